@@ -1,0 +1,4 @@
+Partial Class dsArticulosQuabeRa
+
+
+End Class

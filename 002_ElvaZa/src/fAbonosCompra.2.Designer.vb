@@ -1,0 +1,4 @@
+Partial Class fAbonosCompra
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

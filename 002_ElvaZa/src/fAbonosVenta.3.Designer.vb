@@ -1,0 +1,4 @@
+Partial Class fAbonosVenta
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

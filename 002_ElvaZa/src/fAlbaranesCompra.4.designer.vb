@@ -1,0 +1,4 @@
+Partial Class fAlbaranesCompra
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

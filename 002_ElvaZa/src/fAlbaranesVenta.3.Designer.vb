@@ -1,0 +1,4 @@
+Partial Class fAlbaranesVenta
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class fArticulos
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

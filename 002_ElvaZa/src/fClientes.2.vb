@@ -1,0 +1,4 @@
+Partial Public Class fClientes
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1,0 +1,63 @@
+Partial Class fConfiguracion
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents LabelControl58 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkArticulo5 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtArticulo5 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl53 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkArticulo4 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtArticulo4 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl52 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkArticulo3 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtArticulo3 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl51 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkArticulo2 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtArticulo2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl49 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkArticulo1 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtArticulo1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl48 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ParametrizablesDS1 As EnlaceDatos.ParametrizablesDS
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkProveedor10 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtProveedor10 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl69 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkProveedor9 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtProveedor9 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl70 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkProveedor8 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtProveedor8 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl71 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkProveedor7 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtProveedor7 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl72 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkProveedor6 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtProveedor6 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl73 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkProveedor5 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtProveedor5 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl74 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkProveedor4 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtProveedor4 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl75 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkProveedor3 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtProveedor3 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl76 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkProveedor2 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtProveedor2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl77 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkProveedor1 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtProveedor1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl78 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkClientes10 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtCliente10 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl59 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkClientes9 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtCliente9 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl60 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkClientes8 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtCliente8 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl61 As DevExpress.XtraEditors.LabelControl
+
+End Class

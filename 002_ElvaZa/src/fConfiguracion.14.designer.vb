@@ -1,0 +1,64 @@
+Partial Class fConfiguracion
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents txtFV9 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl96 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkFV8 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtFV8 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl97 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkFV7 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtFV7 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl98 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkFV6 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtFV6 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl99 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkFV5 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtFV5 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl100 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkFV4 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtFV4 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl101 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkFV3 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtFV3 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl102 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkFV2 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtFV2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl103 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkFV1 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtFV1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl104 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkAV10 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtAV10 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl105 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkAV9 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtAV9 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl106 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkAV8 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtAV8 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl107 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkAV7 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtAV7 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl108 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkAV6 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtAV6 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl109 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkAV5 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtAV5 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl110 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkAV4 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtAV4 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl111 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkAV3 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtAV3 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl112 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkAV2 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtAV2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl113 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkAV1 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtAV1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl114 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkOC10 As DevExpress.XtraEditors.CheckEdit
+
+End Class

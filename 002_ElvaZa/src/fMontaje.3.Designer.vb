@@ -1,0 +1,4 @@
+Partial Class fMontaje
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

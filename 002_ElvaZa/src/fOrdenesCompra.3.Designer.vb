@@ -1,0 +1,4 @@
+Partial Class fOrdenesCompra
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class fPedidos
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

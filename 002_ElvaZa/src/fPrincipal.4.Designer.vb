@@ -1,0 +1,49 @@
+Partial Class fPrincipal
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ngCartera As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents nbEfectos As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents miRemesas As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents nbRemesas As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents miBancos As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miCierreEfectos As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents nbCierreEfectos As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents CarteraToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miListadoEfectosPendientes As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ngContabilidad As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents nbExportarPendiente As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents miAbonosVenta As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator18 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator19 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents miAbonosCompra As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miExportacionArticulosTarifas As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTraspasoElnotraSolriRen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miFormasTarifas As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miImportacionArticulosTarifas As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tmrActualizacionTarifas As System.Windows.Forms.Timer
+    Friend WithEvents TPVToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MaestrosToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miCajas As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miVendedores As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator20 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ProcesosToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTPV As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miAgrupacionEfectos As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents nbAgrupacionEfectos As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents miListadoLiquidados As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miCerrarTodoMenosActiva As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miCreacionBDEjemplo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator21 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents LogVersionesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miListadoGeneralVentas As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miListadoGeneralCompras As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExportaciónAContabilidadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExportarPendientesAElnotraContabilidadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExportarPendientesAContaPlusToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents nbExportarElnotra As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents miAlmacenes As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator22 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator23 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents miTraspasoMaterial As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents nbAbonosVentas As DevExpress.XtraNavBar.NavBarItem
+End Class

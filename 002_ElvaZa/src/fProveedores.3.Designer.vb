@@ -1,0 +1,4 @@
+Partial Class fProveedores
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class fProveedores
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

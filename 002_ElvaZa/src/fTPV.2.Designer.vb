@@ -1,0 +1,52 @@
+Partial Class fTPV
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents dgLineas As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gvLineas As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridView2 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents btnCaja As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnArriba As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnAbajo As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnBorrarLinea As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btn1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btn2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btn3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btn6 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btn5 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btn4 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btn9 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btn8 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btn7 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnPunto As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btn00 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btn0 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnTotal As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents btnCliente As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblDireccion As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblNombreComercial As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblIDCliente As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblCIF As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblTelefono1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnHerramientas As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnArticulos As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents lblInput As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtInput As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents bsAlbaranesLineas As System.Windows.Forms.BindingSource
+    Friend WithEvents bsAlbaranes As System.Windows.Forms.BindingSource
+    Friend WithEvents AlbaranesVentaDS1 As EnlaceDatos.AlbaranesVentaDS
+    Friend WithEvents colTempCodigo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDescripcion As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCantidad As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPrecio As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDto As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTempNeto As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnRepetirLinea As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnDescuento As DevExpress.XtraEditors.SimpleButton
+End Class

@@ -1,0 +1,4 @@
+Partial Class fTarifas
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1,0 +1,7 @@
+Partial Public Class EmpresaDS
+    
+    Partial Public Class EmpresasDataTable
+        
+    End Class
+    
+End Class

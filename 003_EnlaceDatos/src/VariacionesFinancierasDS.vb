@@ -1,0 +1,5 @@
+Partial Class VariacionesFinancierasDS
+    Partial Class Variaciones_FinancierasDataTable
+    End Class
+
+End Class
