@@ -1,0 +1,22 @@
+Imports CrystalDecisions.CrystalReports.Engine
+
+''' <summary>
+''' Typed wrapper over the embedded crEfectosImpagados.rpt, opened by Comun.AbrirInformeEfectosImpagados.
+''' The .rpt layout is not in the checkout; its callers name no section, subreport or parameter.
+''' </summary>
+Public Class crEfectosImpagados
+    Inherits ReportClass
+
+    Public Sub New()
+        MyBase.New()
+    End Sub
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "crEfectosImpagados.rpt"
+        End Get
+        Set(ByVal value As String)
+            'Do nothing
+        End Set
+    End Property
+End Class

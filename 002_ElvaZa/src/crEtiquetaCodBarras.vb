@@ -1,0 +1,22 @@
+Imports CrystalDecisions.CrystalReports.Engine
+
+''' <summary>
+''' Typed wrapper over the embedded crEtiquetaCodBarras.rpt, opened by Comun.AbrirInformeEtiquetaCodBarras.
+''' The .rpt layout is not in the checkout; its callers name no section, subreport or parameter.
+''' </summary>
+Public Class crEtiquetaCodBarras
+    Inherits ReportClass
+
+    Public Sub New()
+        MyBase.New()
+    End Sub
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "crEtiquetaCodBarras.rpt"
+        End Get
+        Set(ByVal value As String)
+            'Do nothing
+        End Set
+    End Property
+End Class

@@ -1,0 +1,95 @@
+Imports CrystalDecisions.CrystalReports.Engine
+Imports CrystalDecisions.Shared
+Imports System.ComponentModel
+
+''' <summary>
+''' Typed wrapper over the embedded crMovimientosAlmacen.rpt, opened by Comun.AbrirInformeMovimientosAlmacen.
+''' The .rpt layout is not in the checkout, so the accessors below reach the sections, subreports
+''' and parameters that its callers use by name rather than by position.
+''' </summary>
+Public Class crMovimientosAlmacen
+    Inherits ReportClass
+
+    Public Sub New()
+        MyBase.New()
+    End Sub
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "crMovimientosAlmacen.rpt"
+        End Get
+        Set(ByVal value As String)
+            'Do nothing
+        End Set
+    End Property
+
+    <Browsable(False)> _
+    Public ReadOnly Property Parameter_Codigo() As IParameterField
+        Get
+            Return Me.DataDefinition.ParameterFields("Codigo")
+        End Get
+    End Property
+
+    <Browsable(False)> _
+    Public ReadOnly Property Parameter_Descripcion() As IParameterField
+        Get
+            Return Me.DataDefinition.ParameterFields("Descripcion")
+        End Get
+    End Property
+
+    <Browsable(False)> _
+    Public ReadOnly Property Parameter_Desde() As IParameterField
+        Get
+            Return Me.DataDefinition.ParameterFields("Desde")
+        End Get
+    End Property
+
+    <Browsable(False)> _
+    Public ReadOnly Property Parameter_Hasta() As IParameterField
+        Get
+            Return Me.DataDefinition.ParameterFields("Hasta")
+        End Get
+    End Property
+
+    <Browsable(False)> _
+    Public ReadOnly Property Parameter_TieneDesde() As IParameterField
+        Get
+            Return Me.DataDefinition.ParameterFields("TieneDesde")
+        End Get
+    End Property
+
+    <Browsable(False)> _
+    Public ReadOnly Property Parameter_TieneHasta() As IParameterField
+        Get
+            Return Me.DataDefinition.ParameterFields("TieneHasta")
+        End Get
+    End Property
+
+    <Browsable(False)> _
+    Public ReadOnly Property Parameter_Ubicacion1() As IParameterField
+        Get
+            Return Me.DataDefinition.ParameterFields("Ubicacion1")
+        End Get
+    End Property
+
+    <Browsable(False)> _
+    Public ReadOnly Property Parameter_Ubicacion2() As IParameterField
+        Get
+            Return Me.DataDefinition.ParameterFields("Ubicacion2")
+        End Get
+    End Property
+
+    <Browsable(False)> _
+    Public ReadOnly Property Parameter_Ubicacion3() As IParameterField
+        Get
+            Return Me.DataDefinition.ParameterFields("Ubicacion3")
+        End Get
+    End Property
+
+    <Browsable(False)> _
+    Public ReadOnly Property Parameter_Ubicacion4() As IParameterField
+        Get
+            Return Me.DataDefinition.ParameterFields("Ubicacion4")
+        End Get
+    End Property
+End Class
