@@ -63,7 +63,6 @@ Partial Class fListadoFTP
         Me.bsFTP.AllowNew = False
         Me.bsFTP.DataMember = "Ficheros"
         Me.bsFTP.DataSource = Me.DsFTP1
-        Me.bsFTP.Sort = "FileDateTime DESC"
         '
         'DsFTP1
         '
@@ -129,6 +128,8 @@ Partial Class fListadoFTP
         CType(Me.dgFicheros, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.bsFTP, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DsFTP1, System.ComponentModel.ISupportInitialize).EndInit()
+        ' Sorted here: under Mono the binding source gets its list only once it and the DataSet end their initialization
+        Me.bsFTP.Sort = "FileDateTime DESC"
         Me.ResumeLayout(False)
 
     End Sub
