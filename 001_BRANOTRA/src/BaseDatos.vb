@@ -57,11 +57,15 @@ Public Class BaseDatos
 
         Try
             Try
+                ConsultaDevuelveValor("SELECT COUNT(*) FROM appinfo", TipoValor.Integer, _CadenaConexion)
+            Catch ex As SqlException
+                ' Sin appinfo la base de datos está vacía: se crean sus tablas con el script CreacionBD
+                EjecutaScript(_Scripts.GetString("CreacionBD"), _CadenaConexion)
+            End Try
+            Try
                 VersionBD = New Version(CStr(ConsultaDevuelveValor("SELECT value FROM appinfo WHERE Propiedad='VersionBD'", TipoValor.Texto, _CadenaConexion)))
             Catch ex As Exception
-                ' Sin appinfo la base de datos está vacía: se crean sus tablas con el script CreacionBD
-                ' y después se ejecutan todos los scripts de versión
-                EjecutaScript(_Scripts.GetString("CreacionBD"), _CadenaConexion)
+                ' Sin VersionBD se ejecutan todos los scripts de versión
             End Try
             For Each Recurso As DictionaryEntry In _Scripts.GetResourceSet(Globalization.CultureInfo.InvariantCulture, True, True)
                 If CStr(Recurso.Key).StartsWith("_") Then

@@ -557,6 +557,13 @@ Partial Public Class Comun
     End Function
 
     ''' <summary>
+    ''' Mensaje de texto al usuario, como el MsgBox de Visual Basic (que la importación de Comun oculta).
+    ''' </summary>
+    Public Shared Function MsgBox(ByVal Prompt As Object, Optional ByVal Buttons As MsgBoxStyle = MsgBoxStyle.OkOnly, Optional ByVal Title As Object = Nothing) As MsgBoxResult
+        Return Microsoft.VisualBasic.MsgBox(Prompt, Buttons, Title)
+    End Function
+
+    ''' <summary>
     ''' Devuelve un tooltip detallado de como se ha calculado el precio de la tarifa
     ''' </summary>
     ''' <param name="InfoPrecio">Dataset con la informacion del calculo de precios</param>

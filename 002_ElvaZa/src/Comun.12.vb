@@ -427,4 +427,12 @@ Partial Public Class Comun
 
 #End Region
 
+    ''' <summary>
+    ''' Decimales de la columna Precio (fConfiguracion); el valor es el número que guarda EnlaceDatos.Comun.ActualizaNumDecimales.
+    ''' </summary>
+    Public Enum eDecimales
+        Dos = 2
+        Cuatro = 4
+    End Enum
+
 End Class

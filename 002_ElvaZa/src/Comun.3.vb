@@ -5,10 +5,6 @@ Imports CrystalDecisions.CrystalReports.Engine
 
 
 Partial Public Class Comun
-    ''' <summary>
-    ''' Printer name used by every dot-matrix send in this class.
-    ''' </summary>
-    Public Shared Property ImpMatricial As String
 
     Private Shared Function ImprimePieAlbaranMatricial(ByVal oAlbaranes As EnlaceDatos.AlbaranesVentaDS, ByVal IDAlbaran As Integer, ByVal Lineas As Integer)
         Try
@@ -143,11 +139,6 @@ Partial Public Class Comun
     End Function
 
 #Region "FactVentas"
-    ''' <summary>
-    ''' When false, or when the caller forces it, invoices open as a Crystal report; otherwise they
-    ''' go as plain text to ImpMatricial.
-    ''' </summary>
-    Public Shared Property MatricialFV As Boolean
 
     ''' <summary>
     ''' Wraps the single ID so both entry points share one path.
@@ -190,7 +181,7 @@ Partial Public Class Comun
                     If Not IsNothing(rptFacturas) Then
                         Dim oEfectos As New EnlaceDatos.EfectosDS
                         'Cargamos sólo los efectos por pagar
-                        oEfectos.CargarIDFactura(IDFacturaVentas, EnlaceDatos.TiposEfecto.VentasPagare)
+                        oEfectos.CargarIDFactura(IDFacturaVentas, EnlaceDatos.TiposDocumento.FacturaVenta)
 
                         ConfiguraMargenInforme(rptFacturas)
                         AñadeLogos(rptFacturas, False)
@@ -286,7 +277,7 @@ Partial Public Class Comun
                     If Not IsNothing(rptFacturas) Then
                         Dim oEfectos As New EnlaceDatos.EfectosDS
                         'Cargamos sólo los efectos por pagar
-                        oEfectos.CargarIDFactura(oFacturas.DameIDsCargados, EnlaceDatos.TiposEfecto.VentasPagare)
+                        oEfectos.CargarIDFactura(oFacturas.DameIDsCargados, EnlaceDatos.TiposDocumento.FacturaVenta)
 
                         ConfiguraMargenInforme(rptFacturas)
                         AñadeLogos(rptFacturas, False)

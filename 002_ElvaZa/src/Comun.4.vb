@@ -15,11 +15,6 @@ Partial Public Class Comun
 
 #Region " Impresión Matricial "
 
-    ''' <summary>
-    ''' Every dot-matrix routine here passes this value to Imprimir.SendStringToPrinter. It is
-    ''' shared, so setting it once affects all later printing.
-    ''' </summary>
-    Public Shared Property ImpMatricial() As String
 
     Private Shared Function ImprimePieFacturaMatricial(ByVal oFacturas As FacturasVentaDS, _
                                          ByVal IDFactura As Integer, _

@@ -518,13 +518,13 @@ Partial Public Class Comun
 
             ' Directorio base
             Select Case Norma
-                ' Norma 34 and Norma 34 Euros share the same "34" folder, so their files are
+                ' Both Norma 34 variants (transfer order and cheque) share the same "34" folder, so their files are
                 ' numbered together by RenombraArchivoExistente.
                 Case EnlaceDatos.RemesasDS.Norma.Norma19
                     Directorio = DameRutaInstalacion() & DirectorioRemesas & "19\"
-                Case EnlaceDatos.RemesasDS.Norma._34, EnlaceDatos.RemesasDS.Norma._34Euros
+                Case EnlaceDatos.RemesasDS.Norma.Norma34PorOrdenTransferencia, EnlaceDatos.RemesasDS.Norma.Norma34PorCheque
                     Directorio = DameRutaInstalacion() & DirectorioRemesas & "34\"
-                Case EnlaceDatos.RemesasDS.Norma._58
+                Case EnlaceDatos.RemesasDS.Norma.Norma58
                     Directorio = DameRutaInstalacion() & DirectorioRemesas & "58\"
             End Select
             ' Directorio base

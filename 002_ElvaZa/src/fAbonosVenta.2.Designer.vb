@@ -282,7 +282,7 @@ Partial Class fAbonosVenta
         Me.AlbaranesVentaDS1.EsTPV = False
         Me.AlbaranesVentaDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         Me.AlbaranesVentaDS1.TablaMantenimiento = Me.AlbaranesVentaDS1.Albaranes_Venta
-        Me.AlbaranesVentaDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.ColOrdenacion
+        Me.AlbaranesVentaDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Descendente
         '
         'XtraTabControl1
         '
@@ -1092,7 +1092,7 @@ Partial Class fAbonosVenta
         Me.AgentesDS1.DataSetName = "AgentesDS"
         Me.AgentesDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         Me.AgentesDS1.TablaMantenimiento = Me.AgentesDS1.Agentes
-        Me.AgentesDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Agrupacion
+        Me.AgentesDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Ascendente
         '
         'DxErrorProvider1
         '

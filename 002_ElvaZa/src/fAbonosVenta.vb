@@ -34,7 +34,7 @@ Partial Public Class fAbonosVenta
                 tsbPrevisualizar.Visible = False
             End If
 
-            If DameTaxonomias() Then
+            If EnlaceDatos.Comun.DameTaxonomias() Then
                 tsbTaxonomia.Visible = True
             Else
                 tsbTaxonomia.Visible = False
@@ -151,7 +151,7 @@ Partial Public Class fAbonosVenta
 
                 ' Stock movements are loaded for the same IDs as the credit notes, keeping both
                 ' datasets in step.
-                MovimientosAlmacenDS1.CargarDocumento(TiposMovimiento.Venta, IDAlbaranes)
+                MovimientosAlmacenDS1.CargarDocumento(EstadoAlmacenDS.TipoDocumento.AlbaranVenta, IDAlbaranes)
             End If
         Catch ex As Exception
             Throw ex

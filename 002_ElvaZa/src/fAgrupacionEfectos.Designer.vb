@@ -232,7 +232,7 @@ Partial Class fAgrupacionEfectos
         Me.EfectosDS1.DataSetName = "EfectosDS"
         Me.EfectosDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         Me.EfectosDS1.TablaMantenimiento = Me.EfectosDS1.Efectos
-        Me.EfectosDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.DescripcionAsc
+        Me.EfectosDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Ascendente
         '
         'gvEfectos
         '

@@ -223,7 +223,7 @@ Partial Class fAlbaranadoAutomatico
         Me.AlbaranesVentaDS1.DataSetName = "AlbaranesVentaDS"
         Me.AlbaranesVentaDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         Me.AlbaranesVentaDS1.TablaMantenimiento = Me.AlbaranesVentaDS1.Albaranes_Venta
-        Me.AlbaranesVentaDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Descending
+        Me.AlbaranesVentaDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Descendente
         '
         'gvAlbaranes
         '
@@ -320,7 +320,7 @@ Partial Class fAlbaranadoAutomatico
         Me.PedidosDS1.DataSetName = "PedidosDS"
         Me.PedidosDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         Me.PedidosDS1.TablaMantenimiento = Me.PedidosDS1.Pedidos
-        Me.PedidosDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Descending
+        Me.PedidosDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Descendente
         '
         'GroupBox1
         '

@@ -15,7 +15,7 @@ Partial Public Class fAlbaranesCompra
     ''' </summary>
     Private Sub gvLineas_CellValueChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles gvLineas.CellValueChanged
         Try
-            If bsAlbaranes.Count > 0 AndAlso FacilitarNavegacion Then
+            If bsAlbaranes.Count > 0 AndAlso EnlaceDatos.Comun.FacilitarNavegacion Then
                 If gvLineas.FocusedRowHandle < 0 Then
                     Select Case e.Column.Name
                         Case colTempCodigo.Name

@@ -19,7 +19,7 @@ Partial Public Class fAlbaranesCompra
     Private Sub fAlbaranesCompra_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
-            FormasPagoDS1.CargarTipoEfecto(TipoEfecto.Pagar)
+            FormasPagoDS1.CargarTipoEfecto(EnumTipoEfecto.Proveedor)
 
             'Controles según parámetros:
             CargaMaxLengths()
@@ -30,14 +30,14 @@ Partial Public Class fAlbaranesCompra
             btnBusquedaCompleta.ToolTip = "Pulse aquí para buscar sobre todo el histórico, sin límite de meses."
 
             ' The full-history button makes sense only when normal searches are limited by months.
-            If Comun.DameNumMesesLimite > 0 Then
+            If EnlaceDatos.Comun.DameNumMesesLimite > 0 Then
                 btnBusquedaCompleta.Visible = True
             Else
                 btnBusquedaCompleta.Visible = False
             End If
 
             'Taxonomías
-            If Comun.DameTaxonomias Then
+            If EnlaceDatos.Comun.DameTaxonomias Then
                 tsbTaxonomia.Visible = True
             Else
                 tsbTaxonomia.Visible = False
@@ -114,11 +114,11 @@ Partial Public Class fAlbaranesCompra
             ' The Abono column is dropped from the columns the lookup shows.
             AlbaranesCompraDS.ColumnasMantenimiento.Remove(AlbaranesCompraDS.Albaranes_Compra.AbonoColumn.ColumnName)
 
-            NumMeses = Comun.DameNumMesesLimite()
+            NumMeses = EnlaceDatos.Comun.DameNumMesesLimite()
             ' With a positive month limit, the lookup is restricted to rows with Abono=0 and
             ' FechaAlta on or after the limit date. Zero or less loads the whole history.
             If NumMeses > 0 Then
-                AlbaranesCompraDS.CargarMantenimiento("Albaranes_Compra.Abono=0 AND Albaranes_Compra.FechaAlta >= '" & Comun.DameFechaLimiteBusquedas(NumMeses) & "'", (False))
+                AlbaranesCompraDS.CargarMantenimiento("Albaranes_Compra.Abono=0 AND Albaranes_Compra.FechaAlta >= '" & EnlaceDatos.Comun.DameFechaLimiteBusquedas(NumMeses) & "'", (False))
             Else
                 AlbaranesCompraDS.CargarMantenimiento(False)
             End If
@@ -188,7 +188,7 @@ Partial Public Class fAlbaranesCompra
             ' An empty selection leaves the current data untouched.
             If IDAlbaranes.Count > 0 Then
                 Me.AlbaranesCompraDS1.Cargar(IDAlbaranes)
-                Me.MovimientosAlmacenDS1.CargarDocumento(TipoDocAlmacen.Pedidos, IDAlbaranes)
+                Me.MovimientosAlmacenDS1.CargarDocumento(EstadoAlmacenDS.TipoDocumento.AlbaranCompra, IDAlbaranes)
             End If
         Catch ex As Exception
             Throw ex
@@ -282,7 +282,7 @@ Partial Public Class fAlbaranesCompra
                 ' written.
                 If AlbaranesCompraDS1.Guardar <> -1 Then
                     ActualizaCambiosPantalla()
-                    MovimientosAlmacenDS1.CargarDocumento(TipoDocAlmacen.Pedidos, AlbaranesCompraDS1.DameIDsCargados)
+                    MovimientosAlmacenDS1.CargarDocumento(EstadoAlmacenDS.TipoDocumento.AlbaranCompra, AlbaranesCompraDS1.DameIDsCargados)
                     MsgBox("Grabación Realizada Correctamente.", MsgBoxStyle.OkOnly, Me.Text)
                     Return True
                 Else
@@ -452,7 +452,7 @@ Partial Public Class fAlbaranesCompra
         Try
             ' Only 2 or 4 decimals change the price format, and any other value keeps the designer
             ' format. For example, 12.5 shows as 12.50 or 12.5000.
-            Select Case Comun.DameNumDecimales
+            Select Case EnlaceDatos.Comun.DameNumDecimales
                 Case 2
                     coltxtPrecio.DisplayFormat.FormatType = FormatType.Numeric
                     coltxtPrecio.DisplayFormat.FormatString = "0.00"
@@ -474,10 +474,10 @@ Partial Public Class fAlbaranesCompra
     Private Sub CargaNombreUbicaciones()
         Try
             ' Location column captions come from configuration, not from the designer.
-            colMovUbicacion1.Caption = Comun.DameUbicacion1
-            colMovUbicacion2.Caption = Comun.DameUbicacion2
-            colMovUbicacion3.Caption = Comun.DameUbicacion3
-            colMovUbicacion4.Caption = Comun.DameUbicacion4
+            colMovUbicacion1.Caption = EnlaceDatos.Comun.DameUbicacion1
+            colMovUbicacion2.Caption = EnlaceDatos.Comun.DameUbicacion2
+            colMovUbicacion3.Caption = EnlaceDatos.Comun.DameUbicacion3
+            colMovUbicacion4.Caption = EnlaceDatos.Comun.DameUbicacion4
 
 
         Catch ex As Exception

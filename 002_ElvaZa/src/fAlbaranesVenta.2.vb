@@ -167,7 +167,7 @@ Partial Public Class fAlbaranesVenta
                 AlbaranesVentaDS1.Cargar(IDAlbaranes)
                 ' Warehouse movements are loaded for the same IDs as the notes, so both datasets
                 ' describe the same set of notes.
-                MovimientosAlmacenDS1.CargarDocumento(ElnotraEnumeraciones.Modulo.AlbaranVenta, IDAlbaranes)
+                MovimientosAlmacenDS1.CargarDocumento(EstadoAlmacenDS.TipoDocumento.AlbaranVenta, IDAlbaranes)
             End If
         Catch ex As Exception
             Throw ex
@@ -254,7 +254,7 @@ Partial Public Class fAlbaranesVenta
                     ActualizaCambiosPantalla()
                     ' Movements are reloaded for every loaded note after a save, because the notes
                     ' are saved together with their warehouse movements.
-                    MovimientosAlmacenDS1.CargarDocumento(ElnotraEnumeraciones.Modulo.AlbaranVenta, AlbaranesVentaDS1.DameIDsCargados)
+                    MovimientosAlmacenDS1.CargarDocumento(EstadoAlmacenDS.TipoDocumento.AlbaranVenta, AlbaranesVentaDS1.DameIDsCargados)
                     MsgBox("Grabación Realizada Correctamente.", MsgBoxStyle.OkOnly, Me.Text)
                     Return True
                 Else

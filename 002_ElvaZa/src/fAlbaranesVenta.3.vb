@@ -336,9 +336,9 @@ Partial Public Class fAlbaranesVenta
                                                 ' The tariff is evaluated for today's date and the
                                                 ' line's current quantity, then shown next to the
                                                 ' line's own price.
-                                                e.Info.SuperTip = Comun.DameToolTipoPrecio(Tarifas.DamePrecio(enumTipoCliente.Cliente, ClienteID, ArticuloID, Date.Today, gvLineas.GetDataRow(Info.RowHandle).Item(AlbaranesVentaDS1.Albaranes_Venta_Lineas.CantidadColumn.ColumnName)), gvLineas.GetDataRow(Info.RowHandle).Item(AlbaranesVentaDS1.Albaranes_Venta_Lineas.PrecioColumn.ColumnName))
+                                                e.Info.SuperTip = Comun.DameToolTipoPrecio(Tarifas.DamePrecio(TarifasDS.TiposTarifa.CLIENTE, ClienteID, ArticuloID, Date.Today, gvLineas.GetDataRow(Info.RowHandle).Item(AlbaranesVentaDS1.Albaranes_Venta_Lineas.CantidadColumn.ColumnName)), gvLineas.GetDataRow(Info.RowHandle).Item(AlbaranesVentaDS1.Albaranes_Venta_Lineas.PrecioColumn.ColumnName))
                                             ElseIf Info.Column.Name = colDto.Name Then
-                                                e.Info.SuperTip = Comun.DameToolTipDto(Tarifas.DamePrecio(enumTipoCliente.Cliente, ClienteID, ArticuloID, Date.Today, gvLineas.GetDataRow(Info.RowHandle).Item(AlbaranesVentaDS1.Albaranes_Venta_Lineas.CantidadColumn.ColumnName)), gvLineas.GetDataRow(Info.RowHandle).Item(AlbaranesVentaDS1.Albaranes_Venta_Lineas.DtoColumn.ColumnName))
+                                                e.Info.SuperTip = Comun.DameToolTipDto(Tarifas.DamePrecio(TarifasDS.TiposTarifa.CLIENTE, ClienteID, ArticuloID, Date.Today, gvLineas.GetDataRow(Info.RowHandle).Item(AlbaranesVentaDS1.Albaranes_Venta_Lineas.CantidadColumn.ColumnName)), gvLineas.GetDataRow(Info.RowHandle).Item(AlbaranesVentaDS1.Albaranes_Venta_Lineas.DtoColumn.ColumnName))
                                             End If
 
                                             e.Info.ImmediateToolTip = True

@@ -1249,7 +1249,7 @@ Partial Class fArticulos
         '
         Me.EstadoAlmacenDS1.CampoCabecera = ""
         Me.EstadoAlmacenDS1.DataSetName = "EstadoAlmacenDS"
-        Me.EstadoAlmacenDS1.EntradaSalida = EnlaceDatos.EstadoAlmacenDS.TipoMovimiento.Salida
+        Me.EstadoAlmacenDS1.EntradaSalida = EnlaceDatos.EstadoAlmacenDS.TipoMovimiento.SalidaMaterial
         Me.EstadoAlmacenDS1.IDAlmacen = 0
         Me.EstadoAlmacenDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         '

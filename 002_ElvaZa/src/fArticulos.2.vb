@@ -79,10 +79,10 @@ Partial Public Class fArticulos
             Dim Ubicac3 As String
             Dim Ubicac4 As String
 
-            Ubicac1 = Comun.DameUbicacion1()
-            Ubicac2 = Comun.DameUbicacion2()
-            Ubicac3 = Comun.DameUbicacion3()
-            Ubicac4 = Comun.DameUbicacion4()
+            Ubicac1 = EnlaceDatos.Comun.DameUbicacion1()
+            Ubicac2 = EnlaceDatos.Comun.DameUbicacion2()
+            Ubicac3 = EnlaceDatos.Comun.DameUbicacion3()
+            Ubicac4 = EnlaceDatos.Comun.DameUbicacion4()
 
             colUbicacion1.Caption = Ubicac1
             colUbicacion2.Caption = Ubicac2

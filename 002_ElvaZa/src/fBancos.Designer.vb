@@ -147,7 +147,7 @@ Partial Class fBancos
         Me.BancosDS1.DataSetName = "BancosDS"
         Me.BancosDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         Me.BancosDS1.TablaMantenimiento = Me.BancosDS1.Bancos
-        Me.BancosDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.ASC
+        Me.BancosDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Ascendente
         '
         'LabelControl7
         '

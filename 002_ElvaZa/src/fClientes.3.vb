@@ -38,7 +38,7 @@ Partial Public Class fClientes
         End Try
     End Sub
 
-    Private Sub fClientes_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub fClientes_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
             ' Pending editor and grid values are pushed into the datasets first, so a value still
             ' being typed counts as a change.

@@ -162,7 +162,7 @@ Partial Public Class fClientes
             Throw ex
         End Try
     End Sub
-    Private Sub fClientes_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub fClientes_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             ' With a single logo there is nothing to choose, so the selector is hidden.
             If LogosEmpresasDS.DameNumLogos = 1 Then
@@ -451,7 +451,7 @@ Partial Public Class fClientes
                 Dim Numero As String = Trim(txtCtaBancaria.Text)
                 Numero = EliminaCaracteresRaros(Numero)
 
-                If DigitoControl(Numero) Then
+                If BRANOTRA.Comun.DigitoControl(Numero) Then
                     ' Compared against the untrimmed text, so trimming spaces alone also counts as
                     ' a correction. EndEdit commits the cleaned value to the row.
                     If Numero <> txtCtaBancaria.Text Then
@@ -470,7 +470,7 @@ Partial Public Class fClientes
         End Try
     End Sub
 
-    Private Sub linkEmail_OpenLink(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs)
+    Private Sub linkEmail_OpenLink(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles linkEmail.OpenLink
         Try
             'validamos que hay un email a enviar
             If txtEMail.Text <> String.Empty Then

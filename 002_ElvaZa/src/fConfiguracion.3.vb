@@ -14,7 +14,7 @@ Partial Public Class fConfiguracion
     ''' CargaConfiguracion and returns to the first page. Steps run in order inside one Try, so a
     ''' failure at any step leaves every later control unfilled.
     ''' </summary>
-    Private Sub fConfiguracion_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub fConfiguracion_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         Try
 

@@ -560,7 +560,7 @@ Partial Class fConfiguracion
         Me.BancosDS1.DataSetName = "BancosDS"
         Me.BancosDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         Me.BancosDS1.TablaMantenimiento = Me.BancosDS1.Bancos
-        Me.BancosDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Ninguno
+        Me.BancosDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Ninguna
         '
         'xtcConfiguracion
         '

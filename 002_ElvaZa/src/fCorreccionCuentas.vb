@@ -100,7 +100,7 @@ Public Class fCorreccionCuentas
                 If Not drC.IsRazonSocialNull Then RazonSocial = drC.RazonSocial
 
                 If Not drC.IsCuentaBancariaNull Then
-                    Dim CuentaBanco As String = Comun.EliminaCaracteresRaros(drC.CuentaBancaria)
+                    Dim CuentaBanco As String = EnlaceDatos.Comun.EliminaCaracteresRaros(drC.CuentaBancaria)
 
                     ' A change is logged only when the stored value was not blank. A value that
                     ' was blank or only spaces is rewritten without a log line.
@@ -116,7 +116,7 @@ Public Class fCorreccionCuentas
                 End If
 
                 If Not drC.IsIBANNull Then
-                    Dim Iban As String = Comun.EliminaCaracteresRaros(drC.IBAN)
+                    Dim Iban As String = EnlaceDatos.Comun.EliminaCaracteresRaros(drC.IBAN)
 
                     If Iban <> drC.IBAN And Trim(drC.IBAN) <> String.Empty Then
                         AñadeLineaLog("Modificado el IBAN del Cliente " & RazonSocial & " de " & drC.IBAN & " a " & Iban)
@@ -128,7 +128,7 @@ Public Class fCorreccionCuentas
                 End If
 
                 If Not drC.IsSWIFTNull Then
-                    Dim Swift As String = Comun.EliminaCaracteresRaros(drC.SWIFT)
+                    Dim Swift As String = EnlaceDatos.Comun.EliminaCaracteresRaros(drC.SWIFT)
 
                     If Swift <> drC.SWIFT And Trim(drC.SWIFT) <> String.Empty Then
                         AñadeLineaLog("Modificado el SWIFT del Cliente " & RazonSocial & " de " & drC.SWIFT & " a " & Swift)
@@ -152,7 +152,7 @@ Public Class fCorreccionCuentas
                     If drC.SWIFT = String.Empty Then
                         ' SWIFT is set only when DameBIC returns something non-blank. Otherwise
                         ' the field stays empty and the log asks the user to check with the bank.
-                        Dim BIC As String = Comun.DameBIC(drC.CuentaBancaria)
+                        Dim BIC As String = EnlaceDatos.Comun.DameBIC(drC.CuentaBancaria)
                         If Trim(BIC) <> String.Empty Then
                             AñadeLineaLog("Añadido el SWIFT del Cliente " & RazonSocial & " SWIFT: " & BIC)
                             drC.SWIFT = BIC
@@ -198,7 +198,7 @@ Public Class fCorreccionCuentas
                 If Not drP.IsNombreComercialNull Then NombreComercial = drP.NombreComercial
 
                 If Not drP.IsCuentaBancariaNull Then
-                    Dim CuentaBanco As String = Comun.EliminaCaracteresRaros(drP.CuentaBancaria)
+                    Dim CuentaBanco As String = EnlaceDatos.Comun.EliminaCaracteresRaros(drP.CuentaBancaria)
 
                     If CuentaBanco <> drP.CuentaBancaria And Trim(drP.CuentaBancaria) <> String.Empty Then
                         AñadeLineaLog("Modificada la cuenta del Proveedor " & NombreComercial & " de " & drP.CuentaBancaria & " a " & CuentaBanco)
@@ -210,7 +210,7 @@ Public Class fCorreccionCuentas
                 End If
 
                 If Not drP.IsIBANNull Then
-                    Dim Iban As String = Comun.EliminaCaracteresRaros(drP.IBAN)
+                    Dim Iban As String = EnlaceDatos.Comun.EliminaCaracteresRaros(drP.IBAN)
 
                     If Iban <> drP.IBAN And Trim(drP.IBAN) <> String.Empty Then
                         AñadeLineaLog("Modificado el IBAN del Proveedor " & NombreComercial & " de " & drP.IBAN & " a " & Iban)
@@ -222,7 +222,7 @@ Public Class fCorreccionCuentas
                 End If
 
                 If Not drP.IsSWIFTNull Then
-                    Dim Swift As String = Comun.EliminaCaracteresRaros(drP.SWIFT)
+                    Dim Swift As String = EnlaceDatos.Comun.EliminaCaracteresRaros(drP.SWIFT)
 
                     If Swift <> drP.SWIFT And Trim(drP.SWIFT) <> String.Empty Then
                         AñadeLineaLog("Modificado el SWIFT del Proveedor " & NombreComercial & " de " & drP.SWIFT & " a " & Swift)
@@ -241,7 +241,7 @@ Public Class fCorreccionCuentas
                     End If
 
                     If drP.SWIFT = String.Empty Then
-                        Dim BIC As String = Comun.DameBIC(drP.CuentaBancaria)
+                        Dim BIC As String = EnlaceDatos.Comun.DameBIC(drP.CuentaBancaria)
                         If Trim(BIC) <> String.Empty Then
                             AñadeLineaLog("Añadido el SWIFT del Proveedor " & NombreComercial & " SWIFT: " & BIC)
                             drP.SWIFT = BIC
@@ -284,7 +284,7 @@ Public Class fCorreccionCuentas
                 If Not drB.IsNombreNull Then Nombre = drB.Nombre
 
                 If Not drB.IsCuentaBancariaNull Then
-                    Dim CuentaBanco As String = Comun.EliminaCaracteresRaros(drB.CuentaBancaria)
+                    Dim CuentaBanco As String = EnlaceDatos.Comun.EliminaCaracteresRaros(drB.CuentaBancaria)
 
                     If CuentaBanco <> drB.CuentaBancaria And Trim(drB.CuentaBancaria) <> String.Empty Then
                         AñadeLineaLog("Modificada la cuenta del Banco " & Nombre & " de " & drB.CuentaBancaria & " a " & CuentaBanco)
@@ -296,7 +296,7 @@ Public Class fCorreccionCuentas
                 End If
 
                 If Not drB.IsIBANNull Then
-                    Dim Iban As String = Comun.EliminaCaracteresRaros(drB.IBAN)
+                    Dim Iban As String = EnlaceDatos.Comun.EliminaCaracteresRaros(drB.IBAN)
 
                     If Iban <> drB.IBAN And Trim(drB.IBAN) <> String.Empty Then
                         AñadeLineaLog("Modificado el IBAN del Banco " & Nombre & " de " & drB.IBAN & " a " & Iban)

@@ -42,17 +42,17 @@ Public Class fCreacionArchivoRemesa
             If _IDTipoEfecto = 1 Then
                 'RECIBOS
                 If Me.rbNorma.EditValue = 19 Then
-                    _Resultado = EnlaceDatos.RemesasDS.Norma.RemesaRecibos19
+                    _Resultado = EnlaceDatos.RemesasDS.Norma.Norma19
                 ElseIf Me.rbNorma.EditValue = 58 Then
-                    _Resultado = EnlaceDatos.RemesasDS.Norma.RemesaRecibos58
+                    _Resultado = EnlaceDatos.RemesasDS.Norma.Norma58
                 End If
             Else
                 'EFECTOS
                 If Me.rbChequeBancario.EditValue = True Then
-                    _Resultado = EnlaceDatos.RemesasDS.Norma.RemesaEfectos34
+                    _Resultado = EnlaceDatos.RemesasDS.Norma.Norma34PorCheque
                 Else
                     ' Any value other than True, including Nothing, selects transfer order.
-                    _Resultado = EnlaceDatos.RemesasDS.Norma.RemesaEfectos32
+                    _Resultado = EnlaceDatos.RemesasDS.Norma.Norma34PorOrdenTransferencia
                 End If
             End If
             Me.DialogResult = Windows.Forms.DialogResult.OK

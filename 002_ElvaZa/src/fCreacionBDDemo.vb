@@ -331,7 +331,7 @@ Public Class fCreacionBDDemo
                 ' day 15 and day 30. Porcentaje1Vto 50 puts half on the first one.
                 .DiasEntreVto = 15
                 .DiasPrimerVto = 15
-                .FormaEfectoID = EnlaceDatos.EnumFormasPago.Giro
+                .FormaEfectoID = EnlaceDatos.FormasPagoDS.EnumFormasPagoEfectos.Giros
                 .NumeroEfectos = 2
                 .Porcentaje1Vto = 50
                 .TipoEfectoID = EnlaceDatos.EnumTipoEfecto.Cliente
@@ -344,7 +344,7 @@ Public Class fCreacionBDDemo
                 ' These settings give effects at day 30 and day 60, with 50 on the first one.
                 .DiasEntreVto = 30
                 .DiasPrimerVto = 30
-                .FormaEfectoID = EnlaceDatos.EnumFormasPago.Giro
+                .FormaEfectoID = EnlaceDatos.FormasPagoDS.EnumFormasPagoEfectos.Giros
                 .NumeroEfectos = 2
                 .Porcentaje1Vto = 50
                 .TipoEfectoID = EnlaceDatos.EnumTipoEfecto.Cliente
@@ -356,7 +356,7 @@ Public Class fCreacionBDDemo
                 .ACartera = True
                 .DiasEntreVto = 30
                 .DiasPrimerVto = 30
-                .FormaEfectoID = EnlaceDatos.EnumFormasPago.Giro
+                .FormaEfectoID = EnlaceDatos.FormasPagoDS.EnumFormasPagoEfectos.Giros
                 ' These settings give three effects at day 30, day 60 and day 90. Porcentaje1Vto
                 ' is 33 for the first one.
                 .NumeroEfectos = 3
@@ -370,7 +370,7 @@ Public Class fCreacionBDDemo
                 ' all 100 falls on that one effect.
                 .Descripcion = "Cheque"
                 .ACartera = True
-                .FormaEfectoID = EnlaceDatos.EnumFormasPago.Cheque
+                .FormaEfectoID = EnlaceDatos.FormasPagoDS.EnumFormasPagoEfectos.Cheque
                 .NumeroEfectos = 1
                 .Porcentaje1Vto = 100
                 .TipoEfectoID = EnlaceDatos.EnumTipoEfecto.Cliente

@@ -116,7 +116,7 @@ Partial Class fDocumentosTraspaso
         Me.DocumentosTraspasoDS1.DataSetName = "DocumentosTraspasoDS"
         Me.DocumentosTraspasoDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         Me.DocumentosTraspasoDS1.TablaMantenimiento = Me.DocumentosTraspasoDS1.Traspasos
-        Me.DocumentosTraspasoDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.ASC
+        Me.DocumentosTraspasoDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Ascendente
         '
         'linkTraspaso
         '

@@ -758,7 +758,7 @@ Partial Class fEmpresas
         Me.FormasTarifasDS1.DataSetName = "FormasTarifasDS"
         Me.FormasTarifasDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         Me.FormasTarifasDS1.TablaMantenimiento = Me.FormasTarifasDS1.Formas_Tarifas
-        Me.FormasTarifasDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.None
+        Me.FormasTarifasDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Ninguna
         '
         'LabelControl24
         '

@@ -125,7 +125,7 @@ Partial Class fEntradaPorTaxonomia
         Me.ArticulosDS1.DataSetName = "ArticulosDS"
         Me.ArticulosDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         Me.ArticulosDS1.TablaMantenimiento = Me.ArticulosDS1.Articulos
-        Me.ArticulosDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Foco
+        Me.ArticulosDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Ascendente
         '
         'gvArticulos
         '

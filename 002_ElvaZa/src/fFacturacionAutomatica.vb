@@ -9,7 +9,7 @@ Public Class fFacturacionAutomatica
 
     Private Sub fFacturacionAutomatica_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            FormasPagoDS1.CargarTipoEfecto(FormasPagoDS.TiposEfecto.Recibo)
+            FormasPagoDS1.CargarTipoEfecto(EnumTipoEfecto.Cliente)
             AlbaranesVentaDS1.CargarNoFacturados()
             cboFormasPago.EditValue = FormasPagoDS.DameFormaPagoClientesSistema()
             dtFechaFactura.EditValue = Date.Today

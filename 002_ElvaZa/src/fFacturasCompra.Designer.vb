@@ -300,7 +300,7 @@ Partial Class fFacturasCompra
         Me.AlbaranesCompraDS1.DataSetName = "AlbaranesCompraDS"
         Me.AlbaranesCompraDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         Me.AlbaranesCompraDS1.TablaMantenimiento = Me.AlbaranesCompraDS1.Albaranes_Compra
-        Me.AlbaranesCompraDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.ASC
+        Me.AlbaranesCompraDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Ascendente
         '
         'gvAlbaranes
         '
@@ -462,7 +462,7 @@ Partial Class fFacturasCompra
         Me.FacturasCompraDS1.DataSetName = "FacturasCompraDS"
         Me.FacturasCompraDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         Me.FacturasCompraDS1.TablaMantenimiento = Me.FacturasCompraDS1.Facturas_Compra
-        Me.FacturasCompraDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.ASC
+        Me.FacturasCompraDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Ascendente
         '
         'xtcFC
         '

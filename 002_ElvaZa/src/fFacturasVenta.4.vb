@@ -232,88 +232,88 @@ Partial Public Class fFacturasVenta
             Dim tab As New EnlaceDatos.ParametrizablesDS
             tab.Cargar()
 
-            If tab.TieneParametrizables(EnlaceDatos.Parametrizables.FacturasVenta) Then
+            If tab.TieneParametrizables(EnlaceDatos.ParametrizablesDS.Tipo.FacturaVenta) Then
 
                 ' Tiene parametrizables, disponibilitamos la pagina
                 Me.tpParametrizables.PageVisible = True
 
                 ' Entra por cada parametrizable configurando segun los valores
-                If tab.DameActivo(EnlaceDatos.Parametrizables.FacturasVenta, 1) Then
+                If tab.DameActivo(EnlaceDatos.ParametrizablesDS.Tipo.FacturaVenta, 1) Then
                     Me.lblParam1.Visible = True
                     Me.txtParam1.Visible = True
-                    Me.lblParam1.Text = tab.DameTexto(EnlaceDatos.Parametrizables.FacturasVenta, 1)
+                    Me.lblParam1.Text = tab.DameTexto(EnlaceDatos.ParametrizablesDS.Tipo.FacturaVenta, 1)
                 Else
                     Me.lblParam1.Visible = False
                     Me.txtParam1.Visible = False
                 End If
 
-                If tab.DameActivo(EnlaceDatos.Parametrizables.FacturasVenta, 2) Then
+                If tab.DameActivo(EnlaceDatos.ParametrizablesDS.Tipo.FacturaVenta, 2) Then
                     Me.lblParam2.Visible = True
                     Me.txtParam2.Visible = True
-                    Me.lblParam2.Text = tab.DameTexto(EnlaceDatos.Parametrizables.FacturasVenta, 2)
+                    Me.lblParam2.Text = tab.DameTexto(EnlaceDatos.ParametrizablesDS.Tipo.FacturaVenta, 2)
                 Else
                     Me.lblParam2.Visible = False
                     Me.txtParam2.Visible = False
                 End If
 
-                If tab.DameActivo(EnlaceDatos.Parametrizables.FacturasVenta, 3) Then
+                If tab.DameActivo(EnlaceDatos.ParametrizablesDS.Tipo.FacturaVenta, 3) Then
                     Me.lblParam3.Visible = True
                     Me.txtParam3.Visible = True
-                    Me.lblParam3.Text = tab.DameTexto(EnlaceDatos.Parametrizables.FacturasVenta, 3)
+                    Me.lblParam3.Text = tab.DameTexto(EnlaceDatos.ParametrizablesDS.Tipo.FacturaVenta, 3)
                 Else
                     Me.lblParam3.Visible = False
                     Me.txtParam3.Visible = False
                 End If
 
-                If tab.DameActivo(EnlaceDatos.Parametrizables.FacturasVenta, 4) Then
+                If tab.DameActivo(EnlaceDatos.ParametrizablesDS.Tipo.FacturaVenta, 4) Then
                     Me.lblParam4.Visible = True
                     Me.txtParam4.Visible = True
-                    Me.lblParam4.Text = tab.DameTexto(EnlaceDatos.Parametrizables.FacturasVenta, 4)
+                    Me.lblParam4.Text = tab.DameTexto(EnlaceDatos.ParametrizablesDS.Tipo.FacturaVenta, 4)
                 Else
                     Me.lblParam4.Visible = False
                     Me.txtParam4.Visible = False
                 End If
 
-                If tab.DameActivo(EnlaceDatos.Parametrizables.FacturasVenta, 5) Then
+                If tab.DameActivo(EnlaceDatos.ParametrizablesDS.Tipo.FacturaVenta, 5) Then
                     Me.lblParam5.Visible = True
                     Me.txtParam5.Visible = True
-                    Me.lblParam5.Text = tab.DameTexto(EnlaceDatos.Parametrizables.FacturasVenta, 5)
+                    Me.lblParam5.Text = tab.DameTexto(EnlaceDatos.ParametrizablesDS.Tipo.FacturaVenta, 5)
                 Else
                     Me.lblParam5.Visible = False
                     Me.txtParam5.Visible = False
                 End If
 
-                If tab.DameActivo(EnlaceDatos.Parametrizables.FacturasVenta, 6) Then
+                If tab.DameActivo(EnlaceDatos.ParametrizablesDS.Tipo.FacturaVenta, 6) Then
                     Me.lblParam6.Visible = True
                     Me.txtParam6.Visible = True
-                    Me.lblParam6.Text = tab.DameTexto(EnlaceDatos.Parametrizables.FacturasVenta, 6)
+                    Me.lblParam6.Text = tab.DameTexto(EnlaceDatos.ParametrizablesDS.Tipo.FacturaVenta, 6)
                 Else
                     Me.lblParam6.Visible = False
                     Me.txtParam6.Visible = False
                 End If
 
-                If tab.DameActivo(EnlaceDatos.Parametrizables.FacturasVenta, 7) Then
+                If tab.DameActivo(EnlaceDatos.ParametrizablesDS.Tipo.FacturaVenta, 7) Then
                     Me.lblParam7.Visible = True
                     Me.txtParam7.Visible = True
-                    Me.lblParam7.Text = tab.DameTexto(EnlaceDatos.Parametrizables.FacturasVenta, 7)
+                    Me.lblParam7.Text = tab.DameTexto(EnlaceDatos.ParametrizablesDS.Tipo.FacturaVenta, 7)
                 Else
                     Me.lblParam7.Visible = False
                     Me.txtParam7.Visible = False
                 End If
 
-                If tab.DameActivo(EnlaceDatos.Parametrizables.FacturasVenta, 8) Then
+                If tab.DameActivo(EnlaceDatos.ParametrizablesDS.Tipo.FacturaVenta, 8) Then
                     Me.lblParam8.Visible = True
                     Me.txtParam8.Visible = True
-                    Me.lblParam8.Text = tab.DameTexto(EnlaceDatos.Parametrizables.FacturasVenta, 8)
+                    Me.lblParam8.Text = tab.DameTexto(EnlaceDatos.ParametrizablesDS.Tipo.FacturaVenta, 8)
                 Else
                     Me.lblParam8.Visible = False
                     Me.txtParam8.Visible = False
                 End If
 
-                If tab.DameActivo(EnlaceDatos.Parametrizables.FacturasVenta, 9) Then
+                If tab.DameActivo(EnlaceDatos.ParametrizablesDS.Tipo.FacturaVenta, 9) Then
                     Me.lblParam9.Visible = True
                     Me.txtParam9.Visible = True
-                    Me.lblParam9.Text = tab.DameTexto(EnlaceDatos.Parametrizables.FacturasVenta, 9)
+                    Me.lblParam9.Text = tab.DameTexto(EnlaceDatos.ParametrizablesDS.Tipo.FacturaVenta, 9)
                 Else
                     Me.lblParam9.Visible = False
                     Me.txtParam9.Visible = False

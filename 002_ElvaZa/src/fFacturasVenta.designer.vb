@@ -299,7 +299,7 @@ Partial Class fFacturasVenta
         Me.AlbaranesVentaDS1.EsTPV = False
         Me.AlbaranesVentaDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         Me.AlbaranesVentaDS1.TablaMantenimiento = Me.AlbaranesVentaDS1.Albaranes_Venta
-        Me.AlbaranesVentaDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.DESC
+        Me.AlbaranesVentaDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Descendente
         '
         'gvAlbaranes
         '
@@ -489,7 +489,7 @@ Partial Class fFacturasVenta
         Me.FacturasVentaDS1.DataSetName = "FacturasVentaDS"
         Me.FacturasVentaDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         Me.FacturasVentaDS1.TablaMantenimiento = Me.FacturasVentaDS1.Facturas_Venta
-        Me.FacturasVentaDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.DESC
+        Me.FacturasVentaDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Descendente
         '
         'linkClienteID
         '
@@ -542,7 +542,7 @@ Partial Class fFacturasVenta
         Me.AgentesDS1.DataSetName = "AgentesDS"
         Me.AgentesDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         Me.AgentesDS1.TablaMantenimiento = Me.AgentesDS1.Agentes
-        Me.AgentesDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.ASC
+        Me.AgentesDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Ascendente
         '
         'LabelControl7
         '

@@ -131,7 +131,7 @@ Partial Class fFamilias
         Me.FamiliasDS1.DataSetName = "FamiliasDS"
         Me.FamiliasDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         Me.FamiliasDS1.TablaMantenimiento = Me.FamiliasDS1.SubFamilias
-        Me.FamiliasDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.TextBoxValue
+        Me.FamiliasDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Ascendente
         '
         'gvFamilias
         '

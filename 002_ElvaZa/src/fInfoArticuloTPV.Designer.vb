@@ -472,7 +472,7 @@ Partial Class fInfoArticuloTPV
         '
         Me.EstadoAlmacenDS1.CampoCabecera = ""
         Me.EstadoAlmacenDS1.DataSetName = "EstadoAlmacenDS"
-        Me.EstadoAlmacenDS1.EntradaSalida = EnlaceDatos.EstadoAlmacenDS.TipoMovimiento.Todos
+        Me.EstadoAlmacenDS1.EntradaSalida = EnlaceDatos.EstadoAlmacenDS.TipoMovimiento.Indefinido
         Me.EstadoAlmacenDS1.IDAlmacen = CType(0, Long)
         Me.EstadoAlmacenDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         '

@@ -21,7 +21,7 @@ Public Class fInfoArticuloTPV
         'Precios
         Dim DsTar As New TarifasDS
         'Venta
-        Dim PrecioVenta As EnlaceDatos.TarifasDS.InfoPrecio = DsTar.DamePrecio(EnlaceDatos.TarifasDS.TipoTarifa.Venta, _
+        Dim PrecioVenta As EnlaceDatos.TarifasDS.InfoPrecio = DsTar.DamePrecio(EnlaceDatos.TarifasDS.TiposTarifa.Venta, _
                                                                                     IDCliente, _
                                                                                     IDArticulo, _
                                                                                     Date.Today, _
@@ -31,7 +31,7 @@ Public Class fInfoArticuloTPV
         Me.txtDtoVenta.Text = PrecioVenta.Dto & " %"
 
         'Compra
-        Dim PrecioCompra As EnlaceDatos.TarifasDS.InfoPrecio = DsTar.DamePrecio(EnlaceDatos.TarifasDS.TipoTarifa.Compra, _
+        Dim PrecioCompra As EnlaceDatos.TarifasDS.InfoPrecio = DsTar.DamePrecio(EnlaceDatos.TarifasDS.TiposTarifa.Compra, _
                                                                                     -1, _
                                                                                     IDArticulo, _
                                                                                     Date.Today, _

@@ -140,7 +140,7 @@ Partial Class fInicio
         Me.PedidosDS1.DataSetName = "PedidosDS"
         Me.PedidosDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         Me.PedidosDS1.TablaMantenimiento = Me.PedidosDS1.Pedidos
-        Me.PedidosDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Desc
+        Me.PedidosDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Descendente
         '
         'OrdenesCompraDS1
         '
@@ -152,7 +152,7 @@ Partial Class fInicio
         Me.OrdenesCompraDS1.DataSetName = "OrdenesCompraDS"
         Me.OrdenesCompraDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         Me.OrdenesCompraDS1.TablaMantenimiento = Me.OrdenesCompraDS1.Ordenes_Compra
-        Me.OrdenesCompraDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Desc
+        Me.OrdenesCompraDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Descendente
         '
         'bsOrdenesCompra
         '
@@ -783,7 +783,7 @@ Partial Class fInicio
         Me.EfectosDS1.DataSetName = "EfectosDS"
         Me.EfectosDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         Me.EfectosDS1.TablaMantenimiento = Me.EfectosDS1.Efectos
-        Me.EfectosDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Desc
+        Me.EfectosDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Descendente
         '
         'FacturasCompraDS1
         '
@@ -796,7 +796,7 @@ Partial Class fInicio
         Me.FacturasCompraDS1.DataSetName = "FacturasCompraDS"
         Me.FacturasCompraDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         Me.FacturasCompraDS1.TablaMantenimiento = Me.FacturasCompraDS1.Facturas_Compra
-        Me.FacturasCompraDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Desc
+        Me.FacturasCompraDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Descendente
         '
         'FacturasVentaDS1
         '
@@ -809,7 +809,7 @@ Partial Class fInicio
         Me.FacturasVentaDS1.DataSetName = "FacturasVentaDS"
         Me.FacturasVentaDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         Me.FacturasVentaDS1.TablaMantenimiento = Me.FacturasVentaDS1.Facturas_Venta
-        Me.FacturasVentaDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Desc
+        Me.FacturasVentaDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Descendente
         '
         'bsEfectos
         '

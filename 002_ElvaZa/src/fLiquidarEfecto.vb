@@ -1,4 +1,3 @@
-Imports EnlaceDatos.IMantenimiento
 
 Public Class fLiquidarEfecto
     Inherits DevExpress.XtraEditors.XtraForm

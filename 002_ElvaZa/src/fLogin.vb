@@ -223,7 +223,10 @@ Public Class fLogin
             If Not File.Exists(Comun.DameRutaLogoInformes) Then
                 ' The default logo is written to disk so that the first company can take it from
                 ' this file further down.
-                My.Resources.Resources.logo_informe.Save(Comun.DameRutaLogoInformes)
+                ' Written through a FileStream, so the path goes through System.IO like every other file.
+                Using fs As New FileStream(Comun.DameRutaLogoInformes, FileMode.Create)
+                    My.Resources.Resources.logo_informe.Save(fs, Imaging.ImageFormat.Jpeg)
+                End Using
             End If
 
             'Copiamos el fichero de configuración por defecto, si no existe. Debido a que crear un documento 

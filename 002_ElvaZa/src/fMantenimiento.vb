@@ -159,7 +159,7 @@ Public Class fMantenimiento
                         Me.gvSeleccion.Columns(ColumnaOrden).SortOrder = DevExpress.Data.ColumnSortOrder.Ascending
                     Case EnlaceDatos.IMantenimiento.TipoOrdenacion.Descendente
                         Me.gvSeleccion.Columns(ColumnaOrden).SortOrder = DevExpress.Data.ColumnSortOrder.Descending
-                    Case EnlaceDatos.IMantenimiento.TipoOrdenacion.Ninguno
+                    Case EnlaceDatos.IMantenimiento.TipoOrdenacion.Ninguna
                         Me.gvSeleccion.Columns(ColumnaOrden).SortOrder = DevExpress.Data.ColumnSortOrder.None
                 End Select
                 _ColumnaOrden = ColumnaOrden    'Guarda la Columna Ordenada

@@ -92,9 +92,9 @@ Public Class fMovimientoCaja
                     Case EnlaceDatos.TicketsDS.FormaPagoTPV.Cheque
                         btnCheque.ForeColor = Color.DarkMagenta
                         _FormaPagoTPV = EnlaceDatos.TicketsDS.FormaPagoTPV.Cheque
-                    Case EnlaceDatos.TicketsDS.FormaPagoTPV.Efectivo
+                    Case EnlaceDatos.TicketsDS.FormaPagoTPV.ContadoEfectivo
                         btnContadoEfectivo.ForeColor = Color.DarkMagenta
-                        _FormaPagoTPV = EnlaceDatos.TicketsDS.FormaPagoTPV.Efectivo
+                        _FormaPagoTPV = EnlaceDatos.TicketsDS.FormaPagoTPV.ContadoEfectivo
                     Case EnlaceDatos.TicketsDS.FormaPagoTPV.ImporteEnvases
                         btnImporteEnvases.ForeColor = Color.DarkMagenta
                         _FormaPagoTPV = EnlaceDatos.TicketsDS.FormaPagoTPV.ImporteEnvases
@@ -112,7 +112,7 @@ Public Class fMovimientoCaja
                 ' For cash, the cashier types what was handed over, so the field starts at 0.
                 ' Other methods are prefilled with the exact importe, which gives no change and
                 ' lets Aceptar through.
-                If _FormaPagoTPV = FormaPagoTPV.Efectivo Then
+                If _FormaPagoTPV = FormaPagoTPV.ContadoEfectivo Then
                     txtEfectivo.Text = 0D
                 Else
                     txtEfectivo.Text = _Importe
@@ -133,7 +133,7 @@ Public Class fMovimientoCaja
         Try
             txtImporte.EditValue = _Importe
             If _ImprimirTicket Then btnImprimirTicket.Text = "Con Ticket" Else btnImprimirTicket.Text = "Sin Ticket"
-            CambiaFormaPagoTPV(EnlaceDatos.TicketsDS.FormaPagoTPV.Efectivo)
+            CambiaFormaPagoTPV(EnlaceDatos.TicketsDS.FormaPagoTPV.ContadoEfectivo)
         Catch ex As Exception
             Comun.MsgBox(ex, Me.Text)
         End Try
@@ -213,7 +213,7 @@ Public Class fMovimientoCaja
                 GeneraFactura = True
                 btnPasarAFactura.ForeColor = Color.DarkMagenta
             End If
-            If _FormaPagoTPV = FormaPagoTPV.Efectivo Then EnfocaEfectivo()
+            If _FormaPagoTPV = FormaPagoTPV.ContadoEfectivo Then EnfocaEfectivo()
         Catch ex As Exception
             Comun.MsgBox(ex, Me.Text)
         End Try
@@ -240,7 +240,7 @@ Public Class fMovimientoCaja
 
     Private Sub btnContadoEfectivo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnContadoEfectivo.Click
         Try
-            CambiaFormaPagoTPV(EnlaceDatos.TicketsDS.FormaPagoTPV.Efectivo)
+            CambiaFormaPagoTPV(EnlaceDatos.TicketsDS.FormaPagoTPV.ContadoEfectivo)
         Catch ex As Exception
             Comun.MsgBox(ex, Me.Text)
         End Try

@@ -156,7 +156,7 @@ Public Class fMovimientosCajaContable
             ' names.
             Me.BancosDS1.CargarMantenimiento()
             CargaMaxLengths()
-            Comun.ActivarDesactivarControles(Me)
+            Comun.ActivarDesactivarControles(Me, False)
         Catch ex As Exception
             Comun.MsgBox(ex, Me.Text)
         End Try

@@ -369,7 +369,7 @@ Partial Class fNecesidadAlmacen
         '
         Me.EstadoAlmacenDS1.CampoCabecera = ""
         Me.EstadoAlmacenDS1.DataSetName = "EstadoAlmacenDS"
-        Me.EstadoAlmacenDS1.EntradaSalida = EnlaceDatos.EstadoAlmacenDS.TipoMovimiento.EntradasYSalidas
+        Me.EstadoAlmacenDS1.EntradaSalida = EnlaceDatos.EstadoAlmacenDS.TipoMovimiento.Indefinido
         Me.EstadoAlmacenDS1.IDAlmacen = 0
         Me.EstadoAlmacenDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         '
@@ -383,7 +383,7 @@ Partial Class fNecesidadAlmacen
         Me.PedidosDS1.DataSetName = "PedidosDS"
         Me.PedidosDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         Me.PedidosDS1.TablaMantenimiento = Me.PedidosDS1.Pedidos
-        Me.PedidosDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Asc
+        Me.PedidosDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Ascendente
         '
         'OrdenesCompraDS1
         '
@@ -395,7 +395,7 @@ Partial Class fNecesidadAlmacen
         Me.OrdenesCompraDS1.DataSetName = "OrdenesCompraDS"
         Me.OrdenesCompraDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         Me.OrdenesCompraDS1.TablaMantenimiento = Me.OrdenesCompraDS1.Ordenes_Compra
-        Me.OrdenesCompraDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Asc
+        Me.OrdenesCompraDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Ascendente
         '
         'bsEstadoAlmacen
         '

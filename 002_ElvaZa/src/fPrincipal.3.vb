@@ -305,7 +305,7 @@ Partial Public Class fPrincipal
             ' fPadre is set before the permission check and before ShowDialog. The screen already
             ' knows its parent when it opens modally. Unlike the other entries, this screen
             ' bypasses OpenForm and does its own permission check here.
-            If UsuarioTienePermiso(MovimientosCaja) Then
+            If UsuarioTienePermiso(CType(MovimientosCaja, Form)) Then
                 Call MovimientosCaja.ShowDialog()
             Else
                 ' This uses the fully qualified VB runtime MsgBox, which takes prompt text, a

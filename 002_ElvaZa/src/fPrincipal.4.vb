@@ -1,5 +1,5 @@
 Imports EnlaceDatos
-Imports ClasesNegocio.Comun
+Imports ClasesNegocio = ElvaZa
 Imports System.IO
 Imports System.Text
 Imports BRANOTRA
@@ -221,7 +221,7 @@ Partial Public Class fPrincipal
             If ClasesNegocio.Comun.UsuarioTienePermiso("Exportar a Elnotra Contabilidad") Then
 
                 ' Compruebo la cadena de conexión
-                Do While ClasesNegocio.Comun.NecesitaConfiguracionCadenaConexion(EnlaceDatos.Comun.DameCadenaConexionContabilidad)
+                Do While ClasesNegocio.Comun.NecesitaConfiguracionCadenaConexion(Comun.DameCadenaConexionContabilidad)
                     MsgBox("La cadena de conexión es incorrecta. Se procederá a configurarla de nuevo.", MsgBoxStyle.OkOnly, Me.Text)
                     ' The string passed in is only the starting value offered in the dialog;
                     ' whatever the user returns is trimmed before use.

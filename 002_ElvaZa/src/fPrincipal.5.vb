@@ -176,7 +176,7 @@ Partial Public Class fPrincipal
 
 #End Region
 
-    Private Sub fPrincipal_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub fPrincipal_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim f As fInicio
         Try
             ' The caption combines the product name, the company name and the current user's
@@ -188,7 +188,7 @@ Partial Public Class fPrincipal
             ' The start screen opens only when it is enabled in settings and the current user has
             ' permission for it. The form object is created in both cases because the permission
             ' check takes the form itself.
-            If Comun.MostrarInicio And Comun.UsuarioTienePermiso(f) Then
+            If Comun.MostrarInicio And Comun.UsuarioTienePermiso(CType(f, Form)) Then
                 Comun.OpenForm(f, Me, True)
             End If
             ngMaestros.Expanded = True
@@ -217,7 +217,7 @@ Partial Public Class fPrincipal
         End Try
     End Sub
 
-    Private Sub fPrincipal_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub fPrincipal_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         Try
             ' Closing the main window ends the application, so any other open windows close with
             ' it.

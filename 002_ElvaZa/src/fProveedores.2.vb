@@ -356,9 +356,9 @@ Partial Public Class fProveedores
                 Dim cta As String = Trim(txtCtaBancaria.Text)
 
                 'Limpiamos posibles errores
-                cta = EliminaCaracteresRaros(cta)
+                cta = EnlaceDatos.Comun.EliminaCaracteresRaros(cta)
 
-                If DigitoControl(cta) = True Then
+                If BRANOTRA.Comun.DigitoControl(cta) = True Then
 
                     ' This compares against the raw text, so removing surrounding spaces alone
                     ' counts as a correction and shows the "corregido" message.

@@ -123,53 +123,53 @@ Partial Public Class fProveedores
             Dim dsParam As New ParametrizablesDS
             dsParam.Cargar()
 
-            If dsParam.TieneParametrizables(ParametrizablesDS.Secciones.Proveedores) Then
+            If dsParam.TieneParametrizables(ParametrizablesDS.Tipo.Proveedor) Then
                 tpParametrizables.PageVisible = True
 
                 ' An inactive slot keeps its previous caption, but it is hidden along with its
                 ' text box.
-                If dsParam.DameActivo(ParametrizablesDS.Secciones.Proveedores, 1) Then
-                    lblParam1.Visible = True : txtParam1.Visible = True : lblParam1.Text = dsParam.DameTexto(ParametrizablesDS.Secciones.Proveedores, 1)
+                If dsParam.DameActivo(ParametrizablesDS.Tipo.Proveedor, 1) Then
+                    lblParam1.Visible = True : txtParam1.Visible = True : lblParam1.Text = dsParam.DameTexto(ParametrizablesDS.Tipo.Proveedor, 1)
                 Else
                     lblParam1.Visible = False : txtParam1.Visible = False
                 End If
-                If dsParam.DameActivo(ParametrizablesDS.Secciones.Proveedores, 2) Then
-                    lblParam2.Visible = True : txtParam2.Visible = True : lblParam2.Text = dsParam.DameTexto(ParametrizablesDS.Secciones.Proveedores, 2)
+                If dsParam.DameActivo(ParametrizablesDS.Tipo.Proveedor, 2) Then
+                    lblParam2.Visible = True : txtParam2.Visible = True : lblParam2.Text = dsParam.DameTexto(ParametrizablesDS.Tipo.Proveedor, 2)
                 Else
                     lblParam2.Visible = False : txtParam2.Visible = False
                 End If
-                If dsParam.DameActivo(ParametrizablesDS.Secciones.Proveedores, 3) Then
-                    lblParam3.Visible = True : txtParam3.Visible = True : lblParam3.Text = dsParam.DameTexto(ParametrizablesDS.Secciones.Proveedores, 3)
+                If dsParam.DameActivo(ParametrizablesDS.Tipo.Proveedor, 3) Then
+                    lblParam3.Visible = True : txtParam3.Visible = True : lblParam3.Text = dsParam.DameTexto(ParametrizablesDS.Tipo.Proveedor, 3)
                 Else
                     lblParam3.Visible = False : txtParam3.Visible = False
                 End If
-                If dsParam.DameActivo(ParametrizablesDS.Secciones.Proveedores, 4) Then
-                    lblParam4.Visible = True : txtParam4.Visible = True : lblParam4.Text = dsParam.DameTexto(ParametrizablesDS.Secciones.Proveedores, 4)
+                If dsParam.DameActivo(ParametrizablesDS.Tipo.Proveedor, 4) Then
+                    lblParam4.Visible = True : txtParam4.Visible = True : lblParam4.Text = dsParam.DameTexto(ParametrizablesDS.Tipo.Proveedor, 4)
                 Else
                     lblParam4.Visible = False : txtParam4.Visible = False
                 End If
-                If dsParam.DameActivo(ParametrizablesDS.Secciones.Proveedores, 5) Then
-                    lblParam5.Visible = True : txtParam5.Visible = True : lblParam5.Text = dsParam.DameTexto(ParametrizablesDS.Secciones.Proveedores, 5)
+                If dsParam.DameActivo(ParametrizablesDS.Tipo.Proveedor, 5) Then
+                    lblParam5.Visible = True : txtParam5.Visible = True : lblParam5.Text = dsParam.DameTexto(ParametrizablesDS.Tipo.Proveedor, 5)
                 Else
                     lblParam5.Visible = False : txtParam5.Visible = False
                 End If
-                If dsParam.DameActivo(ParametrizablesDS.Secciones.Proveedores, 6) Then
-                    lblParam6.Visible = True : txtParam6.Visible = True : lblParam6.Text = dsParam.DameTexto(ParametrizablesDS.Secciones.Proveedores, 6)
+                If dsParam.DameActivo(ParametrizablesDS.Tipo.Proveedor, 6) Then
+                    lblParam6.Visible = True : txtParam6.Visible = True : lblParam6.Text = dsParam.DameTexto(ParametrizablesDS.Tipo.Proveedor, 6)
                 Else
                     lblParam6.Visible = False : txtParam6.Visible = False
                 End If
-                If dsParam.DameActivo(ParametrizablesDS.Secciones.Proveedores, 7) Then
-                    lblParam7.Visible = True : txtParam7.Visible = True : lblParam7.Text = dsParam.DameTexto(ParametrizablesDS.Secciones.Proveedores, 7)
+                If dsParam.DameActivo(ParametrizablesDS.Tipo.Proveedor, 7) Then
+                    lblParam7.Visible = True : txtParam7.Visible = True : lblParam7.Text = dsParam.DameTexto(ParametrizablesDS.Tipo.Proveedor, 7)
                 Else
                     lblParam7.Visible = False : txtParam7.Visible = False
                 End If
-                If dsParam.DameActivo(ParametrizablesDS.Secciones.Proveedores, 8) Then
-                    lblParam8.Visible = True : txtParam8.Visible = True : lblParam8.Text = dsParam.DameTexto(ParametrizablesDS.Secciones.Proveedores, 8)
+                If dsParam.DameActivo(ParametrizablesDS.Tipo.Proveedor, 8) Then
+                    lblParam8.Visible = True : txtParam8.Visible = True : lblParam8.Text = dsParam.DameTexto(ParametrizablesDS.Tipo.Proveedor, 8)
                 Else
                     lblParam8.Visible = False : txtParam8.Visible = False
                 End If
-                If dsParam.DameActivo(ParametrizablesDS.Secciones.Proveedores, 9) Then
-                    lblParam9.Visible = True : txtParam9.Visible = True : lblParam9.Text = dsParam.DameTexto(ParametrizablesDS.Secciones.Proveedores, 9)
+                If dsParam.DameActivo(ParametrizablesDS.Tipo.Proveedor, 9) Then
+                    lblParam9.Visible = True : txtParam9.Visible = True : lblParam9.Text = dsParam.DameTexto(ParametrizablesDS.Tipo.Proveedor, 9)
                 Else
                     lblParam9.Visible = False : txtParam9.Visible = False
                 End If

@@ -41,7 +41,7 @@ Partial Public Class fProveedores
 
     End Sub
 
-    Private Sub fProveedores_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub fProveedores_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
             Call TerminaEdicion()
 
@@ -417,7 +417,7 @@ Partial Public Class fProveedores
         End Try
     End Sub
 
-    Private Sub fClientes_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub fClientes_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             EstadoDS1.Cargar()
             SectoresDS1.Cargar()

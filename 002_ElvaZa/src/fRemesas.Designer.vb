@@ -232,7 +232,7 @@ Partial Class fRemesas
         Me.RemesasDS1.EfectosDS = Nothing
         Me.RemesasDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         Me.RemesasDS1.TablaMantenimiento = Me.RemesasDS1.Remesas
-        Me.RemesasDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.ASC
+        Me.RemesasDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Ascendente
         '
         'GroupBox1
         '
@@ -497,7 +497,7 @@ Partial Class fRemesas
         Me.EfectosDS1.DataSetName = "EfectosDS"
         Me.EfectosDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         Me.EfectosDS1.TablaMantenimiento = Me.EfectosDS1.Efectos
-        Me.EfectosDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.ASC
+        Me.EfectosDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Ascendente
         '
         'gvEfectos
         '

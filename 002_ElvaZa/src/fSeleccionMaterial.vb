@@ -40,13 +40,13 @@ Public Class fSeleccionMaterial
             txtPendiente.Text = _Cantidad
             CargaNombreUbicaciones()
             Select Case _Tipo
-                Case EnlaceDatos.EstadoAlmacenDS.TipoMovimiento.Entrada
+                Case EnlaceDatos.EstadoAlmacenDS.TipoMovimiento.EntradaMaterial
                     Text = "Entrada de Material del Artículo: " & txtDescripcion.Text
                     colTempSeleccionado.Caption = "Entrada"
                     ' Only entries may add new lines, since incoming stock can go to a new
                     ' location or batch.
                     btnAñadirLinea.Visible = True
-                Case EnlaceDatos.EstadoAlmacenDS.TipoMovimiento.Salida
+                Case EnlaceDatos.EstadoAlmacenDS.TipoMovimiento.SalidaMaterial
                     Text = "Salida de Material del Artículo: " & txtDescripcion.Text
                     colTempSeleccionado.Caption = "Salida"
                     btnAñadirLinea.Visible = False

@@ -143,7 +143,7 @@ Partial Class fTPV
         Me.AlbaranesVentaDS1.EsTPV = False
         Me.AlbaranesVentaDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         Me.AlbaranesVentaDS1.TablaMantenimiento = Me.AlbaranesVentaDS1.Albaranes_Venta
-        Me.AlbaranesVentaDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Ascending
+        Me.AlbaranesVentaDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Ascendente
         '
         'gvLineas
         '
@@ -888,7 +888,7 @@ Partial Class fTPV
         Me.TicketsDS1.DataSetName = "TicketsDS"
         Me.TicketsDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         Me.TicketsDS1.TablaMantenimiento = Me.TicketsDS1.Tickets
-        Me.TicketsDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Ascending
+        Me.TicketsDS1.TipoOrdenacionColumna = EnlaceDatos.IMantenimiento.TipoOrdenacion.Ascendente
         '
         'LabelControl17
         '

@@ -24,7 +24,7 @@ Partial Public Class fTPV
 
 #Region "Botones de gestion de cobros"
 
-    Private Sub btnCierreCaja_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCierreCaja_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCierreCaja.Click
         Try
             CierraCaja()
         Catch ex As Exception
@@ -44,7 +44,7 @@ Partial Public Class fTPV
         End Try
     End Sub
 
-    Private Sub btnMovimientoCaja_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnMovimientoCaja_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMovimientoCaja.Click
         Try
             MovimientoCaja()
         Catch ex As Exception
@@ -52,7 +52,7 @@ Partial Public Class fTPV
         End Try
     End Sub
 
-    Private Sub btnInfoArticulo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnInfoArticulo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInfoArticulo.Click
         Try
             InfoArticulo()
         Catch ex As Exception

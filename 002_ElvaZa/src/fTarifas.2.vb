@@ -74,7 +74,7 @@ Partial Public Class fTarifas
     ''' </summary>
     Private Sub CargaDecimales()
         Try
-            Select Case Comun.DameNumDecimales
+            Select Case EnlaceDatos.Comun.DameNumDecimales
                 Case 2
                     colZonasVentaPrecio.DisplayFormat.FormatType = FormatType.Numeric
                     colZonasVentaPrecio.DisplayFormat.FormatString = "0.00"

@@ -4,7 +4,7 @@ Partial Public Class fTarifas
     ''' <summary>
     ''' If loading fails, the error is shown and the form still opens with whatever data was loaded.
     ''' </summary>
-    Private Sub fTarifas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub fTarifas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             ' Cargamos los datos en memoria
             TarifasDS1.Cargar()
@@ -19,7 +19,7 @@ Partial Public Class fTarifas
     ''' counted by TieneCambios. Yes saves and closes, No closes without saving, and Cancel keeps
     ''' the form open.
     ''' </summary>
-    Private Sub fClientes_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub fClientes_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
             TerminaEdicion()
 

@@ -132,7 +132,7 @@ Partial Public Class ArticulosDS
         Try
             ' IDArticulo is an Integer, so only digits are placed into the query text. Each call
             ' runs its own query against the database.
-            Return ConsultaDevuelveValor("SELECT Ubicacion1 FROM Articulos WHERE IDArticulo=" & IDArticulo, TipoValor.Char, CadenaConexion)
+            Return BRANOTRA.BaseDatos.ConsultaDevuelveValor("SELECT Ubicacion1 FROM Articulos WHERE IDArticulo=" & IDArticulo, BRANOTRA.BaseDatos.TipoValor.Char, CadenaConexion)
         Catch ex As Exception
             Throw ex
         End Try
@@ -143,7 +143,7 @@ Partial Public Class ArticulosDS
     ''' </summary>
     Public Shared Function DameUbicacion2(ByVal IDArticulo As Integer) As String
         Try
-            Return ConsultaDevuelveValor("SELECT Ubicacion2 FROM Articulos WHERE IDArticulo=" & IDArticulo, TipoValor.Char, CadenaConexion)
+            Return BRANOTRA.BaseDatos.ConsultaDevuelveValor("SELECT Ubicacion2 FROM Articulos WHERE IDArticulo=" & IDArticulo, BRANOTRA.BaseDatos.TipoValor.Char, CadenaConexion)
         Catch ex As Exception
             Throw ex
         End Try
@@ -154,7 +154,7 @@ Partial Public Class ArticulosDS
     ''' </summary>
     Public Shared Function DameUbicacion3(ByVal IDArticulo As Integer) As String
         Try
-            Return ConsultaDevuelveValor("SELECT Ubicacion3 FROM Articulos WHERE IDArticulo=" & IDArticulo, TipoValor.Char, CadenaConexion)
+            Return BRANOTRA.BaseDatos.ConsultaDevuelveValor("SELECT Ubicacion3 FROM Articulos WHERE IDArticulo=" & IDArticulo, BRANOTRA.BaseDatos.TipoValor.Char, CadenaConexion)
         Catch ex As Exception
             Throw ex
         End Try
@@ -165,7 +165,7 @@ Partial Public Class ArticulosDS
     ''' </summary>
     Public Shared Function DameUbicacion4(ByVal IDArticulo As Integer) As String
         Try
-            Return ConsultaDevuelveValor("SELECT Ubicacion4 FROM Articulos WHERE IDArticulo=" & IDArticulo, TipoValor.Char, CadenaConexion)
+            Return BRANOTRA.BaseDatos.ConsultaDevuelveValor("SELECT Ubicacion4 FROM Articulos WHERE IDArticulo=" & IDArticulo, BRANOTRA.BaseDatos.TipoValor.Char, CadenaConexion)
         Catch ex As Exception
             Throw ex
         End Try

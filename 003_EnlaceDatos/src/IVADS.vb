@@ -1,5 +1,5 @@
 Imports EnlaceDatos.IVADSTableAdapters
-Imports Comun
+Imports EnlaceDatos.Comun
 
 Partial Class IVADS
     Partial Public Class IVADataTable

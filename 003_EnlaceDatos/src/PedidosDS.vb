@@ -7,7 +7,7 @@ Partial Public Class PedidosDS
     Inherits Global.System.Data.DataSet
     Implements IMantenimiento, IReglas
 
-    Public Function Cargar(ByVal Filtro As String) As Integer
+    Public Overloads Function Cargar(ByVal Filtro As String) As Integer
         Dim oldPedidos, oldLineas As String
         oldPedidos = taPedidos.daPedidos.SelectCommand.CommandText
         oldLineas = taPedidosLineas.daPedidosLineas.SelectCommand.CommandText

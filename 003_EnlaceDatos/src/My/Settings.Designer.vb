@@ -123,6 +123,16 @@ Namespace My
                 Return CType(Me("Inicio_2000_20140409ConnectionString"), String)
             End Get
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=localhost\SQLEXPRESS;Initial Catalog=GalmeLin;Persist Security Info=True;User ID=koala;Password=PASSWORD"),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString)>  _
+        Public ReadOnly Property GalmeLinConnectionString() As String
+            Get
+                Return CType(Me("GalmeLinConnectionString"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 

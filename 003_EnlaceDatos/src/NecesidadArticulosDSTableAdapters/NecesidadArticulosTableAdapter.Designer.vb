@@ -1,0 +1,180 @@
+Option Strict Off
+Option Explicit On
+
+Namespace NecesidadArticulosDSTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.ComponentModel.DataObjectAttribute(true),  _
+     Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+        ", Version=8.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Partial Public Class NecesidadArticulosTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
+        
+        Private _connection As Global.System.Data.SqlClient.SqlConnection
+        
+        Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+                If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+                    Me.Adapter.InsertCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+                    Me.Adapter.DeleteCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                    Me.Adapter.UpdateCommand.Connection = value
+                End If
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    If (Not (Me.CommandCollection(i)) Is Nothing) Then
+                        CType(Me.CommandCollection(i),Global.System.Data.SqlClient.SqlCommand).Connection = value
+                    End If
+                    i = (i + 1)
+                Loop
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlClient.SqlCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "NecesidadArticulos"
+            tableMapping.ColumnMappings.Add("IDArticulo", "IDArticulo")
+            tableMapping.ColumnMappings.Add("Codigo", "Codigo")
+            tableMapping.ColumnMappings.Add("Descripcion", "Descripcion")
+            tableMapping.ColumnMappings.Add("IDSubFamilia", "IDSubFamilia")
+            tableMapping.ColumnMappings.Add("CodigoSubFamilia", "CodigoSubFamilia")
+            tableMapping.ColumnMappings.Add("IDFamilia", "IDFamilia")
+            tableMapping.ColumnMappings.Add("CodigoFamilia", "CodigoFamilia")
+            tableMapping.ColumnMappings.Add("Familia", "Familia")
+            tableMapping.ColumnMappings.Add("IDProveedor", "IDProveedor")
+            tableMapping.ColumnMappings.Add("Proveedor", "Proveedor")
+            tableMapping.ColumnMappings.Add("Comprado", "Comprado")
+            tableMapping.ColumnMappings.Add("Vendido", "Vendido")
+            tableMapping.ColumnMappings.Add("Stock", "Stock")
+            tableMapping.ColumnMappings.Add("SubFamilia", "SubFamilia")
+            Me._adapter.TableMappings.Add(tableMapping)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitConnection()
+            Me._connection = New Global.System.Data.SqlClient.SqlConnection
+            Me._connection.ConnectionString = My.MySettings.Default.ElvaZaConnectionString
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
+            Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = "SELECT Articulos.IDArticulo, Articulos.Codigo, Articulos.Descripcion, SubFamilia"& _ 
+                "s.IDSubFamilia, SubFamilias.Codigo AS CodigoSubFamilia, Familias.IDFamilia, Fami"& _ 
+                "lias.Codigo AS CodigoFamilia, Familias.Descripcion AS Familia, Articulos.Proveed"& _ 
+                "orID AS IDProveedor, Proveedores.NombreComercial AS Proveedor, ISNULL((SELECT SU"& _ 
+                "M(Ordenes_Compra_Lineas.Cantidad - ISNULL((SELECT SUM(Albaranes_Compra_Lineas.Ca"& _ 
+                "ntidad) FROM Albaranes_Compra_Lineas WHERE Albaranes_Compra_Lineas.OrdenCompraLi"& _ 
+                "neaID = Ordenes_Compra_Lineas.IDOrdenCompraLinea), 0)) FROM Ordenes_Compra_Linea"& _ 
+                "s WHERE (Ordenes_Compra_Lineas.ArticuloID = Articulos.IDArticulo) AND (Ordenes_C"& _ 
+                "ompra_Lineas.Cumplimentada = 0)), 0) AS Comprado, ISNULL((SELECT SUM(Pedidos_Lin"& _ 
+                "eas.Cantidad - ISNULL((SELECT SUM(Albaranes_Venta_Lineas.Cantidad) FROM Albarane"& _ 
+                "s_Venta_Lineas WHERE Albaranes_Venta_Lineas.PedidoLineaID = Pedidos_Lineas.IDPed"& _ 
+                "idoLinea), 0)) FROM Pedidos_Lineas INNER JOIN Pedidos ON Pedidos_Lineas.PedidoID"& _ 
+                " = Pedidos.IDPedido WHERE (Pedidos_Lineas.ArticuloID = Articulos.IDArticulo) AND"& _ 
+                " (Pedidos_Lineas.Cumplimentada = 0) AND (Pedidos.EstadoPedidoID = 2)), 0) AS Ven"& _ 
+                "dido, ISNULL((SELECT SUM(Movimientos_Almacen.Cantidad) FROM Movimientos_Almacen "& _ 
+                "WHERE Movimientos_Almacen.ArticuloID = Articulos.IDArticulo), 0) AS Stock, SubFa"& _ 
+                "milias.Descripcion AS SubFamilia FROM Articulos INNER JOIN SubFamilias ON Articu"& _ 
+                "los.SubFamiliaID = SubFamilias.IDSubFamilia INNER JOIN Familias ON SubFamilias.F"& _ 
+                "amiliaID = Familias.IDFamilia LEFT OUTER JOIN Proveedores ON Articulos.Proveedor"& _ 
+                "ID = Proveedores.IDProveedor"
+            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As NecesidadArticulosDS.NecesidadArticulosDataTable) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
+        Public Overloads Overridable Function GetData() As NecesidadArticulosDS.NecesidadArticulosDataTable
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            Dim dataTable As NecesidadArticulosDS.NecesidadArticulosDataTable = New NecesidadArticulosDS.NecesidadArticulosDataTable
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+        
+        Public ReadOnly Property daNecesidadArticulos() As Global.System.Data.SqlClient.SqlDataAdapter
+            Get
+                If (Me.CommandCollection.Length > 0) Then
+                    Me.Adapter.SelectCommand = Me.CommandCollection(0)
+                End If
+                Return Me.Adapter
+            End Get
+        End Property
+    End Class
+    
+End Namespace

@@ -1,0 +1,170 @@
+Option Strict Off
+Option Explicit On
+
+Namespace TraspasoMaterialDSTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.ComponentModel.DataObjectAttribute(true),  _
+     Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+        ", Version=8.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Partial Public Class TraspasoMaterialTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
+        
+        Private _connection As Global.System.Data.SqlClient.SqlConnection
+        
+        Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+                If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+                    Me.Adapter.InsertCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+                    Me.Adapter.DeleteCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                    Me.Adapter.UpdateCommand.Connection = value
+                End If
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    If (Not (Me.CommandCollection(i)) Is Nothing) Then
+                        CType(Me.CommandCollection(i),Global.System.Data.SqlClient.SqlCommand).Connection = value
+                    End If
+                    i = (i + 1)
+                Loop
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlClient.SqlCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "TraspasoMaterial"
+            tableMapping.ColumnMappings.Add("IDArticulo", "IDArticulo")
+            tableMapping.ColumnMappings.Add("Codigo", "Codigo")
+            tableMapping.ColumnMappings.Add("Descripcion", "Descripcion")
+            tableMapping.ColumnMappings.Add("SubFamiliaID", "SubFamiliaID")
+            tableMapping.ColumnMappings.Add("IVAID", "IVAID")
+            tableMapping.ColumnMappings.Add("Trazable", "Trazable")
+            tableMapping.ColumnMappings.Add("ProveedorID", "ProveedorID")
+            tableMapping.ColumnMappings.Add("Observaciones", "Observaciones")
+            tableMapping.ColumnMappings.Add("TempSubFamilia", "TempSubFamilia")
+            tableMapping.ColumnMappings.Add("TempFamilia", "TempFamilia")
+            tableMapping.ColumnMappings.Add("TempCodSubFamilia", "TempCodSubFamilia")
+            tableMapping.ColumnMappings.Add("TempCodFamilia", "TempCodFamilia")
+            tableMapping.ColumnMappings.Add("TempIVA", "TempIVA")
+            tableMapping.ColumnMappings.Add("TempProveedor", "TempProveedor")
+            tableMapping.ColumnMappings.Add("TempStock", "TempStock")
+            tableMapping.ColumnMappings.Add("TempIDFamilia", "TempIDFamilia")
+            Me._adapter.TableMappings.Add(tableMapping)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitConnection()
+            Me._connection = New Global.System.Data.SqlClient.SqlConnection
+            Me._connection.ConnectionString = My.MySettings.Default.ElvaZaConnectionString
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
+            Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = "SELECT Articulos.IDArticulo, Articulos.Codigo, Articulos.Descripcion, Articulos."& _ 
+                "SubFamiliaID, Articulos.IVAID, Articulos.Trazable, Articulos.ProveedorID, Articu"& _ 
+                "los.Observaciones, SubFamilias.Descripcion AS TempSubFamilia, Familias.Descripci"& _ 
+                "on AS TempFamilia, SubFamilias.Codigo AS TempCodSubFamilia, Familias.Codigo AS T"& _ 
+                "empCodFamilia, IVA.IVA AS TempIVA, Proveedores.NombreComercial AS TempProveedor,"& _ 
+                " (SELECT SUM(Movimientos_Almacen.Cantidad) FROM Movimientos_Almacen WHERE (Movim"& _ 
+                "ientos_Almacen.ArticuloID = Articulos.IDArticulo) AND (Movimientos_Almacen.Almac"& _ 
+                "enID = @IDAlmacen)) AS TempStock, Familias.IDFamilia AS TempIDFamilia FROM Artic"& _ 
+                "ulos INNER JOIN SubFamilias ON Articulos.SubFamiliaID = SubFamilias.IDSubFamilia"& _ 
+                " INNER JOIN Familias ON SubFamilias.FamiliaID = Familias.IDFamilia LEFT OUTER JO"& _ 
+                "IN IVA ON Articulos.IVAID = IVA.IDIVA LEFT OUTER JOIN Proveedores ON Articulos.P"& _ 
+                "roveedorID = Proveedores.IDProveedor WHERE (Articulos.IDArticulo IN (SELECT Arti"& _ 
+                "culoID FROM Movimientos_Almacen WHERE (AlmacenID = @IDAlmacen) GROUP BY Articulo"& _ 
+                "ID HAVING (SUM(Cantidad) > 0))) ORDER BY Articulos.Codigo"
+            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IDAlmacen", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "AlmacenID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As TraspasoMaterialDS.TraspasoMaterialDataTable, ByVal IDAlmacen As Integer) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            Me.Adapter.SelectCommand.Parameters(0).Value = CType(IDAlmacen,Integer)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
+        Public Overloads Overridable Function GetData(ByVal IDAlmacen As Integer) As TraspasoMaterialDS.TraspasoMaterialDataTable
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            Me.Adapter.SelectCommand.Parameters(0).Value = CType(IDAlmacen,Integer)
+            Dim dataTable As TraspasoMaterialDS.TraspasoMaterialDataTable = New TraspasoMaterialDS.TraspasoMaterialDataTable
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+    End Class
+    
+End Namespace
