@@ -75,7 +75,6 @@ Partial Class fAlmacen
         '
         Me.bsAlmacenes.DataMember = "Almacenes"
         Me.bsAlmacenes.DataSource = Me.AlmacenesDS1
-        Me.bsAlmacenes.Sort = "Descripcion"
         '
         'AlmacenesDS1
         '
@@ -124,7 +123,6 @@ Partial Class fAlmacen
         '
         Me.bsEstadoAlmacen.DataMember = "Estado_Almacen"
         Me.bsEstadoAlmacen.DataSource = Me.EstadoAlmacenDS1
-        Me.bsEstadoAlmacen.Sort = "TempCodigo"
         '
         'EstadoAlmacenDS1
         '

@@ -81,7 +81,6 @@ Partial Class fCierreEfectos
         '
         Me.bsEfectos.DataMember = "Efectos"
         Me.bsEfectos.DataSource = Me.EfectosDS1
-        Me.bsEfectos.Sort = "FechaVencimiento"
         '
         'EfectosDS1
         '

@@ -226,7 +226,6 @@ Partial Class fConfiguracion
         Me.bsPermisosSinAsignar.DataMember = "permisos"
         Me.bsPermisosSinAsignar.DataSource = Me.PermisosDS1
         Me.bsPermisosSinAsignar.Filter = "TempSeleccionado=False"
-        Me.bsPermisosSinAsignar.Sort = "Descripcion ASC"
         '
         'PermisosDS1
         '
@@ -238,7 +237,6 @@ Partial Class fConfiguracion
         Me.bsPermisosAsignados.DataMember = "permisos"
         Me.bsPermisosAsignados.DataSource = Me.PermisosDS1
         Me.bsPermisosAsignados.Filter = "TempSeleccionado=True"
-        Me.bsPermisosAsignados.Sort = "Descripcion ASC"
         '
         'DxErrorProvider1
         '

@@ -912,7 +912,6 @@ Partial Class fConfiguracion
         Me.bsColumnasArticulos.DataMember = "Columnas_Mantenimiento"
         Me.bsColumnasArticulos.DataSource = Me.ColumnasMantenimientoDS1
         Me.bsColumnasArticulos.Filter = "TipoParametrizableID=1"
-        Me.bsColumnasArticulos.Sort = "Num ASC"
         '
         'ColumnasMantenimientoDS1
         '

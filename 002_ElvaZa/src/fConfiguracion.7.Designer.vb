@@ -138,7 +138,6 @@ Partial Class fConfiguracion
         Me.bsColumnasClientes.DataMember = "Columnas_Mantenimiento"
         Me.bsColumnasClientes.DataSource = Me.ColumnasMantenimientoDS1
         Me.bsColumnasClientes.Filter = "TipoParametrizableID=2"
-        Me.bsColumnasClientes.Sort = "Num ASC"
         '
         'gvClientes
         '
@@ -254,7 +253,6 @@ Partial Class fConfiguracion
         Me.bsColumnasProveedores.DataMember = "Columnas_Mantenimiento"
         Me.bsColumnasProveedores.DataSource = Me.ColumnasMantenimientoDS1
         Me.bsColumnasProveedores.Filter = "TipoParametrizableID=3"
-        Me.bsColumnasProveedores.Sort = "Num ASC"
         '
         'gvProveedores
         '
@@ -753,6 +751,12 @@ Partial Class fConfiguracion
         CType(Me.RepositoryItemComboBox3, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GridView5, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ParametrizablesDS1, System.ComponentModel.ISupportInitialize).EndInit()
+        ' Mono's BindingSource takes a Sort only once it and its DataSet are initialised (EndInit).
+        Me.bsPermisosSinAsignar.Sort = "Descripcion ASC"
+        Me.bsPermisosAsignados.Sort = "Descripcion ASC"
+        Me.bsColumnasArticulos.Sort = "Num ASC"
+        Me.bsColumnasClientes.Sort = "Num ASC"
+        Me.bsColumnasProveedores.Sort = "Num ASC"
         Me.ResumeLayout(False)
 
     End Sub

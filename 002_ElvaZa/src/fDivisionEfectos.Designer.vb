@@ -109,7 +109,6 @@ Partial Class fDivisionEfectos
         '
         Me.bsFormaEfectos.DataMember = "Formas_Efectos"
         Me.bsFormaEfectos.DataSource = Me.FormasEfectosDS1
-        Me.bsFormaEfectos.Sort = "Descripcion"
         '
         'FormasEfectosDS1
         '

@@ -132,7 +132,6 @@ Partial Class fExportacionArticulos
         Me.bsFormasTarifasVenta.DataMember = "Formas_Tarifas"
         Me.bsFormasTarifasVenta.DataSource = Me.FormasTarifasDS1
         Me.bsFormasTarifasVenta.Filter = "TipoTarifaID=2"
-        Me.bsFormasTarifasVenta.Sort = "Descripcion"
         '
         'LabelControl4
         '
@@ -160,7 +159,6 @@ Partial Class fExportacionArticulos
         Me.bsFormasTarifasCompra.DataMember = "Formas_Tarifas"
         Me.bsFormasTarifasCompra.DataSource = Me.FormasTarifasDS1
         Me.bsFormasTarifasCompra.Filter = "TipoTarifaID=1"
-        Me.bsFormasTarifasCompra.Sort = "Descripcion"
         '
         'chkTarifaVentaComoCompra
         '

@@ -60,7 +60,6 @@ Partial Class fExportacionElnotraContabilidad
         '
         Me.bsEmpresas.DataMember = "tEmpresas"
         Me.bsEmpresas.DataSource = Me.ElnotraContabilidadDS1
-        Me.bsEmpresas.Sort = "Nombre"
         '
         'btnExportar
         '

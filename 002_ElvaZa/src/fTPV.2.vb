@@ -25,6 +25,9 @@ Partial Public Class fTPV
         Try
             AlbaranesVentaDS1.EsTPV = True
             TicketsDS1.AlbaranesDS = AlbaranesVentaDS1
+            ' Mono resolves the lines' relation only once bsAlbaranes is bound, so it is set again.
+            bsAlbaranesLineas.DataMember = String.Empty
+            bsAlbaranesLineas.DataMember = "FK_Albaranes_Venta_Lineas_Albaranes_Venta"
 
             Dim Cajas As New CajasDS
             Cajas.Cargar()
@@ -166,8 +169,9 @@ Partial Public Class fTPV
 
     Private Sub AñadeArticulo(ByVal IDArticulo As Integer)
         Try
-            Dim IDLinea As Integer = TicketsDS1.NuevaLinea(TicketActivo.IDTicket, IDArticulo)
-            bsAlbaranesLineas.Position = bsAlbaranesLineas.Find("IDAlbaranVentaLinea", IDLinea)
+            ' The new line is the last one of the ticket.
+            TicketsDS1.NuevaLinea(TicketActivo.IDTicket, IDArticulo)
+            bsAlbaranesLineas.MoveLast()
         Catch ex As Exception
             Throw ex
         End Try

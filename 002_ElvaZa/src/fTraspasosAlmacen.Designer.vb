@@ -77,7 +77,6 @@ Partial Class fTraspasosAlmacen
         '
         Me.bsAlmacenesOrigen.DataMember = "Almacenes"
         Me.bsAlmacenesOrigen.DataSource = Me.AlmacenesDS1
-        Me.bsAlmacenesOrigen.Sort = "Descripcion"
         '
         'LabelControl2
         '
@@ -104,7 +103,6 @@ Partial Class fTraspasosAlmacen
         '
         Me.bsAlmacenesDestino.DataMember = "Almacenes"
         Me.bsAlmacenesDestino.DataSource = Me.AlmacenesDS1
-        Me.bsAlmacenesDestino.Sort = "Descripcion"
         '
         'btnTraspasar
         '
@@ -131,7 +129,6 @@ Partial Class fTraspasosAlmacen
         '
         Me.bsTraspasoMaterial.DataMember = "TraspasoMaterial"
         Me.bsTraspasoMaterial.DataSource = Me.TraspasoMaterialDS1
-        Me.bsTraspasoMaterial.Sort = "Codigo"
         '
         'TraspasoMaterialDS1
         '

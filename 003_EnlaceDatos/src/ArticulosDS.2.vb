@@ -154,7 +154,7 @@ Partial Public Class ArticulosDS
                 NodoArticulo.AppendChild(TarifasCompra)
 
                 'Filtro que le tenemos que poner a las tarifas de compra
-                TarifasView.RowFilter = "ArticuloID=" + CStr(oArticulosRow.IDArticulo) + " AND TipoTarifaID=" & IIf(TarifaVentaComoTarifaCompra, 2, 1) & " AND FormaTarifaID=" & FormaTarifaVenta & " AND ClienteID IS NULL AND ProveedorID IS NULL"
+                TarifasView.RowFilter = "ArticuloID=" + CStr(oArticulosRow.IDArticulo) + " AND TipoTarifaID=" & IIf(TarifaVentaComoTarifaCompra, 2, 1) & " AND FormaTarifaID=" & IIf(TarifaVentaComoTarifaCompra, FormaTarifaVenta, FormaTarifaCompra) & " AND ClienteID IS NULL AND ProveedorID IS NULL"
                 For j = 0 To TarifasView.Count - 1
                     oTarifasRow = CType(TarifasView.Item(j).Row, TarifasDS.TarifasRow)
 

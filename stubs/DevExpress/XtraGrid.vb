@@ -667,6 +667,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             AddHandler grid.CellValueChanged, AddressOf ValorCambiado
             AddHandler grid.CellPainting, AddressOf PintandoCelda
             AddHandler grid.CellFormatting, AddressOf FormateandoCelda
+            AddHandler grid.CellParsing, AddressOf AnalizandoCelda
+            'AddHandler grid.EditingControlShowing, AddressOf MostrandoEditor
             AddHandler grid.CellMouseClick, AddressOf ClicEnCelda
             AddHandler grid.DataError, AddressOf ErrorDeDatos
             AddHandler grid.Sorted, AddressOf OrdenadaPorUsuario
@@ -714,17 +716,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim edit As RepositoryItem = c.ColumnEdit
             If TypeOf edit Is RepositoryItemCheckEdit OrElse (edit Is Nothing AndAlso c.Tipo Is GetType(Boolean)) Then
                 columna = New DataGridViewCheckBoxColumn
-            ElseIf TypeOf edit Is RepositoryItemLookUpEdit Then
-                Dim l As RepositoryItemLookUpEdit = CType(edit, RepositoryItemLookUpEdit)
-                columna = New DataGridViewComboBoxColumn With {.DataSource = l.Lista(), .DisplayMember = l.DisplayMember, .ValueMember = l.ValueMember,
-                                                              .DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing}
-            ElseIf TypeOf edit Is RepositoryItemComboBox Then
-                Dim combo As New DataGridViewComboBoxColumn With {.DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing}
-                combo.Items.AddRange(CType(edit, RepositoryItemComboBox).Items.ToArray)
-                columna = combo
-            ElseIf TypeOf edit Is RepositoryItemRadioGroup Then
-                columna = New DataGridViewComboBoxColumn With {.DataSource = CType(edit, RepositoryItemRadioGroup).Items.ToList, .DisplayMember = "Description",
-                                                              .ValueMember = "Value", .DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing}
             Else
                 Dim texto As New DataGridViewTextBoxColumn
                 If TypeOf edit Is RepositoryItemTextEdit AndAlso CType(edit, RepositoryItemTextEdit).MaxLength > 0 Then texto.MaxInputLength = CType(edit, RepositoryItemTextEdit).MaxLength
@@ -1085,11 +1076,57 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Next
         End Sub
 
+        ' Valores y textos de una columna de lista (consulta, desplegable u opciones); Nothing si no lo es.
+        ' Se ve el texto; al escribir se elige entre los textos y se guarda su valor.
+        Private Shared Function Pares(ByVal columna As GridColumn) As List(Of KeyValuePair(Of Object, String))
+            Dim edit As RepositoryItem = If(columna Is Nothing, Nothing, columna.ColumnEdit)
+            If TypeOf edit Is RepositoryItemLookUpEdit Then
+                Dim l As RepositoryItemLookUpEdit = CType(edit, RepositoryItemLookUpEdit)
+                Return l.Lista().Cast(Of Object).Select(Function(f) New KeyValuePair(Of Object, String)(l.Valor(f), l.Texto(f))).ToList
+            ElseIf TypeOf edit Is RepositoryItemComboBox Then
+                Return CType(edit, RepositoryItemComboBox).Items.Select(Function(i) New KeyValuePair(Of Object, String)(i, Convert.ToString(i))).ToList
+            ElseIf TypeOf edit Is RepositoryItemRadioGroup Then
+                Return CType(edit, RepositoryItemRadioGroup).Items.Select(Function(i) New KeyValuePair(Of Object, String)(i.Value, i.Description)).ToList
+            End If
+            Return Nothing
+        End Function
+
+        Private Sub AnalizandoCelda(ByVal sender As Object, ByVal e As DataGridViewCellParsingEventArgs)
+            Dim lista As List(Of KeyValuePair(Of Object, String)) = Pares(ColumnaDe(e.ColumnIndex))
+            If lista Is Nothing OrElse e.Value Is Nothing Then Return
+            Dim texto As String = e.Value.ToString
+            If texto = "" Then
+                e.Value = DBNull.Value
+                e.ParsingApplied = True
+                Return
+            End If
+            For Each par As KeyValuePair(Of Object, String) In lista
+                If String.Equals(par.Value, texto, StringComparison.CurrentCultureIgnoreCase) Then
+                    e.Value = par.Key
+                    e.ParsingApplied = True
+                    Return
+                End If
+            Next
+        End Sub
+
+        Private Sub MostrandoEditor(ByVal sender As Object, ByVal e As DataGridViewEditingControlShowingEventArgs)
+            Dim caja As TextBox = TryCast(e.Control, TextBox)
+            If caja Is Nothing Then Return
+            Dim lista As List(Of KeyValuePair(Of Object, String)) = Pares(ColumnaDe(_grid.CurrentCell.ColumnIndex))
+            caja.AutoCompleteMode = If(lista Is Nothing, AutoCompleteMode.None, AutoCompleteMode.SuggestAppend)
+            If lista Is Nothing Then Return
+            caja.AutoCompleteCustomSource = New AutoCompleteStringCollection
+            caja.AutoCompleteCustomSource.AddRange(lista.Select(Function(p) p.Value).ToArray)
+            caja.AutoCompleteSource = AutoCompleteSource.CustomSource
+        End Sub
+
         Private Sub FormateandoCelda(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs)
             If e.RowIndex < 0 OrElse TypeOf _grid.Columns(e.ColumnIndex) IsNot DataGridViewTextBoxColumn Then Return
             Dim columna As GridColumn = ColumnaDe(e.ColumnIndex)
-            If columna Is Nothing OrElse (columna.Formato.FormatString = "" AndAlso CustomColumnDisplayTextEvent Is Nothing) Then Return
+            Dim lista As List(Of KeyValuePair(Of Object, String)) = Pares(columna)
+            If columna Is Nothing OrElse (lista Is Nothing AndAlso columna.Formato.FormatString = "" AndAlso CustomColumnDisplayTextEvent Is Nothing) Then Return
             Dim texto As String = columna.Formato.Formatear(e.Value)
+            If lista IsNot Nothing Then texto = lista.Where(Function(p) RepositoryItemLookUpEdit.Iguales(p.Key, e.Value)).Select(Function(p) p.Value).FirstOrDefault
             Dim args As New CustomColumnDisplayTextEventArgs(HandleDe(e.RowIndex), columna, e.Value, texto)
             RaiseEvent CustomColumnDisplayText(Me, args)
             e.Value = args.DisplayText
