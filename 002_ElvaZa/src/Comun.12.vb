@@ -435,4 +435,17 @@ Partial Public Class Comun
         Cuatro = 4
     End Enum
 
+    ''' <summary>
+    ''' Ordena el BindingSource al terminar su inicialización (EndInit), que es cuando el diseñador deja cargada su
+    ''' lista; Mono rechaza un Sort asignado entre BeginInit y EndInit.
+    ''' </summary>
+    Public Shared Sub OrdenaAlIniciar(ByVal Origen As BindingSource, ByVal Orden As String)
+        Dim Inicio As System.ComponentModel.ISupportInitializeNotification = Origen
+        If Inicio.IsInitialized Then
+            Origen.Sort = Orden
+        Else
+            AddHandler Inicio.Initialized, Sub() Origen.Sort = Orden
+        End If
+    End Sub
+
 End Class

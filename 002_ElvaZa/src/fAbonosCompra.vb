@@ -319,7 +319,7 @@ Partial Public Class fAbonosCompra
         '
         Me.bsFormasPago.DataMember = "Formas_Pago"
         Me.bsFormasPago.DataSource = Me.FormasPagoDS1
-        Me.bsFormasPago.Sort = "Descripcion"
+        Comun.OrdenaAlIniciar(Me.bsFormasPago, "Descripcion")
         '
         'FormasPagoDS1
         '
@@ -443,8 +443,8 @@ Partial Public Class fAbonosCompra
         '
         'bsAlbaranesLineas
         '
-        Me.bsAlbaranesLineas.DataMember = "FK_Albaranes_Compra_Lineas_Albaranes_Compra"
         Me.bsAlbaranesLineas.DataSource = Me.bsAlbaranes
+        Me.bsAlbaranesLineas.DataMember = "FK_Albaranes_Compra_Lineas_Albaranes_Compra"
         '
         'gvLineas
         '

@@ -325,8 +325,8 @@ Partial Class fAbonosVenta
         '
         'bsAlbaranesLineas
         '
-        Me.bsAlbaranesLineas.DataMember = "FK_Albaranes_Venta_Lineas_Albaranes_Venta"
         Me.bsAlbaranesLineas.DataSource = Me.bsAlbaranes
+        Me.bsAlbaranesLineas.DataMember = "FK_Albaranes_Venta_Lineas_Albaranes_Venta"
         '
         'gvLineas
         '
@@ -755,7 +755,7 @@ Partial Class fAbonosVenta
         '
         Me.bsFormasPago.DataMember = "Formas_Pago"
         Me.bsFormasPago.DataSource = Me.FormasPagoDS1
-        Me.bsFormasPago.Sort = "Descripcion"
+        Comun.OrdenaAlIniciar(Me.bsFormasPago, "Descripcion")
         '
         'FormasPagoDS1
         '
@@ -1081,7 +1081,7 @@ Partial Class fAbonosVenta
         '
         Me.bsAgentes.DataMember = "Agentes"
         Me.bsAgentes.DataSource = Me.AgentesDS1
-        Me.bsAgentes.Sort = "Descripcion"
+        Comun.OrdenaAlIniciar(Me.bsAgentes, "Descripcion")
         '
         'AgentesDS1
         '

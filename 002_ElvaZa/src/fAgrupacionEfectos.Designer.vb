@@ -134,7 +134,7 @@ Partial Class fAgrupacionEfectos
         '
         Me.bsFormaEfectos.DataMember = "Formas_Efectos"
         Me.bsFormaEfectos.DataSource = Me.FormasEfectosDS1
-        Me.bsFormaEfectos.Sort = "Descripcion"
+        Comun.OrdenaAlIniciar(Me.bsFormaEfectos, "Descripcion")
         '
         'FormasEfectosDS1
         '

@@ -337,8 +337,8 @@ Partial Class fAlbaranesCompra
         '
         'bsAlbaranesLineas
         '
-        Me.bsAlbaranesLineas.DataMember = "FK_Albaranes_Compra_Lineas_Albaranes_Compra"
         Me.bsAlbaranesLineas.DataSource = Me.bsAlbaranes
+        Me.bsAlbaranesLineas.DataMember = "FK_Albaranes_Compra_Lineas_Albaranes_Compra"
         '
         'gvLineas
         '
@@ -1096,7 +1096,7 @@ Partial Class fAlbaranesCompra
         '
         Me.bsFormasPago.DataMember = "Formas_Pago"
         Me.bsFormasPago.DataSource = Me.FormasPagoDS1
-        Me.bsFormasPago.Sort = "Descripcion"
+        Comun.OrdenaAlIniciar(Me.bsFormasPago, "Descripcion")
         '
         'FormasPagoDS1
         '

@@ -313,7 +313,7 @@ Partial Class fAlbaranesVenta
         '
         Me.bsFormasPago.DataMember = "Formas_Pago"
         Me.bsFormasPago.DataSource = Me.FormasPagoDS1
-        Me.bsFormasPago.Sort = "Descripcion"
+        Comun.OrdenaAlIniciar(Me.bsFormasPago, "Descripcion")
         '
         'FormasPagoDS1
         '
@@ -557,8 +557,8 @@ Partial Class fAlbaranesVenta
         '
         'bsAlbaranesLineas
         '
-        Me.bsAlbaranesLineas.DataMember = "FK_Albaranes_Venta_Lineas_Albaranes_Venta"
         Me.bsAlbaranesLineas.DataSource = Me.bsAlbaranes
+        Me.bsAlbaranesLineas.DataMember = "FK_Albaranes_Venta_Lineas_Albaranes_Venta"
         '
         'gvLineas
         '
@@ -958,7 +958,7 @@ Partial Class fAlbaranesVenta
         '
         Me.bsAgentes.DataMember = "Agentes"
         Me.bsAgentes.DataSource = Me.AgentesDS1
-        Me.bsAgentes.Sort = "Descripcion"
+        Comun.OrdenaAlIniciar(Me.bsAgentes, "Descripcion")
         '
         'AgentesDS1
         '

@@ -1399,8 +1399,8 @@ Partial Class fArticulos
         '
         'bsCodigosBarras
         '
-        Me.bsCodigosBarras.DataMember = "FK_Articulos_Codigos_Barras"
         Me.bsCodigosBarras.DataSource = Me.bsArticulos
+        Me.bsCodigosBarras.DataMember = "FK_Articulos_Codigos_Barras"
         '
         'gvCodigosBarras
         '

@@ -1173,7 +1173,7 @@ Partial Class fClientes
         '
         Me.bsAgentes.DataMember = "Agentes"
         Me.bsAgentes.DataSource = Me.AgentesDS1
-        Me.bsAgentes.Sort = "Descripcion"
+        Comun.OrdenaAlIniciar(Me.bsAgentes, "Descripcion")
         '
         'AgentesDS1
         '
@@ -1213,7 +1213,7 @@ Partial Class fClientes
         '
         Me.bsFormasPago.DataMember = "Formas_Pago"
         Me.bsFormasPago.DataSource = Me.FormasPagoDS1
-        Me.bsFormasPago.Sort = "Descripcion"
+        Comun.OrdenaAlIniciar(Me.bsFormasPago, "Descripcion")
         '
         'FormasPagoDS1
         '
@@ -1371,7 +1371,7 @@ Partial Class fClientes
         '
         Me.bsZonaVentas.DataMember = "zonas_venta"
         Me.bsZonaVentas.DataSource = Me.ZonaVentasDS1
-        Me.bsZonaVentas.Sort = "Descripcion"
+        Comun.OrdenaAlIniciar(Me.bsZonaVentas, "Descripcion")
         '
         'ZonaVentasDS1
         '
@@ -1403,7 +1403,7 @@ Partial Class fClientes
         '
         Me.bsSectores.DataMember = "sectores"
         Me.bsSectores.DataSource = Me.SectoresDS1
-        Me.bsSectores.Sort = "Descripcion"
+        Comun.OrdenaAlIniciar(Me.bsSectores, "Descripcion")
         '
         'SectoresDS1
         '
@@ -2468,8 +2468,8 @@ Partial Class fClientes
         '
         'bsClientesDirecciones
         '
-        Me.bsClientesDirecciones.DataMember = "FK_Clientes_Direcciones_Clientes"
         Me.bsClientesDirecciones.DataSource = Me.bsClientes
+        Me.bsClientesDirecciones.DataMember = "FK_Clientes_Direcciones_Clientes"
         '
         'chkPredeterminada
         '

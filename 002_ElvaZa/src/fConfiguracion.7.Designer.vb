@@ -752,11 +752,11 @@ Partial Class fConfiguracion
         CType(Me.GridView5, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ParametrizablesDS1, System.ComponentModel.ISupportInitialize).EndInit()
         ' Mono's BindingSource takes a Sort only once it and its DataSet are initialised (EndInit).
-        Me.bsPermisosSinAsignar.Sort = "Descripcion ASC"
-        Me.bsPermisosAsignados.Sort = "Descripcion ASC"
-        Me.bsColumnasArticulos.Sort = "Num ASC"
-        Me.bsColumnasClientes.Sort = "Num ASC"
-        Me.bsColumnasProveedores.Sort = "Num ASC"
+        Comun.OrdenaAlIniciar(Me.bsPermisosSinAsignar, "Descripcion ASC")
+        Comun.OrdenaAlIniciar(Me.bsPermisosAsignados, "Descripcion ASC")
+        Comun.OrdenaAlIniciar(Me.bsColumnasArticulos, "Num ASC")
+        Comun.OrdenaAlIniciar(Me.bsColumnasClientes, "Num ASC")
+        Comun.OrdenaAlIniciar(Me.bsColumnasProveedores, "Num ASC")
         Me.ResumeLayout(False)
 
     End Sub

@@ -218,8 +218,8 @@ Partial Class fDocumentosTraspaso
         '
         'bsTraspasosLineas
         '
-        Me.bsTraspasosLineas.DataMember = "FK_Traspasos_Lineas_Traspasos"
         Me.bsTraspasosLineas.DataSource = Me.bsTraspasos
+        Me.bsTraspasosLineas.DataMember = "FK_Traspasos_Lineas_Traspasos"
         '
         'gvLineas
         '

@@ -523,7 +523,7 @@ Partial Class fEfectos
         '
         Me.bsFormasEfectos.DataMember = "Formas_Efectos"
         Me.bsFormasEfectos.DataSource = Me.FormasEfectosDS1
-        Me.bsFormasEfectos.Sort = "Descripcion ASC"
+        Comun.OrdenaAlIniciar(Me.bsFormasEfectos, "Descripcion ASC")
         '
         'FormasEfectosDS1
         '

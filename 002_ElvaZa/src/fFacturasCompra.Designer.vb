@@ -1134,7 +1134,7 @@ Partial Class fFacturasCompra
         '
         Me.bsFormasPago.DataMember = "Formas_Pago"
         Me.bsFormasPago.DataSource = Me.FormasPagoDS1
-        Me.bsFormasPago.Sort = "Descripcion"
+        Comun.OrdenaAlIniciar(Me.bsFormasPago, "Descripcion")
         '
         'FormasPagoDS1
         '
@@ -1220,8 +1220,8 @@ Partial Class fFacturasCompra
         '
         'bsBasesImponibles
         '
-        Me.bsBasesImponibles.DataMember = "FK_Facturas_Compra_Bases_Imponibles"
         Me.bsBasesImponibles.DataSource = Me.bsFacturasCompra
+        Me.bsBasesImponibles.DataMember = "FK_Facturas_Compra_Bases_Imponibles"
         '
         'gvBasesImponibles
         '

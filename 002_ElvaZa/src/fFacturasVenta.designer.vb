@@ -852,7 +852,7 @@ Partial Class fFacturasVenta
         '
         Me.bsFormasPago.DataMember = "Formas_Pago"
         Me.bsFormasPago.DataSource = Me.FormasPagoDS1
-        Me.bsFormasPago.Sort = "Descripcion"
+        Comun.OrdenaAlIniciar(Me.bsFormasPago, "Descripcion")
         '
         'FormasPagoDS1
         '
@@ -937,8 +937,8 @@ Partial Class fFacturasVenta
         '
         'bsBasesImponibles
         '
-        Me.bsBasesImponibles.DataMember = "FK_Facturas_Venta_Bases_Imponibles"
         Me.bsBasesImponibles.DataSource = Me.bsFacturasVenta
+        Me.bsBasesImponibles.DataMember = "FK_Facturas_Venta_Bases_Imponibles"
         '
         'gvBasesImponibles
         '

@@ -246,8 +246,8 @@ Partial Class fHojasCarga
         '
         'bsHojasCargaLineas
         '
-        Me.bsHojasCargaLineas.DataMember = "FK_Hojas_Carga_Lineas_Hojas_Carga"
         Me.bsHojasCargaLineas.DataSource = Me.bsHojasCarga
+        Me.bsHojasCargaLineas.DataMember = "FK_Hojas_Carga_Lineas_Hojas_Carga"
         '
         'gvHojasCargaLineas
         '

@@ -157,8 +157,8 @@ Partial Class fMantenimiento
         '
         'bsCampos
         '
-        Me.bsCampos.DataMember = "Campos"
         Me.bsCampos.DataSource = Me.bsFiltros
+        Me.bsCampos.DataMember = "Campos"
         '
         'colOperadorID
         '
@@ -183,8 +183,8 @@ Partial Class fMantenimiento
         '
         'bsOperadores
         '
-        Me.bsOperadores.DataMember = "Operadores"
         Me.bsOperadores.DataSource = Me.bsFiltros
+        Me.bsOperadores.DataMember = "Operadores"
         '
         'colValor
         '

@@ -320,8 +320,8 @@ Partial Class fMontaje
         '
         'bsSalida
         '
-        Me.bsSalida.DataMember = "FK_Montaje_Lineas_Montaje"
         Me.bsSalida.DataSource = Me.bsMontaje
+        Me.bsSalida.DataMember = "FK_Montaje_Lineas_Montaje"
         Me.bsSalida.Filter = "Entrada=0"
         '
         'gvSalida
@@ -482,8 +482,8 @@ Partial Class fMontaje
         '
         'bsEntradas
         '
-        Me.bsEntradas.DataMember = "FK_Montaje_Lineas_Montaje"
         Me.bsEntradas.DataSource = Me.bsMontaje
+        Me.bsEntradas.DataMember = "FK_Montaje_Lineas_Montaje"
         Me.bsEntradas.Filter = "Entrada=1"
         '
         'gvEntrada

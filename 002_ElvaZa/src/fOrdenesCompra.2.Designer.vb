@@ -306,8 +306,8 @@ Partial Class fOrdenesCompra
         '
         'bsOrdenesCompraLineas
         '
-        Me.bsOrdenesCompraLineas.DataMember = "FK_ordenes_compra_ordenes_compra_lineas"
         Me.bsOrdenesCompraLineas.DataSource = Me.bsOrdenesCompra
+        Me.bsOrdenesCompraLineas.DataMember = "FK_ordenes_compra_ordenes_compra_lineas"
         '
         'gvLineas
         '
@@ -819,7 +819,7 @@ Partial Class fOrdenesCompra
         '
         Me.bsFormasPago.DataMember = "Formas_Pago"
         Me.bsFormasPago.DataSource = Me.FormasPagoDS1
-        Me.bsFormasPago.Sort = "Descripcion"
+        Comun.OrdenaAlIniciar(Me.bsFormasPago, "Descripcion")
         '
         'FormasPagoDS1
         '

@@ -295,7 +295,7 @@ Partial Class fPedidos
         '
         Me.bsAgentes.DataMember = "agentes"
         Me.bsAgentes.DataSource = Me.AgentesDS1
-        Me.bsAgentes.Sort = "Descripcion"
+        Comun.OrdenaAlIniciar(Me.bsAgentes, "Descripcion")
         '
         'AgentesDS1
         '
@@ -705,8 +705,8 @@ Partial Class fPedidos
         '
         'bsPedidosLineas
         '
-        Me.bsPedidosLineas.DataMember = "FK_pedidos_lineas_pedidos"
         Me.bsPedidosLineas.DataSource = Me.bsPedidos
+        Me.bsPedidosLineas.DataMember = "FK_pedidos_lineas_pedidos"
         '
         'gvLineas
         '
@@ -956,7 +956,7 @@ Partial Class fPedidos
         '
         Me.bsFormasPago.DataMember = "Formas_Pago"
         Me.bsFormasPago.DataSource = Me.FormasPagoDS1
-        Me.bsFormasPago.Sort = "Descripcion"
+        Comun.OrdenaAlIniciar(Me.bsFormasPago, "Descripcion")
         '
         'FormasPagoDS1
         '

@@ -1563,7 +1563,7 @@ Partial Class fProveedores
         '
         Me.bsFormasPago.DataMember = "Formas_Pago"
         Me.bsFormasPago.DataSource = Me.FormasPagoDS1
-        Me.bsFormasPago.Sort = "Descripcion"
+        Comun.OrdenaAlIniciar(Me.bsFormasPago, "Descripcion")
         '
         'FormasPagoDS1
         '
@@ -1741,7 +1741,7 @@ Partial Class fProveedores
         '
         Me.bsSectores.DataMember = "sectores"
         Me.bsSectores.DataSource = Me.SectoresDS1
-        Me.bsSectores.Sort = "Descripcion"
+        Comun.OrdenaAlIniciar(Me.bsSectores, "Descripcion")
         '
         'SectoresDS1
         '

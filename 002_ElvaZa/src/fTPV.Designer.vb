@@ -124,8 +124,8 @@ Partial Class fTPV
         '
         'bsAlbaranesLineas
         '
-        Me.bsAlbaranesLineas.DataMember = "FK_Albaranes_Venta_Lineas_Albaranes_Venta"
         Me.bsAlbaranesLineas.DataSource = Me.bsAlbaranes
+        Me.bsAlbaranesLineas.DataMember = "FK_Albaranes_Venta_Lineas_Albaranes_Venta"
         '
         'bsAlbaranes
         '

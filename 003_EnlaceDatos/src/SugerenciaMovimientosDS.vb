@@ -46,7 +46,7 @@ Public Class SugerenciaMovimientosDS
             MyBase.New("Sugerencia_Movimientos")
             Me.columnIDSugerenciaMovimiento = Me.Columns.Add("IDSugerenciaMovimiento", GetType(Integer))
             Me.columnDescripcion = Me.Columns.Add("Descripcion", GetType(String))
-            Me.columnDescripcion.MaxLength = 50
+            Me.columnDescripcion.MaxLength = 150
             Me.PrimaryKey = New Global.System.Data.DataColumn() {Me.columnIDSugerenciaMovimiento}
         End Sub
 

@@ -105,6 +105,7 @@ Namespace DevExpress.XtraTabbedMdi
         Private _mdiParent As Form
         Private ReadOnly _pestanas As New TabControl With {.Dock = DockStyle.Top, .Height = 22, .Visible = False}
         Private ReadOnly _paginas As New List(Of XtraMdiTabPage)
+        Private ReadOnly _hijos As New Dictionary(Of TabPage, Form)
         Private _cambiando As Boolean
 
         Public Sub New(ByVal container As IContainer)
@@ -143,25 +144,27 @@ Namespace DevExpress.XtraTabbedMdi
             If hijo Is Nothing Then Return
             If Not _paginas.Any(Function(p) p.MdiChild Is hijo) Then
                 _paginas.Add(New XtraMdiTabPage(hijo))
-                Dim pestana As New TabPage(hijo.Text) With {.Tag = hijo}
+                Dim pestana As New TabPage(hijo.Text)
+                _hijos(pestana) = hijo
                 _pestanas.TabPages.Add(pestana)
                 AddHandler hijo.TextChanged, Sub() pestana.Text = hijo.Text
                 AddHandler hijo.FormClosed, Sub()
                                                 _paginas.RemoveAll(Function(p) p.MdiChild Is hijo)
                                                 _pestanas.TabPages.Remove(pestana)
+                                                _hijos.Remove(pestana)
                                                 _pestanas.Visible = _pestanas.TabPages.Count > 0
                                             End Sub
                 hijo.WindowState = FormWindowState.Maximized
             End If
             _pestanas.Visible = True
             _cambiando = True
-            _pestanas.SelectedTab = _pestanas.TabPages.Cast(Of TabPage).First(Function(t) t.Tag Is hijo)
+            _pestanas.SelectedTab = _hijos.First(Function(p) p.Value Is hijo).Key
             _cambiando = False
         End Sub
 
         Private Sub PestanaElegida(ByVal sender As Object, ByVal e As EventArgs)
             If _cambiando OrElse _pestanas.SelectedTab Is Nothing Then Return
-            CType(_pestanas.SelectedTab.Tag, Form).Activate()
+            _hijos(_pestanas.SelectedTab).Activate()
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

@@ -241,16 +241,21 @@ Namespace DevExpress.Utils
         ' Control cuyo contenido decide el formulario en GetActiveObjectInfo.
         Friend Sub Registrar(ByVal control As Control)
             AddHandler control.MouseMove, AddressOf RatonMovido
-            AddHandler control.MouseLeave, Sub(s, e) _tip.Hide(CType(s, Control))
+            AddHandler control.MouseLeave, Sub(s, e)
+                                               _ultimo.Remove(CType(s, Control))
+                                               _tip.Hide(CType(s, Control))
+                                           End Sub
         End Sub
 
         Private Sub RatonMovido(ByVal sender As Object, ByVal e As MouseEventArgs)
             Dim control As Control = CType(sender, Control)
             Dim args As New ToolTipControllerGetActiveObjectInfoEventArgs(control, e.Location)
             RaiseEvent GetActiveObjectInfo(Me, args)
+            ' Sólo cambia la ayuda cuando el formulario da otra (otra celda, otra fila); sin ninguna, queda la fija del control.
             Dim clave As Object = If(args.Info Is Nothing, Nothing, args.Info.Object)
             Dim anterior As Object = Nothing
-            If _ultimo.TryGetValue(control, anterior) AndAlso Equals(anterior, clave) Then Return
+            _ultimo.TryGetValue(control, anterior)
+            If Equals(anterior, clave) Then Return
             _ultimo(control) = clave
             If args.Info Is Nothing Then
                 _tip.Hide(control)

@@ -329,9 +329,10 @@ Namespace DevExpress.XtraEditors
             For Each b As EditorButton In Properties.Buttons
                 If Not b.Visible Then Continue For
                 Dim boton As New Button With {.Text = b.Rotulo, .Image = b.Image, .Enabled = b.Enabled, .Dock = DockStyle.Right, .TabStop = False, .Cursor = Cursors.Default,
-                                              .Width = If(b.Width > 0, b.Width, 18), .FlatStyle = FlatStyle.Flat, .Padding = Padding.Empty, .Tag = b}
+                                              .Width = If(b.Width > 0, b.Width, 18), .FlatStyle = FlatStyle.Flat, .Padding = Padding.Empty}
                 boton.FlatAppearance.BorderSize = 0
-                AddHandler boton.Click, Sub(s, e) OnButtonClick(CType(CType(s, Button).Tag, EditorButton))
+                Dim editorButton As EditorButton = b
+                AddHandler boton.Click, Sub(s, e) OnButtonClick(editorButton)
                 Controls.Add(boton)
             Next
         End Sub
@@ -1106,7 +1107,7 @@ Namespace DevExpress.XtraEditors
         Friend Sub New(ByVal tipo As NavigatorButtonType, ByVal rotulo As String)
             ButtonType = tipo
             Boton.Text = rotulo
-            Boton.Tag = Me
+            Boton.AccessibleName = tipo.ToString
         End Sub
 
         Public ReadOnly Property ButtonType As NavigatorButtonType
@@ -1184,7 +1185,8 @@ Namespace DevExpress.XtraEditors
         Public Sub New()
             WrapContents = False
             For Each b As NavigatorButton In Buttons.Todos
-                AddHandler b.Boton.Click, Sub(s, e) Pulsar(CType(CType(s, Button).Tag, NavigatorButton))
+                Dim boton As NavigatorButton = b
+                AddHandler b.Boton.Click, Sub(s, e) Pulsar(boton)
                 Controls.Add(b.Boton)
             Next
             Controls.Add(_texto)

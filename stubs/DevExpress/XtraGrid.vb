@@ -465,6 +465,20 @@ End Namespace
 
 Namespace DevExpress.XtraGrid.Views.Grid
 
+    ' Celda de una columna de lista: el texto escrito se guarda como el valor que le corresponde.
+    Friend Class CeldaLista
+        Inherits DataGridViewTextBoxCell
+
+        Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As TypeConverter, ByVal valueTypeConverter As TypeConverter) As Object
+            Dim texto As String = Convert.ToString(formattedValue)
+            If texto = "" Then Return DBNull.Value
+            For Each par As KeyValuePair(Of Object, String) In GridView.Pares(TryCast(OwningColumn.Tag, GridColumn))
+                If String.Equals(par.Value, texto, StringComparison.CurrentCultureIgnoreCase) Then Return par.Key
+            Next
+            Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+        End Function
+    End Class
+
     Public Enum DrawFocusRectStyle
         [Default]
         CellFocus
@@ -613,6 +627,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private _filaFoco As Integer = GridControl.InvalidRowHandle
         Private _columnaFoco As GridColumn
         Private _enEvento As Boolean
+        Private _sincronizando As Boolean
         Private ReadOnly _ordenadas As New List(Of GridColumn)
 
         Public Sub New()
@@ -667,8 +682,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             AddHandler grid.CellValueChanged, AddressOf ValorCambiado
             AddHandler grid.CellPainting, AddressOf PintandoCelda
             AddHandler grid.CellFormatting, AddressOf FormateandoCelda
-            AddHandler grid.CellParsing, AddressOf AnalizandoCelda
-            'AddHandler grid.EditingControlShowing, AddressOf MostrandoEditor
+            AddHandler grid.EditingControlShowing, AddressOf MostrandoEditor
             AddHandler grid.CellMouseClick, AddressOf ClicEnCelda
             AddHandler grid.DataError, AddressOf ErrorDeDatos
             AddHandler grid.Sorted, AddressOf OrdenadaPorUsuario
@@ -695,20 +709,28 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Function
 
         ' Rehace las columnas del DataGridView a partir de las de la vista.
+        ' Mientras se rehacen, el foco que el DataGridView recoloca no es un cambio de fila del usuario.
         Friend Overrides Sub Sincronizar()
             If _iniciando OrElse Not Activa Then Return
             Dim props As PropertyDescriptorCollection = PropiedadesLista()
-            _grid.Columns.Clear()
-            For Each c As GridColumn In Columns
-                Dim pd As PropertyDescriptor = If(props Is Nothing, Nothing, props.Find(c.FieldName, True))
-                c.Tipo = If(pd Is Nothing, Nothing, pd.PropertyType)
-                c.Columna = CrearColumna(c)
-                _grid.Columns.Add(c.Columna)
-                c.Aplicar()
-            Next
-            Reordenar()
-            AplicarOpciones()
-            Ordenar()
+            _sincronizando = True
+            Try
+                _grid.Columns.Clear()
+                For Each c As GridColumn In Columns
+                    Dim pd As PropertyDescriptor = If(props Is Nothing, Nothing, props.Find(c.FieldName, True))
+                    c.Tipo = If(pd Is Nothing, Nothing, pd.PropertyType)
+                    c.Columna = CrearColumna(c)
+                    _grid.Columns.Add(c.Columna)
+                    c.Aplicar()
+                Next
+                Reordenar()
+                AplicarOpciones()
+                Ordenar()
+            Finally
+                _sincronizando = False
+            End Try
+            _filaFoco = FocusedRowHandle
+            _columnaFoco = ColumnaDe(If(_grid.CurrentCell Is Nothing, -1, _grid.CurrentCell.ColumnIndex))
         End Sub
 
         Private Function CrearColumna(ByVal c As GridColumn) As DataGridViewColumn
@@ -716,6 +738,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim edit As RepositoryItem = c.ColumnEdit
             If TypeOf edit Is RepositoryItemCheckEdit OrElse (edit Is Nothing AndAlso c.Tipo Is GetType(Boolean)) Then
                 columna = New DataGridViewCheckBoxColumn
+            ElseIf TypeOf edit Is RepositoryItemLookUpEdit OrElse TypeOf edit Is RepositoryItemComboBox OrElse TypeOf edit Is RepositoryItemRadioGroup Then
+                columna = New DataGridViewTextBoxColumn With {.CellTemplate = New CeldaLista}
             Else
                 Dim texto As New DataGridViewTextBoxColumn
                 If TypeOf edit Is RepositoryItemTextEdit AndAlso CType(edit, RepositoryItemTextEdit).MaxLength > 0 Then texto.MaxInputLength = CType(edit, RepositoryItemTextEdit).MaxLength
@@ -723,18 +747,17 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
             columna.DataPropertyName = c.FieldName
             columna.Name = c.Name
+            columna.Tag = c
             Return columna
         End Function
 
         ' Orden de las columnas a la vista según VisibleIndex; las de -1 se ocultan.
         Friend Sub Reordenar()
             If Not Activa Then Return
-            Dim visibles As List(Of GridColumn) = VisibleColumns
-            For Each c As GridColumn In Columns
-                If c.Columna IsNot Nothing Then c.Columna.Visible = c.VisibleIndex >= 0
-            Next
-            For i As Integer = 0 To visibles.Count - 1
-                If visibles(i).Columna IsNot Nothing Then visibles(i).Columna.DisplayIndex = i
+            Dim orden As List(Of GridColumn) = VisibleColumns.Concat(Columns.Where(Function(c) c.VisibleIndex < 0)).Where(Function(c) c.Columna IsNot Nothing).ToList
+            For i As Integer = 0 To orden.Count - 1
+                orden(i).Columna.DisplayIndex = i
+                orden(i).Columna.Visible = orden(i).VisibleIndex >= 0
             Next
         End Sub
 
@@ -785,7 +808,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
         ' Lleva el orden de las columnas a la fuente de datos (BindingSource o DataView).
         Private Sub Ordenar()
             If _iniciando OrElse Not Activa Then Return
-            Dim orden As String = String.Join(", ", SortedColumns.Select(Function(c) c.FieldName & If(c.SortOrder = ColumnSortOrder.Descending, " DESC", " ASC")))
+            Dim props As PropertyDescriptorCollection = PropiedadesLista()
+            If props Is Nothing Then Return
+            Dim orden As String = String.Join(", ", SortedColumns.Where(Function(c) props.Find(c.FieldName, False) IsNot Nothing).Select(Function(c) c.FieldName & If(c.SortOrder = ColumnSortOrder.Descending, " DESC", " ASC")))
             If TypeOf _grid.DataSource Is BindingSource Then
                 Dim bs As BindingSource = CType(_grid.DataSource, BindingSource)
                 If bs.SupportsSorting AndAlso If(bs.Sort, "") <> orden Then bs.Sort = orden
@@ -817,7 +842,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Private Function ColumnaDe(ByVal indice As Integer) As GridColumn
             If indice < 0 Then Return Nothing
-            Return Columns.FirstOrDefault(Function(c) c.Columna IsNot Nothing AndAlso c.Columna.Index = indice)
+            Return If(indice < _grid.Columns.Count, TryCast(_grid.Columns(indice).Tag, GridColumn), Nothing)
         End Function
 
         ' Handle de una fila del DataGridView: la fila nueva (la del final, o la que se está añadiendo) es negativa.
@@ -1001,6 +1026,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Function
 
         Private Sub CeldaActualCambiada(ByVal sender As Object, ByVal e As EventArgs)
+            If _sincronizando Then Return
             Dim h As Integer = FocusedRowHandle
             Dim columna As GridColumn = ColumnaDe(If(_grid.CurrentCell Is Nothing, -1, _grid.CurrentCell.ColumnIndex))
             _enEvento = True
@@ -1078,7 +1104,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         ' Valores y textos de una columna de lista (consulta, desplegable u opciones); Nothing si no lo es.
         ' Se ve el texto; al escribir se elige entre los textos y se guarda su valor.
-        Private Shared Function Pares(ByVal columna As GridColumn) As List(Of KeyValuePair(Of Object, String))
+        Friend Shared Function Pares(ByVal columna As GridColumn) As List(Of KeyValuePair(Of Object, String))
             Dim edit As RepositoryItem = If(columna Is Nothing, Nothing, columna.ColumnEdit)
             If TypeOf edit Is RepositoryItemLookUpEdit Then
                 Dim l As RepositoryItemLookUpEdit = CType(edit, RepositoryItemLookUpEdit)
@@ -1090,24 +1116,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
             Return Nothing
         End Function
-
-        Private Sub AnalizandoCelda(ByVal sender As Object, ByVal e As DataGridViewCellParsingEventArgs)
-            Dim lista As List(Of KeyValuePair(Of Object, String)) = Pares(ColumnaDe(e.ColumnIndex))
-            If lista Is Nothing OrElse e.Value Is Nothing Then Return
-            Dim texto As String = e.Value.ToString
-            If texto = "" Then
-                e.Value = DBNull.Value
-                e.ParsingApplied = True
-                Return
-            End If
-            For Each par As KeyValuePair(Of Object, String) In lista
-                If String.Equals(par.Value, texto, StringComparison.CurrentCultureIgnoreCase) Then
-                    e.Value = par.Key
-                    e.ParsingApplied = True
-                    Return
-                End If
-            Next
-        End Sub
 
         Private Sub MostrandoEditor(ByVal sender As Object, ByVal e As DataGridViewEditingControlShowingEventArgs)
             Dim caja As TextBox = TryCast(e.Control, TextBox)

@@ -1,0 +1,91 @@
+' A sales delivery note as fAlbaranesVenta makes it: Nuevo, the customer, a line typed in
+' the lines grid, Guardar.
+Imports EnlaceDatos
+
+Namespace EnlaceDatosTests
+
+    <Collection("Documentos")>
+    Public Class AlbaranesVentaTests
+
+        Private ReadOnly Datos As Datos
+
+        Public Sub New(Datos As Datos)
+            Me.Datos = Datos
+            Datos.Usar()
+        End Sub
+
+        Private Function NuevoAlbaran(Albaranes As AlbaranesVentaDS, Cantidad As Decimal) As AlbaranesVentaDS.Albaranes_VentaRow
+            Dim IDAlbaran As Integer = Albaranes.Nuevo(False)
+            Dim Albaran As AlbaranesVentaDS.Albaranes_VentaRow = Albaranes.Albaranes_Venta.FindByIDAlbaranVenta(IDAlbaran)
+            Albaran.ClienteID = Datos.IDCliente
+            ' The lines grid: a new row from its view, then the code and the quantity typed in.
+            Dim Lineas As New DataView(Albaranes.Albaranes_Venta_Lineas, "AlbaranVentaID=" & IDAlbaran, "", DataViewRowState.CurrentRows)
+            Dim Linea As DataRowView = Albaranes.NuevaLinea(Lineas, IDAlbaran)
+            Linea("TempCodigo") = "00001"
+            Linea("Cantidad") = Cantidad
+            Linea.EndEdit()
+            Return Albaran
+        End Function
+
+        <Fact>
+        Public Sub Albaran_TomaElPrecioDeLaTarifa_SumaPortesEIVA_YAlGuardarDescuentaStock()
+            Dim Albaranes As New AlbaranesVentaDS
+            Dim Albaran As AlbaranesVentaDS.Albaranes_VentaRow = NuevoAlbaran(Albaranes, 3)
+
+            ' 3 x 10.00 plus 5.00 shipping (under the customer's 100.00 free-shipping amount), all at 21 % VAT.
+            Assert.Equal(1, Albaranes.Bases_Imponibles.Count)
+            Dim Base As AlbaranesVentaDS.Bases_ImponiblesRow = Albaranes.Bases_Imponibles(0)
+            Assert.Equal(35D, Base.BaseImponible)
+            Assert.Equal(7.35D, Base.ImporteIVA)
+            Assert.Equal(30D, Albaran.TempNeto)
+            Assert.Equal(42.35D, Albaran.TempImporteTotal)
+
+            Dim Stock As Decimal = New EstadoAlmacenDS().DameStock(Datos.IDArticulo)
+            Assert.NotEqual(-1, Albaranes.Guardar())
+            Assert.Equal(Stock - 3, New EstadoAlmacenDS().DameStock(Datos.IDArticulo))
+
+            Dim Leido As New AlbaranesVentaDS
+            Leido.Cargar(Albaran.IDAlbaranVenta)
+            Assert.Equal(42.35D, Leido.Albaranes_Venta(0).ImporteSOLO_LISTADO)
+            Assert.StartsWith("AV", Leido.Albaranes_Venta(0).Codigo)
+        End Sub
+
+        <Fact>
+        Public Sub Albaran_QueLlegaAlImporteSinPortes_NoCobraPortes()
+            Dim Albaranes As New AlbaranesVentaDS
+            Dim Albaran As AlbaranesVentaDS.Albaranes_VentaRow = NuevoAlbaran(Albaranes, 10)
+
+            Assert.True(Albaran.PortesPagados)
+            Assert.Equal(100D, Albaranes.Bases_Imponibles(0).BaseImponible)
+            Assert.Equal(121D, Albaran.TempImporteTotal)
+        End Sub
+
+        <Fact>
+        Public Sub FacturacionAutomatica_JuntaLosAlbaranesDelCliente_EnUnaFacturaConSuEfectoEnCartera()
+            Dim Albaranes As New AlbaranesVentaDS
+            Dim IDs As New ArrayList From {NuevoAlbaran(Albaranes, 2).IDAlbaranVenta, NuevoAlbaran(Albaranes, 1).IDAlbaranVenta}
+            Albaranes.Guardar()
+            IDs = Albaranes.DameIDsCargados()
+
+            Dim Facturacion As New FacturasVentaDS
+            Facturacion.FacturacionAutomatica(IDs, Date.Today)
+
+            ' (20 + 5) and (10 + 5) at 21 %: 30.25 + 18.15.
+            Dim Facturados As New AlbaranesVentaDS
+            Facturados.Cargar(IDs)
+            Dim IDFactura As Integer = Facturados.Albaranes_Venta(0).FacturaVentaID
+            Assert.Equal(IDFactura, Facturados.Albaranes_Venta(1).FacturaVentaID)
+            Dim Factura As New FacturasVentaDS
+            Factura.Cargar(IDFactura)
+            Assert.Equal(48.4D, Factura.Facturas_Venta(0).ImporteSOLO_LISTADO)
+            Dim Efectos As New EfectosDS
+            Efectos.CargarIDFactura(New ArrayList From {IDFactura}, FacturasVentaDS.IDTipoDocumento)
+            Assert.Equal(1, Efectos.Efectos.Count)
+            Assert.Equal(48.4D, Efectos.Efectos(0).Importe)
+            Assert.Equal(Comun.SituacionEfectoCarteraID, Efectos.Efectos(0).SituacionID)
+            Assert.Equal(ClientesDS.IDTipoSujeto, Efectos.Efectos(0).TipoSujetoID)
+        End Sub
+
+    End Class
+
+End Namespace

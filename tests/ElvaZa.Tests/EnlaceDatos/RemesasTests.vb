@@ -1,0 +1,98 @@
+' A customer's effect through a remittance, as fRemesas and fEfectos move it: remitted, sent (with its accounting
+' entries), then returned unpaid.
+Imports EnlaceDatos
+
+Namespace EnlaceDatosTests
+
+    <Collection("Documentos")>
+    Public Class RemesasTests
+
+        Private ReadOnly Datos As Datos
+
+        Public Sub New(Datos As Datos)
+            Me.Datos = Datos
+            Datos.Usar()
+        End Sub
+
+        ''' <summary>
+        ''' Saves an effect in cartera of Importe, puts it in a new remittance of a new bank, saves, marks the remittance
+        ''' sent and saves again. Returns the remittance's DataSet, whose EfectosDS holds the effect.
+        ''' </summary>
+        Private Function RemesaEnviada(Importe As Decimal, ByRef IDEfecto As Integer) As RemesasDS
+            Dim Bancos As New BancosDS
+            With Bancos.Bancos.FindByIDBanco(Bancos.Nuevo())
+                .Nombre = "Banco " & Importe
+                .CuentaContable = "57200001"
+            End With
+            Bancos.Guardar()
+            Dim Efectos As New EfectosDS
+            Efectos.Nuevo(EnumTipoEfecto.Cliente, FormasPagoDS.EnumFormasPagoEfectos.Giros, ClientesDS.IDTipoSujeto, Datos.IDCliente, Date.Today, Importe, Comun.SituacionEfectoCarteraID)
+            Efectos.Guardar()
+
+            Dim Remesas As New RemesasDS
+            Remesas.EfectosDS = New EfectosDS
+            Dim IDRemesa As Integer = Remesas.Nuevo()
+            Remesas.Remesas.FindByIDRemesa(IDRemesa).BancoID = CInt(Comun.ConsultaDevuelveValor("SELECT MAX(IDBanco) FROM Bancos", Comun.TipoValor.ID))
+            IDEfecto = CInt(Remesas.EfectosDS.Efectos.Select("Importe=" & Importe)(0)("IDEfecto"))
+            Remesas.RemesarEfecto(IDEfecto, IDRemesa)
+            Remesas.Guardar()
+            Remesas.MarcarEnviada(Remesas.Remesas(0).IDRemesa)
+            Remesas.Guardar()
+            Return Remesas
+        End Function
+
+        <Fact>
+        Public Sub RemesaEnviada_ApuntaLaRemesaYSuEfecto_YYaNoAdmiteMasEfectos()
+            Dim IDEfecto As Integer
+            Dim Remesas As RemesasDS = RemesaEnviada(50D, IDEfecto)
+            Dim IDRemesa As Integer = Remesas.Remesas(0).IDRemesa
+
+            Dim Efectos As New EfectosDS
+            Efectos.CargarRemesados()
+            Assert.Equal(IDRemesa, Efectos.Efectos.FindByIDEfecto(IDEfecto).RemesaID)
+
+            ' The bank's entry under the remittance, the customer's under the effect, both numbered once saved.
+            Dim Asientos As New AsientosDS
+            Asientos.CargarDocumento(TiposDocumento.Remesa, IDRemesa)
+            Assert.Equal(1, Asientos.Asientos.Count)
+            Assert.Equal("57200001", Asientos.Asientos(0).Cuenta)
+            Assert.Equal(50D, Asientos.Asientos(0).Debe)
+            Assert.Equal("R:" & IDRemesa, Asientos.Asientos(0).Concepto)
+            Asientos.CargarDocumento(TiposDocumento.Efecto, IDEfecto)
+            Assert.Equal(50D, Asientos.Asientos(0).Haber)
+            Assert.StartsWith("R:" & IDRemesa & " E:" & IDEfecto & " S:Papel", Asientos.Asientos(0).Concepto)
+
+            Dim Rechazada As Boolean
+            AddHandler Remesas.onErrorModificadaEnviada, Sub() Rechazada = True
+            Dim Otro As Integer = Remesas.EfectosDS.Nuevo(EnumTipoEfecto.Cliente, FormasPagoDS.EnumFormasPagoEfectos.Giros, ClientesDS.IDTipoSujeto, Datos.IDCliente, Date.Today, 7D, Comun.SituacionEfectoCarteraID)
+            Remesas.RemesarEfecto(Otro, IDRemesa)
+            Assert.True(Rechazada)
+            Assert.True(Remesas.EfectosDS.Efectos.FindByIDEfecto(Otro).IsRemesaIDNull())
+        End Sub
+
+        <Fact>
+        Public Sub EfectoImpagado_SaleDeLaRemesa_VuelveACartera_YApuntaSusGastos()
+            Dim IDEfecto As Integer
+            RemesaEnviada(30D, IDEfecto)
+
+            Dim Efectos As New EfectosDS
+            Efectos.CargarRemesados()
+            Efectos.DeclararImpagado(IDEfecto, 2D)
+            Efectos.Guardar()
+
+            Efectos.CargarRemesables()
+            With Efectos.Efectos.FindByIDEfecto(IDEfecto)
+                Assert.True(.Impagado)
+                Assert.Equal(Comun.SituacionEfectoCarteraID, .SituacionID)
+                Assert.Equal(32D, .TempImportePendiente)
+            End With
+            ' Customer, bank charges and bank: three lines of one entry, under the effect (with the remittance's).
+            Dim Asientos As New AsientosDS
+            Asientos.CargarDocumento(AsientosDS.TiposPartidas.Efecto, IDEfecto)
+            Assert.Equal(4, Asientos.Asientos.Count)
+            Assert.Equal(1, Asientos.Asientos.Select("Concepto LIKE 'Imp. GB%' AND Debe=2").Length)
+        End Sub
+
+    End Class
+
+End Namespace

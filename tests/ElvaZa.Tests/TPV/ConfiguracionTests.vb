@@ -1,0 +1,74 @@
+' fConfiguracion opened from fPrincipal's menu (Herramientas › Configuración) on the ElvaZaTPV database of BaseTPV:
+' the columns of the article, customer and supplier searches, and the captions of the custom fields.
+Imports EnlaceDatos
+
+Namespace TPVTests
+
+    <Collection("WinForms")>
+    Public Class ConfiguracionTests
+        Implements IClassFixture(Of BaseTPV)
+
+        Public Sub New(Base As BaseTPV)
+            Base.Usar()
+        End Sub
+
+        Private Shared Function Abrir() As Form
+            Dim Principal As Form = BaseTPV.Principal()
+            Dialogos.Pulsar(Principal, "miConfiguracion")
+            Return Principal.MdiChildren.OfType(Of ElvaZa.fConfiguracion).Single
+        End Function
+
+        Private Shared Function Control(f As Form, Nombre As String) As Control
+            Return f.Controls.Find(Nombre, True)(0)
+        End Function
+
+        Private Shared Sub Añadir(d As Dialogos, f As Form, Boton As String, Columna As String)
+            d.Responder("XtraForm", Sub(Lista)
+                                        CType(Control(Lista, "lstColumnas"), ListBox).SelectedValue = Columna
+                                        Dialogos.Pulsar(Lista, "btnAceptar")
+                                    End Sub)
+            Dialogos.Pulsar(f, Boton)
+        End Sub
+
+        Private Shared Function Columnas(IDTipo As Integer) As String
+            Return String.Join(",", ColumnasMantenimientoDS.DameColumnasMantenimiento(IDTipo).ToArray)
+        End Function
+
+        <Fact>
+        Public Sub Busquedas_YCamposParametrizables_SeGrabanYSeLeen()
+            Using d As New Dialogos
+                Dim f As Form = Abrir()
+                CType(Control(f, "rgMenu"), DevExpress.XtraEditors.RadioGroup).EditValue = "Busquedas"
+                Añadir(d, f, "btnArticulosAñadir", "Codigo")
+                Añadir(d, f, "btnArticulosAñadir", "Descripcion")
+                Añadir(d, f, "btnArticulosAñadir", "Observaciones")
+                Dialogos.Pulsar(f, "btnArticulosUp")          ' Observaciones before Descripcion
+                Añadir(d, f, "btnClientesAñadir", "CIF")
+                Añadir(d, f, "btnClientesAñadir", "RazonSocial")
+                Dialogos.Pulsar(f, "btnClientesEliminar")     ' RazonSocial out again
+                Añadir(d, f, "btnProveedoresAñadir", "RazonSocial")
+
+                CType(Control(f, "txtAV1"), TextBox).Text = "Matrícula"
+                CType(Control(f, "chkAV1"), CheckBox).Checked = True
+                CType(Control(f, "txtFC2"), TextBox).Text = "Lote"
+                CType(Control(f, "chkFC2"), CheckBox).Checked = True
+                CType(Control(f, "txtFC2"), TextBox).Text = ""   ' without a caption it can't stay active
+                Assert.False(Control(f, "chkFC2").Enabled)
+                Dialogos.Pulsar(f, "tsbGrabar")
+                f.Close()
+
+                Assert.Equal("Codigo,Observaciones,Descripcion", Columnas(1))
+                Assert.Equal("CIF", Columnas(2))
+                Assert.Equal("RazonSocial", Columnas(3))
+                f = Abrir()
+                Assert.Equal("Matrícula", Control(f, "txtAV1").Text)
+                Assert.True(CType(Control(f, "chkAV1"), CheckBox).Checked)
+                Assert.False(CType(Control(f, "chkFC2"), CheckBox).Checked)
+                f.Close()
+                Assert.Equal({"Configuración: Grabación Realizada Correctamente."}, d.Mensajes)
+                Assert.Equal(0, d.SinResponder)
+            End Using
+        End Sub
+    End Class
+
+End Namespace
