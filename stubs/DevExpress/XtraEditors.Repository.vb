@@ -204,10 +204,24 @@ Namespace DevExpress.XtraEditors.Repository
                 Return _dataSource
             End Get
             Set(ByVal value As Object)
+                Dim Anterior As IBindingList = ListaAvisada()
+                If Anterior IsNot Nothing Then RemoveHandler Anterior.ListChanged, AddressOf ListaCambiada
                 _dataSource = value
+                ' Las filas que lleguen después (Fill de la tabla) vuelven a cargar el editor.
+                Dim Nueva As IBindingList = ListaAvisada()
+                If Nueva IsNot Nothing Then AddHandler Nueva.ListChanged, AddressOf ListaCambiada
                 Avisar()
             End Set
         End Property
+
+        ' Un BindingSource avisa él mismo, también cuando su DataSource/DataMember llegan después que él.
+        Private Function ListaAvisada() As IBindingList
+            Return If(TryCast(_dataSource, IBindingList), TryCast(Lista(), IBindingList))
+        End Function
+
+        Private Sub ListaCambiada(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+            Avisar()
+        End Sub
 
         Public Property DisplayMember As String
             Get
