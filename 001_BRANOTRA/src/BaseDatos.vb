@@ -14,7 +14,7 @@ Public Class BaseDatos
 
     ''' <summary>
     ''' Tipo del valor que espera ConsultaDevuelveValor; decide lo que devuelve cuando la consulta
-    ''' no trae valor: -1 para Integer, 0 para Long y TVEntero, cadena vacía para el resto.
+    ''' no trae valor: -1 para Integer y TVCadena, 0 para Long y TVEntero, cadena vacía para el resto.
     ''' </summary>
     Public Enum TipoValor
         [Integer]
@@ -183,7 +183,7 @@ Public Class BaseDatos
             End Using
             If Not IsNothing(Valor) AndAlso Not IsDBNull(Valor) Then Return Valor
             Select Case Tipo
-                Case TipoValor.Integer
+                Case TipoValor.Integer, TipoValor.TVCadena
                     Return -1
                 Case TipoValor.Long, TipoValor.TVEntero
                     Return 0
