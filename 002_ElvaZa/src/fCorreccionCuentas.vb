@@ -63,6 +63,8 @@ Public Class fCorreccionCuentas
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        ' The work writes to the form's controls: it runs on the form's thread (Mono's controls fail when touched from another).
+        If InvokeRequired Then Invoke(Sub() BackgroundWorker1_DoWork(sender, e)) : Exit Sub
         Try
             AñadeLineaLog("-------------------------------------------------------------------------")
             AñadeLineaLog("Herramienta de Corrección de Cuentas Bancarias")
