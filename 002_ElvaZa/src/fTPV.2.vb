@@ -25,9 +25,6 @@ Partial Public Class fTPV
         Try
             AlbaranesVentaDS1.EsTPV = True
             TicketsDS1.AlbaranesDS = AlbaranesVentaDS1
-            ' Mono resolves the lines' relation only once bsAlbaranes is bound, so it is set again.
-            bsAlbaranesLineas.DataMember = String.Empty
-            bsAlbaranesLineas.DataMember = "FK_Albaranes_Venta_Lineas_Albaranes_Venta"
 
             Dim Cajas As New CajasDS
             Cajas.Cargar()
