@@ -97,7 +97,7 @@ Namespace DevExpress.XtraEditors
         End Function
     End Module
 
-    Public Class XtraForm
+    Partial Public Class XtraForm
         Inherits Form
 
         Public Sub New()
@@ -1274,7 +1274,7 @@ Namespace DevExpress.XtraEditors
                 Case NavigatorButtonType.Next : _fuente.MoveNext()
                 Case NavigatorButtonType.NextPage : _fuente.Position = Math.Min(_fuente.Count - 1, _fuente.Position + Pagina)
                 Case NavigatorButtonType.Last : _fuente.MoveLast()
-                Case NavigatorButtonType.Append : _fuente.Position = _fuente.IndexOf(_fuente.AddNew())
+                Case NavigatorButtonType.Append : Anadir(_fuente)
                 Case NavigatorButtonType.Remove : If _fuente.Count > 0 Then _fuente.RemoveCurrent()
                 Case NavigatorButtonType.EndEdit : _fuente.EndEdit()
                 Case NavigatorButtonType.CancelEdit : _fuente.CancelEdit()

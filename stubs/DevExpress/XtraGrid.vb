@@ -101,8 +101,10 @@ Namespace DevExpress.XtraGrid
         End Sub
 
         ' Al confirmarse una fila nueva, el DataGridView de Mono añade otra fila más: si hay más filas
-        ' que elementos en la lista, se vuelven a leer todas.
+        ' que elementos en la lista, se vuelven a leer todas. Si la fuente cambia de lista (un BindingSource de
+        ' relación que pasa de su lista vacía a la de su cabecera), las columnas se vuelven a unir a sus campos.
         Private Sub ListaCambiada(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+            If e.ListChangedType = ListChangedType.PropertyDescriptorChanged AndAlso _mainView IsNot Nothing Then _mainView.Sincronizar()
             If e.ListChangedType <> ListChangedType.ItemAdded OrElse Not TypeOf DataSource Is BindingSource Then Return
             If Rows.Count > _lista.Count Then CType(DataSource, BindingSource).ResetBindings(False)
         End Sub
@@ -867,9 +869,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Friend Sub AnadirFila()
             If Not PermiteAnadir Then Return
             _grid.EndEdit()
-            _grid.BindingContext(_grid.DataSource, _grid.DataMember).AddNew()
+            If TypeOf _grid.DataSource Is BindingSource AndAlso _grid.DataMember = "" Then Anadir(CType(_grid.DataSource, BindingSource)) Else _grid.BindingContext(_grid.DataSource, _grid.DataMember).AddNew()
             Dim primera As GridColumn = VisibleColumns.FirstOrDefault(Function(c) c.Columna IsNot Nothing AndAlso Not c.Columna.ReadOnly)
-            If primera IsNot Nothing AndAlso _grid.CurrentCell IsNot Nothing Then _grid.CurrentCell = _grid(primera.Columna.Index, _grid.CurrentCell.RowIndex)
+            Dim fila As Integer = _grid.BindingContext(_grid.DataSource, _grid.DataMember).Position
+            If primera IsNot Nothing AndAlso fila >= 0 AndAlso fila < _grid.Rows.Count Then _grid.CurrentCell = _grid(primera.Columna.Index, fila)
         End Sub
 
         Public ReadOnly Property FocusedRowHandle As Integer
