@@ -68,7 +68,7 @@ Namespace DevExpress.XtraGrid
 
         Public ReadOnly Property FocusedView As BaseView
             Get
-                Return _mainView
+                Return VistaConFoco
             End Get
         End Property
 
@@ -272,9 +272,11 @@ Namespace DevExpress.XtraGrid.Columns
             End Set
         End Property
 
-        ' Agrupar: las filas del mismo valor quedan juntas (se ordena por esta columna antes que por las demás).
+        ' Agrupar: las filas del mismo valor quedan juntas (se ordena por esta columna antes que por las demás)
+        ' y la columna deja de verse entre las de la rejilla.
         Public Sub Group()
             GroupIndex = 0
+            VisibleIndex = -1
             If _sortOrder = ColumnSortOrder.None Then _sortOrder = ColumnSortOrder.Ascending
             If Vista IsNot Nothing Then Vista.CambioOrden(Me)
         End Sub
@@ -710,13 +712,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         ' Rehace las columnas del DataGridView a partir de las de la vista.
         ' Mientras se rehacen, el foco que el DataGridView recoloca no es un cambio de fila del usuario.
+        ' Se añaden en el orden en que se ven: el DataGridView de Mono desempata los DisplayIndex iguales por Index.
         Friend Overrides Sub Sincronizar()
             If _iniciando OrElse Not Activa Then Return
             Dim props As PropertyDescriptorCollection = PropiedadesLista()
             _sincronizando = True
             Try
                 _grid.Columns.Clear()
-                For Each c As GridColumn In Columns
+                For Each c As GridColumn In VisibleColumns.Concat(Columns.Where(Function(o) o.VisibleIndex < 0))
                     Dim pd As PropertyDescriptor = If(props Is Nothing, Nothing, props.Find(c.FieldName, True))
                     c.Tipo = If(pd Is Nothing, Nothing, pd.PropertyType)
                     c.Columna = CrearColumna(c)
@@ -928,6 +931,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         Public Sub CollapseAllDetails()
+            If _grid IsNot Nothing Then _grid.CerrarDetalle()
         End Sub
 
         Public Function GetSelectedRows() As Integer()

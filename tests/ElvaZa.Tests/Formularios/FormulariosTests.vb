@@ -46,7 +46,7 @@ Namespace FormulariosTests
             End Using
         End Sub
 
-        Private Shared Function NuevoEfecto(Cliente As Integer, Importe As Decimal, Optional Vencimiento As Date = Nothing, Optional Concepto As String = "Efecto de prueba") As Integer
+        Friend Shared Function NuevoEfecto(Cliente As Integer, Importe As Decimal, Optional Vencimiento As Date = Nothing, Optional Concepto As String = "Efecto de prueba") As Integer
             Return CInt(Sql("INSERT INTO Efectos (TipoEfectoID, TipoSujetoID, SujetoID, FechaCreacion, FechaVencimiento, Importe, Liquidado, Gastos, SituacionID, FormaEfectoID, Impagado, Concepto, Observaciones) " &
                             "VALUES (1, 1, @p0, @p1, @p2, @p3, 0, 0, 1, 3, 0, @p4, ''); SELECT SCOPE_IDENTITY()", Cliente, Date.Today, If(Vencimiento = Nothing, Date.Today, Vencimiento), Importe, Concepto))
         End Function
