@@ -25,6 +25,10 @@ if [ ! -f "$CONF" ]; then
 else
   sed -i 's|<UtilizaTransacciones>[^<]*</UtilizaTransacciones>|<UtilizaTransacciones>0</UtilizaTransacciones>|' "$CONF"
 fi
+# The main window's tariff update check lists /Intranet/<CentroIntranet>/Central on the FTP server (the centre of
+# Configuracion.agi: Portal_Centro unless the sign-in window saved another).
+CENTRO=$(sed -n 's|.*<CentroIntranet>\(.*\)</CentroIntranet>.*|\1|p' "$CONF")
+mkdir -p "/tmp/elvaza-ftp/Intranet/${CENTRO:-Portal_Centro}/Central"
 
 dotnet build 002_ElvaZa/src/ElvaZa.vbproj -v q -nologo | grep -E "error|Build succeeded" | sort -u
 cd 002_ElvaZa/src/bin/Debug/net48

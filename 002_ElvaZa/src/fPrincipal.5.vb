@@ -192,6 +192,7 @@ Partial Public Class fPrincipal
                 Comun.OpenForm(f, Me, True)
             End If
             ngMaestros.Expanded = True
+            tmrActualizacionTarifas.Start()
 
             ' In debug mode the status bar shows the active connection string and the debug menu
             ' becomes visible. Neither is shown otherwise.

@@ -1,6 +1,6 @@
 ' The FTP jobs of BRANOTRA (fListadoFTP, fSeleccion, FTPclient) against the vsftpd that .ci/ftp-server.sh starts on
 ' loopback: a folder with Tarifas20250101.xml (1536 bytes), Tarifas20250301.xml (2048), leeme.txt (100) and
-' Central/Tarifas20250401.xml (512).
+' Central/Tarifas20250401.xml (512); and the Intranet folder that start.sh adds for the tariff update, left out here.
 Imports System.Reflection
 Imports BRANOTRA
 
@@ -52,7 +52,7 @@ Namespace BRANOTRATests
                 Dim Rejilla As DataGridView = Control(Of DataGridView)(f, "dgFicheros")
                 Dim Filas As Dictionary(Of String, DataRow) = Rejilla.Rows.Cast(Of DataGridViewRow).ToDictionary(Function(r) CStr(r.Cells(0).Value), Function(r) CType(r.DataBoundItem, DataRowView).Row)
 
-                Assert.Equal({"Central", "Tarifas20250101.xml", "Tarifas20250301.xml", "leeme.txt"}, Filas.Keys.OrderBy(Function(k) k, StringComparer.Ordinal))
+                Assert.Equal({"Central", "Tarifas20250101.xml", "Tarifas20250301.xml", "leeme.txt"}, Filas.Keys.Where(Function(k) k <> "Intranet").OrderBy(Function(k) k, StringComparer.Ordinal))
                 Dim Tarifa As DataRow = Filas("Tarifas20250101.xml")
                 Assert.Equal("xml", Tarifa("Extension"))
                 Assert.Equal("Archivo", Tarifa("FileType"))
@@ -106,7 +106,7 @@ Namespace BRANOTRATests
                 Assert.Empty(Mensajes(Sub() f.Show()))
                 Dim Lista As ListBox = Control(Of ListBox)(f, "lbSeleccion")
 
-                Assert.Equal({"Central", "Tarifas20250101.xml", "Tarifas20250301.xml", "leeme.txt"}, Lista.Items.Cast(Of String).OrderBy(Function(k) k, StringComparer.Ordinal))
+                Assert.Equal({"Central", "Tarifas20250101.xml", "Tarifas20250301.xml", "leeme.txt"}, Lista.Items.Cast(Of String).Where(Function(k) k <> "Intranet").OrderBy(Function(k) k, StringComparer.Ordinal))
                 Lista.SelectedItem = "Tarifas20250301.xml"
                 Control(Of Button)(f, "btnAceptar").PerformClick()
 
