@@ -25,6 +25,7 @@ Namespace PrincipalTests
         Public Sub AlAbrirse_SuRelojImportaLaTarifaNuevaDelFTP_YNoLaVuelveAOfrecer()
             Dim Articulo As Integer = NuevoArticulo("AT1", "Broca de prueba")
             Dim Forma As Object = Sql("INSERT INTO Formas_Tarifas (Descripcion, TipoTarifaID) VALUES ('Venta central', 2); SELECT SCOPE_IDENTITY()")
+            ' A price line, with no discount (TarifasDS keeps price and discount apart).
             Sql("INSERT INTO Tarifas (TipoTarifaID, ArticuloID, Precio, CantidadMin, Acumulable, FormaTarifaID) VALUES (2, @p0, 3.5, 1, 0, @p1)", Articulo, Forma)
             ' The program's FTP settings (as Comun.CargaConfiguracion reads them) and a centre of this process.
             Comun.FTP = Variable("ELVAZA_FTP_HOST", "127.0.0.1") & ":" & Variable("ELVAZA_FTP_PORT", "2121")
