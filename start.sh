@@ -28,4 +28,5 @@ fi
 
 dotnet build 002_ElvaZa/src/ElvaZa.vbproj -v q -nologo | grep -E "error|Build succeeded" | sort -u
 cd 002_ElvaZa/src/bin/Debug/net48
-exec mono ElvaZa.exe
+# The program's users run it on a Spanish system (decimal comma): Mono takes the culture from LANG.
+LANG=es_ES.UTF-8 exec mono ElvaZa.exe

@@ -111,7 +111,7 @@ Public Class fFacturacionAutomatica
             Dim sFiltro As New System.Text.StringBuilder
 
             If Not IsNothing(cboFormasPago.EditValue) Then
-                sFiltro.Append("FormaPagoID=" & cboFormasPago.EditValue)
+                sFiltro.Append(" AND FormaPagoID=" & cboFormasPago.EditValue)
             End If
 
             If Not IsNothing(dtDesde.EditValue) Then sFiltro.Append(" AND FechaAlta >= '" & dtDesde.EditValue & "'")
@@ -126,7 +126,8 @@ Public Class fFacturacionAutomatica
                 sFiltro.Append(" AND ClienteID <= " & Trim(linkClienteIDHasta.Text))
             End If
 
-            bsAlbaranesVenta.Filter = sFiltro.ToString
+            ' Every condition starts with " AND "; the first one's is dropped.
+            bsAlbaranesVenta.Filter = Mid(sFiltro.ToString, 6)
 
             ' Any filter change unticks every note, so a note hidden by the new filter can't stay
             ' selected and be billed unseen.

@@ -324,12 +324,12 @@ Public Class fImportacionQuabeRa
                                     Dim miNodo As XmlElement = mLineas.ChildNodes(ii)
                                     mIDLinea = mDs.NuevaLinea(mIDPedido, CInt(Trim(miNodo.Item("IdArticulo").InnerText)), CDec(Trim(miNodo.Item("Cantidad").InnerText)))
                                     With mDs.Pedidos_Lineas.FindByIDPedidoLinea(mIDLinea)
-                                        ' Dots are replaced by commas before CDec, which parses
-                                        ' with the current culture. For example, "12.50" becomes
-                                        ' "12,50". These values overwrite the ones just passed to
-                                        ' NuevaLinea.
-                                        .Cantidad = CDec(Trim(miNodo.Item("Cantidad").InnerText).Replace(".", ","))
-                                        .Precio = CDec(Trim(miNodo.Item("Importe").InnerText).Replace(".", ","))
+                                        ' Dots become the decimal separator of the culture CDec
+                                        ' parses with (the worker's: fLogin's, which flows to it, or
+                                        ' the system's). These values overwrite the ones just passed
+                                        ' to NuevaLinea.
+                                        .Cantidad = CDec(Trim(miNodo.Item("Cantidad").InnerText).Replace(".", Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
+                                        .Precio = CDec(Trim(miNodo.Item("Importe").InnerText).Replace(".", Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
                                         ' Dtos a 0,00 %
                                         .Dto = 0
                                     End With
@@ -345,7 +345,7 @@ Public Class fImportacionQuabeRa
                                 ' leaves the earlier orders stored.
                                 mDs.Guardar()
                                 AñadeLineaLog("Importado Pedido Web Nº " & Trim(mNodo.Item("NumPedido").InnerText))
-                                Dim ImporteWeb As Decimal = CDec(Trim(mNodo.Item("ImporteIVAIncl").InnerText).Replace(".", ","))
+                                Dim ImporteWeb As Decimal = CDec(Trim(mNodo.Item("ImporteIVAIncl").InnerText).Replace(".", Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
                                 Dim mFilaPed() As DataRow
                                 ' mDs holds every order added in this run, so the first row whose
                                 ' Param1 matches is used. Any difference, even 0.01, is only

@@ -505,7 +505,9 @@ Public Class Comun
   End Function
   Public Shared Function DamePasswordSa() As String
     Try
-      Return Desencripta(DameValorAppInfo("PasswordSa"))
+      ' An empty PasswordSa (as InsertaObligatorios leaves it) stands for no sa password.
+      Dim PasswordSa As String = DameValorAppInfo("PasswordSa")
+      Return If(PasswordSa = String.Empty, String.Empty, Desencripta(PasswordSa))
     Catch ex As Exception
       Throw ex
     End Try

@@ -690,6 +690,8 @@ Partial Public Class ElnotraContabilidadDS
             MyBase.Columns.Add(Me.columnConIva)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnIDAsiento}, true))
             Me.columnIDAsiento.AutoIncrement = true
+            Me.columnIDAsiento.AutoIncrementSeed = -1
+            Me.columnIDAsiento.AutoIncrementStep = -1
             Me.columnIDAsiento.AllowDBNull = false
             Me.columnIDAsiento.ReadOnly = true
             Me.columnIDAsiento.Unique = true
@@ -1724,6 +1726,8 @@ Partial Public Class ElnotraContabilidadDS
             MyBase.Columns.Add(Me.columnConIva)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnIDPgc}, true))
             Me.columnIDPgc.AutoIncrement = true
+            Me.columnIDPgc.AutoIncrementSeed = -1
+            Me.columnIDPgc.AutoIncrementStep = -1
             Me.columnIDPgc.AllowDBNull = false
             Me.columnIDPgc.ReadOnly = true
             Me.columnIDPgc.Unique = true

@@ -755,13 +755,13 @@ Partial Public Class RemesasDS
                                 RazonSocialCuenta = ClientesDS.DameRazonSocial(Efectos.SujetoID)
                                 CuentaHTM2 = ClientesDS.DameCuentaBancaria(Efectos.SujetoID)
                                 Direccionres = ClientesDS.DameDireccion(Efectos.SujetoID)
-                                poblacionsuj = ClientesDS.DameCodPostal(Efectos.SujetoID)
+                                poblacionsuj = ClientesDS.DamePoblacion(Efectos.SujetoID)
                                 CodProR = ClientesDS.DameCodPostal(Efectos.SujetoID)
                             ElseIf Efectos.TipoSujetoID = 2 Then
                                 RazonSocialCuenta = ProveedoresDS.DameRazonSocial(Efectos.SujetoID)
                                 CuentaHTM2 = ProveedoresDS.DameCuentaBancaria(Efectos.SujetoID)
                                 Direccionres = ProveedoresDS.DameDireccion(Efectos.SujetoID)
-                                poblacionsuj = ProveedoresDS.DameCodPostal(Efectos.SujetoID)
+                                poblacionsuj = ProveedoresDS.DamePoblacion(Efectos.SujetoID)
                                 CodProR = ProveedoresDS.DameCodPostal(Efectos.SujetoID)
                             End If
                             If RazonSocialCuenta = String.Empty Then

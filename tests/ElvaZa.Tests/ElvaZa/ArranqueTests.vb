@@ -58,7 +58,7 @@ Namespace ElvaZaTests
                 Assert.Equal({"FF-D8"}, Notas("Logo"))
                 ' the settings file: the defaults, the application's version, the connection the user gave
                 Dim Config = XElement.Parse(Agi)
-                Assert.Equal("0.0.0.0", Config.Element("VersionAplicacion").Value)
+                Assert.Equal("0.15.11.0", Config.Element("VersionAplicacion").Value)
                 Assert.Equal("0", Config.Element("UtilizaTransacciones").Value)
                 Dim Cadena As New SqlConnectionStringBuilder(Config.Element("CadenaConexion").Value)
                 Assert.Equal({"ElvaZaArranque", "elvaza"}, {Cadena.InitialCatalog, Cadena.UserID})

@@ -12,6 +12,9 @@ Namespace ElvaZaTests
         ' the test) starts the user inside with Vigilar. Returns what the user noted with Anota (name -> lines).
         Public Shared Function Ejecutar(Usuario As CrossAppDomainDelegate, Datos As Dictionary(Of String, String)) As Dictionary(Of String, String())
             Dim Carpeta As String = Path.GetDirectoryName(GetType(Programa).Assembly.Location)
+            ' As start.sh, on the Spanish system of the program's users: the domain takes its culture from LANG.
+            Dim Idioma As String = Environment.GetEnvironmentVariable("LANG")
+            Environment.SetEnvironmentVariable("LANG", "es_ES.UTF-8")
             Dim Dominio As AppDomain = AppDomain.CreateDomain("ElvaZa", Nothing, New AppDomainSetup With {.ApplicationBase = Carpeta})
             Try
                 For Each Dato In Datos
@@ -27,6 +30,7 @@ Namespace ElvaZaTests
                 Return Notas
             Finally
                 AppDomain.Unload(Dominio)
+                Environment.SetEnvironmentVariable("LANG", Idioma)
             End Try
         End Function
 
