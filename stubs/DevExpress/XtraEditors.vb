@@ -66,9 +66,12 @@ Namespace DevExpress.XtraEditors
                 Dim pd As PropertyDescriptor = TypeDescriptor.GetProperties(fila).Find(b.BindingMemberInfo.BindingField, True)
                 If pd Is Nothing OrElse Mismo(pd.GetValue(fila), valor) Then Continue For
                 Try
+                    _escribiendo = editor
                     b.WriteValue()
                 Catch ex As Exception
                     ' Como el enlace con formato de WinForms: un valor que la columna no admite no se escribe.
+                Finally
+                    _escribiendo = Nothing
                 End Try
             Next
         End Sub
@@ -79,6 +82,39 @@ Namespace DevExpress.XtraEditors
                                                                   Dim b As Binding = TryCast(e.Element, Binding)
                                                                   If e.Action = CollectionChangeAction.Add AndAlso b IsNot Nothing AndAlso b.PropertyName = "EditValue" Then b.DataSourceUpdateMode = DataSourceUpdateMode.Never
                                                               End Sub
+            ReleerAlCambiar(editor)
+        End Sub
+
+        Private _escribiendo As Control
+
+        ' Mono no vuelve a pintar los controles enlazados cuando un valor de la fila actual se cambia por detrás (desde el
+        ' código, otra vista o un cálculo de la fila) si esa fila está en edición, como lo está una fila nueva: cada cambio
+        ' de la columna enlazada en la fila actual se vuelve a leer aquí, salvo en el editor que lo está escribiendo.
+        Sub ReleerAlCambiar(ByVal control As Control)
+            Dim seguidos As New HashSet(Of Binding)
+            AddHandler control.DataBindings.CollectionChanged,
+                Sub(s, e)
+                    Dim b As Binding = TryCast(e.Element, Binding)
+                    Dim fuente As BindingSource = If(b Is Nothing, Nothing, TryCast(b.DataSource, BindingSource))
+                    If e.Action <> CollectionChangeAction.Add OrElse fuente Is Nothing OrElse Not seguidos.Add(b) Then Return
+                    Dim tabla As DataTable = Nothing
+                    Dim releer As DataColumnChangeEventHandler =
+                        Sub(o, c)
+                            Dim actual As DataRowView = TryCast(fuente.Current, DataRowView)
+                            If control IsNot _escribiendo AndAlso actual IsNot Nothing AndAlso c.Row Is actual.Row AndAlso c.Column.ColumnName = b.BindingMemberInfo.BindingField Then b.ReadValue()
+                        End Sub
+                    ' La tabla es la de la lista de la fuente, que cambia con su DataSource o DataMember.
+                    Dim seguir As ListChangedEventHandler =
+                        Sub(o, c)
+                            Dim vista As DataView = TryCast(fuente.List, DataView)
+                            If vista Is Nothing OrElse vista.Table Is tabla Then Return
+                            If tabla IsNot Nothing Then RemoveHandler tabla.ColumnChanged, releer
+                            tabla = vista.Table
+                            AddHandler tabla.ColumnChanged, releer
+                        End Sub
+                    AddHandler fuente.ListChanged, seguir
+                    seguir(fuente, Nothing)
+                End Sub
         End Sub
 
         Function Mismo(ByVal a As Object, ByVal b As Object) As Boolean
@@ -999,6 +1035,7 @@ Namespace DevExpress.XtraEditors
         Public Sub New()
             Appearance.Destino = Me
             AutoSize = True
+            ReleerAlCambiar(Me)
         End Sub
 
         Public ReadOnly Property Appearance As New AppearanceObject

@@ -111,7 +111,7 @@ Namespace TPVTests
             Return TPV
         End Function
 
-        Private Shared Sub Articulo(TPV As Form, PrecioConIVA As String)
+        Friend Shared Sub Articulo(TPV As Form, PrecioConIVA As String)
             Teclear(TPV, "77") : Dialogos.Pulsar(TPV, "btnTotal")
             Dialogos.Pulsar(TPV, "btnPrecio") : Teclear(TPV, PrecioConIVA) : Dialogos.Pulsar(TPV, "btnTotal")
         End Sub
