@@ -51,6 +51,8 @@ Public Class fImportacionQuabeRa
     End Sub
 
     Private Sub bwImportacion_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bwImportacion.DoWork
+        ' The work writes to the form's controls: it runs on the form's thread (Mono's controls fail when touched from another).
+        If InvokeRequired Then Invoke(Sub() bwImportacion_DoWork(sender, e)) : Exit Sub
         Try
             ' Deshabilitamos los controles
             Me.txtClientes.Enabled = False

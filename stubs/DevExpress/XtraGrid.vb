@@ -100,9 +100,11 @@ Namespace DevExpress.XtraGrid
             If _mainView IsNot Nothing Then _mainView.Sincronizar()
         End Sub
 
-        ' Al confirmarse una fila nueva, el DataGridView de Mono añade otra fila más: si hay más filas
-        ' que elementos en la lista, se vuelven a leer todas.
+        ' Si la fuente cambia sus propiedades (recibe su DataSource después de dársela a la rejilla), Mono no vuelve a
+        ' enlazar las columnas: se rehacen. Al confirmarse una fila nueva, el DataGridView de Mono añade otra fila más:
+        ' si hay más filas que elementos en la lista, se vuelven a leer todas.
         Private Sub ListaCambiada(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+            If e.ListChangedType = ListChangedType.PropertyDescriptorChanged AndAlso _mainView IsNot Nothing Then _mainView.Sincronizar()
             If e.ListChangedType <> ListChangedType.ItemAdded OrElse Not TypeOf DataSource Is BindingSource Then Return
             If Rows.Count > _lista.Count Then CType(DataSource, BindingSource).ResetBindings(False)
         End Sub

@@ -64,6 +64,7 @@ Namespace RedibujadoTests
                 d.Responder("fMantenimiento", Sub(f) Dialogos.Elegir(f, "IDCaja", Base.IDCaja))
                 d.Responder("fMantenimiento", Sub(f) Dialogos.Elegir(f, "IDVendedor", Base.IDVendedor))
                 Dim TPV As Form = Abrir(New ElvaZa.fTPV)
+                ' Article 77 keyed with its price (VAT in): its line's cells and the ticket's total.
                 TPVTests.TPVTests.Articulo(TPV, "12.10")
                 Dim Fila As DataGridViewRow = CType(TPV.Controls.Find("dgLineas", True)(0), DataGridView).Rows(0)
                 Assert.Equal({"77", "Tornillo", "1"}, {"colTempCodigo", "colDescripcion", "colCantidad"}.Select(Function(c) CStr(Fila.Cells(c).FormattedValue)))
@@ -80,9 +81,10 @@ Namespace RedibujadoTests
                 "<Direccion>Calle</Direccion><CP>50001</CP><Poblacion>Zaragoza</Poblacion><Provincia>Zaragoza</Provincia><Pais>España</Pais><email>web@ejemplo.es</email><Telefono>976</Telefono><Fax></Fax></Cliente>")) & "</Clientes>")
 
             Using d As New Dialogos
-                ' As fPrincipal's menu opens it (the background job reports its end through the form's thread).
+                ' As fPrincipal.miImportacionDatos_Click opens it (the background job reports its end through the form's thread).
                 Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
-                Dim Importacion As Form = Abrir(New ElvaZa.fImportacionQuabeRa)
+                Dim Importacion As New ElvaZa.fImportacionQuabeRa
+                Importacion.Show()
                 Dim Registro As Control = Importacion.Controls.Find("txtLog", True)(0)
                 Importacion.Controls.Find("txtClientes", True)(0).Text = Clientes
                 Dialogos.Pulsar(Importacion, "btnImportar")
@@ -91,10 +93,11 @@ Namespace RedibujadoTests
                     Application.DoEvents()
                     Threading.Thread.Sleep(5)
                 Loop
-                Assert.Contains("Añadido Cliente Web 40", Registro.Text)
+                Assert.Equal({"Importación desde Web: Importación Completada"}, d.Mensajes)
+                ' A control whose painting fails is hidden by Mono behind a red cross.
                 Assert.True(Registro.Visible)
+                Assert.Contains("Añadido Cliente Web 40", Registro.Text)
                 Importacion.Dispose()
-                Assert.Equal(1, d.Mensajes.Count)
             End Using
         End Sub
     End Class
