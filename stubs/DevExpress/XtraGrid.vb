@@ -104,6 +104,7 @@ Namespace DevExpress.XtraGrid
         ' que elementos en la lista, se vuelven a leer todas. Si la fuente cambia de lista (un BindingSource de
         ' relación que pasa de su lista vacía a la de su cabecera), las columnas se vuelven a unir a sus campos.
         Private Sub ListaCambiada(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+            Invalidate()
             If e.ListChangedType = ListChangedType.PropertyDescriptorChanged AndAlso _mainView IsNot Nothing Then _mainView.Sincronizar()
             If e.ListChangedType <> ListChangedType.ItemAdded OrElse Not TypeOf DataSource Is BindingSource Then Return
             If Rows.Count > _lista.Count Then CType(DataSource, BindingSource).ResetBindings(False)
@@ -125,10 +126,19 @@ Namespace DevExpress.XtraGrid
             If vista IsNot Nothing AndAlso vista.PermiteAnadir AndAlso e.Y >= FinFilas() AndAlso HitTest(e.X, e.Y).Type = DataGridViewHitTestType.None Then vista.AnadirFila()
         End Sub
 
-        ' Bajo la última fila se escribe el texto de la fila nueva (NewItemRowText).
+        ' Bajo la última fila se escribe el texto de la fila nueva (NewItemRowText) y, con ShowFooter, al pie de la
+        ' rejilla el resumen de cada columna que lo tiene, bajo la columna.
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
             Dim vista As GridView = TryCast(_mainView, GridView)
+            If vista IsNot Nothing AndAlso vista.OptionsView.ShowFooter Then
+                Dim pie As New Rectangle(0, ClientSize.Height - RowTemplate.Height - If(HorizontalScrollBar.Visible, HorizontalScrollBar.Height, 0), ClientSize.Width, RowTemplate.Height)
+                e.Graphics.FillRectangle(SystemBrushes.Control, pie)
+                For Each c As GridColumn In vista.Columns.Where(Function(x) x.Columna IsNot Nothing AndAlso x.Columna.Visible AndAlso x.SummaryText <> "")
+                    Dim r As Rectangle = GetColumnDisplayRectangle(c.Columna.Index, False)
+                    TextRenderer.DrawText(e.Graphics, c.SummaryText, Font, New Rectangle(r.Right - 200, pie.Y, 198, pie.Height), ForeColor, TextFormatFlags.Right Or TextFormatFlags.VerticalCenter)
+                Next
+            End If
             If vista Is Nothing OrElse Not vista.PermiteAnadir OrElse vista.NewItemRowText = "" Then Return
             TextRenderer.DrawText(e.Graphics, vista.NewItemRowText, Font, New Rectangle(RowHeadersWidth + 4, FinFilas() + 2, ClientSize.Width, RowTemplate.Height), SystemColors.GrayText, TextFormatFlags.Left)
         End Sub
@@ -138,6 +148,12 @@ Namespace DevExpress.XtraGrid
             Dim r As Rectangle = GetRowDisplayRectangle(Rows.Count - 1, False)
             Return If(r.Height = 0, ClientSize.Height, r.Bottom)
         End Function
+
+        ' El pie no se desplaza con las filas.
+        Protected Overrides Sub OnScroll(ByVal e As ScrollEventArgs)
+            MyBase.OnScroll(e)
+            Invalidate()
+        End Sub
 
         Protected Overrides Sub OnDataMemberChanged(ByVal e As EventArgs)
             MyBase.OnDataMemberChanged(e)
@@ -220,6 +236,15 @@ Namespace DevExpress.XtraGrid.Columns
         Public ReadOnly Property OptionsColumn As OptionsColumn
         Public ReadOnly Property DisplayFormat As New FormatInfo
         Public ReadOnly Property SummaryItem As New SummaryItem
+
+        ' Texto del resumen de la columna, el que se ve al pie de la vista: la suma de sus valores, con su formato.
+        Public ReadOnly Property SummaryText As String
+            Get
+                If SummaryItem.SummaryType <> SummaryItemType.Sum OrElse Columna Is Nothing OrElse Columna.DataGridView Is Nothing Then Return ""
+                Dim valores = Columna.DataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(f) f.Cells(Columna.Index).Value).Where(Function(v) v IsNot Nothing AndAlso Not IsDBNull(v))
+                Return String.Format(If(SummaryItem.DisplayFormat = "", "{0}", SummaryItem.DisplayFormat), valores.Sum(Function(v) CDec(v)))
+            End Get
+        End Property
 
         Public Property Caption As String
             Get
