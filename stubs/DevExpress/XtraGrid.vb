@@ -238,7 +238,7 @@ Namespace DevExpress.XtraGrid.Columns
         Public ReadOnly Property SummaryItem As New SummaryItem
 
         ' Texto del resumen de la columna, el que se ve al pie de la vista: la suma de sus valores, con su formato.
-        Public ReadOnly Property SummaryText As String
+        Friend ReadOnly Property SummaryText As String
             Get
                 If SummaryItem.SummaryType <> SummaryItemType.Sum OrElse Columna Is Nothing OrElse Columna.DataGridView Is Nothing Then Return ""
                 Dim valores = Columna.DataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(f) f.Cells(Columna.Index).Value).Where(Function(v) v IsNot Nothing AndAlso Not IsDBNull(v))

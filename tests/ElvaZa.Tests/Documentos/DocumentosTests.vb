@@ -10,13 +10,11 @@ Namespace DocumentosTests
         Implements IDisposable
 
         Private Shared ReadOnly Servidor As String = "Data Source=127.0.0.1," & If(Environment.GetEnvironmentVariable("ELVAZA_SQL_PORT"), "1433") & ";User ID=elvaza;Password=elvaza;ConnectRetryCount=0;Initial Catalog="
-        ' One per test process, so that two runs at once don't share it.
-        Private Shared ReadOnly Nombre As String = "ElvaZaDocumentos" & Process.GetCurrentProcess().Id
 
         Public Sub New()
-            BRANOTRA.BaseDatos.ConsultaNonQuery("DROP DATABASE IF EXISTS [" & Nombre & "]", Servidor & "master")
-            BRANOTRA.BaseDatos.ConsultaNonQuery("CREATE DATABASE [" & Nombre & "]", Servidor & "master")
-            EnlaceDatos.Comun.CadenaConexion = Servidor & Nombre
+            BRANOTRA.BaseDatos.ConsultaNonQuery("DROP DATABASE IF EXISTS [ElvaZaDocumentos]", Servidor & "master")
+            BRANOTRA.BaseDatos.ConsultaNonQuery("CREATE DATABASE [ElvaZaDocumentos]", Servidor & "master")
+            EnlaceDatos.Comun.CadenaConexion = Servidor & "ElvaZaDocumentos"
             EnlaceDatos.Comun.UtilizaTransacciones = False
             MantenimientoBD.SetupBaseDatos("0.15.11.0")
         End Sub
@@ -26,7 +24,7 @@ Namespace DocumentosTests
         ''' </summary>
         Public Sub Usar()
             Global.ElvaZa.Comun.CambiaCultura()
-            EnlaceDatos.Comun.CadenaConexion = Servidor & Nombre
+            EnlaceDatos.Comun.CadenaConexion = Servidor & "ElvaZaDocumentos"
             EnlaceDatos.Comun.UtilizaTransacciones = False
             EnlaceDatos.Comun.IDUsuario = UsuariosDS.DameIDUsuario("admin", "admin")
             EnlaceDatos.Comun.IDAlmacen = UsuariosDS.DameAlmacenID(EnlaceDatos.Comun.IDUsuario)
@@ -34,7 +32,7 @@ Namespace DocumentosTests
 
         Public Sub Dispose() Implements IDisposable.Dispose
             SqlClient.SqlConnection.ClearAllPools()
-            BRANOTRA.BaseDatos.ConsultaNonQuery("DROP DATABASE IF EXISTS [" & Nombre & "]", Servidor & "master")
+            BRANOTRA.BaseDatos.ConsultaNonQuery("DROP DATABASE IF EXISTS [ElvaZaDocumentos]", Servidor & "master")
         End Sub
     End Class
 
