@@ -448,4 +448,18 @@ Partial Public Class Comun
         End If
     End Sub
 
+    ''' <summary>
+    ''' Añade una fila al BindingSource. Si su AddingNew devuelve una fila que la capa de datos ya ha añadido a la lista,
+    ''' .NET solo la hace actual; Mono 6.8 la añade otra vez y la lista la rechaza (ArgumentException): aquí se hace actual.
+    ''' </summary>
+    Public Shared Function AñadeNuevo(ByVal Origen As BindingSource) As Object
+        Dim Filas As Integer = Origen.Count
+        Try
+            Return Origen.AddNew()
+        Catch ex As ArgumentException When Origen.Count > Filas
+            Origen.Position = Origen.Count - 1
+            Return Origen.Current
+        End Try
+    End Function
+
 End Class

@@ -359,7 +359,7 @@ Partial Public Class fAbonosCompra
                     ' On the grid's new-item row a real line is added first, so the chosen article
                     ' has a row to land on. Only the first returned item is used.
                     If gvLineas.IsNewItemRow(gvLineas.FocusedRowHandle) Then
-                        bsAlbaranesLineas.AddNew()
+                        Comun.AñadeNuevo(bsAlbaranesLineas)
                     End If
 
                     bsAlbaranesLineas.Current.Row.item(AlbaranesCompraDS1.Albaranes_Compra_Lineas.ArticuloIDColumn.ColumnName) = alDevueltos(0)

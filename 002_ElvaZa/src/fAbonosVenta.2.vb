@@ -269,7 +269,7 @@ Partial Public Class fAbonosVenta
           ' On the new-item row a real line is added first, so Current points to it. Otherwise the
           ' article of the focused existing line is replaced.
           If gvLineas.IsNewItemRow(gvLineas.FocusedRowHandle) Then
-            bsAlbaranesLineas.AddNew()
+            Comun.AñadeNuevo(bsAlbaranesLineas)
           End If
           ' Only the first selected article is used.
           bsAlbaranesLineas.Current.Row.item(AlbaranesVentaDS1.Albaranes_Venta_Lineas.ArticuloIDColumn.ColumnName) = arr(0)

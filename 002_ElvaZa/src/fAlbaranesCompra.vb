@@ -546,7 +546,7 @@ Partial Public Class fAlbaranesCompra
                     ' On the grid's new-item row, AddNew first creates a real line. Otherwise the
                     ' article replaces the one on the focused line.
                     If gvLineas.IsNewItemRow(gvLineas.FocusedRowHandle) Then
-                        bsAlbaranesLineas.AddNew()
+                        Comun.AñadeNuevo(bsAlbaranesLineas)
                     End If
 
                     ' Only the first selected article is used.

@@ -141,7 +141,7 @@ Partial Public Class fAlbaranesVenta
                     ' line through bsAlbaranesLineas_AddingNew. Without it, Current would not
                     ' point at the row the grid shows.
                     If gvLineas.IsNewItemRow(gvLineas.FocusedRowHandle) Then
-                        bsAlbaranesLineas.AddNew()
+                        Comun.AñadeNuevo(bsAlbaranesLineas)
                     End If
 
 

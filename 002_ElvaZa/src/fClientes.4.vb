@@ -540,7 +540,7 @@ Partial Public Class fClientes
                     ' AddNew creates one so the family can be written to bsTarifas.Current.
                     ' Otherwise the family of the focused existing rate is overwritten.
                     If gvTarifas.IsNewItemRow(gvTarifas.FocusedRowHandle) Then
-                        bsTarifas.AddNew()
+                        Comun.AñadeNuevo(bsTarifas)
                     End If
                     bsTarifas.Current.Row.item(TarifasDS1.Tarifas.FamiliaIDColumn.ColumnName) = Mantenimiento(0)
                     bsTarifas.ResetCurrentItem()

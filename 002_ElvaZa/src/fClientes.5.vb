@@ -31,7 +31,7 @@ Partial Public Class fClientes
                     ' chosen value lands on a new tariff. Otherwise it overwrites the subfamily of
                     ' the tariff row already focused.
                     If Me.gvTarifas.IsNewItemRow(Me.gvTarifas.FocusedRowHandle) Then
-                        Me.bsTarifas.AddNew()
+                        Comun.AñadeNuevo(Me.bsTarifas)
                     End If
                     ' Only the first selected element is used. An empty selection was already
                     ' filtered out by the Count check.
@@ -70,7 +70,7 @@ Partial Public Class fClientes
                     ' The same new-item-row rule applies here: add a row first, or else overwrite
                     ' the focused one.
                     If Me.gvTarifas.IsNewItemRow(Me.gvTarifas.FocusedRowHandle) Then
-                        Me.bsTarifas.AddNew()
+                        Comun.AñadeNuevo(Me.bsTarifas)
                     End If
                     Me.bsTarifas.Current.Row.item(TarifasDS1.Tarifas.ArticuloIDColumn.ColumnName) = c(0)
                     Me.bsTarifas.ResetCurrentItem()

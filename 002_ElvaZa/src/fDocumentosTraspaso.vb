@@ -370,7 +370,7 @@ Public Class fDocumentosTraspaso
                 If IDs.Count > 0 Then
                     'En primer lugar, comprobamos si se esta seleccionando el elemento de una nueva fila,
                     'en cuyo caso, tendremos que añadir una nueva fila y añadir a partir de ella los valores seleccionados
-                    If gvLineas.IsNewItemRow(gvLineas.FocusedRowHandle) Then bsTraspasosLineas.AddNew()
+                    If gvLineas.IsNewItemRow(gvLineas.FocusedRowHandle) Then Comun.AñadeNuevo(bsTraspasosLineas)
 
                     'Asignamos el Nuevo Codigo seleccionado al Row actual (esto disparara el cambio de valores asociados a esta columna)
                     bsTraspasosLineas.Current.Row.item(DocumentosTraspasoDS1.Traspasos_Lineas.ArticuloIDColumn.ColumnName) = IDs(0)

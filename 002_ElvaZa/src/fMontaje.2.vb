@@ -348,7 +348,7 @@ Partial Public Class fMontaje
                 If resultado.Count > 0 Then
 
                     If Me.gvEntrada.IsNewItemRow(Me.gvEntrada.FocusedRowHandle) Then
-                        bsEntradas.AddNew()
+                        Comun.AñadeNuevo(bsEntradas)
                     End If
                     bsEntradas.Current.Row.item(MontajesDS1.Montaje_Lineas.ArticuloIDColumn.ColumnName) = resultado(0)
 
@@ -382,7 +382,7 @@ Partial Public Class fMontaje
                 If resultado.Count > 0 Then
 
                     If Me.gvSalida.IsNewItemRow(Me.gvSalida.FocusedRowHandle) Then
-                        bsSalida.AddNew()
+                        Comun.AñadeNuevo(bsSalida)
                     End If
                     bsSalida.Current.Row.item(MontajesDS1.Montaje_Lineas.ArticuloIDColumn.ColumnName) = resultado(0)
 

@@ -247,7 +247,7 @@ Partial Public Class fOrdenesCompra
                     ' in bsOrdenesCompraLineas_AddingNew, so the chosen article has a row to go
                     ' into.
                     If gvLineas.IsNewItemRow(gvLineas.FocusedRowHandle) Then
-                        bsOrdenesCompraLineas.AddNew()
+                        Comun.AñadeNuevo(bsOrdenesCompraLineas)
                     End If
                     ' Only the first chosen article is used, even if more than one is returned.
                     bsOrdenesCompraLineas.Current.Row.item(OrdenesCompraDS1.Ordenes_Compra_Lineas.ArticuloIDColumn.ColumnName) = Res(0)

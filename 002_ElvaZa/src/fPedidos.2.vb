@@ -275,7 +275,7 @@ Partial Public Class fPedidos
                     ' On the grid's new-item row there is no line yet, so one is added to receive
                     ' the article. Otherwise the focused line's article is replaced.
                     If gvLineas.IsNewItemRow(gvLineas.FocusedRowHandle) Then
-                        bsPedidosLineas.AddNew()
+                        Comun.AñadeNuevo(bsPedidosLineas)
                     End If
                     bsPedidosLineas.Current.Row.item(PedidosDS1.Pedidos_Lineas.ArticuloIDColumn.ColumnName) = acodArticulo.item(0)
                     gvLineas.RefreshEditor(True)

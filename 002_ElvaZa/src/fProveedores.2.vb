@@ -174,7 +174,7 @@ Partial Public Class fProveedores
                     ' (raising AddingNew, which stamps the supplier), so the chosen ID is written
                     ' to a real row rather than to whatever row Current points at.
                     If gvTarifas.IsNewItemRow(gvTarifas.FocusedRowHandle) Then
-                        bsTarifas.AddNew()
+                        Comun.AñadeNuevo(bsTarifas)
                     End If
 
                     ' Only the first selected ID is used; any further selections are ignored.
@@ -207,7 +207,7 @@ Partial Public Class fProveedores
                 If arID.Count > 0 Then
 
                     If gvTarifas.IsNewItemRow(gvTarifas.FocusedRowHandle) Then
-                        bsTarifas.AddNew()
+                        Comun.AñadeNuevo(bsTarifas)
                     End If
 
                     bsTarifas.Current.Row.Item(TarifasDS1.Tarifas.SubFamiliaIDColumn.ColumnName) = arID.Item(0)
@@ -239,7 +239,7 @@ Partial Public Class fProveedores
                 If arID.Count > 0 Then
 
                     If gvTarifas.IsNewItemRow(gvTarifas.FocusedRowHandle) Then
-                        bsTarifas.AddNew()
+                        Comun.AñadeNuevo(bsTarifas)
                     End If
 
                     bsTarifas.Current.Row.Item(TarifasDS1.Tarifas.ArticuloIDColumn.ColumnName) = arID.Item(0)

@@ -344,10 +344,10 @@ Public Class fTaxonomia
                             'Necesitamos mirar si tenemos una linea disponible o tenemos que crearla
                             If gvTaxones.IsNewItemRow(gvTaxones.FocusedRowHandle) Then
                                 'Añadimos la linea
-                                bsTaxonesArticulos.AddNew()
+                                Comun.AñadeNuevo(bsTaxonesArticulos)
                             End If
                         Else
-                            bsTaxonesArticulos.AddNew()
+                            Comun.AñadeNuevo(bsTaxonesArticulos)
                         End If
 
                         ' Only ArticuloID is set here. TaxonID comes from the row created in
