@@ -29,6 +29,9 @@ Namespace DevExpress.XtraGrid
                                        End Sub
             AddHandler Enter, Sub() _detalleConFoco = False
             AddHandler CurrentCellChanged, AddressOf FilaMaestraCambiada
+            ' La fila que llega a la rejilla sin fila actual queda enfocada, y el detalle la sigue.
+            Dim lista As ComponentModel.IBindingList = TryCast(DataSource, ComponentModel.IBindingList)
+            If lista IsNot Nothing Then AddHandler lista.ListChanged, Sub() If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf EnfocarPrimera))
             FilaMaestraCambiada(Me, EventArgs.Empty)
         End Sub
 
@@ -38,6 +41,10 @@ Namespace DevExpress.XtraGrid
             If fila IsNot Nothing AndAlso fila.Row Is _filaMaestra Then Return
             _filaMaestra = If(fila Is Nothing, Nothing, fila.Row)
             _detalle.DataSource = If(fila Is Nothing, Nothing, New BindingSource(fila.CreateChildView(LevelTree.Nodes(0).RelationName), ""))
+        End Sub
+
+        Private Sub EnfocarPrimera()
+            If CurrentCell Is Nothing AndAlso Rows.Count > 0 Then CurrentCell = Rows(0).Cells.Cast(Of DataGridViewCell).FirstOrDefault(Function(c) c.Visible)
         End Sub
 
         ' Cerrado el detalle, se vuelve a abrir sobre la fila actual: sus hijas se leen de nuevo por la relación.

@@ -1107,7 +1107,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If columna Is Nothing Then Return
             Dim botones As List(Of EditorButton) = BotonesDe(columna)
             If CustomDrawCellEvent Is Nothing AndAlso botones.Count = 0 Then Return
-            e.PaintBackground(e.ClipBounds, True)
+            ' El fondo de selección también (PaintBackground de Mono lo omite y la fila actual quedaría en blanco).
+            e.Paint(e.ClipBounds, DataGridViewPaintParts.Background Or DataGridViewPaintParts.Border Or DataGridViewPaintParts.SelectionBackground)
             RaiseEvent CustomDrawCell(Me, New RowCellCustomDrawEventArgs(e.Graphics, e.CellBounds, HandleDe(e.RowIndex), columna))
             e.PaintContent(e.ClipBounds)
             For i As Integer = 0 To botones.Count - 1
