@@ -24,7 +24,10 @@ Module Programa
                 If Direccion Is IPAddress.Loopback Then Throw
             End Try
             Try
-                Dim Udp As New UdpClient(New IPEndPoint(Direccion, 1434))
+                ' Mono binds with SO_REUSEADDR, which would let a second instance take the lookups from the first.
+                Dim Udp As New UdpClient(Direccion.AddressFamily)
+                Udp.Client.SetSocketOption(SocketOptionLevel.Socket, SocketOptionName.ReuseAddress, False)
+                Udp.Client.Bind(New IPEndPoint(Direccion, 1434))
                 Inicia(Sub() Navegador(Udp))
             Catch ex As SocketException
                 Console.Error.WriteLine("SQL Browser (UDP 1434) on " & Direccion.ToString() & ": " & ex.Message)
