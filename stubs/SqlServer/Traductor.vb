@@ -1,7 +1,7 @@
 ' Stand-in for SQL Server: turns the T-SQL that the program sends into MariaDB statements, rewriting only what
-' MariaDB lacks (TOP, 2-argument ISNULL, SCOPE_IDENTITY, dbo., DBCC CHECKIDENT, EXEC, es-ES date literals,
-' CREATE DATABASE file clauses, the DDL types, IF/BEGIN...END and CREATE PROCEDURE). It works on tokens, so text
-' inside literals is never touched.
+' MariaDB lacks (TOP, 2-argument ISNULL, SCOPE_IDENTITY, dbo., DBCC CHECKIDENT, EXEC, es-ES dates in literals and in
+' compared text parameters, CREATE DATABASE file clauses, the DDL types, IF/BEGIN...END and CREATE PROCEDURE). It works
+' on tokens, so text inside literals is never touched.
 Imports System.Globalization
 Imports System.Text
 Imports System.Text.RegularExpressions
@@ -76,6 +76,7 @@ Public Class Traductor
         {"TINYINT", "TINYINT UNSIGNED"}, {"SMALLINT", "SMALLINT"}, {"INT", "INT"}, {"BIGINT", "BIGINT"}, {"DECIMAL", "DECIMAL"},
         {"NUMERIC", "DECIMAL"}, {"FLOAT", "DOUBLE"}, {"REAL", "FLOAT"}, {"SYSNAME", "VARCHAR(128)"}}
 
+    Private Shared ReadOnly Comparaciones As String() = {"=", "<", ">", "<=", ">=", "<>", "!="}
     Private Shared ReadOnly FechaEs As New Regex("^'(\d{1,2})/(\d{1,2})/(\d{4})(?: (\d{1,2}):(\d{2})(?::(\d{2}))?)?'$")
 
 #Region " Troceado "
@@ -255,7 +256,8 @@ Public Class Traductor
             Dim x As Pieza = P(k), c As String = x.Clave
             Dim Siguiente As Integer = SiguienteSignificativa(P, k)
             Dim Sigte As String = If(Siguiente < P.Count, P(Siguiente).Clave, "")
-            If x.Tipo = TipoPieza.Cadena Then
+            If x.Tipo = TipoPieza.Cadena OrElse (x.Tipo = TipoPieza.Numero AndAlso x.Texto.StartsWith("'") AndAlso Comparado(P, k)) Then
+                ' Un literal, o un parámetro de texto que se compara, con una fecha es-ES (día/mes/año, como lee el login)
                 Dim m As Match = FechaEs.Match(x.Texto)
                 If m.Success Then
                     x.Texto = String.Format("'{0}-{1:00}-{2:00}", m.Groups(3).Value, CInt(m.Groups(2).Value), CInt(m.Groups(1).Value)) &
@@ -379,6 +381,16 @@ Public Class Traductor
         If P(i).Tipo <> TipoPieza.Palabra AndAlso P(i).Tipo <> TipoPieza.Nombre Then Return False
         Dim Antes As String = AnteriorSignificativa(P, i).Clave
         Return Antes = "(" OrElse Antes = "," OrElse Antes = "ADD" OrElse Antes = "COLUMN"
+    End Function
+
+    ''' <summary>True si el valor en k se compara (x op valor, valor op x, BETWEEN valor AND valor) y no es lo que asigna un SET.</summary>
+    Private Shared Function Comparado(ByVal P As List(Of Pieza), ByVal k As Integer) As Boolean
+        Dim Antes As List(Of Pieza) = P.Take(k).Where(Function(x) x.Tipo <> TipoPieza.Espacio AndAlso x.Texto <> "").Reverse().
+            Concat(Enumerable.Repeat(New Pieza(TipoPieza.Espacio, ""), 3)).ToList()
+        Dim Tras As Integer = SiguienteSignificativa(P, k)
+        If Tras < P.Count AndAlso Comparaciones.Contains(P(Tras).Texto) Then Return True
+        If Antes(0).Texto = "=" AndAlso (Antes(2).Clave = "SET" OrElse Antes(2).Texto = ",") Then Return False
+        Return Comparaciones.Contains(Antes(0).Texto) OrElse Antes(0).Clave = "BETWEEN" OrElse (Antes(0).Clave = "AND" AndAlso Antes(2).Clave = "BETWEEN")
     End Function
 
     ''' <summary>TOP n / TOP (n) pasa a LIMIT n al final de su SELECT (o antes del paréntesis que cierra la subconsulta).</summary>
