@@ -192,7 +192,7 @@ Public Class Sesion
             Dim Bien As Boolean
             If o.Condicion IsNot Nothing Then
                 Dim Valor As Object = Nothing
-                Bien = Intenta(R, Sub() Valor = Escalar("SELECT CASE WHEN " & Traductor.Traduce(o.Condicion, Parametros) & " THEN 1 ELSE 0 END")) AndAlso
+                Bien = Intenta(R, Sub() Valor = Escalar("SELECT CASE WHEN " & Traductor.Traduce(o.Condicion, Parametros, AddressOf Defectos) & " THEN 1 ELSE 0 END")) AndAlso
                        Ejecuta(If(CInt(Valor) = 1, o.Entonces, o.SiNo), Parametros, R)
             ElseIf o.Piezas Is Nothing Then
                 Bien = Ejecuta(o.Entonces, Parametros, R)
@@ -252,6 +252,11 @@ Public Class Sesion
         End Using
     End Function
 
+    ''' <summary>Los valores por defecto de los parámetros de la función Nombre de la base en uso (el COMMENT que le pone Traductor).</summary>
+    Private Function Defectos(ByVal Nombre As String) As String()
+        Return CStr(If(Escalar("SELECT ROUTINE_COMMENT FROM information_schema.ROUTINES WHERE ROUTINE_SCHEMA = DATABASE() AND ROUTINE_TYPE = 'FUNCTION' AND ROUTINE_NAME = @p0", Nombre), "")).Split(ControlChars.Tab)
+    End Function
+
     Private Sub Sentencia(ByVal o As Orden, ByVal Parametros As IDictionary(Of String, Object), ByVal R As Respuesta)
         Dim Sig As List(Of Pieza) = o.Significativas, Comando As Integer = 0
         Select Case o.Verbo
@@ -271,7 +276,7 @@ Public Class Sesion
             Case "UPDATE" : Comando = &HC5
             Case "EXEC", "EXECUTE" : Comando = &HE0
         End Select
-        Dim Sql As String = Traductor.Traduce(o.Piezas, Parametros)
+        Dim Sql As String = Traductor.Traduce(o.Piezas, Parametros, AddressOf Defectos)
         If Sql.Trim() = "" Then R.Hecho(FinSentencia, 0, 0, 0) : Return
         Using Cmd As New MySqlCommand(Sql, Conexion) With {.CommandTimeout = 0}
             Using Lector As MySqlDataReader = Cmd.ExecuteReader()

@@ -1,7 +1,7 @@
 ' Stand-in for SQL Server: turns the T-SQL that the program sends into MariaDB statements, rewriting only what
 ' MariaDB lacks (TOP, 2-argument ISNULL, SCOPE_IDENTITY, dbo., DBCC CHECKIDENT, EXEC, es-ES dates in literals and in
-' compared text parameters, CREATE DATABASE file clauses, the DDL types, IF/BEGIN...END and CREATE PROCEDURE). It works
-' on tokens, so text inside literals is never touched.
+' compared text parameters, CREATE DATABASE file clauses, the DDL types, IF/BEGIN...END, CREATE PROCEDURE, and CREATE
+' FUNCTION with its DEFAULT arguments). It works on tokens, so text inside literals is never touched.
 Imports System.Globalization
 Imports System.Text
 Imports System.Text.RegularExpressions
@@ -65,7 +65,7 @@ End Class
 Public Class Traductor
 
     Private Shared ReadOnly Inicios As New HashSet(Of String) From {"SELECT", "INSERT", "UPDATE", "DELETE", "CREATE", "ALTER", "DROP",
-        "TRUNCATE", "EXEC", "EXECUTE", "USE", "SET", "DECLARE", "IF", "ELSE", "BEGIN", "END", "PRINT", "GRANT", "BACKUP", "RESTORE", "DBCC"}
+        "TRUNCATE", "EXEC", "EXECUTE", "USE", "SET", "DECLARE", "IF", "ELSE", "BEGIN", "END", "PRINT", "GRANT", "BACKUP", "RESTORE", "DBCC", "RETURN"}
     Private Shared ReadOnly Rutinas As String() = {"PROC", "PROCEDURE", "FUNCTION", "TRIGGER", "VIEW"}
 
     ' Tipos de T-SQL en una definición de columna o parámetro, con su equivalente en MariaDB (Nothing: se queda igual).
@@ -225,9 +225,10 @@ Public Class Traductor
 
     ''' <summary>
     ''' Una sentencia (o la condición de un IF) en MariaDB, con los parámetros dados como literales.
-    ''' Devuelve cadena vacía si en MariaDB no hay nada que hacer (SET de opciones, DECLARE, PRINT ...).
+    ''' Devuelve cadena vacía si en MariaDB no hay nada que hacer (SET de opciones, DECLARE, PRINT ...). Defectos da los
+    ''' valores por defecto de los parámetros de una función, para sus argumentos DEFAULT.
     ''' </summary>
-    Public Shared Function Traduce(ByVal Piezas As List(Of Pieza), ByVal Parametros As IDictionary(Of String, Object)) As String
+    Public Shared Function Traduce(ByVal Piezas As List(Of Pieza), ByVal Parametros As IDictionary(Of String, Object), Optional ByVal Defectos As Func(Of String, String()) = Nothing) As String
         Dim P As New List(Of Pieza)
         For Each x As Pieza In Piezas
             If x.Tipo = TipoPieza.Variable AndAlso Parametros IsNot Nothing AndAlso Parametros.ContainsKey(x.Texto) Then
@@ -248,7 +249,7 @@ Public Class Traductor
                 ' DBCC CHECKIDENT (T, RESEED, n): el siguiente valor de identidad es n + 1
                 If Segundo <> "CHECKIDENT" OrElse Sig.Count < 8 OrElse Sig(5).Clave <> "RESEED" Then Return String.Empty
                 Return "ALTER TABLE " & QuitaDbo(Sig(3).Nombre) & " AUTO_INCREMENT = " & (CLng(Sig(7).Texto) + 1).ToString()
-            Case "CREATE" : If Segundo = "PROC" OrElse Segundo = "PROCEDURE" Then Return Procedimiento(P)
+            Case "CREATE" : If Segundo = "PROC" OrElse Segundo = "PROCEDURE" OrElse Segundo = "FUNCTION" Then Return Procedimiento(P)
         End Select
 
         Dim k As Integer = 0
@@ -280,6 +281,19 @@ Public Class Traductor
                             x.Texto = Literal(If(Propiedad.ToUpperInvariant().StartsWith("INSTANCEDEFAULT"), CObj(Programa.DirectorioBackup), DBNull.Value))
                         End If
                     Case "TOP" : Top(P, k)
+                    Case "DEFAULT"
+                        ' Argumento de una función: el valor por defecto de su parámetro en esa posición
+                        If Defectos IsNot Nothing AndAlso {"(", ","}.Contains(AnteriorSignificativa(P, k).Texto) Then
+                            Dim Abre As Integer = k, Nivel As Integer = 0, Posicion As Integer = 0
+                            Do
+                                Abre -= 1
+                                If P(Abre).Texto = ")" Then Nivel += 1
+                                If P(Abre).Texto = "(" Then Nivel -= 1
+                                If P(Abre).Texto = "," AndAlso Nivel = 0 Then Posicion += 1
+                            Loop Until Nivel < 0 OrElse Abre = 0
+                            Dim Valores As String() = Defectos(AnteriorSignificativa(P, Abre).Nombre)
+                            If Posicion < Valores.Length AndAlso Valores(Posicion) <> "" Then x.Texto = Valores(Posicion)
+                        End If
                     Case "IDENTITY"
                         If Ddl Then
                             x.Texto = "AUTO_INCREMENT"
@@ -443,17 +457,21 @@ Public Class Traductor
 
     ''' <summary>
     ''' CREATE PROCEDURE p @a tipo, ... AS cuerpo pasa a un procedimiento de MariaDB cuyos parámetros p_a se copian a
-    ''' las variables @a que usa el cuerpo; los IF del cuerpo pasan a IF ... THEN ... END IF.
+    ''' las variables @a que usa el cuerpo; los IF del cuerpo pasan a IF ... THEN ... END IF. CREATE FUNCTION f (@a tipo
+    ''' = defecto, ...) RETURNS tipo AS BEGIN ... END pasa igual a una función, que guarda los valores por defecto de sus
+    ''' parámetros, separados por tabuladores, en su COMMENT (MariaDB no los tiene).
     ''' </summary>
     Private Shared Function Procedimiento(ByVal P As List(Of Pieza)) As String
         Dim Sig As List(Of Pieza) = P.Where(Function(x) x.Tipo <> TipoPieza.Espacio AndAlso x.Texto <> "").ToList()
         Dim ComoEn As Integer = Sig.FindIndex(Function(x) x.Clave = "AS")
-        Dim Parametros As New List(Of String), Copias As New StringBuilder
+        Dim Parametros As New List(Of String), Copias As New StringBuilder, Defectos As New List(Of String)
         If Sig(2).Clave = "DBO" AndAlso Sig(3).Texto = "." Then Sig.RemoveRange(2, 2) : ComoEn -= 2
-        For j As Integer = 3 To ComoEn - 1
+        Dim Funcion As Boolean = Sig(1).Clave = "FUNCTION"
+        Dim Fin As Integer = If(Funcion, Sig.FindIndex(Function(x) x.Clave = "RETURNS"), ComoEn)
+        For j As Integer = 3 To Fin - 1
             If Sig(j).Tipo = TipoPieza.Variable Then
                 Dim Nombre As String = Sig(j).Texto.Substring(1), Tipo As New List(Of String), Nivel As Integer = 0, m As Integer = j + 1
-                While m < ComoEn AndAlso Not (Nivel = 0 AndAlso (Sig(m).Texto = "," OrElse Sig(m).Texto = "=" OrElse Sig(m).Clave = "OUTPUT"))
+                While m < Fin AndAlso Nivel >= 0 AndAlso Not (Nivel = 0 AndAlso (Sig(m).Texto = "," OrElse Sig(m).Texto = "=" OrElse Sig(m).Clave = "OUTPUT"))
                     If Sig(m).Texto = "(" Then Nivel += 1
                     If Sig(m).Texto = ")" Then Nivel -= 1
                     If Nivel >= 0 Then Tipo.Add(Sig(m).Texto)
@@ -461,11 +479,18 @@ Public Class Traductor
                 End While
                 If Tipo.Count > 0 AndAlso Tipos.ContainsKey(Tipo(0).Trim("["c, "]"c).ToUpperInvariant()) Then Tipo(0) = Tipos(Tipo(0).Trim("["c, "]"c).ToUpperInvariant())
                 If Tipo.Any(Function(t) t.ToUpperInvariant() = "MAX") Then Tipo = New List(Of String) From {"LONGTEXT"}
-                Parametros.Add("IN p_" & Nombre & " " & String.Join("", Tipo))
+                Parametros.Add(If(Funcion, "", "IN ") & "p_" & Nombre & " " & String.Join("", Tipo))
                 Copias.Append("SET @").Append(Nombre).Append(" = p_").Append(Nombre).Append("; ")
+                Defectos.Add(If(Sig(m).Texto = "=", Sig(m + 1).Texto, ""))
             End If
         Next
         Dim Cuerpo As String = Texto(P.Skip(P.IndexOf(Sig(ComoEn)) + 1))
+        If Funcion Then
+            Dim Retorno As List(Of String) = Sig.GetRange(Fin + 1, ComoEn - Fin - 1).Select(Function(x) x.Texto).ToList()
+            If Tipos.ContainsKey(Retorno(0).Trim("["c, "]"c).ToUpperInvariant()) Then Retorno(0) = Tipos(Retorno(0).Trim("["c, "]"c).ToUpperInvariant())
+            Return "CREATE FUNCTION " & Sig(2).Nombre & "(" & String.Join(", ", Parametros) & ") RETURNS " & String.Join("", Retorno) &
+                   " COMMENT " & Literal(String.Join(vbTab, Defectos)) & " BEGIN " & Copias.ToString() & Bloque(Analiza(Cuerpo)) & " END"
+        End If
         Return "CREATE PROCEDURE " & Sig(2).Nombre & "(" & String.Join(", ", Parametros) & ") BEGIN " & Copias.ToString() & Bloque(Analiza(Cuerpo)) & " END"
     End Function
 

@@ -125,23 +125,13 @@ Namespace NecesidadArticulosDSTableAdapters
             Me._commandCollection(0).CommandText = "SELECT Articulos.IDArticulo, Articulos.Codigo, Articulos.Descripcion, SubFamilia"& _ 
                 "s.IDSubFamilia, SubFamilias.Codigo AS CodigoSubFamilia, Familias.IDFamilia, Fami"& _ 
                 "lias.Codigo AS CodigoFamilia, Familias.Descripcion AS Familia, Articulos.Proveed"& _ 
-                "orID AS IDProveedor, Proveedores.NombreComercial AS Proveedor, ISNULL((SELECT SU"& _ 
-                "M(Ordenes_Compra_Lineas.Cantidad - ISNULL((SELECT SUM(Albaranes_Compra_Lineas.Ca"& _ 
-                "ntidad) FROM Albaranes_Compra_Lineas WHERE Albaranes_Compra_Lineas.OrdenCompraLi"& _ 
-                "neaID = Ordenes_Compra_Lineas.IDOrdenCompraLinea), 0)) FROM Ordenes_Compra_Linea"& _ 
-                "s WHERE (Ordenes_Compra_Lineas.ArticuloID = Articulos.IDArticulo) AND (Ordenes_C"& _ 
-                "ompra_Lineas.Cumplimentada = 0)), 0) AS Comprado, ISNULL((SELECT SUM(Pedidos_Lin"& _ 
-                "eas.Cantidad - ISNULL((SELECT SUM(Albaranes_Venta_Lineas.Cantidad) FROM Albarane"& _ 
-                "s_Venta_Lineas WHERE Albaranes_Venta_Lineas.PedidoLineaID = Pedidos_Lineas.IDPed"& _ 
-                "idoLinea), 0)) FROM Pedidos_Lineas INNER JOIN Pedidos ON Pedidos_Lineas.PedidoID"& _ 
-                " = Pedidos.IDPedido WHERE (Pedidos_Lineas.ArticuloID = Articulos.IDArticulo) AND"& _ 
-                " (Pedidos_Lineas.Cumplimentada = 0) AND (Pedidos.EstadoPedidoID = 2)), 0) AS Ven"& _ 
-                "dido, ISNULL((SELECT SUM(Movimientos_Almacen.Cantidad) FROM Movimientos_Almacen "& _ 
-                "WHERE Movimientos_Almacen.ArticuloID = Articulos.IDArticulo), 0) AS Stock, SubFa"& _ 
-                "milias.Descripcion AS SubFamilia FROM Articulos INNER JOIN SubFamilias ON Articu"& _ 
-                "los.SubFamiliaID = SubFamilias.IDSubFamilia INNER JOIN Familias ON SubFamilias.F"& _ 
-                "amiliaID = Familias.IDFamilia LEFT OUTER JOIN Proveedores ON Articulos.Proveedor"& _ 
-                "ID = Proveedores.IDProveedor"
+                "orID AS IDProveedor, Proveedores.NombreComercial AS Proveedor, dbo.CompradoArtic"& _ 
+                "ulo(Articulos.IDArticulo, DEFAULT) AS Comprado, dbo.VendidoArticulo(Articulos.ID"& _ 
+                "Articulo, DEFAULT) AS Vendido, dbo.StockArticulo(Articulos.IDArticulo, DEFAULT) "& _ 
+                "AS Stock, SubFamilias.Descripcion AS SubFamilia FROM Articulos INNER JOIN SubFam"& _ 
+                "ilias ON Articulos.SubFamiliaID = SubFamilias.IDSubFamilia INNER JOIN Familias O"& _ 
+                "N SubFamilias.FamiliaID = Familias.IDFamilia LEFT OUTER JOIN Proveedores ON Arti"& _ 
+                "culos.ProveedorID = Proveedores.IDProveedor"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         

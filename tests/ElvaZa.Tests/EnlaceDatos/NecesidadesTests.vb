@@ -1,0 +1,45 @@
+' fNecesidadAlmacen's needs "A Fecha de" a date (NecesidadArticulosDS.Cargar(Fecha)): what is sold and bought counts
+' the customer and purchase order lines due by that date, as the form's detail lists them.
+Imports EnlaceDatos
+
+Namespace EnlaceDatosTests
+
+    <Collection("Documentos")>
+    Public Class NecesidadesTests
+
+        Private ReadOnly Datos As Datos
+
+        Public Sub New(Datos As Datos)
+            Me.Datos = Datos
+            Datos.Usar()
+        End Sub
+
+        <Fact>
+        Public Sub NecesidadAFecha_DejaFueraLasLineasQueSeEntreganDespues()
+            Dim Fecha As Date = Date.Today.AddDays(20)
+            Dim Pedidos As New PedidosDS
+            Dim IDPedido As Integer = Pedidos.Nuevo()
+            Pedidos.Pedidos.FindByIDPedido(IDPedido).ClienteID = Datos.IDCliente
+            Pedidos.Pedidos_Lineas.FindByIDPedidoLinea(Pedidos.NuevaLinea(IDPedido, Datos.IDArticulo, 4)).FechaEntrega = Fecha.AddDays(-10)
+            Pedidos.Pedidos_Lineas.FindByIDPedidoLinea(Pedidos.NuevaLinea(IDPedido, Datos.IDArticulo, 6)).FechaEntrega = Fecha.AddDays(10)
+            Pedidos.Guardar()
+            Dim Proveedores As New ProveedoresDS
+            Dim Proveedor As ProveedoresDS.ProveedoresRow = Proveedores.Proveedores.FindByIDProveedor(Proveedores.Nuevo())
+            Proveedor.NombreComercial = "Suministros Necesidad"
+            Proveedores.Guardar(New TarifasDS)
+            Dim Ordenes As New OrdenesCompraDS
+            Dim IDOrden As Integer = Ordenes.Nuevo()
+            Ordenes.Ordenes_Compra.FindByIDOrdenCompra(IDOrden).ProveedorID = Proveedor.IDProveedor
+            Ordenes.Ordenes_Compra_Lineas.FindByIDOrdenCompraLinea(Ordenes.NuevaLinea(IDOrden, Datos.IDArticulo, 3)).FechaEntrega = Fecha.AddDays(10)
+            Ordenes.Guardar()
+
+            Dim SinFecha As New NecesidadArticulosDS, AFecha As New NecesidadArticulosDS
+            SinFecha.Cargar()
+            AFecha.Cargar(Fecha)
+            Assert.Equal(SinFecha.NecesidadArticulos.FindByIDArticulo(Datos.IDArticulo).Vendido - 6D, AFecha.NecesidadArticulos.FindByIDArticulo(Datos.IDArticulo).Vendido)
+            Assert.Equal(SinFecha.NecesidadArticulos.FindByIDArticulo(Datos.IDArticulo).Comprado - 3D, AFecha.NecesidadArticulos.FindByIDArticulo(Datos.IDArticulo).Comprado)
+        End Sub
+
+    End Class
+
+End Namespace
