@@ -38,6 +38,10 @@ Namespace EnlaceDatosTests
             AFecha.Cargar(Fecha)
             Assert.Equal(SinFecha.NecesidadArticulos.FindByIDArticulo(Datos.IDArticulo).Vendido - 6D, AFecha.NecesidadArticulos.FindByIDArticulo(Datos.IDArticulo).Vendido)
             Assert.Equal(SinFecha.NecesidadArticulos.FindByIDArticulo(Datos.IDArticulo).Comprado - 3D, AFecha.NecesidadArticulos.FindByIDArticulo(Datos.IDArticulo).Comprado)
+
+            ' The order goes, so the counter tests of this database still find no order of this year.
+            FormulariosTests.Sql("DELETE FROM Pedidos_Lineas WHERE PedidoID = @p0", Pedidos.Pedidos(0).IDPedido)
+            FormulariosTests.Sql("DELETE FROM Pedidos WHERE IDPedido = @p0", Pedidos.Pedidos(0).IDPedido)
         End Sub
 
     End Class
