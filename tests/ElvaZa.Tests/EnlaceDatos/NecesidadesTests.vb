@@ -38,6 +38,12 @@ Namespace EnlaceDatosTests
             AFecha.Cargar(Fecha)
             Assert.Equal(SinFecha.NecesidadArticulos.FindByIDArticulo(Datos.IDArticulo).Vendido - 6D, AFecha.NecesidadArticulos.FindByIDArticulo(Datos.IDArticulo).Vendido)
             Assert.Equal(SinFecha.NecesidadArticulos.FindByIDArticulo(Datos.IDArticulo).Comprado - 3D, AFecha.NecesidadArticulos.FindByIDArticulo(Datos.IDArticulo).Comprado)
+
+            ' The order goes again: EmpresaTests, on the same database, counts on no order of this year.
+            Pedidos.Pedidos_Lineas(1).Delete()
+            Pedidos.Pedidos_Lineas(0).Delete()
+            Pedidos.Pedidos(0).Delete()
+            Pedidos.Guardar()
         End Sub
 
     End Class
