@@ -14,9 +14,9 @@ Namespace BRANOTRATests
             Return If(String.IsNullOrEmpty(Valor), PorDefecto, Valor)
         End Function
 
-        Private Shared ReadOnly Servidor As String = Variable("ELVAZA_FTP_HOST", "127.0.0.1") & ":" & Variable("ELVAZA_FTP_PORT", "2121")
-        Private Shared ReadOnly Usuario As String = Variable("ELVAZA_FTP_USER", "elvaza")
-        Private Shared ReadOnly Clave As String = Variable("ELVAZA_FTP_PASSWORD", "elvaza")
+        Friend Shared ReadOnly Servidor As String = Variable("ELVAZA_FTP_HOST", "127.0.0.1") & ":" & Variable("ELVAZA_FTP_PORT", "2121")
+        Friend Shared ReadOnly Usuario As String = Variable("ELVAZA_FTP_USER", "elvaza")
+        Friend Shared ReadOnly Clave As String = Variable("ELVAZA_FTP_PASSWORD", "elvaza")
 
         ''' <summary>
         ''' Runs Accion while a timer closes every message box it opens, and returns the texts of those

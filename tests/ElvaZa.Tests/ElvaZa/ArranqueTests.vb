@@ -15,9 +15,9 @@ Namespace ElvaZaTests
         Private Shared ReadOnly Servidor As String = "Data Source=127.0.0.1," & If(Environment.GetEnvironmentVariable("ELVAZA_SQL_PORT"), "1433") & ";User ID=elvaza;Password=elvaza;ConnectRetryCount=0;Initial Catalog="
         Private Const Dialogo As String = "Conexión a la Base de Datos"
 
-        ' Runs the program on a Configuracion.agi that holds only this machine's UtilizaTransacciones (the program fills
-        ' in the rest), keeping the user's own settings file and logo aside meanwhile.
-        Private Shared Function Arranca(Usuario As CrossAppDomainDelegate, Datos As Dictionary(Of String, String), ByRef Agi As String) As Dictionary(Of String, String())
+        ' Runs the program on a Configuracion.agi that holds only this machine's UtilizaTransacciones and, if given, the
+        ' connection string (the program fills in the rest), keeping the user's own settings file and logo aside meanwhile.
+        Friend Shared Function Arranca(Usuario As CrossAppDomainDelegate, Datos As Dictionary(Of String, String), ByRef Agi As String, Optional CadenaConexion As String = Nothing) As Dictionary(Of String, String())
             Dim Ruta As String = Global.ElvaZa.Comun.DameRutaInstalacion()
             Dim Guardados As New Dictionary(Of String, Byte())
             For Each Fichero As String In {"Configuracion.agi", "LogoInformes.jpg"}
@@ -25,7 +25,7 @@ Namespace ElvaZaTests
                 File.Delete(Ruta & Fichero)
             Next
             Try
-                File.WriteAllText(Ruta & "Configuracion.agi", "<?xml version=""1.0"" encoding=""utf-8""?>" & vbLf & "<Configuracion><UtilizaTransacciones>0</UtilizaTransacciones></Configuracion>")
+                File.WriteAllText(Ruta & "Configuracion.agi", "<?xml version=""1.0"" encoding=""utf-8""?>" & vbLf & "<Configuracion>" & If(CadenaConexion Is Nothing, "", "<CadenaConexion>" & CadenaConexion & "</CadenaConexion>") & "<UtilizaTransacciones>0</UtilizaTransacciones></Configuracion>")
                 Dim Notas = Programa.Ejecutar(Usuario, Datos)
                 Agi = File.ReadAllText(Ruta & "Configuracion.agi")
                 If File.Exists(Ruta & "LogoInformes.jpg") Then Notas("Logo") = {BitConverter.ToString(File.ReadAllBytes(Ruta & "LogoInformes.jpg"), 0, 2)}

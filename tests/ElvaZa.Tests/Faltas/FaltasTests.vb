@@ -115,28 +115,18 @@ Namespace FaltasTests
         End Sub
 
         ' Starts the program (its own Main, Programa) on the database Base, created empty, with this machine's settings
-        ' (UtilizaTransacciones 0), keeping the user's settings file and logo aside meanwhile.
+        ' (UtilizaTransacciones 0), as ArranqueTests does.
         Private Shared Function Arranca(Usuario As CrossAppDomainDelegate, Base As String) As Dictionary(Of String, String())
-            Dim Ruta As String = Global.ElvaZa.Comun.DameRutaInstalacion()
-            Dim Guardados As New Dictionary(Of String, Byte())
-            For Each Fichero As String In {"Configuracion.agi", "LogoInformes.jpg"}
-                If File.Exists(Ruta & Fichero) Then Guardados(Fichero) = File.ReadAllBytes(Ruta & Fichero)
-                File.Delete(Ruta & Fichero)
-            Next
             BRANOTRA.BaseDatos.ConsultaNonQuery("DROP DATABASE IF EXISTS [" & Base & "]", Servidor & "master")
             BRANOTRA.BaseDatos.ConsultaNonQuery("CREATE DATABASE [" & Base & "]", Servidor & "master")
             Try
-                File.WriteAllText(Ruta & "Configuracion.agi", New XDocument(New XElement("Configuracion", New XElement("CadenaConexion", Servidor & Base), New XElement("UtilizaTransacciones", 0))).ToString())
-                Dim Notas = Programa.Ejecutar(Usuario, New Dictionary(Of String, String))
-                Notas("VersionAplicacion") = {XElement.Load(Ruta & "Configuracion.agi").Element("VersionAplicacion").Value}
+                Dim Agi As String = Nothing
+                Dim Notas = ElvaZaTests.ArranqueTests.Arranca(Usuario, New Dictionary(Of String, String), Agi, Servidor & Base)
+                Notas("VersionAplicacion") = {XElement.Parse(Agi).Element("VersionAplicacion").Value}
                 Return Notas
             Finally
                 Data.SqlClient.SqlConnection.ClearAllPools()
                 BRANOTRA.BaseDatos.ConsultaNonQuery("DROP DATABASE IF EXISTS [" & Base & "]", Servidor & "master")
-                For Each Fichero As String In {"Configuracion.agi", "LogoInformes.jpg"}
-                    File.Delete(Ruta & Fichero)
-                    If Guardados.ContainsKey(Fichero) Then File.WriteAllBytes(Ruta & Fichero, Guardados(Fichero))
-                Next
             End Try
         End Function
 

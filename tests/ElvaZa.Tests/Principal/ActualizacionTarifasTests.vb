@@ -16,11 +16,6 @@ Namespace PrincipalTests
             Datos.Usar()
         End Sub
 
-        Private Shared Function Variable(Nombre As String, PorDefecto As String) As String
-            Dim Valor As String = Environment.GetEnvironmentVariable(Nombre)
-            Return If(String.IsNullOrEmpty(Valor), PorDefecto, Valor)
-        End Function
-
         <Fact>
         Public Sub AlAbrirse_SuRelojImportaLaTarifaNuevaDelFTP_YNoLaVuelveAOfrecer()
             Dim Articulo As Integer = NuevoArticulo("AT1", "Broca de prueba")
@@ -28,9 +23,9 @@ Namespace PrincipalTests
             ' A price line, with no discount (TarifasDS keeps price and discount apart).
             Sql("INSERT INTO Tarifas (TipoTarifaID, ArticuloID, Precio, CantidadMin, Acumulable, FormaTarifaID) VALUES (2, @p0, 3.5, 1, 0, @p1)", Articulo, Forma)
             ' The program's FTP settings (as Comun.CargaConfiguracion reads them) and a centre of this process.
-            Comun.FTP = Variable("ELVAZA_FTP_HOST", "127.0.0.1") & ":" & Variable("ELVAZA_FTP_PORT", "2121")
-            Comun.UsuarioFTP = Variable("ELVAZA_FTP_USER", "elvaza")
-            Comun.PasswordFTP = Variable("ELVAZA_FTP_PASSWORD", "elvaza")
+            Comun.FTP = BRANOTRATests.FTPTests.Servidor
+            Comun.UsuarioFTP = BRANOTRATests.FTPTests.Usuario
+            Comun.PasswordFTP = BRANOTRATests.FTPTests.Clave
             Comun.CentroIntranet = "Pruebas" & Process.GetCurrentProcess().Id
             Dim Intranet As String = "/tmp/elvaza-ftp/Intranet", Carpeta As String = Path.Combine(Intranet, Comun.CentroIntranet)
             Dim Fichero As String = Path.Combine(Carpeta, "Central", "Tarifas20250601.xml")
