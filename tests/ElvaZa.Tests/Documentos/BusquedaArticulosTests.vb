@@ -28,8 +28,7 @@ Namespace DocumentosTests
                 Global.ElvaZa.Comun.OpenForm(Formulario, Principal, True)
                 Application.DoEvents()
                 Dim Rejilla As DataGridView = Elemento(Of DataGridView)(Formulario, "dgTaxones")
-                Rejilla.Focus()
-                GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Rejilla, {New KeyEventArgs(Keys.Down)})
+                NuevosDocumentosTests.FilaNueva(Rejilla)
                 Ventanas.Responder("fMantenimiento", Sub(f)
                                                          For Each Fila As DataGridViewRow In Elemento(Of DataGridView)(f, "dgSeleccion").Rows
                                                              Fila.Selected = IDArticulos.Contains(CInt(CType(Fila.DataBoundItem, DataRowView)("IDArticulo")))

@@ -19,7 +19,7 @@ Namespace DocumentosTests
         ''' <summary>
         ''' The grid's new row as the user asks for it: the down arrow on the grid's last row (or on an empty grid).
         ''' </summary>
-        Private Shared Sub FilaNueva(Rejilla As DataGridView)
+        Friend Shared Sub FilaNueva(Rejilla As DataGridView)
             Rejilla.Focus()
             GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Rejilla, {New KeyEventArgs(Keys.Down)})
         End Sub
