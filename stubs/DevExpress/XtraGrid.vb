@@ -782,6 +782,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Function
 
         ' Orden de las columnas a la vista según VisibleIndex; las de -1 se ocultan.
+        ' Solo tras añadirlas en ese orden (Sincronizar): el DataGridView de Mono no aplica un DisplayIndex cambiado suelto.
         Friend Sub Reordenar()
             If Not Activa Then Return
             Dim orden As List(Of GridColumn) = VisibleColumns.Concat(Columns.Where(Function(c) c.VisibleIndex < 0)).Where(Function(c) c.Columna IsNot Nothing).ToList
@@ -800,7 +801,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             For i As Integer = 0 To visibles.Count - 1
                 visibles(i).FijarIndice(i)
             Next
-            Reordenar()
+            Sincronizar()
         End Sub
 
         Public ReadOnly Property VisibleColumns As List(Of GridColumn)

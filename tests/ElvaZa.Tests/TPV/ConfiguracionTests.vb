@@ -34,11 +34,19 @@ Namespace TPVTests
             Return String.Join(",", ColumnasMantenimientoDS.DameColumnasMantenimiento(IDTipo).ToArray)
         End Function
 
+        ' The customers' search emptied, so that each test starts from none whichever ran first.
+        Private Shared Sub Vaciar(f As Form)
+            For Each c As String In Columnas(2).Split(","c)
+                Dialogos.Pulsar(f, "btnClientesEliminar")
+            Next
+        End Sub
+
         <Fact>
         Public Sub Busquedas_YCamposParametrizables_SeGrabanYSeLeen()
             Using d As New Dialogos
                 Dim f As Form = Abrir()
                 CType(Control(f, "rgMenu"), DevExpress.XtraEditors.RadioGroup).EditValue = "Busquedas"
+                Vaciar(f)
                 Añadir(d, f, "btnArticulosAñadir", "Codigo")
                 Añadir(d, f, "btnArticulosAñadir", "Descripcion")
                 Añadir(d, f, "btnArticulosAñadir", "Observaciones")
@@ -67,6 +75,33 @@ Namespace TPVTests
                 f.Close()
                 Assert.Equal({"Configuración: Grabación Realizada Correctamente."}, d.Mensajes)
                 Assert.Equal(0, d.SinResponder)
+            End Using
+        End Sub
+
+        ' Issue 24, item 2: the customers' search saved with CIF first, then Nombre Comercial; the picker that
+        ' fClientes' "Nº Cliente" link opens shows them so, left to right.
+        <Fact>
+        Public Sub BusquedaDeClientes_ElSelectorMuestraLasColumnasEnElOrdenGrabado()
+            Using d As New Dialogos
+                Dim f As Form = Abrir()
+                CType(Control(f, "rgMenu"), DevExpress.XtraEditors.RadioGroup).EditValue = "Busquedas"
+                Vaciar(f)
+                Añadir(d, f, "btnClientesAñadir", "NombreComercial")
+                Añadir(d, f, "btnClientesAñadir", "CIF")
+                Dialogos.Pulsar(f, "btnClientesUp")
+                Dialogos.Pulsar(f, "tsbGrabar")
+                f.Close()
+
+                Dim Vistas As String = Nothing
+                d.Responder("fMantenimiento", Sub(m)
+                                                 Vistas = String.Join(",", CType(Control(m, "dgSeleccion"), DataGridView).Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).Select(Function(c) c.DataPropertyName))
+                                                 m.Close()
+                                             End Sub)
+                Dialogos.Pulsar(BaseTPV.Principal(), "miClientes")
+                Dim Clientes As Form = BaseTPV.Principal().MdiChildren.OfType(Of ElvaZa.fClientes).Single
+                GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Control(Clientes, "linkCliente"), {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+                Clientes.Close()
+                Assert.Equal("CIF,NombreComercial", Vistas)
             End Using
         End Sub
     End Class
