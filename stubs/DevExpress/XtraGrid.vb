@@ -739,7 +739,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         ' Rehace las columnas del DataGridView a partir de las de la vista.
         ' Mientras se rehacen, el foco que el DataGridView recoloca no es un cambio de fila del usuario.
-        ' Se añaden en el orden en que se ven: el DataGridView de Mono desempata los DisplayIndex iguales por Index.
+        ' Se añaden en el orden en que se ven: el DataGridView de Mono no aplica bien un DisplayIndex cambiado después (véase Reordenar).
         Friend Overrides Sub Sincronizar()
             If _iniciando OrElse Not Activa Then Return
             Dim props As PropertyDescriptorCollection = PropiedadesLista()
