@@ -22,12 +22,16 @@ Namespace DevExpress.XtraGrid
             Height -= alto + 4
             _detalle.MainView = LevelTree.Nodes(0).LevelTemplate
             Parent.Controls.Add(_detalle)
-            ' Al pasar al detalle, la fila maestra que se está escribiendo queda en su tabla, para que tenga hijas.
+            ' Al pasar al detalle, la fila maestra que se está escribiendo queda en su tabla, para que tenga hijas; al volver
+            ' a la maestra, o al cambiar de fila maestra, queda en la suya la fila del detalle que se estaba escribiendo.
             AddHandler _detalle.Enter, Sub()
                                            _detalleConFoco = True
                                            _mainView.UpdateCurrentRow()
                                        End Sub
-            AddHandler Enter, Sub() _detalleConFoco = False
+            AddHandler Enter, Sub()
+                                  _detalleConFoco = False
+                                  _detalle.MainView.UpdateCurrentRow()
+                              End Sub
             AddHandler CurrentCellChanged, AddressOf FilaMaestraCambiada
             ' La fila que llega a la rejilla sin fila actual queda enfocada, y el detalle la sigue.
             Dim lista As ComponentModel.IBindingList = TryCast(DataSource, ComponentModel.IBindingList)
@@ -40,6 +44,7 @@ Namespace DevExpress.XtraGrid
             Dim fila As DataRowView = If(CurrentRow Is Nothing, Nothing, TryCast(CurrentRow.DataBoundItem, DataRowView))
             If fila IsNot Nothing AndAlso fila.Row Is _filaMaestra Then Return
             _filaMaestra = If(fila Is Nothing, Nothing, fila.Row)
+            _detalle.MainView.UpdateCurrentRow()
             _detalle.DataSource = If(fila Is Nothing, Nothing, New BindingSource(fila.CreateChildView(LevelTree.Nodes(0).RelationName), ""))
         End Sub
 

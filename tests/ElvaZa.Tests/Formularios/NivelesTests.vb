@@ -27,7 +27,7 @@ Namespace FormulariosTests
         End Sub
 
         <Fact>
-        Public Sub Familias_UnaFamiliaNuevaYDosSubfamiliasEnSuDetalleSeGraban()
+        Public Sub Familias_UnaFamiliaNuevaYDosSubfamiliasEnSuDetalleSeGrabanTrasPulsarOtraFamilia()
             Using Ventanas As New Dialogos
                 ' As fPrincipal.miFamilias_Click
                 Dim Familias As New fFamilias
@@ -45,9 +45,11 @@ Namespace FormulariosTests
                     Detalle.CurrentRow.Cells("colSubFamiliaCodigo").Value = Subfamilia(0)
                     Detalle.CurrentRow.Cells("colSubFamiliaDescripcion").Value = Subfamilia(1)
                 Next
+                ' The user clicks on the other family (issue 24): the subfamily still being typed stays.
+                Rejilla.Focus()
+                Rejilla.CurrentCell = Rejilla.Rows(0).Cells(0)
                 TPVTests.Dialogos.Pulsar(Familias, "tsbGrabar")
                 Assert.Equal({"Grabación Realizada Correctamente."}, Ventanas.Mensajes)
-                Assert.Equal(2, Detalle.Rows.Count)
                 Familias.Close()
             End Using
             Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM SubFamilias s JOIN Familias f ON f.IDFamilia = s.FamiliaID WHERE f.Codigo = 'FD' AND s.Codigo IN ('FD-1', 'FD-2')")))
