@@ -332,6 +332,7 @@ Partial Public Class AlbaranesCompraDS
                     Return -1 'devolvemos osocosa
                 End If
 
+                CalculaImportesAlbaran(oAlbCompraCabeceraNuevoRow.IDAlbaranCompra)
                 Return oAlbCompraCabeceraNuevoRow.IDAlbaranCompra
             Else
                 Return -1 'devolvemos osocosa

@@ -1239,7 +1239,7 @@ Public Class EfectosDS
                 Dim CuentasContables As Comun.CuentasContables = Comun.DameCuentasContables
                 ' RemesaID is read from the Original version because DeclararImpagado has already
                 ' cleared the current one.
-                Dim CuentaContableC As String = BancosDS.DameCuentaContable(DameValorSiExiste(Efectos.FindByIDEfecto(IDEfecto), Efectos.RemesaIDColumn.ColumnName, DataRowVersion.Original))
+                Dim CuentaContableC As String = BancosDS.DameCuentaContable(RemesasDS.DameBancoID(DameValorSiExiste(Efectos.FindByIDEfecto(IDEfecto), Efectos.RemesaIDColumn.ColumnName, DataRowVersion.Original)))
                 Dim CuentaContableSujeto As String
                 If .TipoSujetoID = ClientesDS.IDTipoSujeto Then
                     CuentaContableSujeto = ClientesDS.DameCuentaContable(.SujetoID)

@@ -395,6 +395,9 @@ Partial Public Class OrdenesCompraDS
                         End If
                     End With
                 End If
+                CalculaImportesOrdenCompra(IDOrden)
+                ' The events are off, so the TempImporteTotal handler doesn't copy the total for the listing.
+                Ordenes_Compra.FindByIDOrdenCompra(IDOrden).ImporteSOLO_LISTADO = Ordenes_Compra.FindByIDOrdenCompra(IDOrden).TempImporteTotal
             Next
         Catch ex As Exception
             Throw ex

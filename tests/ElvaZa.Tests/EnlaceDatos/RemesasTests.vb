@@ -15,14 +15,14 @@ Namespace EnlaceDatosTests
         End Sub
 
         ''' <summary>
-        ''' Saves an effect in cartera of Importe, puts it in a new remittance of a new bank, saves, marks the remittance
-        ''' sent and saves again. Returns the remittance's DataSet, whose EfectosDS holds the effect.
+        ''' Saves an effect in cartera of Importe, puts it in a new remittance of a new bank (of account Cuenta), saves,
+        ''' marks the remittance sent and saves again. Returns the remittance's DataSet, whose EfectosDS holds the effect.
         ''' </summary>
-        Private Function RemesaEnviada(Importe As Decimal, ByRef IDEfecto As Integer) As RemesasDS
+        Private Function RemesaEnviada(Importe As Decimal, ByRef IDEfecto As Integer, Optional Cuenta As String = "57200001") As RemesasDS
             Dim Bancos As New BancosDS
             With Bancos.Bancos.FindByIDBanco(Bancos.Nuevo())
                 .Nombre = "Banco " & Importe
-                .CuentaContable = "57200001"
+                .CuentaContable = Cuenta
             End With
             Bancos.Guardar()
             Dim Efectos As New EfectosDS
@@ -73,7 +73,7 @@ Namespace EnlaceDatosTests
         <Fact>
         Public Sub EfectoImpagado_SaleDeLaRemesa_VuelveACartera_YApuntaSusGastos()
             Dim IDEfecto As Integer
-            RemesaEnviada(30D, IDEfecto)
+            RemesaEnviada(30D, IDEfecto, "57200030")
 
             Dim Efectos As New EfectosDS
             Efectos.CargarRemesados()
@@ -86,11 +86,13 @@ Namespace EnlaceDatosTests
                 Assert.Equal(Comun.SituacionEfectoCarteraID, .SituacionID)
                 Assert.Equal(32D, .TempImportePendiente)
             End With
-            ' Customer, bank charges and bank: three lines of one entry, under the effect (with the remittance's).
+            ' Customer, bank charges and bank: three lines of one entry, under the effect (with the remittance's);
+            ' the bank's is the remittance's bank's account.
             Dim Asientos As New AsientosDS
             Asientos.CargarDocumento(AsientosDS.TiposPartidas.Efecto, IDEfecto)
             Assert.Equal(4, Asientos.Asientos.Count)
             Assert.Equal(1, Asientos.Asientos.Select("Concepto LIKE 'Imp. GB%' AND Debe=2").Length)
+            Assert.Equal("57200030", Asientos.Asientos.Select("Concepto LIKE 'Imp. E%' AND Haber>0")(0)("Cuenta"))
         End Sub
 
     End Class

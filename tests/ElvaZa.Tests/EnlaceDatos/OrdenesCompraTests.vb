@@ -1,0 +1,59 @@
+' Purchase orders as fNecesidadAlmacen's "Compra múltiple" makes them, and the delivery note fOrdenesCompra's
+' "Crear Albaran" makes from an order: the totals they are stored with, which the listings show (the DataSets
+' recompute their own totals when they load, so the tests read the stored ones).
+Imports EnlaceDatos
+
+Namespace EnlaceDatosTests
+
+    <Collection("Documentos")>
+    Public Class OrdenesCompraTests
+
+        Private ReadOnly Datos As Datos
+
+        Public Sub New(Datos As Datos)
+            Me.Datos = Datos
+            Datos.Usar()
+        End Sub
+
+        Private Shared Function NuevoProveedor(Nombre As String) As Integer
+            Dim Proveedores As New ProveedoresDS
+            Dim Proveedor As ProveedoresDS.ProveedoresRow = Proveedores.Proveedores.FindByIDProveedor(Proveedores.Nuevo())
+            Proveedor.NombreComercial = Nombre
+            Proveedores.Guardar(New TarifasDS)
+            Return Proveedor.IDProveedor
+        End Function
+
+        <Fact>
+        Public Sub CompraMultiple_GuardaLaOrdenConSuImporte()
+            Dim Necesidad As New NecesidadArticulosDS
+            Necesidad.Cargar()
+            With Necesidad.NecesidadArticulos.FindByIDArticulo(Datos.IDArticulo)
+                .IDProveedor = NuevoProveedor("Suministros Compra Múltiple")
+                .TempComprar = 4
+            End With
+            Dim Ordenes As New OrdenesCompraDS
+            Ordenes.Nuevo(Necesidad)
+            Ordenes.Guardar()
+
+            ' 4 x 6.00 (the article's purchase price) at 21 % VAT.
+            Assert.Equal(1, Ordenes.Ordenes_Compra.Count)
+            Assert.Equal(29.04D, CDec(Comun.ConsultaDevuelveValor("SELECT ImporteSOLO_LISTADO FROM Ordenes_Compra WHERE IDOrdenCompra=" & Ordenes.Ordenes_Compra(0).IDOrdenCompra, Comun.TipoValor.NumDecimal)))
+        End Sub
+
+        <Fact>
+        Public Sub AlbaranDeUnaOrden_SeGuardaConSuImporte()
+            Dim Ordenes As New OrdenesCompraDS
+            Ordenes.Nuevo(NuevoProveedor("Suministros Albarán"), Datos.IDArticulo, 3)
+            Ordenes.Guardar()
+
+            Dim Albaranes As New AlbaranesCompraDS
+            Albaranes.Nuevo(Ordenes.Ordenes_Compra(0).IDOrdenCompra)
+            Albaranes.Guardar()
+
+            ' 3 x 6.00 at 21 % VAT.
+            Assert.Equal(21.78D, CDec(Comun.ConsultaDevuelveValor("SELECT ImporteSOLO_LISTADO FROM Albaranes_Compra WHERE IDAlbaranCompra=" & Albaranes.Albaranes_Compra(0).IDAlbaranCompra, Comun.TipoValor.NumDecimal)))
+        End Sub
+
+    End Class
+
+End Namespace
