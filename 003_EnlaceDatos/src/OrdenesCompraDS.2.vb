@@ -328,6 +328,7 @@ Partial Public Class OrdenesCompraDS
                     .PortesPagados = True
                 End If
                 CalculaImportesOrdenCompra(.IDOrdenCompra)
+                .ImporteSOLO_LISTADO = .TempImporteTotal
             End With
 
         Catch ex As Exception

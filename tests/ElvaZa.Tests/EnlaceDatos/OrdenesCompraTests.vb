@@ -1,4 +1,4 @@
-' Purchase orders as fNecesidadAlmacen's "Compra múltiple" makes them, and the delivery note fOrdenesCompra's
+' Purchase orders as fNecesidadAlmacen's "Compra múltiple" and "Comprar" make them, and the delivery note fOrdenesCompra's
 ' "Crear Albaran" makes from an order: the totals they are stored with, which the listings show (the DataSets
 ' recompute their own totals when they load, so the tests read the stored ones).
 Imports EnlaceDatos
@@ -45,6 +45,7 @@ Namespace EnlaceDatosTests
             Dim Ordenes As New OrdenesCompraDS
             Ordenes.Nuevo(NuevoProveedor("Suministros Albarán"), Datos.IDArticulo, 3)
             Ordenes.Guardar()
+            Assert.Equal(21.78D, CDec(Comun.ConsultaDevuelveValor("SELECT ImporteSOLO_LISTADO FROM Ordenes_Compra WHERE IDOrdenCompra=" & Ordenes.Ordenes_Compra(0).IDOrdenCompra, Comun.TipoValor.NumDecimal)))
 
             Dim Albaranes As New AlbaranesCompraDS
             Albaranes.Nuevo(Ordenes.Ordenes_Compra(0).IDOrdenCompra)
