@@ -23,13 +23,10 @@ Namespace EnlaceDatosTests
             Pedidos.Pedidos_Lineas.FindByIDPedidoLinea(Pedidos.NuevaLinea(IDPedido, Datos.IDArticulo, 4)).FechaEntrega = Fecha.AddDays(-10)
             Pedidos.Pedidos_Lineas.FindByIDPedidoLinea(Pedidos.NuevaLinea(IDPedido, Datos.IDArticulo, 6)).FechaEntrega = Fecha.AddDays(10)
             Pedidos.Guardar()
-            Dim Proveedores As New ProveedoresDS
-            Dim Proveedor As ProveedoresDS.ProveedoresRow = Proveedores.Proveedores.FindByIDProveedor(Proveedores.Nuevo())
-            Proveedor.NombreComercial = "Suministros Necesidad"
-            Proveedores.Guardar(New TarifasDS)
+            Dim IDProveedor As Integer = OrdenesCompraTests.NuevoProveedor("Suministros Necesidad")
             Dim Ordenes As New OrdenesCompraDS
             Dim IDOrden As Integer = Ordenes.Nuevo()
-            Ordenes.Ordenes_Compra.FindByIDOrdenCompra(IDOrden).ProveedorID = Proveedor.IDProveedor
+            Ordenes.Ordenes_Compra.FindByIDOrdenCompra(IDOrden).ProveedorID = IDProveedor
             Ordenes.Ordenes_Compra_Lineas.FindByIDOrdenCompraLinea(Ordenes.NuevaLinea(IDOrden, Datos.IDArticulo, 3)).FechaEntrega = Fecha.AddDays(10)
             Ordenes.Guardar()
 

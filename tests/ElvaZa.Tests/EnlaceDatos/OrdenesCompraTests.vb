@@ -15,7 +15,8 @@ Namespace EnlaceDatosTests
             Datos.Usar()
         End Sub
 
-        Private Shared Function NuevoProveedor(Nombre As String) As Integer
+        ' A supplier saved as fProveedores saves it, with its trade name.
+        Friend Shared Function NuevoProveedor(Nombre As String) As Integer
             Dim Proveedores As New ProveedoresDS
             Dim Proveedor As ProveedoresDS.ProveedoresRow = Proveedores.Proveedores.FindByIDProveedor(Proveedores.Nuevo())
             Proveedor.NombreComercial = Nombre

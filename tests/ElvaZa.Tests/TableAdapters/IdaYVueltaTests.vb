@@ -98,14 +98,11 @@ Namespace TableAdaptersTests
 
         <Fact>
         Public Sub AlbaranesDeCompra_SeInsertanLeenCambianYBorran()
-            Dim Proveedores As New ProveedoresDS
-            Dim Proveedor As ProveedoresDS.ProveedoresRow = Proveedores.Proveedores.FindByIDProveedor(Proveedores.Nuevo())
-            Proveedor.NombreComercial = "Papelera del Norte"
-            Proveedores.Guardar(New TarifasDS)
+            Dim IDProveedor As Integer = EnlaceDatosTests.OrdenesCompraTests.NuevoProveedor("Papelera del Norte")
 
             Dim Albaranes As New AlbaranesCompraDS
             Dim IDAlbaran As Integer = Albaranes.Nuevo(False)
-            Albaranes.Albaranes_Compra.FindByIDAlbaranCompra(IDAlbaran).ProveedorID = Proveedor.IDProveedor
+            Albaranes.Albaranes_Compra.FindByIDAlbaranCompra(IDAlbaran).ProveedorID = IDProveedor
             ' The lines grid, as fAlbaranesCompra fills it: a new row from its view, the code and the quantity typed in.
             Dim Linea As DataRowView = Albaranes.NuevaLinea(New DataView(Albaranes.Albaranes_Compra_Lineas), IDAlbaran)
             Linea("TempCodigo") = "00001"
@@ -207,14 +204,11 @@ Namespace TableAdaptersTests
 
         <Fact>
         Public Sub OrdenesDeCompra_SeInsertanLeenCambianYBorran()
-            Dim Proveedores As New ProveedoresDS
-            Dim Proveedor As ProveedoresDS.ProveedoresRow = Proveedores.Proveedores.FindByIDProveedor(Proveedores.Nuevo())
-            Proveedor.NombreComercial = "Papelera del Este"
-            Proveedores.Guardar(New TarifasDS)
+            Dim IDProveedor As Integer = EnlaceDatosTests.OrdenesCompraTests.NuevoProveedor("Papelera del Este")
 
             Dim Ordenes As New OrdenesCompraDS
             Dim IDOrden As Integer = Ordenes.Nuevo()
-            Ordenes.Ordenes_Compra.FindByIDOrdenCompra(IDOrden).ProveedorID = Proveedor.IDProveedor
+            Ordenes.Ordenes_Compra.FindByIDOrdenCompra(IDOrden).ProveedorID = IDProveedor
             Ordenes.NuevaLinea(IDOrden, Datos.IDArticulo, 20)
             Ordenes.Guardar()
             IDOrden = Ordenes.Ordenes_Compra(0).IDOrdenCompra
