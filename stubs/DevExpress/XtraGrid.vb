@@ -739,7 +739,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         ' Rehace las columnas del DataGridView a partir de las de la vista.
         ' Mientras se rehacen, el foco que el DataGridView recoloca no es un cambio de fila del usuario.
-        ' Se añaden en el orden en que se ven: el DataGridView de Mono no aplica bien un DisplayIndex cambiado después (véase Reordenar).
+        ' Se añaden en el orden en que se ven (las de VisibleIndex -1, ocultas, al final): el DataGridView de Mono no aplica bien
+        ' un DisplayIndex cambiado después.
         Friend Overrides Sub Sincronizar()
             If _iniciando OrElse Not Activa Then Return
             Dim props As PropertyDescriptorCollection = PropiedadesLista()
@@ -752,8 +753,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     c.Columna = CrearColumna(c)
                     _grid.Columns.Add(c.Columna)
                     c.Aplicar()
+                    c.Columna.Visible = c.VisibleIndex >= 0
                 Next
-                Reordenar()
                 AplicarOpciones()
                 Ordenar()
             Finally
@@ -780,17 +781,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             columna.Tag = c
             Return columna
         End Function
-
-        ' Orden de las columnas a la vista según VisibleIndex; las de -1 se ocultan.
-        ' Solo tras añadirlas en ese orden (Sincronizar): el DataGridView de Mono no aplica un DisplayIndex cambiado suelto.
-        Friend Sub Reordenar()
-            If Not Activa Then Return
-            Dim orden As List(Of GridColumn) = VisibleColumns.Concat(Columns.Where(Function(c) c.VisibleIndex < 0)).Where(Function(c) c.Columna IsNot Nothing).ToList
-            For i As Integer = 0 To orden.Count - 1
-                orden(i).Columna.DisplayIndex = i
-                orden(i).Columna.Visible = orden(i).VisibleIndex >= 0
-            Next
-        End Sub
 
         ' Pone la columna en la posición dada entre las visibles (o la oculta con -1) y renumera las demás.
         Friend Sub Colocar(ByVal columna As GridColumn, ByVal indice As Integer)
