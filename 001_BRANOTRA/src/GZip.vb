@@ -23,18 +23,27 @@ Public Class GZip
       End If
       Dim sourceFile As FileStream = New FileStream(Fichero, FileMode.Open, FileAccess.Read, FileShare.Read)
       Dim donearray(sourceFile.Length) As Byte
-      Dim numBytesRead As Long = sourceFile.Read(donearray, 0, donearray.Length)
-      sourceFile.Close()
+      Dim numBytesRead As Long
+      Try
+        numBytesRead = sourceFile.Read(donearray, 0, donearray.Length)
+      Finally
+        sourceFile.Close()
+      End Try
 
       Dim newFile As FileStream = New FileStream(FicheroGzip, FileMode.Create, FileAccess.Write)
       ' leaveOpen is True, so the file stream needs its own Close; the gzip stream must close
       ' first to write its trailer.
-      Dim zipStream As GZipStream = New GZipStream(newFile, CompressionMode.Compress, True)
-      zipStream.Write(donearray, 0, CInt(numBytesRead))
-
-      zipStream.Close()
-      newFile.Flush()
-      newFile.Close()
+      Try
+        Dim zipStream As GZipStream = New GZipStream(newFile, CompressionMode.Compress, True)
+        Try
+          zipStream.Write(donearray, 0, CInt(numBytesRead))
+        Finally
+          zipStream.Close()
+        End Try
+        newFile.Flush()
+      Finally
+        newFile.Close()
+      End Try
 
       Return FicheroGzip
     Catch ex As Exception
@@ -79,10 +88,18 @@ Public Class GZip
       Dim Datos(CInt(fileSize)) As Byte
 
       ' The file is reopened because the gzip stream cannot seek back to the start.
+      zipStream.Close()
       inStream = New FileStream(Fichero, FileMode.Open, FileAccess.Read, FileShare.Read)
       zipStream = New GZipStream(inStream, CompressionMode.Decompress)
 
-      Dim numBytesRead As Long = zipStream.Read(Datos, 0, CInt(fileSize))
+      Dim numBytesRead As Long = 0
+      Do While numBytesRead < fileSize
+        Dim leidos As Integer = zipStream.Read(Datos, CInt(numBytesRead), CInt(fileSize - numBytesRead))
+        If leidos = 0 Then
+          Exit Do
+        End If
+        numBytesRead += leidos
+      Loop
 
       zipStream.Close()
 
