@@ -29,8 +29,8 @@ Public Class GestionXML
                                     ByVal ArchivoConfiguracion As String, _
                                     ByVal NodoRaiz As String, _
                                     ByVal CamposXML As ArrayList) As Boolean
-        ' The file path is RutaInstalacion and ArchivoConfiguracion joined with no separator, so
-        ' the directory must already end in one for the file to land inside it.
+        ' The file path is RutaInstalacion and ArchivoConfiguracion joined with IO.Path.Combine, so
+        ' the directory may be given with or without a trailing separator.
         Try
             '*** Si la ruta de instalacion que pasan por argumento no existe...
             If Not Trim(RutaInstalacion) = String.Empty AndAlso Not IO.Directory.Exists(RutaInstalacion) Then
@@ -38,7 +38,7 @@ Public Class GestionXML
                 IO.Directory.CreateDirectory(RutaInstalacion)
             End If
             '*** Si el archivo xml de configuracion de soportes no existe, se crea (desde cero)
-            If IO.File.Exists(RutaInstalacion & ArchivoConfiguracion) = False Then
+            If IO.File.Exists(IO.Path.Combine(RutaInstalacion, ArchivoConfiguracion)) = False Then
                 Dim XMLDoc As New XmlDocument
                 Dim XMLNode As XmlNode
                 Dim XMLElement As XmlElement
@@ -58,7 +58,7 @@ Public Class GestionXML
                     XMLElement.AppendChild(XMLNode)
                 Next i
                 '*** Guardo los cambios en el archivo
-                XMLDoc.Save(RutaInstalacion & ArchivoConfiguracion)
+                XMLDoc.Save(IO.Path.Combine(RutaInstalacion, ArchivoConfiguracion))
                 '*** Mensaje de confirmacion
                 Return True
             Else
@@ -67,7 +67,7 @@ Public Class GestionXML
                 ' With no resolver, Load does not fetch external resources such as DTDs that the
                 ' file refers to.
                 XMLDoc.XmlResolver = Nothing
-                XMLDoc.Load(RutaInstalacion & ArchivoConfiguracion)
+                XMLDoc.Load(IO.Path.Combine(RutaInstalacion, ArchivoConfiguracion))
                 If Not IsNothing(XMLDoc) Then
                     '*** Compruebo que exista el nodo raiz
                     Dim XMLElement As XmlElement = XMLDoc.Item(NodoRaiz)
@@ -100,7 +100,7 @@ Public Class GestionXML
                 End If
                 '*** Comprueba si hubo cambios en el archivo. Si los hubo guarda el archivo
                 If huboCambios = True Then
-                    XMLDoc.Save(RutaInstalacion & ArchivoConfiguracion)
+                    XMLDoc.Save(IO.Path.Combine(RutaInstalacion, ArchivoConfiguracion))
                     Return True
                 Else
                     Return False
