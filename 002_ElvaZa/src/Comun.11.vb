@@ -294,6 +294,7 @@ Partial Public Class Comun
             If Comun.DameCadenaConexion = String.Empty Then
                 fCreacion = New fCreacionBD
                 fCreacion.ShowDialog()
+                fCreacion.Dispose()
             End If
         Catch ex As Exception
             Throw ex
