@@ -217,9 +217,9 @@ Partial Public Class Comun
                     txtLineaToolTip.Append("  ")
                 End If
                 txtLineaToolTip.Append(" U2: ")
-                If Not .IsUbicacion1Null Then
-                    If Trim(.Ubicacion1) <> String.Empty Then
-                        txtLineaToolTip.Append(Trim(.Ubicacion1))
+                If Not .IsUbicacion2Null Then
+                    If Trim(.Ubicacion2) <> String.Empty Then
+                        txtLineaToolTip.Append(Trim(.Ubicacion2))
                     Else
                         txtLineaToolTip.Append("  ")
                     End If
@@ -227,9 +227,9 @@ Partial Public Class Comun
                     txtLineaToolTip.Append("  ")
                 End If
                 txtLineaToolTip.Append(" U3: ")
-                If Not .IsUbicacion1Null Then
-                    If Trim(.Ubicacion1) <> String.Empty Then
-                        txtLineaToolTip.Append(Trim(.Ubicacion1))
+                If Not .IsUbicacion3Null Then
+                    If Trim(.Ubicacion3) <> String.Empty Then
+                        txtLineaToolTip.Append(Trim(.Ubicacion3))
                     Else
                         txtLineaToolTip.Append("  ")
                     End If
@@ -237,9 +237,9 @@ Partial Public Class Comun
                     txtLineaToolTip.Append("  ")
                 End If
                 txtLineaToolTip.Append(" U4: ")
-                If Not .IsUbicacion1Null Then
-                    If Trim(.Ubicacion1) <> String.Empty Then
-                        txtLineaToolTip.Append(Trim(.Ubicacion1))
+                If Not .IsUbicacion4Null Then
+                    If Trim(.Ubicacion4) <> String.Empty Then
+                        txtLineaToolTip.Append(Trim(.Ubicacion4))
                     Else
                         txtLineaToolTip.Append("  ")
                     End If
