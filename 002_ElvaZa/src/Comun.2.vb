@@ -128,9 +128,9 @@ Partial Public Class Comun
             ' In date mode both ends are inclusive and Años is ignored. In year mode, an empty
             ' Años adds no date condition at all.
             If FiltroFechasAños = fSeleccionDatosListados.SeleccionFechasAños.Fechas Then
-                ' Desde and Hasta are turned into text by VB's default Date-to-String conversion
-                ' and placed inside quotes.
-                Filtro = " Pedidos.FechaAlta >= '" & Desde & "' AND Pedidos.FechaAlta <= '" & Hasta & "'"
+                ' Desde and Hasta are written as yyyyMMdd text inside quotes, and the range runs
+                ' up to the start of the day after Hasta.
+                Filtro = " Pedidos.FechaAlta >= '" & Desde.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "' AND Pedidos.FechaAlta < '" & Hasta.Date.AddDays(1).ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "'"
             Else
                 If Años.Count > 0 Then
                     Filtro = " YEAR(Pedidos.FechaAlta) IN (" & EnlaceDatos.Comun.ArrayListToString(Años) & ")"
@@ -284,7 +284,7 @@ Partial Public Class Comun
             ' In date mode both ends are inclusive and Años is ignored. In year mode, an empty
             ' Años adds no date condition.
             If FiltroFechasAños = fSeleccionDatosListados.SeleccionFechasAños.Fechas Then
-                Filtro = " Albaranes_Venta.FechaAlta >= '" & Desde & "' AND Albaranes_Venta.FechaAlta <= '" & Hasta & "'"
+                Filtro = " Albaranes_Venta.FechaAlta >= '" & Desde.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "' AND Albaranes_Venta.FechaAlta < '" & Hasta.Date.AddDays(1).ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "'"
             Else
                 If Años.Count > 0 Then
                     Filtro = " YEAR(Albaranes_Venta.FechaAlta) IN (" & EnlaceDatos.Comun.ArrayListToString(Años) & ")"
@@ -382,8 +382,8 @@ Partial Public Class Comun
                     LineasApunte.Add(Linea)
                     ImporteTotal += drLinea.TempNeto
                 Else
-                    ' A page break happens only when a further line remains after this one.
-                    If j <> lineas.Length - 1 Then
+                    ' A full page always breaks, and the current line goes on the next page.
+                    If LineasApunte.Count >= 26 Then
                         '1)Insertar linea en blanco o linea de total
                         Dim Linea As New InfoLineaMatricial()
                         Linea.Tipo = TipoLineaMatricial.LineaVacia
@@ -406,10 +406,9 @@ Partial Public Class Comun
                         Dim LineaSubTotal As New InfoLineaMatricial()
                         LineaSubTotal.Tipo = TipoLineaMatricial.SumaAnterior
                         ' The new page repeats the carried amount as SumaAnterior, and
-                        ' ImporteTotal then restarts at zero.
+                        ' ImporteTotal keeps running over the following pages.
                         LineaSubTotal.Importe = ImporteTotal
                         LineasApunte.Add(LineaSubTotal)
-                        ImporteTotal = 0
                         ' The same blank line object is added again after the carried subtotal.
                         ' The new page therefore starts with three entries: SumaAnterior, blank,
                         ' then the current line.
@@ -419,6 +418,7 @@ Partial Public Class Comun
                         Linea2.Tipo = TipoLineaMatricial.LineaAlbaran
                         Linea2.IDLinea = drLinea.IDAlbaranVentaLinea
                         LineasApunte.Add(Linea2)
+                        ImporteTotal += drLinea.TempNeto
                     End If
                 End If
                 drLinea = Nothing
