@@ -52,7 +52,7 @@ Partial Public Class Comun
                         oInfo.Append(String.Format("{0,15}", .ImporteRecargo))
                     Else
                         oInfo.Append(Space(5))
-                        oInfo.Append(Space(17))
+                        oInfo.Append(Space(16))
                     End If
                     If x = 0 Then
                         oInfo.AppendLine(String.Format("{0,18}", oAlbaranes.Albaranes_Venta.FindByIDAlbaranVenta(IDAlbaran).TempImporteTotal))
@@ -391,10 +391,9 @@ Partial Public Class Comun
                             oInfoLinea.IDLinea = .IDAlbaranVentaLinea
                             InfoLineas.Add(oInfoLinea)
 
-                            ' Running amount for the current page, shown in Suma y sigue.
+                            ' Running amount of all lines placed so far, shown in Suma y sigue.
                             ImporteLineas += .TempNeto
                         Else
-                            If y <> lLineas.Count - 1 Then
                                 Dim oInfoNewLinea As InfoLineaMatricial
                                 'Mete una línea en blanco
                                 oInfoNewLinea = New InfoLineaMatricial
@@ -416,7 +415,6 @@ Partial Public Class Comun
                                 oInfoNewLinea.Tipo = TipoLineaMatricial.SumaAnterior
                                 oInfoNewLinea.Importe = ImporteLineas
                                 InfoLineas.Add(oInfoNewLinea)
-                                ImporteLineas = 0
                                 'Mete una línea en blanco
                                 oInfoNewLinea = New InfoLineaMatricial
                                 oInfoNewLinea.Tipo = TipoLineaMatricial.LineaVacia
@@ -446,7 +444,6 @@ Partial Public Class Comun
                                 oInfoLinea.IDLinea = .IDAlbaranVentaLinea
                                 InfoLineas.Add(oInfoLinea)
                                 ImporteLineas += .TempNeto
-                            End If
                         End If
                     End With
                 Next
