@@ -72,7 +72,7 @@ Partial Public Class Comun
                     Series.Append(String.Format("{0,15}", rows.ImporteRecargo))
                 Else
                     Series.Append(Space(5))
-                    Series.Append(Space(17))
+                    Series.Append(Space(16))
                 End If
 
                 ' The invoice total is printed once, at the end of the first tax row. The
@@ -355,6 +355,9 @@ Partial Public Class Comun
             End If
 
             If SubFamilias.Count > 0 Then
+                If whereArt <> "" Then
+                    whereArt &= " AND "
+                End If
                 whereArt &= " ArticuloID IN (SELECT IDArticulo FROM Articulos WHERE SubFamiliaID IN (" & EnlaceDatos.Comun.ArrayListToString(SubFamilias) & "))"
             End If
 
