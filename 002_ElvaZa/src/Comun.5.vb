@@ -296,6 +296,7 @@ Partial Public Class Comun
                 FiltroArticulos &= " ArticuloID IN (" & EnlaceDatos.Comun.ArrayListToString(Articulos) & ")"
             End If
             If SubFamilias.Count > 0 Then
+                If FiltroArticulos <> "" Then FiltroArticulos &= " AND "
                 ' Subfamilies are matched through a subquery on Articulos.SubFamiliaID, not by a
                 ' column on the delivery-note lines.
                 FiltroArticulos &= " ArticuloID IN (SELECT IDArticulo FROM Articulos WHERE SubFamiliaID IN (" & EnlaceDatos.Comun.ArrayListToString(SubFamilias) & "))"
