@@ -105,12 +105,16 @@ Partial Public Class Comun
             ' release it, then close and release the Workbooks collection, quit Excel, and release
             ' the application. Releasing the workbook after the application leaves an Excel
             ' process running.
-            objWorkBook.Close(False)
-            NAR(objWorkBook)
-            objExcel.Workbooks.Close()
-            NAR(objExcel.Workbooks)
-            objExcel.Quit()
-            NAR(objExcel)
+            If objWorkBook IsNot Nothing Then
+                objWorkBook.Close(False)
+                NAR(objWorkBook)
+            End If
+            If objExcel IsNot Nothing Then
+                objExcel.Workbooks.Close()
+                NAR(objExcel.Workbooks)
+                objExcel.Quit()
+                NAR(objExcel)
+            End If
             ' Runs the finalizers of any remaining runtime wrappers so the Excel process can end.
             GC.Collect()
         End Try
