@@ -61,7 +61,7 @@ Partial Public Class Comun
                     Impresora = CajasDS.DameImpresora(IDCaja)
                     ' A blank or whitespace-only printer name counts as not configured.
                     If Trim(Impresora) <> String.Empty Then
-                        rpt.PrintOptions.PrinterName = Impresora
+                        rpt.PrintOptions.PrinterName = Trim(Impresora)
                         ' Start and end page 0 print every page.
                         rpt.PrintToPrinter(0, False, 0, 0)
                     Else
@@ -77,6 +77,8 @@ Partial Public Class Comun
                             End If
                         End If
                     End If
+                    rpt.Close()
+                    rpt.Dispose()
                 Else
                     MsgBox("Se ha producido un error al cargar el Fichero del Informe.", MsgBoxStyle.OkOnly, Titulo)
                 End If
@@ -147,6 +149,8 @@ Partial Public Class Comun
                         End If
                     End If
                 End If
+                rpt.Close()
+                rpt.Dispose()
 
             Else
                 MsgBox("Se ha producido un error al cargar el Fichero del Informe.", MsgBoxStyle.OkOnly, Titulo)
@@ -220,6 +224,8 @@ Partial Public Class Comun
                                     End If
                                 End If
                             End If
+                            rpt.Close()
+                            rpt.Dispose()
                         End With
                     End If
                 End If
@@ -307,6 +313,8 @@ Partial Public Class Comun
 
                     Largo = imagen.Height
                     Ancho = imagen.Width
+                    imagen.Dispose()
+                    ms.Dispose()
                     LargoInforme = Listado.Subreports("crSubLogos.rpt").ReportDefinition.Sections("SeccionLogo").ReportObjects("LogoInformes").Height
                     AnchoInforme = Listado.Subreports("crSubLogos.rpt").ReportDefinition.Sections("SeccionLogo").ReportObjects("LogoInformes").Width
 
