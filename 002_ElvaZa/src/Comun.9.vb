@@ -151,12 +151,16 @@ Partial Public Class Comun
             ' The workbook is closed without saving, because it was already saved above or the
             ' export failed. The COM references are then released and Excel is quit, so that no
             ' Excel process stays running.
-            libros_trabajo.Close(False)
-            NAR(libros_trabajo)
-            aplicacion.Workbooks.Close()
-            NAR(aplicacion.Workbooks)
-            aplicacion.Quit()
-            NAR(aplicacion)
+            If libros_trabajo IsNot Nothing Then
+                libros_trabajo.Close(False)
+                NAR(libros_trabajo)
+            End If
+            If aplicacion IsNot Nothing Then
+                aplicacion.Workbooks.Close()
+                NAR(aplicacion.Workbooks)
+                aplicacion.Quit()
+                NAR(aplicacion)
+            End If
             ' Forcing a collection finalizes any remaining COM wrappers still held by .NET.
             GC.Collect()
         End Try
