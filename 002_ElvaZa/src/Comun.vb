@@ -274,11 +274,13 @@ Partial Public Class Comun
 
             ' A missing file returns Nothing instead of throwing, so callers must check for it.
             If System.IO.File.Exists(RutaImagen) Then
-                Dim Stream As New IO.FileStream(RutaImagen, IO.FileMode.Open, IO.FileAccess.Read)
-                Dim Reader As New IO.BinaryReader(Stream)
-                ' The whole file is read in one call. A length beyond Integer.MaxValue makes CInt
-                ' throw an OverflowException.
-                Return Reader.ReadBytes(CInt(Reader.BaseStream.Length))
+                Using Stream As New IO.FileStream(RutaImagen, IO.FileMode.Open, IO.FileAccess.Read)
+                    Using Reader As New IO.BinaryReader(Stream)
+                        ' The whole file is read in one call. A length beyond Integer.MaxValue makes CInt
+                        ' throw an OverflowException.
+                        Return Reader.ReadBytes(CInt(Reader.BaseStream.Length))
+                    End Using
+                End Using
             Else
                 Return Nothing
             End If
