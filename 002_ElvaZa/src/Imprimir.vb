@@ -5,7 +5,7 @@ Imports System.Runtime.InteropServices
 ''' </summary>
 Public Class Imprimir
 
-    Public Declare Unicode Function OpenPrinter Lib "winspool.Drv" Alias "OpenPrinterW" (ByVal src As String, ByRef hPrinter As IntPtr, ByVal pd As Long) As Boolean
+    Public Declare Unicode Function OpenPrinter Lib "winspool.Drv" Alias "OpenPrinterW" (ByVal src As String, ByRef hPrinter As IntPtr, ByVal pd As IntPtr) As Boolean
 
     Public Declare Unicode Function ClosePrinter Lib "winspool.Drv" (ByVal hPrinter As IntPtr) As Boolean
 
@@ -53,7 +53,7 @@ Public Class Imprimir
         bSuccess = False
         ' Each End/Close runs only when its matching Start succeeded, and they close in reverse
         ' order: page, document, printer.
-        If OpenPrinter(szPrinterName, hPrinter, 0) Then
+        If OpenPrinter(szPrinterName, hPrinter, IntPtr.Zero) Then
             If StartDocPrinter(hPrinter, 1, di) Then
                 If StartPagePrinter(hPrinter) Then
                     ' The result comes only from WritePrinter's return value. dwWritten is not
@@ -79,9 +79,9 @@ Public Class Imprimir
     ''' </summary>
     Public Shared Function SendFileToPrinter(ByVal szPrinterName As String, ByVal szFileName As String) As Boolean
 
-        ' FileMode.Open throws if the file does not exist. The default access is read/write, so a
-        ' read-only file cannot be opened.
-        Dim fs As New IO.FileStream(szFileName, IO.FileMode.Open)
+        ' FileMode.Open throws if the file does not exist. The file is opened for reading only, so a
+        ' read-only file can be printed.
+        Dim fs As New IO.FileStream(szFileName, IO.FileMode.Open, IO.FileAccess.Read)
         Dim br As New IO.BinaryReader(fs)
         Dim bytes(fs.Length) As Byte
         Dim bSuccess As Boolean
@@ -106,7 +106,7 @@ Public Class Imprimir
     End Function
 
     ''' <summary>
-    ''' Returns True regardless of the outcome of SendBytesToPrinter. A Nothing string fails at
+    ''' Returns the outcome of SendBytesToPrinter. A Nothing string fails at
     ''' Length.
     ''' </summary>
     Public Shared Function SendStringToPrinter(ByVal szPrinterName As String, ByVal szString As String)
@@ -118,9 +118,9 @@ Public Class Imprimir
         ' UTF-16 characters, so the null is not sent. Byte count and character count match only
         ' for single-byte code pages, e.g. "Total 12,50" is 11 characters and 11 bytes.
         pBytes = Runtime.InteropServices.Marshal.StringToCoTaskMemAnsi(szString)
-        SendBytesToPrinter(szPrinterName, pBytes, ciString)
+        Dim bSuccess As Boolean = SendBytesToPrinter(szPrinterName, pBytes, ciString)
         Runtime.InteropServices.Marshal.FreeCoTaskMem(pBytes)
-        Return True
+        Return bSuccess
     End Function
 
 
