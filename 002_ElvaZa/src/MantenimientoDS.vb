@@ -129,6 +129,8 @@ Partial Public Class MantenimientoDS
                                     FiltroSencillo.Append("=" & Trim(Filtro))
                                 Case GetType(String).ToString
                                     FiltroSencillo.Append("LIKE '%" & Trim(Filtro) & "%'")
+                                Case Else
+                                    FiltroSencillo.Append("IS NOT NULL AND Convert(" & VistaCampos(i).Item("NombreReal") & ", 'System.String') LIKE '%" & Trim(Filtro) & "%'")
                             End Select
                             If i <> VistaCampos.Count - 1 Then FiltroSencillo.Append(" OR ")
                         Next
@@ -187,12 +189,15 @@ Partial Public Class MantenimientoDS
                             If Me.Operadores.FindByIDOperador(Me.Filtros(i).OperadorID).Descripcion = "=" _
                             Or Me.Operadores.FindByIDOperador(Me.Filtros(i).OperadorID).Descripcion = "<>" Then
                                 FiltroSQL.Append(Me.Operadores.FindByIDOperador(Me.Filtros(i).OperadorID).DescripcionTexto)
+                                FiltroSQL.Append(" '%")
+                                FiltroSQL.Append(Me.Filtros(i).Valor.ToString.Replace("'", "''"))
+                                FiltroSQL.Append("%'")
                             Else
                                 FiltroSQL.Append(Me.Operadores.FindByIDOperador(Me.Filtros(i).OperadorID).Descripcion)
+                                FiltroSQL.Append(" '")
+                                FiltroSQL.Append(Me.Filtros(i).Valor.ToString.Replace("'", "''"))
+                                FiltroSQL.Append("'")
                             End If
-                            FiltroSQL.Append(" '%")
-                            FiltroSQL.Append(Me.Filtros(i).Valor.ToString.Replace("'", "''"))
-                            FiltroSQL.Append("%'")
                         Case GetType(DateTime).ToString
                             FiltroSQL.Append(Me.Operadores.FindByIDOperador(Me.Filtros(i).OperadorID).Descripcion)
                             FiltroSQL.Append(" '")
