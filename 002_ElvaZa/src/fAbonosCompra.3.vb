@@ -595,6 +595,8 @@ Partial Public Class fAbonosCompra
 
         Catch ex As Exception
             MsgBox(ex, Me.Text)
+        Finally
+            If f IsNot Nothing Then f.Dispose()
         End Try
     End Sub
 
