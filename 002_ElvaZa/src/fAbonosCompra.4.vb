@@ -60,12 +60,13 @@ Partial Public Class fAbonosCompra
 
     Private Sub AlbaranesCompraDS1_onSeleccionarArticuloVariosCodigosBarras(ByVal CodigoBarras As String, ByRef IDArticulo As Integer) Handles AlbaranesCompraDS1.onSeleccionarArticuloVariosCodigosBarras
         Try
-            Dim f As New fSelecArticulosCodBarras(CodigoBarras)
+            Using f As New fSelecArticulosCodBarras(CodigoBarras)
             If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 ' IDArticulo is ByRef, so the chosen article goes back to the raising code. If the
                 ' dialog is cancelled, the value passed in stays as it was.
                 IDArticulo = f.IDArticulo
             End If
+            End Using
         Catch ex As Exception
             Comun.MsgBox(ex, Me.Text)
         End Try
@@ -83,7 +84,7 @@ Partial Public Class fAbonosCompra
         Try
             ' Bulk entry needs a selected document to attach lines to.
             If bsAlbaranes.Count > 0 Then
-                Dim f As fEntradaPorTaxonomia = New fEntradaPorTaxonomia
+                Using f As fEntradaPorTaxonomia = New fEntradaPorTaxonomia
                 If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
                     Dim i As Integer
                     ' Each picked article becomes one line on the current document, with its
@@ -92,6 +93,7 @@ Partial Public Class fAbonosCompra
                         AlbaranesCompraDS1.NuevaLinea(CType(Me.bsAlbaranes.Current.row, AlbaranesCompraDS.Albaranes_CompraRow).IDAlbaranCompra, CType(f.Resultado(i), ElvaZa.fEntradaPorTaxonomia.ArticuloTax).IDArticulo, CType(f.Resultado(i), ElvaZa.fEntradaPorTaxonomia.ArticuloTax).Cantidad)
                     Next
                 End If
+                End Using
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, Me.Text)
