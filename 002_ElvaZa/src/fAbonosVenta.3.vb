@@ -39,6 +39,7 @@ Partial Public Class fAbonosVenta
          If aux.ShowDialog() = DialogResult.OK Then
             movimientos = aux.MaterialSeleccionado
          End If
+         aux.Dispose()
       Catch ex As Exception
          Comun.MsgBox(ex, Me.Text)
       End Try
@@ -159,6 +160,7 @@ Partial Public Class fAbonosVenta
          If aux.ShowDialog() = DialogResult.OK Then
             IDArticulo = aux.IDArticulo
          End If
+         aux.Dispose()
 
       Catch ex As Exception
          Comun.MsgBox(ex, Me.Text)
@@ -190,6 +192,7 @@ Partial Public Class fAbonosVenta
                   Me.AlbaranesVentaDS1.NuevaLinea(CType(bsAlbaranes.Current.row, AlbaranesVentaDS.Albaranes_VentaRow).IDAlbaranVenta, CType(aux.Resultado(i), fEntradaPorTaxonomia.ArticuloTax).IDArticulo, CType(aux.Resultado(i), fEntradaPorTaxonomia.ArticuloTax).Cantidad)
                Next
             End If
+            aux.Dispose()
          End If
 
       Catch ex As Exception
