@@ -80,6 +80,8 @@ Public Class fAgrupacionEfectos
             ' An ID picked from one subject type's list is not valid for the other, so the user
             ' must pick again.
             IDSujeto = -1
+            txtNombreComercial.Text = ""
+            EfectosDS1.Clear()
             CargaSujeto()
         Catch ex As Exception
             MsgBox(ex, Me.Text)
