@@ -220,10 +220,11 @@ Public Class fAlbaranadoAutomatico
     Private Sub AlbaranesVentaDS1_onMovimientoMaterial(ByVal MovimientosRealizados As EnlaceDatos.MovimientosAlmacenDS, ByRef movimientos As System.Collections.ArrayList, ByVal IDArticulo As Integer, ByVal Cantidad As Decimal, ByVal TipoMovimiento As EnlaceDatos.EstadoAlmacenDS.TipoMovimiento) Handles AlbaranesVentaDS1.onMovimientoMaterial
 
         Try
-            Dim form As New fSeleccionMaterial(MovimientosRealizados, IDArticulo, Cantidad, TipoMovimiento, -1)
+            Using form As New fSeleccionMaterial(MovimientosRealizados, IDArticulo, Cantidad, TipoMovimiento, -1)
 
-            ' movimientos is left unchanged unless the dialog returns OK.
-            If form.ShowDialog() = Windows.Forms.DialogResult.OK Then movimientos = form.MaterialSeleccionado
+                ' movimientos is left unchanged unless the dialog returns OK.
+                If form.ShowDialog() = Windows.Forms.DialogResult.OK Then movimientos = form.MaterialSeleccionado
+            End Using
 
         Catch ex As Exception
             Comun.MsgBox(ex, Me.Text)
@@ -277,14 +278,14 @@ Public Class fAlbaranadoAutomatico
             ' Si hay filas
             If bsAlbaranesVenta.Count > 0 Then
                 ' Controlamos el DrawCell de la vista de líneas
-                If Not IsNothing(dgAlbaranes.Views.Item(1)) Then
+                If Not IsNothing(sender) Then
                     ' Comprobamos si la fila actual existe en la vista de líneas
-                    If Not IsNothing(CType(dgAlbaranes.Views.Item(1), DevExpress.XtraGrid.Views.Grid.GridView).GetDataRow(e.RowHandle)) Then
+                    If Not IsNothing(CType(sender, DevExpress.XtraGrid.Views.Grid.GridView).GetDataRow(e.RowHandle)) Then
                         Select Case e.Column.Name
                             Case colAlbLinPendiente.Name
                                 ' Only a pending quantity above zero is highlighted. Zero or less
                                 ' draws normally.
-                                If CType(dgAlbaranes.Views.Item(1), DevExpress.XtraGrid.Views.Grid.GridView).GetDataRow(e.RowHandle).Item(AlbaranesVentaDS1.Albaranes_Venta_Lineas.TempPendienteColumn.ColumnName) > 0 Then
+                                If CType(sender, DevExpress.XtraGrid.Views.Grid.GridView).GetDataRow(e.RowHandle).Item(AlbaranesVentaDS1.Albaranes_Venta_Lineas.TempPendienteColumn.ColumnName) > 0 Then
                                     ' Rectangulo de color pendiente
                                     e.Graphics.FillRectangle(Comun.BrushPendiente, e.Bounds)
                                 End If
