@@ -10,14 +10,16 @@ Partial Public Class fAlbaranesCompra
             ' while the note has no purchase invoice, otherwise the button silently does nothing.
             If Me.bsAlbaranes.Count > 0 AndAlso CType(Me.bsAlbaranes.Current.row, EnlaceDatos.AlbaranesCompraDS.Albaranes_CompraRow).IsFacturaCompraIDNull Then
                 f = New fEntradaPorTaxonomia
-                ' Cancelling the dialog adds nothing.
-                If f.ShowDialog = Windows.Forms.DialogResult.OK Then
-                    For i = 0 To f.Resultado.Count - 1
-                        ' One line is added per result entry, so an item that appears twice in
-                        ' Resultado gets two lines.
-                        Me.AlbaranesCompraDS1.NuevaLinea(CType(Me.bsAlbaranes.Current.row, EnlaceDatos.AlbaranesCompraDS.Albaranes_CompraRow).IDAlbaranCompra, CType(f.Resultado(i), fEntradaPorTaxonomia.ArticuloTax).IDArticulo, CType(f.Resultado(i), fEntradaPorTaxonomia.ArticuloTax).Cantidad)
-                    Next
-                End If
+                Using f
+                    ' Cancelling the dialog adds nothing.
+                    If f.ShowDialog = Windows.Forms.DialogResult.OK Then
+                        For i = 0 To f.Resultado.Count - 1
+                            ' One line is added per result entry, so an item that appears twice in
+                            ' Resultado gets two lines.
+                            Me.AlbaranesCompraDS1.NuevaLinea(CType(Me.bsAlbaranes.Current.row, EnlaceDatos.AlbaranesCompraDS.Albaranes_CompraRow).IDAlbaranCompra, CType(f.Resultado(i), fEntradaPorTaxonomia.ArticuloTax).IDArticulo, CType(f.Resultado(i), fEntradaPorTaxonomia.ArticuloTax).Cantidad)
+                        Next
+                    End If
+                End Using
             End If
         Catch ex As Exception
             ' An exception stops the loop, and lines already added in earlier passes are left in
