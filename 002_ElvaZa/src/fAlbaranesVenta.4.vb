@@ -13,10 +13,11 @@ Partial Public Class fAlbaranesVenta
     ''' </summary>
     Private Sub AlbaranesVentaDS1_onMovimientoMaterial(ByVal MovimientosRealizados As EnlaceDatos.MovimientosAlmacenDS, ByRef movimientos As System.Collections.ArrayList, ByVal IDArticulo As Integer, ByVal Cantidad As Decimal, ByVal TipoMovimiento As EnlaceDatos.EstadoAlmacenDS.TipoMovimiento) Handles AlbaranesVentaDS1.onMovimientoMaterial
         Try
-            Dim f As New fSeleccionMaterial(MovimientosRealizados, IDArticulo, Cantidad, TipoMovimiento, -1)
+            Using f As New fSeleccionMaterial(MovimientosRealizados, IDArticulo, Cantidad, TipoMovimiento, -1)
             If f.ShowDialog = DialogResult.OK Then
                 movimientos = f.MaterialSeleccionado
             End If
+            End Using
         Catch ex As Exception
             Comun.MsgBox(ex, Me.Text)
         End Try
@@ -221,12 +222,13 @@ Partial Public Class fAlbaranesVenta
 
     Private Sub AlbaranesVentaDS1_onSeleccionarArticuloVariosCodigosBarras(ByVal CodigoBarras As String, ByRef IDArticulo As Integer) Handles AlbaranesVentaDS1.onSeleccionarArticuloVariosCodigosBarras
         Try
-            Dim f As New fSelecArticulosCodBarras(CodigoBarras)
+            Using f As New fSelecArticulosCodBarras(CodigoBarras)
             ' The ByRef IDArticulo is set only on OK. On cancel it keeps the value the dataset
             ' passed in.
             If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 IDArticulo = f.IDArticulo
             End If
+            End Using
         Catch ex As Exception
             Comun.MsgBox(ex, Me.Text)
         End Try
@@ -248,7 +250,7 @@ Partial Public Class fAlbaranesVenta
         Try
             ' Lines by category are added only to notes that have no invoice yet.
             If bsAlbaranes.Count > 0 AndAlso CType(bsAlbaranes.Current.row, AlbaranesVentaDS.Albaranes_VentaRow).IsFacturaVentaIDNull Then
-                Dim f As New fEntradaPorTaxonomia()
+                Using f As New fEntradaPorTaxonomia()
                 If f.ShowDialog = Windows.Forms.DialogResult.OK Then
                     ' Each selected item becomes one new line with its quantity, in result order.
                     ' An empty result adds nothing. If NuevaLinea throws, the remaining items are
@@ -257,6 +259,7 @@ Partial Public Class fAlbaranesVenta
                         AlbaranesVentaDS1.NuevaLinea(CType(bsAlbaranes.Current.row, AlbaranesVentaDS.Albaranes_VentaRow).IDAlbaranVenta, CType(f.Resultado(i), fEntradaPorTaxonomia.ArticuloTax).IDArticulo, CType(f.Resultado(i), fEntradaPorTaxonomia.ArticuloTax).Cantidad)
                     Next
                 End If
+                End Using
             End If
         Catch ex As Exception
             MsgBox(ex.Message, , Me.Text)
