@@ -51,6 +51,9 @@ Public Class fArticulosQuabeRa
                     Exit Sub
                 End If
 
+                DsArticulosQuabeRa1.Articulos.Clear()
+                DsArticulosQuabeRa1.Motos.Clear()
+                DsArticulosQuabeRa1.Piezas.Clear()
                 bwLeer.RunWorkerAsync()
 
             End If
@@ -248,6 +251,11 @@ Public Class fArticulosQuabeRa
     Private Sub bwLeer_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bwLeer.RunWorkerCompleted
         Try
 
+            If e.Error IsNot Nothing Then
+                MsgBox(e.Error.Message, MsgBoxStyle.OkOnly, Me.Text)
+                Exit Sub
+            End If
+
             'Ventana de seleccion de motos que se van a procesar para crear
             Dim ventana As fSeleccionMoto = New fSeleccionMoto(DsArticulosQuabeRa1)
             ventana.ShowDialog()
@@ -294,8 +302,14 @@ Public Class fArticulosQuabeRa
                 Me.Close()
             Else
                 If MsgBox("Hay un proceso en curso. ¿Desea cancelarlo y salir del formulario?", MsgBoxStyle.OkCancel, Me.Text) = MsgBoxResult.Ok Then
-                    'Cerramos igualmente
-                    Me.Close()
+                    If bwProcesar.IsBusy Then
+                        ' The form closes from RunWorkerCompleted once the current article is done.
+                        bwProcesar.WorkerSupportsCancellation = True
+                        bwProcesar.CancelAsync()
+                    Else
+                        'Cerramos igualmente
+                        Me.Close()
+                    End If
                 End If
             End If
 
@@ -340,6 +354,11 @@ Public Class fArticulosQuabeRa
             Dim dsArticulos As New EnlaceDatos.ArticulosDS
             Dim i As Integer
             For i = 0 To Vista.Count - 1
+
+                If bwProcesar.CancellationPending Then
+                    e.Cancel = True
+                    Exit For
+                End If
 
                 With CType(Vista(i).Row, dsArticulosQuabeRa.ArticulosRow)
 
@@ -387,16 +406,21 @@ Public Class fArticulosQuabeRa
 
 
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.OkOnly, Me.Text)
+            ' The exception reaches RunWorkerCompleted as e.Error.
+            Throw ex
         End Try
     End Sub
 
     Private Sub bwProcesar_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bwProcesar.RunWorkerCompleted
         Try
 
-            ' DoWork catches its own errors, so this message and the close also run when the loop
-            ' stopped early.
-            MsgBox("Proceso finalizado correctamente", MsgBoxStyle.OkOnly, Me.Text)
+            ' An error from DoWork is shown instead of the success message, and a cancelled run
+            ' shows neither. The form closes in every case.
+            If e.Error IsNot Nothing Then
+                MsgBox(e.Error.Message, MsgBoxStyle.OkOnly, Me.Text)
+            ElseIf Not e.Cancelled Then
+                MsgBox("Proceso finalizado correctamente", MsgBoxStyle.OkOnly, Me.Text)
+            End If
             Me.Close()
 
         Catch ex As Exception
