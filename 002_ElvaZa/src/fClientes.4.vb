@@ -133,7 +133,7 @@ Partial Public Class fClientes
             txtProvincia.Properties.MaxLength = ClientesDS1.Clientes_Direcciones.ProvinciaColumn.MaxLength
             txtRazonSocial.Properties.MaxLength = ClientesDS1.Clientes.RazonSocialColumn.MaxLength
             txtTelefono1.Properties.MaxLength = ClientesDS1.Clientes_Direcciones.Telefono1Column.MaxLength
-            txtTelefono2.Properties.MaxLength = ClientesDS1.Clientes_Direcciones.Telefono1Column.MaxLength
+            txtTelefono2.Properties.MaxLength = ClientesDS1.Clientes_Direcciones.Telefono2Column.MaxLength
             txtWeb.Properties.MaxLength = ClientesDS1.Clientes_Direcciones.WebColumn.MaxLength
         Catch ex As Exception
             Throw ex
