@@ -61,9 +61,9 @@ Partial Public Class fConfiguracion
 
             txtMargenInformes.Text = DameMargenInformes()
             chkMostrarInicio.Checked = DameMuestraInicio()
-            ' This assignment runs after the one above, so the value from Comun.MostrarInicio is
-            ' the one that remains in chkMantenimientoComplejo.
-            chkMantenimientoComplejo.Checked = Comun.MostrarInicio
+            ' This assignment runs after the one above, so the stored complex-maintenance setting
+            ' is the one that remains in chkMantenimientoComplejo.
+            chkMantenimientoComplejo.Checked = DameMantenimientoComplejo()
 
             chkAgruparEfectos.Checked = DameAgruparEfectos()
 
