@@ -555,8 +555,9 @@ Public Class fDocumentosTraspaso
     ''' </summary>
     Private Sub DocumentosTraspasoDS1_onMovimientoMaterial(ByVal MovimientosRealizados As EnlaceDatos.MovimientosAlmacenDS, ByRef movimientos As System.Collections.ArrayList, ByVal IDArticulo As Integer, ByVal Cantidad As Decimal, ByVal TipoMovimiento As EnlaceDatos.EstadoAlmacenDS.TipoMovimiento, ByVal IDAlmacen As Integer) Handles DocumentosTraspasoDS1.onMovimientoMaterial
         Try
-            Dim fSelecMaterial As New fSeleccionMaterial(MovimientosRealizados, IDArticulo, Cantidad, TipoMovimiento, IDAlmacen)
-            If fSelecMaterial.ShowDialog = Windows.Forms.DialogResult.OK Then movimientos = fSelecMaterial.MaterialSeleccionado
+            Using fSelecMaterial As New fSeleccionMaterial(MovimientosRealizados, IDArticulo, Cantidad, TipoMovimiento, IDAlmacen)
+                If fSelecMaterial.ShowDialog = Windows.Forms.DialogResult.OK Then movimientos = fSelecMaterial.MaterialSeleccionado
+            End Using
         Catch ex As Exception
             MsgBox(ex, Me.Text)
         End Try
@@ -579,8 +580,9 @@ Public Class fDocumentosTraspaso
     ''' </summary>
     Private Sub DocumentosTraspasoDS1_onSeleccionarArticuloVariosCodigosBarras(ByVal CodigoBarras As String, ByRef IDArticulo As Integer) Handles DocumentosTraspasoDS1.onSeleccionarArticuloVariosCodigosBarras
         Try
-            Dim FSeleccionArticuloVariosCodBarras As New fSelecArticulosCodBarras(CodigoBarras)
-            If FSeleccionArticuloVariosCodBarras.ShowDialog = Windows.Forms.DialogResult.OK Then IDArticulo = FSeleccionArticuloVariosCodBarras.IDArticulo
+            Using FSeleccionArticuloVariosCodBarras As New fSelecArticulosCodBarras(CodigoBarras)
+                If FSeleccionArticuloVariosCodBarras.ShowDialog = Windows.Forms.DialogResult.OK Then IDArticulo = FSeleccionArticuloVariosCodBarras.IDArticulo
+            End Using
         Catch ex As Exception
             MsgBox(ex, Me.Text)
         End Try
