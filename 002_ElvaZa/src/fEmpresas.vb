@@ -65,7 +65,6 @@ Public Class fEmpresas
             FormasTarifasDS1.Cargar()
             CargaMaxLengths()
             Cargar()
-            LogosEmpresasDS1.Cargar()
         Catch ex As Exception
             MsgBox(ex, Text)
         End Try
@@ -80,6 +79,7 @@ Public Class fEmpresas
     Private Sub Cargar()
         Try
             EmpresaDS1.Cargar()
+            LogosEmpresasDS1.Cargar()
             txtRazonSocial.Focus()
         Catch ex As Exception
             Throw ex
@@ -131,7 +131,7 @@ Public Class fEmpresas
             End If
 
         Catch ex As Exception
-            Throw ex
+            MsgBox(ex, Text)
         End Try
     End Sub
 
