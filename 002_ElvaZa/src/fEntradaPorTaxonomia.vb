@@ -68,12 +68,12 @@ Public Class fEntradaPorTaxonomia
     End Sub
 
     ''' <summary>
-    ''' cboTax8 is not wired here because level 8 has no child level to filter. Clearing a child
+    ''' cboTax8 only reloads the items here because level 8 has no child level to filter. Clearing a child
     ''' combo below raises this handler again for that child, so one change cascades down and resets
     ''' every deeper level. The inner calls finish first, so the outer OcultaNiveles and CargarDatos
     ''' calls decide the final visibility and load.
     ''' </summary>
-    Private Sub Combos_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboTax1.EditValueChanged, cboTax2.EditValueChanged, cboTax3.EditValueChanged, cboTax4.EditValueChanged, cboTax5.EditValueChanged, cboTax6.EditValueChanged, cboTax7.EditValueChanged
+    Private Sub Combos_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboTax1.EditValueChanged, cboTax2.EditValueChanged, cboTax3.EditValueChanged, cboTax4.EditValueChanged, cboTax5.EditValueChanged, cboTax6.EditValueChanged, cboTax7.EditValueChanged, cboTax8.EditValueChanged
         Try
             Dim combo As DevExpress.XtraEditors.LookUpEdit = sender
 
