@@ -14,10 +14,8 @@ Public Class fExportacionMaestros
 
     Private Sub fExportacionMaestros_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            ' The export methods run on the BackgroundWorker thread and set lblProgreso and
-            ' pbProgreso directly. This turns off the cross-thread check that would otherwise
-            ' throw InvalidOperationException on those calls when a debugger is attached.
-            Control.CheckForIllegalCrossThreadCalls = False
+            ' The export methods run on the BackgroundWorker thread and update lblProgreso and
+            ' pbProgreso through ActualizarProgreso, which runs the change on the UI thread.
 
             Me.chkArticulos.Checked = EnlaceDatos.Comun.DameExpArticulos
             Me.chkFamilias.Checked = EnlaceDatos.Comun.DameExpFamilias
@@ -72,6 +70,19 @@ Public Class fExportacionMaestros
 
     End Sub
 
+    Private Delegate Sub ProgresoCallback(ByVal texto As String, ByVal valor As Integer, ByVal maximo As Integer)
+
+    Private Sub ActualizarProgreso(ByVal texto As String, ByVal valor As Integer, ByVal maximo As Integer)
+        If Me.InvokeRequired Then
+            Me.Invoke(New ProgresoCallback(AddressOf ActualizarProgreso), texto, valor, maximo)
+            Return
+        End If
+        lblProgreso.Text = texto
+        pbProgreso.Properties.Minimum = 0
+        pbProgreso.Properties.Maximum = maximo
+        pbProgreso.EditValue = valor
+    End Sub
+
     ''' <summary>
     ''' Runs on a worker thread and reads the checkboxes directly. Their values are fixed because
     ''' the click handler disabled GroupControl1 before starting.
@@ -87,19 +98,24 @@ Public Class fExportacionMaestros
             If Me.chkProveedores.Checked Then ExportarProveedores()
 
         Catch ex As Exception
-            ' The exception is shown here and not rethrown. RunWorkerCompleted therefore always
-            ' runs: it saves the options, reports success and closes the form even when an export
-            ' failed part way through.
-            MsgBox(ex.Message, MsgBoxStyle.OkOnly, Me.Text)
+            ' The exception is rethrown so that RunWorkerCompleted receives it in e.Error and
+            ' does not save the options or report success.
+            Throw (ex)
         End Try
     End Sub
 
     ''' <summary>
-    ''' Raised on the UI thread after DoWork returns. By then DoWork has already caught any export
-    ''' exception, so this always follows the success path.
+    ''' Raised on the UI thread after DoWork returns. An export exception rethrown by DoWork
+    ''' arrives in e.Error and is shown instead of following the success path.
     ''' </summary>
     Private Sub bwExportacion_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bwExportacion.RunWorkerCompleted
         Try
+            If e.Error IsNot Nothing Then
+                MsgBox(e.Error.Message, MsgBoxStyle.OkOnly, Me.Text)
+                GroupControl1.Enabled = True
+                btnExcluir.Enabled = True
+                Exit Sub
+            End If
             ' The chosen options are saved only here, after an export has run. Closing the form
             ' without exporting keeps the previously stored choices.
             ActualizaAppInfo()
@@ -123,17 +139,15 @@ Public Class fExportacionMaestros
             Dim xmlTaxonomia As System.Xml.XmlElement
             Dim i, j As Integer
 
-            lblProgreso.Text = String.Empty
+            ActualizarProgreso(String.Empty, 0, 0)
 
             dsTaxonomia = New TaxonesDS
             dsTaxonomia.Cargar(_IDFamiliaExcluir)
 
-            pbProgreso.Properties.Minimum = 0
             ' Maximum is Count - 1 because EditValue takes the zero-based row index. With 10 rows
             ' the label runs from "0 de 9" to "9 de 9". With no rows Maximum becomes -1 and the
             ' loop body never runs.
-            pbProgreso.Properties.Maximum = dsTaxonomia.Taxones.Count - 1
-            pbProgreso.EditValue = 0
+            ActualizarProgreso(String.Empty, 0, dsTaxonomia.Taxones.Count - 1)
 
             xmlDoc = New System.Xml.XmlDocument
             Fichero = Comun.DameFicheroExportacionMaestros("Taxonomia")
@@ -146,8 +160,7 @@ Public Class fExportacionMaestros
 
             For i = 0 To dsTaxonomia.Taxones.Count - 1
                 With dsTaxonomia.Taxones(i)
-                    lblProgreso.Text = "Taxonomia " & i & " de " & dsTaxonomia.Taxones.Count - 1
-                    pbProgreso.EditValue = i
+                    ActualizarProgreso("Taxonomia " & i & " de " & dsTaxonomia.Taxones.Count - 1, i, dsTaxonomia.Taxones.Count - 1)
 
                     xmlTaxonomia = xmlDoc.CreateElement("Taxonomia")
                     xmlRaiz.AppendChild(xmlTaxonomia)
@@ -210,7 +223,7 @@ Public Class fExportacionMaestros
             Dim Precios As TarifasDS
             Dim i As Integer
 
-            lblProgreso.Text = String.Empty
+            ActualizarProgreso(String.Empty, 0, 0)
 
             dsArticulos = New ArticulosDS
 
@@ -226,9 +239,7 @@ Public Class fExportacionMaestros
                 dsArticulos.Cargar("SubFamiliaID NOT IN (SELECT IDSubFamilia FROM SubFamilias WHERE FamiliaID=" & _IDFamiliaExcluir & ")")
             End If
 
-            pbProgreso.Properties.Minimum = 0
-            pbProgreso.Properties.Maximum = dsArticulos.Articulos.Count - 1
-            pbProgreso.EditValue = 0
+            ActualizarProgreso(String.Empty, 0, dsArticulos.Articulos.Count - 1)
 
             xmlDoc = New System.Xml.XmlDocument
             Fichero = Comun.DameFicheroExportacionMaestros("Articulos")
@@ -247,8 +258,7 @@ Public Class fExportacionMaestros
 
             For i = 0 To dsArticulos.Articulos.Count - 1
                 With dsArticulos.Articulos(i)
-                    lblProgreso.Text = "Artículos " & i & " de " & dsArticulos.Articulos.Count - 1
-                    pbProgreso.EditValue = i
+                    ActualizarProgreso("Artículos " & i & " de " & dsArticulos.Articulos.Count - 1, i, dsArticulos.Articulos.Count - 1)
 
                     xmlNodoArticulo = xmlDoc.CreateElement("Articulo")
                     xmlRaiz.AppendChild(xmlNodoArticulo)
@@ -361,14 +371,12 @@ Public Class fExportacionMaestros
             Dim SQL As String
             Dim i, j As Integer
 
-            lblProgreso.Text = String.Empty
+            ActualizarProgreso(String.Empty, 0, 0)
 
             dsFamilias = New FamiliasDS
             dsFamilias.Cargar()
 
-            pbProgreso.Properties.Minimum = 0
-            pbProgreso.Properties.Maximum = dsFamilias.Familias.Count - 1
-            pbProgreso.EditValue = 0
+            ActualizarProgreso(String.Empty, 0, dsFamilias.Familias.Count - 1)
 
             xmlDoc = New System.Xml.XmlDocument
             Fichero = Comun.DameFicheroExportacionMaestros("Familias")
@@ -385,8 +393,7 @@ Public Class fExportacionMaestros
                     ' its subfamilies. Its index is skipped too, so the progress counter jumps by
                     ' one at that row.
                     If .IDFamilia <> _IDFamiliaExcluir Then
-                        lblProgreso.Text = "Familias " & i & " de " & dsFamilias.Familias.Count - 1
-                        pbProgreso.EditValue = i
+                        ActualizarProgreso("Familias " & i & " de " & dsFamilias.Familias.Count - 1, i, dsFamilias.Familias.Count - 1)
 
                         ' Each family is written as a "Familias" element and each of its
                         ' subfamilies under a "SubFamilias" list. That list is empty when the
@@ -453,14 +460,12 @@ Public Class fExportacionMaestros
             Dim i, j As Integer
             Dim SQL As String
 
-            lblProgreso.Text = String.Empty
+            ActualizarProgreso(String.Empty, 0, 0)
 
             dsClientes = New ClientesDS
             dsClientes.Cargar("")
 
-            pbProgreso.Properties.Minimum = 0
-            pbProgreso.Properties.Maximum = dsClientes.Clientes.Count - 1
-            pbProgreso.EditValue = 0
+            ActualizarProgreso(String.Empty, 0, dsClientes.Clientes.Count - 1)
 
             xmlDoc = New System.Xml.XmlDocument
             Fichero = Comun.DameFicheroExportacionMaestros("Clientes")
@@ -473,8 +478,7 @@ Public Class fExportacionMaestros
 
             For i = 0 To dsClientes.Clientes.Count - 1
                 With dsClientes.Clientes(i)
-                    lblProgreso.Text = "Clientes " & i & " de " & dsClientes.Clientes.Count - 1
-                    pbProgreso.EditValue = i
+                    ActualizarProgreso("Clientes " & i & " de " & dsClientes.Clientes.Count - 1, i, dsClientes.Clientes.Count - 1)
 
                     xmlNodoCliente = xmlDoc.CreateElement("Cliente")
                     xmlRaiz.AppendChild(xmlNodoCliente)
@@ -611,14 +615,12 @@ Public Class fExportacionMaestros
             Dim Fichero As String
             Dim i As Integer
 
-            lblProgreso.Text = String.Empty
+            ActualizarProgreso(String.Empty, 0, 0)
 
             dsProveedores = New ProveedoresDS
             dsProveedores.Cargar("")
 
-            pbProgreso.Properties.Minimum = 0
-            pbProgreso.Properties.Maximum = dsProveedores.Proveedores.Count - 1
-            pbProgreso.EditValue = 0
+            ActualizarProgreso(String.Empty, 0, dsProveedores.Proveedores.Count - 1)
 
             xmlDoc = New System.Xml.XmlDocument
             Fichero = Comun.DameFicheroExportacionMaestros("Proveedores")
@@ -633,8 +635,7 @@ Public Class fExportacionMaestros
             ' Suppliers carry a single address inline, written after the contact and bank fields.
             For i = 0 To dsProveedores.Proveedores.Count - 1
                 With dsProveedores.Proveedores(i)
-                    lblProgreso.Text = "Proveedores " & i & " de " & dsProveedores.Proveedores.Count - 1
-                    pbProgreso.EditValue = i
+                    ActualizarProgreso("Proveedores " & i & " de " & dsProveedores.Proveedores.Count - 1, i, dsProveedores.Proveedores.Count - 1)
 
                     xmlNodoProveedor = xmlDoc.CreateElement("Proveedor")
                     xmlRaiz.AppendChild(xmlNodoProveedor)
