@@ -111,11 +111,13 @@ Partial Public Class fFacturasCompra
         Catch exSQL As SqlException
             ' 2627 is SQL Server's error number for a duplicate key, here a repeated invoice
             ' number. The message sends the user to the invoice counter, and ValidaFormulario
-            ' re-marks the form's errors. Any other SqlException number gets no message.
+            ' re-marks the form's errors. Any other SqlException number is shown as is.
             If exSQL.Number = 2627 Then
                 MsgBox("El Número de Factura introducido ya existe en la Base de Datos." + Chr(13) + Chr(10) + "Asegúrese de que el contador de Facturas de la pantalla Empresas, apunta a un número que no haya sido utilizado previamente.", _
                        MsgBoxStyle.OkOnly, Me.Text)
                 Me.ValidaFormulario()
+            Else
+                Comun.MsgBox(exSQL, Me.Text)
             End If
         Catch ex As Exception
             Comun.MsgBox(ex, Me.Text)
