@@ -84,14 +84,16 @@ Partial Public Class fFacturasVenta
                     Select Case e.Column.Name
                         Case Me.colAlbTempFormaPago.Name
                             ' The typed FormaPagoID properties throw on DBNull. A note or invoice
-                            ' without a payment method therefore goes to the Catch instead of
+                            ' without a payment method is therefore drawn normally instead of
                             ' being compared.
-                            Dim formapago As Integer = CType(Me.gvAlbaranes.GetDataRow(e.RowHandle), EnlaceDatos.AlbaranesVentaDS.Albaranes_VentaRow).FormaPagoID
-                            ' The note is compared with the invoice currently selected in
-                            ' bsFacturasVenta.
-                            Dim formapagoFactura As Integer = CType(Me.bsFacturasVenta.Current.Row, EnlaceDatos.FacturasVentaDS.Facturas_VentaRow).FormaPagoID
-                            If formapago <> formapagoFactura Then
-                                e.Graphics.FillRectangle(Comun.BrushAlerta(), e.Bounds)
+                            If Not IsDBNull(CType(Me.gvAlbaranes.GetDataRow(e.RowHandle), EnlaceDatos.AlbaranesVentaDS.Albaranes_VentaRow).Item(AlbaranesVentaDS1.Albaranes_Venta.FormaPagoIDColumn.ColumnName)) AndAlso Not IsDBNull(CType(Me.bsFacturasVenta.Current.Row, EnlaceDatos.FacturasVentaDS.Facturas_VentaRow).Item(Me.FacturasVentaDS1.Facturas_Venta.FormaPagoIDColumn.ColumnName)) Then
+                                Dim formapago As Integer = CType(Me.gvAlbaranes.GetDataRow(e.RowHandle), EnlaceDatos.AlbaranesVentaDS.Albaranes_VentaRow).FormaPagoID
+                                ' The note is compared with the invoice currently selected in
+                                ' bsFacturasVenta.
+                                Dim formapagoFactura As Integer = CType(Me.bsFacturasVenta.Current.Row, EnlaceDatos.FacturasVentaDS.Facturas_VentaRow).FormaPagoID
+                                If formapago <> formapagoFactura Then
+                                    e.Graphics.FillRectangle(Comun.BrushAlerta(), e.Bounds)
+                                End If
                             End If
                     End Select
                 End If
