@@ -18,7 +18,9 @@ Public Class fFormasTarifas
             If FormasTarifasDS1.TieneCambios Then
                 Select Case MsgBox("Existen cambios sin actualizar en la BD. ¿Desea guardar antes de salir?", MsgBoxStyle.YesNoCancel, Me.Text)
                     Case MsgBoxResult.Yes
+                        e.Cancel = True
                         Guardar()
+                        e.Cancel = False
                     Case MsgBoxResult.Cancel
                         ' Cancel keeps the form open with its changes; No closes without saving.
                         e.Cancel = True
@@ -31,11 +33,9 @@ Public Class fFormasTarifas
 
     Private Sub bsCompras_AddingNew(ByVal sender As Object, ByVal e As System.ComponentModel.AddingNewEventArgs) Handles bsCompras.AddingNew
         Try
-            If bsCompras.Count > 0 Then
-                ' The type passed must match this grid's filter (1), or the new row drops out of
-                ' view. With an empty list no object is supplied.
-                e.NewObject = FormasTarifasDS1.Nuevo(bsCompras.List, 1)
-            End If
+            ' The type passed must match this grid's filter (1), or the new row drops out of
+            ' view. An object is supplied even when the list is empty.
+            e.NewObject = FormasTarifasDS1.Nuevo(bsCompras.List, 1)
         Catch ex As Exception
             Comun.MsgBox(ex, Me.Text)
         End Try
@@ -43,10 +43,8 @@ Public Class fFormasTarifas
 
     Private Sub bsVentas_AddingNew(ByVal sender As Object, ByVal e As System.ComponentModel.AddingNewEventArgs) Handles bsVentas.AddingNew
         Try
-            If bsVentas.Count > 0 Then
-                ' 2 must match the sales filter.
-                e.NewObject = FormasTarifasDS1.Nuevo(bsVentas.List, 2)
-            End If
+            ' 2 must match the sales filter.
+            e.NewObject = FormasTarifasDS1.Nuevo(bsVentas.List, 2)
         Catch ex As Exception
             Comun.MsgBox(ex, Me.Text)
         End Try
