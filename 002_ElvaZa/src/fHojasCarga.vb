@@ -391,11 +391,12 @@ Public Class fHojasCarga
     Private Sub HojasCargaDS1_onMovimientoMaterial(ByVal MovimientosRealizados As EnlaceDatos.MovimientosAlmacenDS, ByRef movimientos As System.Collections.ArrayList, ByVal IDArticulo As Integer, ByVal Cantidad As Decimal, ByVal TipoMovimiento As EnlaceDatos.EstadoAlmacenDS.TipoMovimiento) Handles HojasCargaDS1.onMovimientoMaterial
         Try
             ' abrimos el form material disponible
-            Dim oSeleccion As New fSeleccionMaterial(MovimientosRealizados, IDArticulo, Cantidad, TipoMovimiento, -1)
-            If oSeleccion.ShowDialog() = DialogResult.OK Then
-                ' Only a confirmed selection replaces the caller's list.
-                movimientos = oSeleccion.MaterialSeleccionado
-            End If
+            Using oSeleccion As New fSeleccionMaterial(MovimientosRealizados, IDArticulo, Cantidad, TipoMovimiento, -1)
+                If oSeleccion.ShowDialog() = DialogResult.OK Then
+                    ' Only a confirmed selection replaces the caller's list.
+                    movimientos = oSeleccion.MaterialSeleccionado
+                End If
+            End Using
 
         Catch ex As Exception
             Comun.MsgBox(ex, Me.Text)
