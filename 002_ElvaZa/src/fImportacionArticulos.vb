@@ -69,7 +69,8 @@ Public Class fImportacionArticulos
             If Trim(lblFichero.Text) <> String.Empty Then
                 ' RunWorkerAsync throws if the worker is still busy, so a second click during an
                 ' import ends in the message of the catch.
-                bwImportacion.RunWorkerAsync()
+                bwImportacion.RunWorkerAsync(Trim(lblFichero.Text))
+                txtImportacion.Text = "Realizando Importación..."
             End If
 
         Catch ex As Exception
@@ -89,10 +90,6 @@ Public Class fImportacionArticulos
             Me.StartPosition = FormStartPosition.CenterScreen
 
             bwImportacion.WorkerSupportsCancellation = True
-            ' DoWork reads lblFichero and writes txtImportacion from the worker thread, which this
-            ' allows. The property is shared, so it turns the check off for every control in the
-            ' process until the form closes.
-            CheckForIllegalCrossThreadCalls = False
 
             ' With the default constructor the field is Nothing, which VB treats as equal to an
             ' empty string, so the label is left as it is.
@@ -136,7 +133,7 @@ Public Class fImportacionArticulos
     Private Sub fExportacionArticulos_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
 
-            ' Turns the cross-thread check back on for the whole application.
+            ' Keeps the cross-thread check on for the whole application.
             CheckForIllegalCrossThreadCalls = True
 
         Catch ex As Exception
@@ -163,12 +160,12 @@ Public Class fImportacionArticulos
     Private Sub bwImportacion_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bwImportacion.DoWork
         Try
 
-            txtImportacion.Text = "Realizando Importación..."
-            ' Imports whatever the label shows, so a file chosen with the button replaces the
-            ' initial one.
-            ArticulosDS1.ImportacionArticulos(Trim(lblFichero.Text))
+            Dim Fichero As String = CStr(e.Argument)
+            ' Imports whatever the label showed when Aceptar was pressed, so a file chosen with the
+            ' button replaces the initial one.
+            ArticulosDS1.ImportacionArticulos(Fichero)
             'Actualizamos Fecha de última actualización.
-            If _FicheroInicial <> String.Empty Then EnlaceDatos.Comun.ActualizaActualizacionTarifas(EnlaceDatos.Comun.StringToFecha(IO.Path.GetFileNameWithoutExtension(_FicheroInicial).Substring(7, 8)))
+            If _FicheroInicial <> String.Empty AndAlso Fichero = Trim(_FicheroInicial) Then EnlaceDatos.Comun.ActualizaActualizacionTarifas(EnlaceDatos.Comun.StringToFecha(IO.Path.GetFileNameWithoutExtension(_FicheroInicial).Substring(7, 8)))
             ErrorImportacion = False
 
         Catch ex As Exception
@@ -211,6 +208,11 @@ Public Class fImportacionArticulos
     Private Sub ArticulosDS1_onMovimientoExportacionImportacion(ByVal Actual As Integer, ByVal Total As Integer) Handles ArticulosDS1.onMovimientoExportacionImportacion
         Try
 
+            If Me.InvokeRequired Then
+                Me.Invoke(New MovimientoDelegate(AddressOf ArticulosDS1_onMovimientoExportacionImportacion), Actual, Total)
+                Return
+            End If
+
             ' The maximum is set before the value so that Actual is never compared with an older,
             ' smaller maximum.
             ProgressBarControl1.Properties.Maximum = Total
@@ -241,6 +243,11 @@ Public Class fImportacionArticulos
     Private Sub ArticulosDS1_onImportacionFinalizada(ByVal numCreados As Integer, ByVal numModificados As Integer, ByVal numFamCreadas As Integer, ByVal numSubFamCreadas As Integer, ByVal numTarifasCreadas As Integer, ByVal numTarifasModificadas As Integer) Handles ArticulosDS1.onImportacionFinalizada
         Try
 
+            If Me.InvokeRequired Then
+                Me.Invoke(New FinalizadaDelegate(AddressOf ArticulosDS1_onImportacionFinalizada), numCreados, numModificados, numFamCreadas, numSubFamCreadas, numTarifasCreadas, numTarifasModificadas)
+                Return
+            End If
+
             Dim sb As New Text.StringBuilder
             sb.AppendLine("Importación Finalizada.")
             sb.AppendLine("-----------------------")
@@ -264,6 +271,10 @@ Public Class fImportacionArticulos
     ''' </summary>
     ''' <remarks></remarks>
     Private ErrorImportacion As Boolean = False
+
+    Private Delegate Sub MovimientoDelegate(ByVal Actual As Integer, ByVal Total As Integer)
+
+    Private Delegate Sub FinalizadaDelegate(ByVal numCreados As Integer, ByVal numModificados As Integer, ByVal numFamCreadas As Integer, ByVal numSubFamCreadas As Integer, ByVal numTarifasCreadas As Integer, ByVal numTarifasModificadas As Integer)
 
     ''' <summary>
     ''' Declaración de Variable Local para Fichero origen.
