@@ -140,9 +140,14 @@ Public Class fImportacionQuabeRa
             Dim sr As System.IO.StreamReader
             sr = New System.IO.StreamReader(Fichero, System.Text.Encoding.UTF8)
             treader = New XmlTextReader(sr)
-            ' With no resolver, external DTDs and entities are not fetched while loading.
-            treader.XmlResolver = Nothing
-            doc.Load(treader)
+            Try
+                ' With no resolver, external DTDs and entities are not fetched while loading.
+                treader.XmlResolver = Nothing
+                doc.Load(treader)
+            Finally
+                treader.Close()
+                sr.Close()
+            End Try
 
             If Not IsNothing(doc) Then
                 Dim mNodoPadre As XmlElement
@@ -256,8 +261,13 @@ Public Class fImportacionQuabeRa
             Dim sr As System.IO.StreamReader
             sr = New System.IO.StreamReader(Fichero, System.Text.Encoding.UTF8)
             treader = New XmlTextReader(sr)
-            treader.XmlResolver = Nothing
-            doc.Load(treader)
+            Try
+                treader.XmlResolver = Nothing
+                doc.Load(treader)
+            Finally
+                treader.Close()
+                sr.Close()
+            End Try
 
             If Not IsNothing(doc) Then
                 Dim mNodoPadre As XmlElement
@@ -312,10 +322,10 @@ Public Class fImportacionQuabeRa
                                     .Direccion = Trim(mNodo.Item("DireccionFacturacion").InnerText)
 
                                     .FormaPagoID = mIDFormaPago
-                                    ' GastosEnvio is parsed without the dot replacement.
+                                    ' GastosEnvio is parsed with the same dot replacement as the lines below.
                                     ' Math.Round on a Decimal rounds half to even, so 4.985 gives
                                     ' 4.98.
-                                    .Portes = Math.Round(CDec(Trim(mNodo.Item("GastosEnvio").InnerText)), 2)
+                                    .Portes = Math.Round(CDec(Trim(mNodo.Item("GastosEnvio").InnerText).Replace(".", Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)), 2)
                                 End With
 
                                 Dim mIDLinea As Integer
