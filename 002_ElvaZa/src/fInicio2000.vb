@@ -12,15 +12,19 @@ Public Class fInicio2000
     Dim HoraInicio As DateTime
     Dim HoraFin As DateTime
 
+    Private Delegate Sub ComenzandoMaestroDelegate(ByVal i As Integer, ByVal TotalElementos As Integer, ByVal Arg As String)
+    Private Delegate Sub SiguienteElementoDelegate(ByVal Actual As Integer, ByVal Total As Integer)
+    Private Delegate Sub LineaLogDelegate(ByVal Linea As String)
+
     Private Sub fInicio2000_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
-            ' The oTraspaso handlers below run on the BackgroundWorker thread and write straight
-            ' to controls, so the cross-thread check is turned off for this form.
+            ' The oTraspaso handlers below run on the BackgroundWorker thread and hand their control
+            ' updates to the UI thread through Invoke; the cross-thread check stays off for this form.
             CheckForIllegalCrossThreadCalls = False
 
             pbMaestro.Properties.Minimum = 0
-            pbMaestro.Properties.Maximum = 17
+            pbMaestro.Properties.Maximum = 18
 
             ' One entry per year from 2000 up to and including the current year.
             For i As Integer = 2000 To Date.Today.Year
@@ -44,7 +48,7 @@ Public Class fInicio2000
                 oTraspaso.ActualizaConexion("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Fichero.FileName)
                 ' Calling this while a transfer is still running throws, and the Catch below shows
                 ' it.
-                BackgroundWorker1.RunWorkerAsync()
+                BackgroundWorker1.RunWorkerAsync(Trim(cboFecha.Text))
             End If
 
         Catch ex As Exception
@@ -56,6 +60,10 @@ Public Class fInicio2000
     Private Sub oTraspaso_onComenzandoMaestro1(ByVal i As Integer, ByVal TotalElementos As Integer, ByVal Arg As String) Handles oTraspaso.onComenzandoMaestro
 
         Try
+            If InvokeRequired Then
+                Invoke(New ComenzandoMaestroDelegate(AddressOf oTraspaso_onComenzandoMaestro1), i, TotalElementos, Arg)
+                Return
+            End If
 
             ' An empty Arg adds no " - " suffix.
             lblMaestro.Text = "Importando " & DameNombreMaestro(i) & IIf(Arg <> String.Empty, " - " & Arg, String.Empty)
@@ -73,6 +81,10 @@ Public Class fInicio2000
     Private Sub oTraspaso_onSiguienteElemento(ByVal Actual As Integer, ByVal Total As Integer) Handles oTraspaso.onSiguienteElemento
 
         Try
+            If InvokeRequired Then
+                Invoke(New SiguienteElementoDelegate(AddressOf oTraspaso_onSiguienteElemento), Actual, Total)
+                Return
+            End If
 
             lblEstado.Text = "Traspasando " & Actual & " de " & Total
             pbEstado.EditValue = Actual
@@ -96,6 +108,10 @@ Public Class fInicio2000
     Private Sub AñadeLineaLog(ByVal Linea As String)
 
         Try
+            If InvokeRequired Then
+                Invoke(New LineaLogDelegate(AddressOf AñadeLineaLog), Linea)
+                Return
+            End If
             ' A log that is empty or only whitespace is replaced, so it never starts with a blank
             ' line.
             If Trim(txtLog.Text) <> String.Empty Then
@@ -178,7 +194,7 @@ Public Class fInicio2000
             _Errores = False
             ' Non-numeric text in cboFecha makes CInt throw, and the Catch marks the run as
             ' failed.
-            oTraspaso.Traspasar(CInt(Trim(cboFecha.Text)))
+            oTraspaso.Traspasar(CInt(Trim(CStr(e.Argument))))
         Catch ex As Exception
             _Errores = True
             MsgBox(ex, Text)
