@@ -668,6 +668,7 @@ Public Class fMantenimiento
                         Clave = Me._Entidad.TablaMantenimiento.PrimaryKey(0).ColumnName
                     Else
                         MsgBox("No se ha seleccionado una Clave Principal.", MsgBoxStyle.OkOnly, Me.Text)
+                        Exit Sub
                     End If
                 End If
 
@@ -702,6 +703,7 @@ Public Class fMantenimiento
                     Clave = Me._Entidad.TablaMantenimiento.PrimaryKey(0).ColumnName
                 Else
                     MsgBox("No se ha seleccionado una Clave Principal.", MsgBoxStyle.OkOnly, Me.Text)
+                    Exit Sub
                 End If
             End If
 
@@ -926,7 +928,7 @@ Public Class fMantenimiento
     Private Sub tsbExcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbExcel.Click
         Try
             Dim Guardar As New SaveFileDialog
-            Guardar.Filter = "Hoja Excel|*.xls;*.xlsx"
+            Guardar.Filter = "Hoja Excel|*.xls"
             If Guardar.ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' The export is taken from the grid view, so it follows the current filter,
                 ' grouping and column layout.
