@@ -458,12 +458,13 @@ Partial Public Class fMontaje
     ''' </summary>
     Private Sub AlbaranesVentaDS1_onMovimientoMaterial(ByVal MovimientosRealizados As EnlaceDatos.MovimientosAlmacenDS, ByRef movimientos As System.Collections.ArrayList, ByVal IDArticulo As Integer, ByVal Cantidad As Decimal, ByVal TipoMovimiento As EnlaceDatos.EstadoAlmacenDS.TipoMovimiento) Handles MontajesDS1.onMovimientoMaterial
         Try
-            Dim f As New fSeleccionMaterial(MovimientosRealizados, IDArticulo, Cantidad, TipoMovimiento, -1)
+            Using f As New fSeleccionMaterial(MovimientosRealizados, IDArticulo, Cantidad, TipoMovimiento, -1)
 
             If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 movimientos = f.MaterialSeleccionado
 
             End If
+            End Using
         Catch ex As Exception
             Comun.MsgBox(ex, Me.Text)
         End Try
@@ -533,7 +534,7 @@ Partial Public Class fMontaje
                     If gvSalida.FocusedRowHandle < 0 Then
                         Select Case e.Column.Name
                             Case colTempCodigoSalida.Name
-                                gvSalida.FocusedColumn = gvSalida.Columns(colCantidadSalida.VisibleIndex - 1)
+                                gvSalida.FocusedColumn = gvSalida.VisibleColumns(colCantidadSalida.VisibleIndex - 1)
                             Case colCantidadSalida.Name
                                 Dim detailView As GridView
                                 'Recorremos las filas de detalle, una determinada
@@ -546,7 +547,7 @@ Partial Public Class fMontaje
 
                         Select Case e.Column.Name
                             Case colTempCodigoSalida.Name
-                                gvSalida.FocusedColumn = gvSalida.Columns(colCantidadSalida.VisibleIndex)
+                                gvSalida.FocusedColumn = gvSalida.VisibleColumns(colCantidadSalida.VisibleIndex)
                             Case colCantidadSalida.Name
 
                         End Select
@@ -575,6 +576,7 @@ Partial Public Class fMontaje
                 Dim i As Integer
 
                 f = New fEntradaPorTaxonomia
+                Using f
                 If f.ShowDialog = Windows.Forms.DialogResult.OK Then
 
                     'Comenzamos a cargar los datos obtenidos de la selección por taxonomia
@@ -587,6 +589,7 @@ Partial Public Class fMontaje
                     Next
 
                 End If
+                End Using
             End If
         Catch ex As Exception
             MsgBox(ex.Message, , Me.Text)
