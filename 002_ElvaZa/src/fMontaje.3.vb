@@ -9,7 +9,7 @@ Partial Public Class fMontaje
 
     Private Sub btnTaxonomiaEntrada_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTaxonomiaEntrada.Click
 
-        Dim f As fEntradaPorTaxonomia
+        Dim f As fEntradaPorTaxonomia = Nothing
         Try
             ' Lines need the IDMontaje of the current assembly, so nothing is added while the
             ' binding source has no record.
@@ -31,6 +31,8 @@ Partial Public Class fMontaje
             ' The loop stops at the first failure, and lines added by earlier iterations are not
             ' removed here.
             MsgBox(ex.Message, , Me.Text)
+        Finally
+            If f IsNot Nothing Then f.Dispose()
         End Try
 
     End Sub
@@ -66,6 +68,7 @@ Partial Public Class fMontaje
         Try
             ' The lot is the only field checked here.
             Me.ValidaLote()
+            Return String.IsNullOrEmpty(DxErrorProvider1.GetError(txtLote))
 
         Catch ex As Exception
             Throw ex
