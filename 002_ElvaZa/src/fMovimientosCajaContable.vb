@@ -238,7 +238,7 @@ Public Class fMovimientosCajaContable
 
     Private Sub btnListado_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnListado.Click
         Try
-            Dim fSeleccion As New fSeleccionBancoFechas
+            Using fSeleccion As New fSeleccionBancoFechas
 
             If (fSeleccion.ShowDialog = Windows.Forms.DialogResult.OK) Then
 
@@ -252,6 +252,7 @@ Public Class fMovimientosCajaContable
                 Comun.AbrirInformeMovimientosCajaContable(fSeleccion.TieneDesde, fSeleccion.Desde, _
                       fSeleccion.TieneHasta, fSeleccion.Hasta & " 23:59:59", fSeleccion.IDBanco, Me.fPadre)
             End If
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, Me.Text)
         End Try
