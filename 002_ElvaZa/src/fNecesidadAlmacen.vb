@@ -314,7 +314,7 @@ Public Class fNecesidadAlmacen
                 ' A supplier is required first, then a quantity above zero. A null or zero
                 ' quantity only gets a message.
                 If Not IsDBNull(bsNecesidad.Current.Row.item(NecesidadArticulosDS1.NecesidadArticulos.IDProveedorColumn.ColumnName)) Then
-                    If bsNecesidad.Current.Row.item(NecesidadArticulosDS1.NecesidadArticulos.TempComprarColumn.ColumnName) > 0 Then
+                    If Not IsDBNull(bsNecesidad.Current.Row.item(NecesidadArticulosDS1.NecesidadArticulos.TempComprarColumn.ColumnName)) AndAlso bsNecesidad.Current.Row.item(NecesidadArticulosDS1.NecesidadArticulos.TempComprarColumn.ColumnName) > 0 Then
                         Dim rNecesidad As NecesidadArticulosDS.NecesidadArticulosRow = bsNecesidad.Current.Row
                         Dim OrdenCompra As New OrdenesCompraDS
                         OrdenCompra.Nuevo(rNecesidad.IDProveedor, rNecesidad.IDArticulo, rNecesidad.TempComprar)
