@@ -364,14 +364,17 @@ Partial Public Class fOrdenesCompra
                                 If Not IsDBNull(gvLineas.GetDataRow(Info.RowHandle).Item(OrdenesCompraDS1.Ordenes_Compra_Lineas.ArticuloIDColumn.ColumnName)) Then
                                     IDArticulo = CInt(gvLineas.GetDataRow(Info.RowHandle).Item(OrdenesCompraDS1.Ordenes_Compra_Lineas.ArticuloIDColumn.ColumnName))
                                 End If
-                                If IDProveedor <> -1 And IDArticulo <> -1 Then
+                                If (IDProveedor <> -1 And IDArticulo <> -1) _
+                                    AndAlso Not IsDBNull(gvLineas.GetDataRow(Info.RowHandle).Item(OrdenesCompraDS1.Ordenes_Compra_Lineas.CantidadColumn.ColumnName)) _
+                                    AndAlso Not (Info.Column.Name = colPrecio.Name AndAlso IsDBNull(gvLineas.GetDataRow(Info.RowHandle).Item(OrdenesCompraDS1.Ordenes_Compra_Lineas.PrecioColumn.ColumnName))) _
+                                    AndAlso Not (Info.Column.Name = colDto.Name AndAlso IsDBNull(gvLineas.GetDataRow(Info.RowHandle).Item(OrdenesCompraDS1.Ordenes_Compra_Lineas.DtoColumn.ColumnName))) Then
                                     Dim T As New TarifasDS
 
                                     If Info.Column.Name = colPrecio.Name Then
                                         ' The tariff price is looked up for today and for the
-                                        ' line's quantity, then shown next to the price entered. A
-                                        ' null quantity or price makes CDec fail, and the error is
-                                        ' reported through Comun.MsgBox.
+                                        ' line's quantity, then shown next to the price entered. No
+                                        ' tooltip is built while the quantity or the hovered value
+                                        ' is still empty.
                                         e.Info.SuperTip = Comun.DameToolTipoPrecio(T.DamePrecio(1, IDProveedor, IDArticulo, Date.Today, CDec(gvLineas.GetDataRow(Info.RowHandle).Item(OrdenesCompraDS1.Ordenes_Compra_Lineas.CantidadColumn.ColumnName))), CDec(gvLineas.GetDataRow(Info.RowHandle).Item(OrdenesCompraDS1.Ordenes_Compra_Lineas.PrecioColumn.ColumnName)))
                                     ElseIf Info.Column.Name = colDto.Name Then
                                         e.Info.SuperTip = Comun.DameToolTipDto(T.DamePrecio(1, IDProveedor, IDArticulo, Date.Today, CDec(gvLineas.GetDataRow(Info.RowHandle).Item(OrdenesCompraDS1.Ordenes_Compra_Lineas.CantidadColumn.ColumnName))), CDec(gvLineas.GetDataRow(Info.RowHandle).Item(OrdenesCompraDS1.Ordenes_Compra_Lineas.DtoColumn.ColumnName)))
