@@ -52,10 +52,11 @@ Partial Public Class fOrdenesCompra
     ''' </summary>
     Private Sub OrdenesCompraDS1_onSeleccionarArticuloVariosCodigosBarras(ByVal CodigoBarras As String, ByRef IDArticulo As Integer) Handles OrdenesCompraDS1.onSeleccionarArticuloVariosCodigosBarras
         Try
-            Dim fsel As New fSelecArticulosCodBarras(CodigoBarras)
-            If fsel.ShowDialog = Windows.Forms.DialogResult.OK Then
-                IDArticulo = fsel.IDArticulo
-            End If
+            Using fsel As New fSelecArticulosCodBarras(CodigoBarras)
+                If fsel.ShowDialog = Windows.Forms.DialogResult.OK Then
+                    IDArticulo = fsel.IDArticulo
+                End If
+            End Using
         Catch ex As Exception
             Comun.MsgBox(ex, Me.Text)
         End Try
@@ -66,15 +67,16 @@ Partial Public Class fOrdenesCompra
             ' Without an order there is no current row to take IDOrdenCompra from, so the taxonomy
             ' dialog is not offered.
             If Me.bsOrdenesCompra.Count > 0 Then
-                Dim fent As New fEntradaPorTaxonomia
-                If fent.ShowDialog = Windows.Forms.DialogResult.OK Then
-                    For i As Integer = 0 To fent.Resultado.Count - 1
-                        ' Each taxonomy pick becomes a new line on the current order, with the
-                        ' quantity chosen in that dialog. If NuevaLinea throws partway, earlier
-                        ' lines stay added and the remaining picks are skipped.
-                        OrdenesCompraDS1.NuevaLinea(CType(bsOrdenesCompra.Current.row, Ordenes_CompraRow).IDOrdenCompra, CType(fent.Resultado.Item(i), fEntradaPorTaxonomia.ArticuloTax).IDArticulo, CType(fent.Resultado.Item(i), fEntradaPorTaxonomia.ArticuloTax).Cantidad)
-                    Next
-                End If
+                Using fent As New fEntradaPorTaxonomia
+                    If fent.ShowDialog = Windows.Forms.DialogResult.OK Then
+                        For i As Integer = 0 To fent.Resultado.Count - 1
+                            ' Each taxonomy pick becomes a new line on the current order, with the
+                            ' quantity chosen in that dialog. If NuevaLinea throws partway, earlier
+                            ' lines stay added and the remaining picks are skipped.
+                            OrdenesCompraDS1.NuevaLinea(CType(bsOrdenesCompra.Current.row, Ordenes_CompraRow).IDOrdenCompra, CType(fent.Resultado.Item(i), fEntradaPorTaxonomia.ArticuloTax).IDArticulo, CType(fent.Resultado.Item(i), fEntradaPorTaxonomia.ArticuloTax).Cantidad)
+                        Next
+                    End If
+                End Using
             End If
         Catch ex As Exception
             ' Unlike the other handlers, this one shows only the exception message.
