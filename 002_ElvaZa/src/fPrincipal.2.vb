@@ -23,6 +23,8 @@ Partial Public Class fPrincipal
                     For Each hijo As Form In MdiChildren
                         hijo.Close()
                     Next
+                Else
+                    Exit Sub
                 End If
             End If
 
