@@ -283,7 +283,7 @@ Partial Public Class fPrincipal
             Dim CierreEfectos As New fCierreEfectos
             OpenForm(CierreEfectos, Me, True)
         Catch ex As Exception
-            Throw ex
+            MsgBox(ex, Me.Text)
         End Try
     End Sub
 
