@@ -380,7 +380,7 @@ Partial Public Class fProveedores
             txtProvincia.Properties.MaxLength = ProveedoresDS1.Proveedores.ProvinciaColumn.MaxLength
             txtRazonSocial.Properties.MaxLength = ProveedoresDS1.Proveedores.RazonSocialColumn.MaxLength
             txtTelefono1.Properties.MaxLength = ProveedoresDS1.Proveedores.Telefono1Column.MaxLength
-            txtTelefono2.Properties.MaxLength = ProveedoresDS1.Proveedores.Telefono1Column.MaxLength
+            txtTelefono2.Properties.MaxLength = ProveedoresDS1.Proveedores.Telefono2Column.MaxLength
             txtWeb.Properties.MaxLength = ProveedoresDS1.Proveedores.WebColumn.MaxLength
 
         Catch ex As Exception
