@@ -112,6 +112,8 @@ Partial Public Class AlbaranesCompraDS
                     taAlbaranes.CargarMantenimiento(Albaranes_Compra, Abonos)
             End Select
 
+            Return Albaranes_Compra.Count
+
         Catch ex As Exception
             Throw ex
         Finally
@@ -328,7 +330,7 @@ Partial Public Class AlbaranesCompraDS
                 If LineasGeneradas = True Then
                     RaiseEvent onErrorAlbaranSinLineas()
                     'eliminamos el albarán creado
-                    Me.Clear()
+                    Albaranes_Compra.Rows.Remove(oAlbCompraCabeceraNuevoRow)
                     Return -1 'devolvemos osocosa
                 End If
 
@@ -624,7 +626,7 @@ Partial Public Class AlbaranesCompraDS
 
         Try
             Me.Clear()
-            Return Cargar("Albaranes_Compra.FechaAlta >= '" & Desde & "' AND Albaranes_Compra.FechaAlta <= '" & Hasta & "'")
+            Return Cargar("Albaranes_Compra.FechaAlta >= '" & Desde.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' AND Albaranes_Compra.FechaAlta <= '" & Hasta.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'")
         Catch ex As Exception
             Throw ex
         End Try
