@@ -216,6 +216,7 @@ Partial Public Class AlbaranesCompraDS
                 ' Worked example: on a normal note a line going from 5 to 3 gives -2, so a
                 ' SalidaMaterial of 2 is made from Devolucion. On a credit note the same change
                 ' gives +2 and an EntradaMaterial of 2 into Envio.
+                tmpRet = 0
                 If Cantidad <> 0 Then
                     'Si ha cambiado la cantidad generaré movimiento
                     If Cantidad > 0 Then
