@@ -592,7 +592,7 @@ Partial Public Class AlbaranesCompraDS
     ''' </summary>
     Public Shared Function DamePrecioUltimaCompra(ByVal IDArticulo As Integer) As Decimal
         Try
-            Return ConsultaDevuelveValor("SELECT TOP 1 Precio FROM Albaranes_Compra_Lineas WHERE ArticuloID=" & IDArticulo & " ORDER BY IDAlbaranCompraLinea DESC", TipoValor.Entero)
+            Return ConsultaDevuelveValor("SELECT TOP 1 Precio FROM Albaranes_Compra_Lineas WHERE ArticuloID=" & IDArticulo & " ORDER BY IDAlbaranCompraLinea DESC", TipoValor.NumDecimal)
         Catch ex As Exception
             Throw ex
         End Try
@@ -604,7 +604,7 @@ Partial Public Class AlbaranesCompraDS
     ''' </summary>
     Public Shared Function DameDtoUltimaCompra(ByVal IDArticulo As Integer) As Decimal
         Try
-            Return ConsultaDevuelveValor("SELECT TOP 1 Dto FROM Albaranes_Compra_Lineas WHERE ArticuloID=" & IDArticulo & " ORDER BY IDAlbaranCompraLinea DESC", TipoValor.Entero)
+            Return ConsultaDevuelveValor("SELECT TOP 1 Dto FROM Albaranes_Compra_Lineas WHERE ArticuloID=" & IDArticulo & " ORDER BY IDAlbaranCompraLinea DESC", TipoValor.NumDecimal)
         Catch ex As Exception
             Throw ex
         End Try
