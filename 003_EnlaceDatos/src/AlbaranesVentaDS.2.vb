@@ -312,6 +312,7 @@ Partial Public Class AlbaranesVentaDS
         Catch ex As Exception
             Throw ex
         Finally
+            PonerEventos()
             taAlbaranes.daAlbaranes.SelectCommand.CommandText = strSQLCabecera
         End Try
 
@@ -596,8 +597,8 @@ Partial Public Class AlbaranesVentaDS
                     RaiseEvent onAvisoClienteEfectosImpagados()
                 End If
 
-                ' FirstLine is still True only if no line was added. Clear() then empties the
-                ' whole DataSet, not just this header, and -1 is returned.
+                ' FirstLine is still True only if no line was added. The new header is then
+                ' removed and -1 is returned.
                 If FirstLine Then
                     ' No se ha aniadido ninguna linea:
                     ' avisamos que no se puede generar el albaran porque no hay 
@@ -605,7 +606,7 @@ Partial Public Class AlbaranesVentaDS
 
                     ' borramos para evitar una entidad no completa
                     RaiseEvent onErrorAlbaranSinLineas()
-                    Clear()
+                    Albaranes_Venta.RemoveAlbaranes_VentaRow(AlbaranesRow)
                     Return -1
                 Else
                     Return AlbaranesRow.IDAlbaranVenta
@@ -694,6 +695,12 @@ Partial Public Class AlbaranesVentaDS
                     End With
 
                 Next
+
+                ' No se ha aniadido ninguna linea: se quita la cabecera vacia
+                If FirstLine Then
+                    Albaranes_Venta.RemoveAlbaranes_VentaRow(AlbaranesRow)
+                    Return -1
+                End If
 
 
                 ' controlo el estado de los portes 
