@@ -181,7 +181,7 @@ Partial Public Class AlbaranesVentaDS
                     If decDisponible >= Cantidad Then
                         .Cantidad = Cantidad
                     Else
-                        .Cantidad = decDisponible
+                        .Cantidad = Math.Max(decDisponible, 0D)
                     End If
                 Else
                     .Cantidad = Cantidad
@@ -567,6 +567,7 @@ Partial Public Class AlbaranesVentaDS
             oDataView = New DataView
             oDataView.Table = Me.Albaranes_Venta_Lineas
             oDataView.RowFilter = "AlbaranVentaID=" & IDAlbaran
+            oDataView.RowStateFilter = DataViewRowState.CurrentRows Or DataViewRowState.Deleted
             For i = 0 To oDataView.Count - 1
                 oArrayList.Add(oDataView.Item(i)(Me.Albaranes_Venta_Lineas.IDAlbaranVentaLineaColumn.ColumnName))
             Next
