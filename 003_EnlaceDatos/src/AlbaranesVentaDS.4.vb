@@ -409,6 +409,7 @@ Partial Public Class AlbaranesVentaDS
             ' into return entries. Deleted rows only keep Original values, so every read below
             ' picks the version by row state.
             For lAlbaran = 0 To Me.Albaranes_Venta_Lineas.Count - 1
+                limiteMovimientos = 0
                 CantidadModificada = DameCantidadModificada(Me.Albaranes_Venta_Lineas.Item(lAlbaran))
                 ' A net change of zero produces no movement.
                 If CantidadModificada <> 0 Then ' 0 no genera. Movimiento
@@ -500,6 +501,7 @@ Partial Public Class AlbaranesVentaDS
             For lAlbaran = 0 To dv.Count - 1
 
                 With CType(dv.Item(lAlbaran).Row, AlbaranesVentaDS.Albaranes_Venta_LineasRow)
+                    limiteMovimientos = 0
                     CantidadModificada = DameCantidadModificada(dv.Item(lAlbaran).Row)
                     If CantidadModificada <> 0 Then ' 0 no genera. Movimiento
                         'Rellena variables AlbaranID, AlbaranLineaID, ArticuloID y ClienteID
