@@ -360,9 +360,11 @@ Partial Public Class AlbaranesVentaDS
                             End If
 
                             'Modificamos el Precio de costo
-                            Dim Tarifas2 As New TarifasDS
-                            Dim Info2 As TarifasDS.InfoPrecio = Tarifas2.DamePrecio(TarifasDS.clTipoCoste.CosteMedioAdquisicionVenta, -1, .ArticuloID, Date.Today, CDec(e.ProposedValue))
-                            .PrecioCosto = Info2.Precio
+                            If Not IsDBNull(.Item(Albaranes_Venta_Lineas.ArticuloIDColumn.ColumnName)) Then
+                                Dim Tarifas2 As New TarifasDS
+                                Dim Info2 As TarifasDS.InfoPrecio = Tarifas2.DamePrecio(TarifasDS.clTipoCoste.CosteMedioAdquisicionVenta, -1, .ArticuloID, Date.Today, CDec(e.ProposedValue))
+                                .PrecioCosto = Info2.Precio
+                            End If
 
                             If Not _EsTPV Then
                                 .Item("PrecioTPV") = DBNull.Value
