@@ -275,7 +275,7 @@ Partial Public Class AlmacenesDS
     Public Function Cargar() As Integer
         Try
             Clear()
-            taAlmacenes.Fill(Almacenes)
+            Return taAlmacenes.Fill(Almacenes)
         Catch ex As Exception
             Throw ex
         End Try
