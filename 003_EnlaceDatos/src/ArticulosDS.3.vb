@@ -186,7 +186,7 @@ Partial Public Class ArticulosDS
                             ' The tariff form is matched by description only, not by tariff type.
                             ' A name first created for purchase tariffs is reused for sale
                             ' tariffs, and the reverse also holds.
-                            vistaproveedores.RowFilter = "Descripcion='" & Microsoft.VisualBasic.Trim(tarifa.Item("Nombre").InnerText) & "'"
+                            vistaproveedores.RowFilter = "Descripcion='" & Microsoft.VisualBasic.Trim(tarifa.Item("Nombre").InnerText).Replace("'", "''") & "'"
 
                             If vistaproveedores.Count > 0 Then
                                 IDFormaTarifa = vistaproveedores(0).Item(proveedoresDS.Formas_Tarifas.IDFormaTarifaColumn.ColumnName)
@@ -294,7 +294,7 @@ Partial Public Class ArticulosDS
                         For i = 0 To TarifasCompra.ChildNodes.Count - 1
                             tarifa = TarifasCompra.ChildNodes(i)
 
-                            vistaproveedores.RowFilter = "Descripcion='" & Microsoft.VisualBasic.Trim(tarifa.Item("Nombre").InnerText) & "'"
+                            vistaproveedores.RowFilter = "Descripcion='" & Microsoft.VisualBasic.Trim(tarifa.Item("Nombre").InnerText).Replace("'", "''") & "'"
                             If vistaproveedores.Count > 0 Then
                                 IDFormaTarifa = vistaproveedores(0).Item(proveedoresDS.Formas_Tarifas.IDFormaTarifaColumn.ColumnName)
                             Else
