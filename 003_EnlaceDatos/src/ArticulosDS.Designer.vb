@@ -518,6 +518,8 @@ Partial Public Class ArticulosDS
 
                     AcceptChanges()
             End Select
+
+            Return Articulos.Count
         Catch ex As Exception
             Throw ex
         Finally
