@@ -84,8 +84,8 @@ Partial Public Class ArticulosDS
     End Function
 
     ''' <summary>
-    ''' -1 is not a DataViewRowState member. It means "write every pending change of Articulos in
-    ''' one call". Other values write only rows in that state.
+    ''' -1 is not a DataViewRowState member. It means "write every pending change of Articulos and
+    ''' Codigos_Barras in one call". Other values write only rows in that state.
     ''' </summary>
     Public Function Actualizar(Optional ByVal TipoRows As DataViewRowState = -1) As Integer
         Dim iNumRegs As Integer
@@ -93,7 +93,9 @@ Partial Public Class ArticulosDS
         Try
             Select Case TipoRows
                 Case -1
-                    Return taArticulos.Update(Me.Articulos)
+                    iNumRegs += taCodigosBarras.Update(Me.Codigos_Barras.Select("", "", DataViewRowState.Deleted))
+                    iNumRegs += taArticulos.Update(Me.Articulos)
+                    iNumRegs += taCodigosBarras.Update(Me.Codigos_Barras)
 
                 Case DataViewRowState.Added
 
