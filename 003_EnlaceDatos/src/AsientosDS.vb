@@ -232,8 +232,10 @@ Partial Public Class AsientosDS
             dv.Sort = "Asiento, Debe, Haber"
             If dv.Count > 0 Then
                 ' The file is opened in append mode with ASCII encoding, so any non-ASCII
-                ' character is written as '?'. A failure deletes the whole file, not only the
-                ' lines added by this call.
+                ' character is written as '?'. A failure removes only the lines added by this
+                ' call.
+                Dim lLongitudPrevia As Long = 0
+                If IO.File.Exists(Fichero) Then lLongitudPrevia = New IO.FileInfo(Fichero).Length
                 Dim sw As New IO.StreamWriter(Fichero, True, System.Text.Encoding.ASCII)
                 Dim bAdd As Boolean = False
                 Try
@@ -355,11 +357,17 @@ Partial Public Class AsientosDS
                     Throw ex
                 Finally
                     ' bAdd is set only after the save succeeds. Any earlier exception closes the
-                    ' writer and removes the file.
+                    ' writer and removes the lines written by this call.
                     If Not bAdd AndAlso Not IsNothing(sw) Then
                         sw.Close()
                         If Fichero <> String.Empty Then
-                            System.IO.File.Delete(Fichero)
+                            If lLongitudPrevia > 0 Then
+                                Using fs As New IO.FileStream(Fichero, IO.FileMode.Open, IO.FileAccess.Write)
+                                    fs.SetLength(lLongitudPrevia)
+                                End Using
+                            Else
+                                System.IO.File.Delete(Fichero)
+                            End If
                         End If
                     End If
                 End Try
