@@ -1393,6 +1393,7 @@ Public Class CajasDS
             If Not IsNothing(Me.Cajas.FindByIDCaja(IDCaja)) Then Me.Cajas.FindByIDCaja(IDCaja).ClienteID = IDCliente
             Actualizar()
         Catch ex As Exception
+            Throw ex
         End Try
     End Sub
 End Class
