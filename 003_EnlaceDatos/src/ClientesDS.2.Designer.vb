@@ -337,7 +337,7 @@ Partial Public Class ClientesDS
 
             oView.RowFilter = "ClienteID=" & IDCliente & " AND IDClienteDireccion<>" & IDClienteDireccion & " AND Predeterminada=1"
 
-            For i As Integer = 0 To oView.Count - 1
+            For i As Integer = oView.Count - 1 To 0 Step -1
                 CType(oView(i).Row, ClientesDS.Clientes_DireccionesRow).Predeterminada = False
             Next
 
