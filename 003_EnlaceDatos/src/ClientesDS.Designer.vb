@@ -503,6 +503,7 @@ Partial Public Class ClientesDS
                 Case Me.Clientes.TableName
                     Me.taClientes.CargarMantenimiento(Me.Clientes)
                     Me.Clientes.AcceptChanges()
+                    CargarMantenimiento = Me.Clientes.Count
             End Select
         Catch ex As Exception
             Throw ex
@@ -532,7 +533,7 @@ Partial Public Class ClientesDS
             Me.QuitarEventos()
             Me.Clear()
 
-            Me.Cargar(IDCliente)
+            CargarMantenimientoDirecciones = Me.Cargar(IDCliente)
         Catch ex As Exception
             Throw ex
         Finally
