@@ -157,7 +157,7 @@ Partial Public Class ColumnasMantenimientoDS
          QuitarEventos()
 
          If e.Action = DataRowAction.Change Then
-            If Not e.Row.Orden = String.Empty Then
+            If Not e.Row.IsOrdenNull AndAlso Not e.Row.Orden = String.Empty Then
                Dim row As Columnas_MantenimientoRow
                For Each row In Columnas_Mantenimiento.Select("ISNULL(Orden,'')<>'' AND TipoParametrizableID=" & e.Row.TipoParametrizableID & " AND IDColumnaMantenimiento <> " & e.Row.IDColumnaMantenimiento)
                   row.Orden = String.Empty
@@ -355,7 +355,7 @@ Partial Public Class ColumnasMantenimientoDS
                CType(DtS, ProveedoresDS).CargarColumnasMantenimiento()
          End Select
 
-         Dim ColNum As Integer = 1
+         Dim ColNum As Integer = DameNumSiguiente(IDTipo)
          For i As Integer = 0 To DtS.TablaMantenimiento.Columns.Count - 1
             If Not ColumnasActuales.Contains(DtS.TablaMantenimiento.Columns.Item(i).ColumnName) And ColumnasPosibles.Contains(DtS.TablaMantenimiento.Columns.Item(i).ColumnName) Then
                With DtS.TablaMantenimiento.Columns.Item(i)
