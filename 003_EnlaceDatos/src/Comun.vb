@@ -324,7 +324,7 @@ Public Class Comun
         cc &= "0"
       Next
       Return Trim(Letra) & IIf(Trim(Letra).Length = 2, Now.Year.ToString().Substring(2, 2), String.Empty) & _
-        cc.Substring(0, cc.Length - Numero.ToString.Length) & Numero.ToString
+        cc.Substring(0, Math.Max(0, cc.Length - Numero.ToString.Length)) & Numero.ToString
     Catch ex As Exception
       Throw ex
     End Try
@@ -338,7 +338,7 @@ Public Class Comun
       If System.IO.File.Exists(sFicheroBak) Then System.IO.File.Delete(sFicheroBak)
       BRANOTRA.BaseDatos.BackupBD(Comun.CadenaConexion, sFicheroBak)
       If System.IO.File.Exists(sFicheroBak) Then
-        System.IO.File.Copy(sFicheroBak, Fichero)
+        System.IO.File.Copy(sFicheroBak, Fichero, True)
         System.IO.File.Delete(sFicheroBak)
         Return Fichero
       Else
