@@ -479,6 +479,7 @@ Partial Class DocumentosTraspasoDS
             Else
                 Return -1
             End If
+            Return totmovimientos
 
         Catch ex As Exception
             Throw ex
@@ -537,10 +538,10 @@ Partial Class DocumentosTraspasoDS
 
                         TotMov2 = oEstadoAlmacenDestino.GeneraMovimientos(oAlmacen, MovimientosPorUsuario, 1, Comun.TipoDocumentoMovimiento.Traspaso, TraspasoRow.IDTraspaso, .IDTraspasoLinea, .ArticuloID, .TempServir, EstadoAlmacenDS.TipoMovimiento.EntradaMaterial, TraspasoRow.AlmacenOrigenID)
                         If TotMov2 = -1 Then Return -1
-                    End If
 
-                    TotalMovimientos += Movimiento
-                    TotalMovimientos += TotMov2
+                        TotalMovimientos += Movimiento
+                        TotalMovimientos += TotMov2
+                    End If
                 End With
             Next i
 
