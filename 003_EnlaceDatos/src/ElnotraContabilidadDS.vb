@@ -62,7 +62,7 @@ Partial Class ElnotraContabilidadDS
                         CuentaBanco = ClientesDS.DameCuentaBancaria(SubCuentaRow.SujetoID)
                         Email = ClientesDS.DameEmail(SubCuentaRow.SujetoID)
                         Telefono = ClientesDS.DameTelefono(SubCuentaRow.SujetoID)
-                        ConIva = ClientesDS.DameClienteSinIva(SubCuentaRow.SujetoID)
+                        ConIva = Not ClientesDS.DameClienteSinIva(SubCuentaRow.SujetoID)
                     Case Else
                         CuentaBanco = ProveedoresDS.DameCuentaBancaria(SubCuentaRow.SujetoID)
                         Email = ProveedoresDS.DameEmail(SubCuentaRow.SujetoID)
