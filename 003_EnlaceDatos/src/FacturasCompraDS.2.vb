@@ -99,7 +99,7 @@ Partial Public Class FacturasCompraDS
         Dim Resultado As Integer
         Try
             Me.Clear()
-            Resultado = Me.Cargar("Facturas_Compra.Fecha >= '" & Desde & "' AND Facturas_Compra.Fecha <= '" & Hasta & "'", "")
+            Resultado = Me.Cargar("Facturas_Compra.Fecha >= '" & Desde.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' AND Facturas_Compra.Fecha <= '" & Hasta.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'", "")
         Catch ex As Exception
             Throw ex
         End Try
@@ -422,12 +422,14 @@ Partial Public Class FacturasCompraDS
 
                 Dim IdFactura As Integer
 
-                For i As Integer = 0 To dv.Count - 1
+                Dim Filas(dv.Count - 1) As DataRowView
+                dv.CopyTo(Filas, 0)
+                For i As Integer = 0 To Filas.Length - 1
                     ' Each new invoice takes the next company counter. When it returns 0, the code
                     ' stays "----" and the row is saved without a number.
                     IdFactura = oEmpresa.GeneraNumFacturaCompras
                     If IdFactura <> 0 Then
-                        dv.Item(i).Item(Facturas_Compra.CodigoColumn.ColumnName) = Comun.ComponeCodigoEntidad(FacturasCompraDS.LetraFacturaCompra, IdFactura)
+                        Filas(i).Row(Facturas_Compra.CodigoColumn.ColumnName) = Comun.ComponeCodigoEntidad(FacturasCompraDS.LetraFacturaCompra, IdFactura)
                     End If
                 Next
 
