@@ -192,11 +192,11 @@ Partial Public Class FacturasCompraDS
 
                         ' Replaces the last two characters of the account code with the VAT rate
                         ' as an integer, giving one account per rate: "47200000" with IVA 10
-                        ' becomes "47200010". A rate under 10 adds one digit, so the code ends up
-                        ' one character shorter. Convert.ToInt32 rounds fractional rates to even,
+                        ' becomes "47200010". A rate under 10 is padded to two digits, so IVA 4
+                        ' gives "47200004". Convert.ToInt32 rounds fractional rates to even,
                         ' so 10.5 gives 10. Codes of two characters or fewer are used unchanged.
-                        If sSopIVACargo.Length > 2 Then sSopIVACargo = sSopIVACargo.Substring(0, sSopIVACargo.Length - 2) & System.Convert.ToInt32(CType(dwBases.Item(j).Row, Bases_ImponiblesRow).IVA)
-                        If sSopIVACargoRE.Length > 2 Then sSopIVACargoRE = sSopIVACargoRE.Substring(0, sSopIVACargoRE.Length - 2) & System.Convert.ToInt32(CType(dwBases.Item(j).Row, Bases_ImponiblesRow).IVA)
+                        If sSopIVACargo.Length > 2 Then sSopIVACargo = sSopIVACargo.Substring(0, sSopIVACargo.Length - 2) & System.Convert.ToInt32(CType(dwBases.Item(j).Row, Bases_ImponiblesRow).IVA).ToString("00")
+                        If sSopIVACargoRE.Length > 2 Then sSopIVACargoRE = sSopIVACargoRE.Substring(0, sSopIVACargoRE.Length - 2) & System.Convert.ToInt32(CType(dwBases.Item(j).Row, Bases_ImponiblesRow).IVA).ToString("00")
 
                         ' Tax lines pass the supplier account as a second account, along with the
                         ' rate, surcharge rate and base, and the final flag True. The other lines
@@ -293,8 +293,8 @@ Partial Public Class FacturasCompraDS
                         sSopIVAAbonoRE = cr.RecargoECompraAbono
                         ' Same per-rate account rule as for invoices, using the credit-note
                         ' accounts: the last two characters become the integer VAT rate.
-                        If sSopIVAAbono.Length > 2 Then sSopIVAAbono = sSopIVAAbono.Substring(0, sSopIVAAbono.Length - 2) & System.Convert.ToInt32(CType(dwBases.Item(j).Row, Bases_ImponiblesRow).IVA)
-                        If sSopIVAAbonoRE.Length > 2 Then sSopIVAAbonoRE = sSopIVAAbonoRE.Substring(0, sSopIVAAbonoRE.Length - 2) & System.Convert.ToInt32(CType(dwBases.Item(j).Row, Bases_ImponiblesRow).IVA)
+                        If sSopIVAAbono.Length > 2 Then sSopIVAAbono = sSopIVAAbono.Substring(0, sSopIVAAbono.Length - 2) & System.Convert.ToInt32(CType(dwBases.Item(j).Row, Bases_ImponiblesRow).IVA).ToString("00")
+                        If sSopIVAAbonoRE.Length > 2 Then sSopIVAAbonoRE = sSopIVAAbonoRE.Substring(0, sSopIVAAbonoRE.Length - 2) & System.Convert.ToInt32(CType(dwBases.Item(j).Row, Bases_ImponiblesRow).IVA).ToString("00")
 
 
                         If CType(dwBases.Item(j).Row, Bases_ImponiblesRow).TieneRecargo Then
