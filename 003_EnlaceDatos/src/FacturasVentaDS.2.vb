@@ -74,6 +74,7 @@ Partial Public Class FacturasVentaDS
                     If oVistaFacturas.Count > 0 Then
                         ' Only these five placeholder texts are expanded; each keeps its prefix in
                         ' front of the code.
+                        Concepto = .Concepto
                         If .Concepto = "F: C: " Then
                             Concepto = "F:" & oVistaFacturas.Item(0).Item(Facturas_Venta.CodigoColumn.ColumnName) & " C:" & oVistaFacturas.Item(0).Item(Facturas_Venta.NombreComercialColumn.ColumnName)
                         ElseIf .Concepto = "DtoPP F: C: " Then
@@ -292,13 +293,13 @@ Partial Public Class FacturasVentaDS
                     Cta2 = Cuentas.RecargoECargo
 
                     ' The last two characters of the configured VAT account are replaced by the
-                    ' rate as an integer. For example, "47700000" with IVA 21 gives "47700021",
-                    ' but a rate of 4 gives "4770004", which is one character shorter. An account
+                    ' rate as a two-digit integer. For example, "47700000" with IVA 21 gives
+                    ' "47700021", and a rate of 4 gives "47700004". An account
                     ' of two characters or fewer is used unchanged.
-                    If Cta1.Length > 2 Then Cta1 = Cta1.Substring(0, Cta1.Length - 2) & Convert.ToInt32(CType(oVista.Item(i).Row, FacturasVentaDS.Bases_ImponiblesRow).IVA)
+                    If Cta1.Length > 2 Then Cta1 = Cta1.Substring(0, Cta1.Length - 2) & Convert.ToInt32(CType(oVista.Item(i).Row, FacturasVentaDS.Bases_ImponiblesRow).IVA).ToString("00")
                     ' The equivalence surcharge account is also suffixed with the VAT rate of the
                     ' base, not with RecargoEquivalencia.
-                    If Cta2.Length > 2 Then Cta2 = Cta2.Substring(0, Cta2.Length - 2) & Convert.ToInt32(CType(oVista.Item(i).Row, FacturasVentaDS.Bases_ImponiblesRow).IVA)
+                    If Cta2.Length > 2 Then Cta2 = Cta2.Substring(0, Cta2.Length - 2) & Convert.ToInt32(CType(oVista.Item(i).Row, FacturasVentaDS.Bases_ImponiblesRow).IVA).ToString("00")
 
                     ' A base with TieneRecargo yields a VAT line and a surcharge line. Without it,
                     ' only the VAT line is posted, with the surcharge rate passed as 0.
@@ -366,8 +367,8 @@ Partial Public Class FacturasVentaDS
                     Cta1 = Cuentas.IVARepAbono
                     Cta2 = Cuentas.RecargoEAbono
 
-                    If Cta1.Length > 2 Then Cta1 = Cta1.Substring(0, Cta1.Length - 2) & Convert.ToInt32(CType(oVista.Item(i).Row, FacturasVentaDS.Bases_ImponiblesRow).IVA)
-                    If Cta2.Length > 2 Then Cta2 = Cta2.Substring(0, Cta2.Length - 2) & Convert.ToInt32(CType(oVista.Item(i).Row, FacturasVentaDS.Bases_ImponiblesRow).IVA)
+                    If Cta1.Length > 2 Then Cta1 = Cta1.Substring(0, Cta1.Length - 2) & Convert.ToInt32(CType(oVista.Item(i).Row, FacturasVentaDS.Bases_ImponiblesRow).IVA).ToString("00")
+                    If Cta2.Length > 2 Then Cta2 = Cta2.Substring(0, Cta2.Length - 2) & Convert.ToInt32(CType(oVista.Item(i).Row, FacturasVentaDS.Bases_ImponiblesRow).IVA).ToString("00")
 
                     If CType(oVista.Item(i).Row, FacturasVentaDS.Bases_ImponiblesRow).TieneRecargo = True Then
                         If Cuentas.IVARepAbonoDH = "Debe" Then
