@@ -340,15 +340,15 @@ Partial Public Class FacturasVentaDS
                             ' When Abono is set, line amounts are negated, so these notes reduce
                             ' the bases.
                             If vh(i)(_Albaranes.Albaranes_Venta.AbonoColumn.ColumnName) = True Then
-                                ' Lines with a PrecioTPV use the overload that takes VAT from the
-                                ' gross price.
-                                If Not IsDBNull(caluh(o)(_Albaranes.Albaranes_Venta_Lineas.PrecioTPVColumn.ColumnName)) Then
-                                    AñadeBaseImponible(IDFactura, iva, porc_iva, porc_rec, caluh(o)(_Albaranes.Albaranes_Venta_Lineas.RecargoEquivalenciaColumn.ColumnName), CDec(caluh(o)(_Albaranes.Albaranes_Venta_Lineas.TempNetoColumn.ColumnName) * -1), CDec(caluh(o)(_Albaranes.Albaranes_Venta_Lineas.CantidadColumn.ColumnName)), CDec(caluh(o)(_Albaranes.Albaranes_Venta_Lineas.PrecioTPVColumn.ColumnName)), fvRow.Fecha)
+                                ' Lines with a PrecioTPV, for customers that pay VAT, use the
+                                ' overload that takes VAT from the gross price.
+                                If Not IsDBNull(caluh(o)(_Albaranes.Albaranes_Venta_Lineas.PrecioTPVColumn.ColumnName)) AndAlso Not ClienteSinIVA Then
+                                    AñadeBaseImponible(IDFactura, iva, porc_iva, porc_rec, caluh(o)(_Albaranes.Albaranes_Venta_Lineas.RecargoEquivalenciaColumn.ColumnName), CDec(caluh(o)(_Albaranes.Albaranes_Venta_Lineas.TempNetoColumn.ColumnName) * -1), CDec(caluh(o)(_Albaranes.Albaranes_Venta_Lineas.CantidadColumn.ColumnName) * -1), CDec(caluh(o)(_Albaranes.Albaranes_Venta_Lineas.PrecioTPVColumn.ColumnName)), fvRow.Fecha)
                                 Else
                                     AñadeBaseImponible(IDFactura, iva, porc_iva, porc_rec, caluh(o)(_Albaranes.Albaranes_Venta_Lineas.RecargoEquivalenciaColumn.ColumnName), CDec(caluh(o)(_Albaranes.Albaranes_Venta_Lineas.TempNetoColumn.ColumnName) * -1), fvRow.Fecha)
                                 End If
                             Else
-                                If Not IsDBNull(caluh(o)(_Albaranes.Albaranes_Venta_Lineas.PrecioTPVColumn.ColumnName)) Then
+                                If Not IsDBNull(caluh(o)(_Albaranes.Albaranes_Venta_Lineas.PrecioTPVColumn.ColumnName)) AndAlso Not ClienteSinIVA Then
                                     AñadeBaseImponible(IDFactura, iva, porc_iva, porc_rec, caluh(o)(_Albaranes.Albaranes_Venta_Lineas.RecargoEquivalenciaColumn.ColumnName), caluh(o)(_Albaranes.Albaranes_Venta_Lineas.TempNetoColumn.ColumnName), caluh(o)(_Albaranes.Albaranes_Venta_Lineas.CantidadColumn.ColumnName), caluh(o)(_Albaranes.Albaranes_Venta_Lineas.PrecioTPVColumn.ColumnName), fvRow.Fecha)
                                 Else
                                     AñadeBaseImponible(IDFactura, iva, porc_iva, porc_rec, caluh(o)(_Albaranes.Albaranes_Venta_Lineas.RecargoEquivalenciaColumn.ColumnName), caluh(o)(_Albaranes.Albaranes_Venta_Lineas.TempNetoColumn.ColumnName), fvRow.Fecha)
