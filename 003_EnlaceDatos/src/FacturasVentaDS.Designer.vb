@@ -88,7 +88,7 @@ Partial Public Class FacturasVentaDS
     Public Function CargarListado(ByVal Desde As Date, ByVal Hasta As Date) As Integer
         Try
             Me.Clear()
-            Return Cargar("Facturas_Venta.Fecha >= '" & Desde & "' AND Facturas_Venta.Fecha <= '" & Hasta & "'", "Codigo ASC")
+            Return Cargar("Facturas_Venta.Fecha >= '" & Desde.ToString("yyyy-MM-dd'T'HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "' AND Facturas_Venta.Fecha <= '" & Hasta.ToString("yyyy-MM-dd'T'HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "'", "Codigo ASC")
         Catch ex As Exception
             Throw (ex)
         End Try
@@ -444,9 +444,11 @@ Partial Public Class FacturasVentaDS
 
                 Dim i As Integer
                 Dim pos As Integer
-                For i = 0 To vFac.Count - 1
+                Dim Filas(vFac.Count - 1) As DataRowView
+                vFac.CopyTo(Filas, 0)
+                For i = 0 To Filas.Length - 1
                     pos = oEmpresa.GeneraNumFacturaVentas
-                    If pos <> 0 Then vFac.Item(i)(Facturas_Venta.CodigoColumn.ColumnName) = _
+                    If pos <> 0 Then Filas(i).Row(Facturas_Venta.CodigoColumn.ColumnName) = _
                         ComponeCodigoEntidad(EmpresaDS.DameSerieFacturaVentas, pos)
                 Next
                 oEmpresa.Actualizar()
