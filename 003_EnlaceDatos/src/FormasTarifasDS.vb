@@ -28,7 +28,7 @@ Partial Public Class FormasTarifasDS
             ' Clear drops every row, including unsaved changes, so the table ends up holding only
             ' what Fill loads.
             Me.Clear()
-            taFormasTarifas.Fill(Me.Formas_Tarifas)
+            Return taFormasTarifas.Fill(Me.Formas_Tarifas)
         Catch ex As Exception
             Throw ex
         End Try
