@@ -311,7 +311,10 @@ Partial Public Class HojasCargaDS
                 ' The parent is read before Delete, because the current values of a deleted row
                 ' cannot be read.
                 IDHojaCarga = CType(Linea.GetParentRow(relationFK_Hojas_Carga_Lineas_Hojas_Carga), Hojas_CargaRow).IDHojaCarga
-                oEstadoAlmacen.GeneraMovimientos(Me.MovimientosAlmacenDS, Comun.DameSugerenciaMovimientos, 1, 9, IDHojaCarga, Linea.IDHojaCargaLinea, Linea.TempIDArticulo, Linea.CantidadPrevista, EstadoAlmacenDS.TipoMovimiento.EntradaMaterial)
+                If oEstadoAlmacen.GeneraMovimientos(Me.MovimientosAlmacenDS, Comun.DameSugerenciaMovimientos, 1, 9, IDHojaCarga, Linea.IDHojaCargaLinea, Linea.TempIDArticulo, Linea.CantidadPrevista, EstadoAlmacenDS.TipoMovimiento.EntradaMaterial) = -1 Then
+                    Me.MovimientosAlmacenDS.RejectChanges()
+                    Exit Sub
+                End If
             End If
             Linea.Delete()
             Guardar()
