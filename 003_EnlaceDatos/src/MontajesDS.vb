@@ -251,7 +251,7 @@ Partial Public Class MontajesDS
 
                 'Obtenemos info de precio
                 Dim odsTarifa As New TarifasDS
-                Dim oPrecio As TarifasDS.InfoPrecio = odsTarifa.DamePrecio(2, -1, IDArticulo, Date.Today, .Cantidad)
+                Dim oPrecio As TarifasDS.InfoPrecio = odsTarifa.DamePrecio(1, -1, IDArticulo, Date.Today, .Cantidad)
                 .Precio = oPrecio.Precio
                 .Dto = oPrecio.Dto
                 rowMontajeLinea.TempNeto = Comun.CalculaNeto(.Cantidad, .Precio, .Dto)
