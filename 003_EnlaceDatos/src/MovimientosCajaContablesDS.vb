@@ -230,6 +230,8 @@ Partial Class MovimientosCajaContablesDS
             'Añadir los movimientos temporales para poder editarlo correctamente
             Me.AñadeTempMovimientos()
 
+            Me.AcceptChanges()
+
             Return Me.Movimientos_CajaContable.Count
 
         Catch ex As Exception
