@@ -300,6 +300,7 @@ Partial Public Class OrdenesCompraDS
             QuitarEventos()
             For iOrden = 0 To Ordenes_Compra.Count - 1
                 With Ordenes_Compra(iOrden)
+                    If .RowState <> DataRowState.Deleted Then
                     neto = DameSumaNeto(.IDOrdenCompra)
                     If neto <> .TempNeto Then
                         If neto < .TempImporteSinPortes Then
@@ -309,6 +310,7 @@ Partial Public Class OrdenesCompraDS
                         End If
                     End If
                     CalculaImportesOrdenCompra(.IDOrdenCompra)
+                    End If
                 End With
             Next
         Catch ex As Exception
