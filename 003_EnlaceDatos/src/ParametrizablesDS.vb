@@ -115,7 +115,7 @@ Partial Class ParametrizablesDS
     Public Function TieneParametrizables(ByVal IDTipoParametrizable As Integer) As Boolean
         Try
             ' Only active rows are counted.
-            Dim filas() As DataRow = Me.Parametrizables.Select("TipoParametrizableID=" & IDTipoParametrizable & " AND Activo=1")
+            Dim filas() As DataRow = Me.Parametrizables.Select("TipoParametrizableID=" & IDTipoParametrizable & " AND Activo=True")
             If filas.Length > 0 Then
                 Return True
             Else
