@@ -486,6 +486,7 @@ Partial Public Class ProveedoresDS
                 Case Me.Proveedores.TableName
                     Me.taProveedores.Fill(Me.Proveedores)
             End Select
+            Return Me.Proveedores.Count
         Catch ex As System.Exception
             Throw ex
         End Try
