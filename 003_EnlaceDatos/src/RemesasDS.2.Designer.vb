@@ -166,6 +166,7 @@ Partial Public Class RemesasDS
                 Case Me.Remesas.TableName
                     Me.taRemesas.Fill(Me.Remesas)
             End Select
+            Return Me.Remesas.Count
 
         Catch ex As Exception
             Throw ex
