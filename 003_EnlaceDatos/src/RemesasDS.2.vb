@@ -481,7 +481,7 @@ Partial Public Class RemesasDS
                         mandato.AppendFormat("{0,-10:}", CIFEmpresa.Substring(0, IIf(CIFEmpresa.Length > 10, 10, CIFEmpresa.Length))) 'CODIGO IDENTIFICACION DE REMESA, EMPRESA U ORDENANTE
                         mandato.Append(Space(12)) 'CODIGO CONCEPTO 
                         mandato.Append("002") 'REFERENCIA COMPLEMENTARIA
-                        mandato.AppendFormat("{0,-36:}", RazonSocial.Substring(0, IIf(RazonSocial.Length > 36, 35, RazonSocial.Length))) 'NOMBRE DEL ORDENANTE
+                        mandato.AppendFormat("{0,-36:}", RazonSocial.Substring(0, IIf(RazonSocial.Length > 36, 36, RazonSocial.Length))) 'NOMBRE DEL ORDENANTE
                         mandato.Append(Space(7)) 'FILLER
 
                         FicheroRemesa.WriteLine(mandato.ToString)
@@ -491,7 +491,7 @@ Partial Public Class RemesasDS
                         mandato.AppendFormat("{0,-10:}", CIFEmpresa.Substring(0, IIf(CIFEmpresa.Length > 10, 10, CIFEmpresa.Length))) 'CODIGO IDENTIFICACION DE REMESA, EMPRESA U ORDENANTE
                         mandato.Append(Space(12)) 'CODIGO CONCEPTO 
                         mandato.Append("003") 'REFERENCIA COMPLEMENTARIA
-                        mandato.AppendFormat("{0,-36:}", Direccion.Substring(0, IIf(Direccion.Length > 36, 35, Direccion.Length))) 'DOMICILIO DEL ORDENANTE
+                        mandato.AppendFormat("{0,-36:}", Direccion.Substring(0, IIf(Direccion.Length > 36, 36, Direccion.Length))) 'DOMICILIO DEL ORDENANTE
                         mandato.Append(Space(7)) 'FILLER
 
                         FicheroRemesa.WriteLine(mandato.ToString)
