@@ -69,6 +69,7 @@ Partial Public Class RemesasDS
     End Function
 
     Public Function CrearBinarioSEPA(ByVal IDRemesa As Integer, ByVal Norma As Norma, ByVal Fichero As String) As Boolean
+        Dim objSW As System.IO.StreamWriter = Nothing
         Try
             'Preparamos el fichero
             If Not System.IO.Directory.Exists(System.IO.Path.GetDirectoryName(Fichero)) Then
@@ -85,7 +86,7 @@ Partial Public Class RemesasDS
             End If
 
             'Abrimos el fichero con permisos de escritura
-            Dim objSW As New System.IO.StreamWriter(Fichero, True, System.Text.Encoding.ASCII)
+            objSW = New System.IO.StreamWriter(Fichero, True, System.Text.Encoding.ASCII)
             Dim NumEfectos As Integer = DameNumEfectos(IDRemesa)
             Dim i As Integer
 
@@ -122,6 +123,7 @@ Partial Public Class RemesasDS
             End If
             Return True
         Catch ex As Exception
+            If Not IsNothing(objSW) Then objSW.Close()
             Throw ex
         End Try
     End Function
