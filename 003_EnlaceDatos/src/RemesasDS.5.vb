@@ -474,7 +474,7 @@ Partial Public Class RemesasDS
                     nodoDrctDbtTxInf.AppendChild(nodoPmtId)
 
                     nodoEndToEndId = Documento.CreateElement("EndToEndId")
-                    nodoEndToEndId.InnerText = "1"
+                    nodoEndToEndId.InnerText = Registro.IDEfecto
                     nodoPmtId.AppendChild(nodoEndToEndId)
 
                     nodoInstdAmt = Documento.CreateElement("InstdAmt")
