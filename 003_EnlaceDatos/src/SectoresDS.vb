@@ -17,7 +17,7 @@ Partial Class SectoresDS
             ' only what the database returns.
             Me.Clear()
 
-            Me.taSectores.Fill(Me.Sectores)
+            Return Me.taSectores.Fill(Me.Sectores)
         Catch ex As Exception
             Throw ex
         End Try
