@@ -130,6 +130,8 @@ Partial Class SubCuentasDS
                 Dim i As Integer
                 ' The file is opened in append mode and with ASCII encoding, so characters outside
                 ' ASCII are written as '?'.
+                Dim largoPrevio As Long = -1
+                If System.IO.File.Exists(Fichero) Then largoPrevio = New System.IO.FileInfo(Fichero).Length
                 Dim s As System.IO.StreamWriter = New System.IO.StreamWriter(Fichero, True, System.Text.Encoding.ASCII)
                 Dim ok As Boolean = False
                 Try
@@ -159,12 +161,18 @@ Partial Class SubCuentasDS
                 Catch ex As Exception
                     Throw ex
                 Finally
-                    ' If writing fails, the whole file is deleted, including any content that was
-                    ' already in it before the append.
+                    ' If writing fails, the file is put back to the content it had before the
+                    ' append, or deleted if it did not exist.
                     If Not ok AndAlso Not IsNothing(s) Then
                         s.Close()
                         If Fichero <> String.Empty Then
-                            System.IO.File.Delete(Fichero)
+                            If largoPrevio < 0 Then
+                                System.IO.File.Delete(Fichero)
+                            Else
+                                Using fs As New System.IO.FileStream(Fichero, System.IO.FileMode.Open)
+                                    fs.SetLength(largoPrevio)
+                                End Using
+                            End If
                         End If
                     End If
                 End Try
@@ -224,15 +232,15 @@ Partial Class SubCuentasDS
     End Sub
     Public Function DameProximaSubCuenta(ByVal Encabezado As String) As String
         Try
-            Dim i As Integer = ConsultaDevuelveValor("SELECT MAX(CuentaContable) FROM SubCuentas WHERE CuentaContable LIKE '" & Replace(Encabezado, "'", "''") & "%'", TipoValor.Texto)
+            Dim i As String = ConsultaDevuelveValor("SELECT MAX(CuentaContable) FROM SubCuentas WHERE CuentaContable LIKE '" & Replace(Encabezado, "'", "''") & "%'", TipoValor.Texto)
             Dim dv As New DataView
             dv.Table = Me.SubCuentas
             dv.Sort = "CuentaContable DESC"
 
             ' Codes that exist only in memory also count, so rows that are not yet saved are not
             ' overlooked.
-            If dv.Count > 0 AndAlso dv(0)(Me.SubCuentas.CuentaContableColumn.ColumnName) > i Then
-                i = CInt(dv(0)(Me.SubCuentas.CuentaContableColumn.ColumnName))
+            If dv.Count > 0 AndAlso String.CompareOrdinal(CStr(dv(0)(Me.SubCuentas.CuentaContableColumn.ColumnName)), i) > 0 Then
+                i = CStr(dv(0)(Me.SubCuentas.CuentaContableColumn.ColumnName))
             End If
             Return i
         Catch ex As Exception
@@ -249,7 +257,7 @@ Partial Class SubCuentasDS
             ' saved also counts as existing.
             Dim dv As New DataView
             dv.Table = Me.SubCuentas
-            dv.RowFilter = "CuentaContable=" & CuentaContable
+            dv.RowFilter = "CuentaContable='" & Replace(CuentaContable, "'", "''") & "'"
             If dv.Count > 0 Then
                 Return True
             End If
