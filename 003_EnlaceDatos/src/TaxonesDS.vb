@@ -365,7 +365,7 @@ Partial Class TaxonesDS
                 Dim TaxonesFila As TaxonesRow = Me.Taxones.Item(i)
                 'Si el taxon es negativo, es porque es nuevo, y ha sido asociado a una fila con un nivel superior
                 ' que a su vez es nuevo
-                If TaxonesFila.TaxonID < 0 Then
+                If Not TaxonesFila.IsTaxonIDNull AndAlso TaxonesFila.TaxonID < 0 Then
                     ' TempIDTaxon still holds the parent's provisional key after its IDTaxon has
                     ' been replaced. A child whose TaxonID is -3 finds that parent row and takes
                     ' its current IDTaxon, for example 120.
@@ -521,13 +521,13 @@ Partial Class TaxonesDS
                 If iIDTAxonPadre <> -1 Then
                     ' Select compares strings according to the DataSet's CaseSensitive setting.
                     ' That setting is left unset here, so matching ignores case.
-                    Filas = Me.Taxones.Select("TRIM(Descripcion)='" & Trim(Taxones(i)) & "' AND TaxonID=" & iIDTAxonPadre)
+                    Filas = Me.Taxones.Select("TRIM(Descripcion)='" & Replace(Trim(Taxones(i)), "'", "''") & "' AND TaxonID=" & iIDTAxonPadre)
                     If Filas.Length > 0 Then
                         Dim TaxonesFila As TaxonesRow = Filas(0)
                         iIDTaxon = TaxonesFila.IDTaxon
                     End If
                 Else
-                    Filas = Me.Taxones.Select("TRIM(Descripcion)='" & Trim(Taxones(i)) & "' AND TaxonID IS NULL")
+                    Filas = Me.Taxones.Select("TRIM(Descripcion)='" & Replace(Trim(Taxones(i)), "'", "''") & "' AND TaxonID IS NULL")
                     If Filas.Length > 0 Then
                         Dim TaxonesFila As TaxonesRow = Filas(0)
                         iIDTaxon = TaxonesFila.IDTaxon
