@@ -190,6 +190,7 @@ Partial Public Class TicketsDS
                 Case Tickets.TableName
                     taTickets.Fill(Tickets)
             End Select
+            Return Tickets.Count
         Catch ex As Exception
             Throw ex
         End Try
@@ -203,9 +204,9 @@ Partial Public Class TicketsDS
             ' With no opening date for the till, nothing is loaded and 0 is returned.
             If Not IsNothing(FechaApertura) Then
                 ' Only tickets of this till created since it was opened.
-                taTickets.daTickets.SelectCommand.CommandText = OrdenadoPor & " WHERE FechaCreacion >= '" & CDate(FechaApertura) & "' AND CajaID=" & IDCaja
+                taTickets.daTickets.SelectCommand.CommandText = OrdenadoPor & " WHERE FechaCreacion >= '" & CDate(FechaApertura).ToString("yyyy-MM-dd'T'HH:mm:ss.fff", System.Globalization.CultureInfo.InvariantCulture) & "' AND CajaID=" & IDCaja
                 taTickets.Fill(Tickets)
-                AlbaranesDS.Cargar("IDAlbaranVenta IN (SELECT AlbaranVentaID FROM Tickets WHERE FechaCreacion >= '" & CDate(FechaApertura) & "' AND CajaID=" & IDCaja & ")", False)
+                AlbaranesDS.Cargar("IDAlbaranVenta IN (SELECT AlbaranVentaID FROM Tickets WHERE FechaCreacion >= '" & CDate(FechaApertura).ToString("yyyy-MM-dd'T'HH:mm:ss.fff", System.Globalization.CultureInfo.InvariantCulture) & "' AND CajaID=" & IDCaja & ")", False)
             End If
             AcceptChanges()
             Return Tickets.Count
@@ -678,8 +679,10 @@ Partial Public Class TicketsDS
             ' The current active ticket and its delivery note are discarded from memory before the
             ' chosen ticket becomes active.
             Dim iTicketActivo As Integer = DameIDTicketActivo()
-            _Albaranes.Albaranes_Venta.RemoveAlbaranes_VentaRow(_Albaranes.Albaranes_Venta.FindByIDAlbaranVenta(Tickets.FindByIDTicket(iTicketActivo).AlbaranVentaID))
-            Tickets.RemoveTicketsRow(Tickets.FindByIDTicket(iTicketActivo))
+            If iTicketActivo <> 0 Then
+                _Albaranes.Albaranes_Venta.RemoveAlbaranes_VentaRow(_Albaranes.Albaranes_Venta.FindByIDAlbaranVenta(Tickets.FindByIDTicket(iTicketActivo).AlbaranVentaID))
+                Tickets.RemoveTicketsRow(Tickets.FindByIDTicket(iTicketActivo))
+            End If
             Tickets.FindByIDTicket(IDTicket).EstadoTicketID = 1
         Catch ex As Exception
             Throw ex
