@@ -83,7 +83,7 @@ Partial Public Class TraspasoSolriRenDS
 
             For i = 0 To tSectorActividad.Count - 1
 
-                RaiseEvent onSectoresMasUno(i + 1, tSectorActividad.Count - 1)
+                RaiseEvent onSectoresMasUno(i + 1, tSectorActividad.Count)
                 'Cargamos sectores de solriRen temporal
 
                 If Not tSectorActividad(i).IsDescripcionNull AndAlso _
@@ -114,7 +114,7 @@ Partial Public Class TraspasoSolriRenDS
 
             For i = 0 To tZonaVentas.Count - 1
 
-                RaiseEvent onZonaVentasMasUno(i + 1, tZonaVentas.Count - 1)
+                RaiseEvent onZonaVentasMasUno(i + 1, tZonaVentas.Count)
                 'Cargamos zonas de venta de solriRen temporal
 
                 If Not tZonaVentas(i).IsDescripcionNull AndAlso _
@@ -143,7 +143,7 @@ Partial Public Class TraspasoSolriRenDS
 
             For i = 0 To tAgentes.Count - 1
 
-                RaiseEvent onAgentesMasUno(i + 1, tAgentes.Count - 1)
+                RaiseEvent onAgentesMasUno(i + 1, tAgentes.Count)
 
                 'Cargamos agentes de solriRen temporal
 
@@ -187,11 +187,13 @@ Partial Public Class TraspasoSolriRenDS
 
             For i = 0 To tFormasPago.Count - 1
 
-                RaiseEvent onFormasPagoMasUno(i + 1, tFormasPago.Count - 1)
+                RaiseEvent onFormasPagoMasUno(i + 1, tFormasPago.Count)
 
                 'Cargamos formas de pago de solriRen temporal
-                If Not FormasPagoDS.ExisteFormaPago(tFormasPago(i).Descripcion, _
+                If tFormasPago(i).IsDescripcionNull OrElse _
+                    Not FormasPagoDS.ExisteFormaPago(tFormasPago(i).Descripcion, _
                                                   IIf((tFormasPago(i).TipoEfectoID <= 5) Or _
+                                                      (tFormasPago(i).TipoEfectoID = 11) Or _
                                                       (tFormasPago(i).TipoEfectoID = 12), 1, 2)) Then
 
                     IDFormaPago = oFormasPago.Nuevo
@@ -307,7 +309,7 @@ Partial Public Class TraspasoSolriRenDS
 
             For i = 0 To tTarifas.Count - 1
 
-                RaiseEvent onFormasTarifasMasUno(i + 1, tTarifas.Count - 1)
+                RaiseEvent onFormasTarifasMasUno(i + 1, tTarifas.Count)
 
                 'Cargamos formas de Tarifas de cliente de solriRen temporal
 
@@ -316,7 +318,7 @@ Partial Public Class TraspasoSolriRenDS
                     ' This view sits on the live Formas_Tarifas table, so rows added earlier in
                     ' this loop pass the filter. A description repeated in the source therefore
                     ' creates one price form, not two.
-                    dtvFormasTarifas.RowFilter = "Descripcion='" & Trim(tTarifas(i).Descripcion) & "'"
+                    dtvFormasTarifas.RowFilter = "Descripcion='" & Trim(tTarifas(i).Descripcion).Replace("'", "''") & "'"
 
                     If dtvFormasTarifas.Count = 0 Then
 
@@ -375,7 +377,7 @@ Partial Public Class TraspasoSolriRenDS
             For i = 0 To tClientes.Count - 1
 
 
-                RaiseEvent onClientesMasUno(i + 1, tClientes.Count - 1)
+                RaiseEvent onClientesMasUno(i + 1, tClientes.Count)
 
                 'Cargamos clientes de solriRen temporal
 
@@ -426,7 +428,7 @@ Partial Public Class TraspasoSolriRenDS
                         ' Customers are matched only against payment methods of TipoEfectoID 1, by
                         ' the source description. If nothing matches, the system default is used
                         ' further down.
-                        dtvFormaPago.RowFilter = "Descripcion='" & tFormasPago.FindByIDFormaPago(tClientes(i).FormaPagoID).Descripcion & "' " & _
+                        dtvFormaPago.RowFilter = "Descripcion='" & tFormasPago.FindByIDFormaPago(tClientes(i).FormaPagoID).Descripcion.Replace("'", "''") & "' " & _
                             "AND TipoEfectoID=1"
 
                         If dtvFormaPago.Count > 0 Then
@@ -459,7 +461,7 @@ Partial Public Class TraspasoSolriRenDS
                                 sbNombreClave.Append(Trim(tAgentes.FindByIDAgente(tClientes(i).Agente1).Nombre))
                             End If
 
-                            dtvAgentes.RowFilter = "Descripcion='" & sbNombreClave.ToString & "'"
+                            dtvAgentes.RowFilter = "Descripcion='" & sbNombreClave.ToString.Replace("'", "''") & "'"
 
                             If dtvAgentes.Count > 0 Then IDAgente = dtvAgentes(0)(oAgentes.Agentes.IDAgenteColumn.ColumnName)
                         End If
@@ -470,7 +472,7 @@ Partial Public Class TraspasoSolriRenDS
                             Not IsNothing(tSectorActividad.FindByIDSector(tClientes(i).SectorActividad)) AndAlso _
                             Not tSectorActividad.FindByIDSector(tClientes(i).SectorActividad).IsDescripcionNull Then
 
-                        dtvSectores.RowFilter = "Descripcion='" & Trim(tSectorActividad.FindByIDSector(tClientes(i).SectorActividad).Descripcion) & "'"
+                        dtvSectores.RowFilter = "Descripcion='" & Trim(tSectorActividad.FindByIDSector(tClientes(i).SectorActividad).Descripcion).Replace("'", "''") & "'"
 
                         ' The sector is matched by trimmed description against the sectors created
                         ' or loaded above. With no match, IDSector stays -1.
@@ -483,7 +485,7 @@ Partial Public Class TraspasoSolriRenDS
                             Not IsNothing(tZonaVentas.FindByIDZonaVentas(tClientes(i).ZonaVenta)) AndAlso _
                             Not tZonaVentas.FindByIDZonaVentas(tClientes(i).ZonaVenta).IsDescripcionNull Then
 
-                        dtvZonaventas.RowFilter = "Descripcion='" & Trim(tZonaVentas.FindByIDZonaVentas(tClientes(i).ZonaVenta).Descripcion) & "'"
+                        dtvZonaventas.RowFilter = "Descripcion='" & Trim(tZonaVentas.FindByIDZonaVentas(tClientes(i).ZonaVenta).Descripcion).Replace("'", "''") & "'"
 
                         If dtvZonaventas.Count > 0 Then IDZonaventas = dtvZonaventas(0)(oZonaventas.Zonas_Venta.IDZonaVentaColumn.ColumnName)
                     End If
@@ -562,8 +564,8 @@ Partial Public Class TraspasoSolriRenDS
                             ' these extra fields. With no auxiliary row the fields keep their
                             ' defaults.
                             If dtvClientes.Count > 0 Then
-                                If Not IsDBNull(dtvClientes(0)("AvisosPedidos")) Then .AvisosPreparacion = CType(dtvClientes(0)("AvisosPedidos"), String)
-                                If Not IsDBNull(dtvClientes(0)("AvisosPreparacion")) Then .AvisosPedido = CType(dtvClientes(0)("AvisosPreparacion"), String)
+                                If Not IsDBNull(dtvClientes(0)("AvisosPedidos")) Then .AvisosPedido = CType(dtvClientes(0)("AvisosPedidos"), String)
+                                If Not IsDBNull(dtvClientes(0)("AvisosPreparacion")) Then .AvisosPreparacion = CType(dtvClientes(0)("AvisosPreparacion"), String)
                                 If Not IsDBNull(dtvClientes(0)("AvisosVentas")) Then .AvisosVentas = CType(dtvClientes(0)("AvisosVentas"), String)
 
                                 If Not IsDBNull(dtvClientes(0)("RAdmin")) Then .Contacto = Trim(CType(dtvClientes(0)("RAdmin"), String))
@@ -648,7 +650,7 @@ Partial Public Class TraspasoSolriRenDS
 
             For i = 0 To tProveedores.Count - 1
 
-                RaiseEvent onProveedoresMasUno(i + 1, tProveedores.Count - 1)
+                RaiseEvent onProveedoresMasUno(i + 1, tProveedores.Count)
                 'Cargamos proveedores de solriRen temporal
 
                 If Not ProveedoresDS.ExisteProveedor(Trim(tProveedores(i).RazonSocial)) Then
@@ -665,7 +667,7 @@ Partial Public Class TraspasoSolriRenDS
                             Not IsNothing(tFormasPago.FindByIDFormaPago(tProveedores(i).FormaPagoID)) AndAlso _
                             Not tFormasPago.FindByIDFormaPago(tProveedores(i).FormaPagoID).IsDescripcionNull Then
 
-                        dtvFormaPago.RowFilter = "Descripcion='" & tFormasPago.FindByIDFormaPago(tProveedores(i).FormaPagoID).Descripcion & "' " & _
+                        dtvFormaPago.RowFilter = "Descripcion='" & tFormasPago.FindByIDFormaPago(tProveedores(i).FormaPagoID).Descripcion.Replace("'", "''") & "' " & _
                             "AND TipoEfectoID=1"
 
                         If dtvFormaPago.Count > 0 Then IDFormaPago = dtvFormaPago(0)(oFormasPago.Formas_Pago.IDFormaPagoColumn.ColumnName)
@@ -676,7 +678,7 @@ Partial Public Class TraspasoSolriRenDS
                             Not IsNothing(tSectorActividad.FindByIDSector(tProveedores(i).SectorActividad)) AndAlso _
                             Not tSectorActividad.FindByIDSector(tProveedores(i).SectorActividad).IsDescripcionNull Then
 
-                        dtvSectores.RowFilter = "Descripcion='" & Trim(tSectorActividad.FindByIDSector(tProveedores(i).SectorActividad).Descripcion) & "'"
+                        dtvSectores.RowFilter = "Descripcion='" & Trim(tSectorActividad.FindByIDSector(tProveedores(i).SectorActividad).Descripcion).Replace("'", "''") & "'"
 
                         If dtvSectores.Count > 0 Then IDSector = dtvSectores(0)(oSectores.Sectores.IDSectorColumn.ColumnName)
                     End If
@@ -689,29 +691,29 @@ Partial Public Class TraspasoSolriRenDS
                     ' is no separate address row here.
                     With oProveedores.Proveedores.FindByIDProveedor(NuevoIDProveedor)
 
-                        If Not IsDBNull(dtvProveedoresTemp(0)("AvisosPedidos")) Then .AvisosPedido = CType(dtvProveedoresTemp(0)("AvisosPedidos"), String)
+                        If dtvProveedoresTemp.Count > 0 AndAlso Not IsDBNull(dtvProveedoresTemp(0)("AvisosPedidos")) Then .AvisosPedido = CType(dtvProveedoresTemp(0)("AvisosPedidos"), String)
 
                         If Not tProveedores(i).IsCifNull Then .CIF = Trim(tProveedores(i).Cif)
 
                         If Not tProveedores(i).IsCodPostalNull Then .CodPostal = Trim(tProveedores(i).CodPostal)
 
-                        If Not IsDBNull(dtvProveedoresTemp(0)("RAdmin")) Then .Contacto = Trim(CType(dtvProveedoresTemp(0)("RAdmin"), String))
+                        If dtvProveedoresTemp.Count > 0 AndAlso Not IsDBNull(dtvProveedoresTemp(0)("RAdmin")) Then .Contacto = Trim(CType(dtvProveedoresTemp(0)("RAdmin"), String))
 
-                        If Not IsDBNull(dtvProveedoresTemp(0)("CodigoCuenta")) Then .CuentaBancaria = Trim(CType(dtvProveedoresTemp(0)("CodigoCuenta"), String))
+                        If dtvProveedoresTemp.Count > 0 AndAlso Not IsDBNull(dtvProveedoresTemp(0)("CodigoCuenta")) Then .CuentaBancaria = Trim(CType(dtvProveedoresTemp(0)("CodigoCuenta"), String))
 
-                        If Not tClientes(i).IsCtaContableNull Then .CuentaContable = Trim(tClientes(i).CtaContable)
+                        If Not tProveedores(i).IsCtaContableNull Then .CuentaContable = Trim(tProveedores(i).CtaContable)
 
                         ' Same rule as for customers: payment days are copied only when numeric
                         ' and from 1 to 31.
-                        If Not IsDBNull(dtvProveedoresTemp(0)("DiasPago1")) AndAlso _
+                        If dtvProveedoresTemp.Count > 0 AndAlso Not IsDBNull(dtvProveedoresTemp(0)("DiasPago1")) AndAlso _
                             IsNumeric(dtvProveedoresTemp(0)("DiasPago1")) AndAlso _
                             (dtvProveedoresTemp(0)("DiasPago1") > 0 And dtvProveedoresTemp(0)("DiasPago1") < 32) Then .DiaPago1 = CInt(Trim(CType(dtvProveedoresTemp(0)("DiasPago1"), String)))
 
-                        If Not IsDBNull(dtvProveedoresTemp(0)("DiasPago2")) AndAlso _
+                        If dtvProveedoresTemp.Count > 0 AndAlso Not IsDBNull(dtvProveedoresTemp(0)("DiasPago2")) AndAlso _
                             IsNumeric(dtvProveedoresTemp(0)("DiasPago2")) AndAlso _
                             (dtvProveedoresTemp(0)("DiasPago2") > 0 And dtvProveedoresTemp(0)("DiasPago2") < 32) Then .DiaPago2 = CInt(Trim(CType(dtvProveedoresTemp(0)("DiasPago2"), String)))
 
-                        If Not IsDBNull(dtvProveedoresTemp(0)("DiasPago3")) AndAlso _
+                        If dtvProveedoresTemp.Count > 0 AndAlso Not IsDBNull(dtvProveedoresTemp(0)("DiasPago3")) AndAlso _
                             IsNumeric(dtvProveedoresTemp(0)("DiasPago3")) AndAlso _
                             (dtvProveedoresTemp(0)("DiasPago3") > 0 And dtvProveedoresTemp(0)("DiasPago3") < 32) Then .DiaPago3 = CInt(Trim(CType(dtvProveedoresTemp(0)("DiasPago3"), String)))
 
@@ -736,11 +738,11 @@ Partial Public Class TraspasoSolriRenDS
 
                         If Not tProveedores(i).IsNombreComercialNull Then .NombreComercial = Trim(tProveedores(i).NombreComercial)
 
-                        If Not IsDBNull(dtvProveedoresTemp(0)("Observaciones")) Then .Observaciones = Trim(CType(dtvProveedoresTemp(0)("Observaciones"), String))
+                        If dtvProveedoresTemp.Count > 0 AndAlso Not IsDBNull(dtvProveedoresTemp(0)("Observaciones")) Then .Observaciones = Trim(CType(dtvProveedoresTemp(0)("Observaciones"), String))
 
-                        If Not IsDBNull(dtvProveedoresTemp(0)("AvisosPedidos")) Then .ObservacionesPedido = Trim(CType(dtvProveedoresTemp(0)("AvisosPedidos"), String))
+                        If dtvProveedoresTemp.Count > 0 AndAlso Not IsDBNull(dtvProveedoresTemp(0)("AvisosPedidos")) Then .ObservacionesPedido = Trim(CType(dtvProveedoresTemp(0)("AvisosPedidos"), String))
 
-                        If Not IsDBNull(dtvProveedoresTemp(0)("AvisosPreparacion")) Then .ObservacionesPreparacion = Trim(CType(dtvProveedoresTemp(0)("AvisosPreparacion"), String))
+                        If dtvProveedoresTemp.Count > 0 AndAlso Not IsDBNull(dtvProveedoresTemp(0)("AvisosPreparacion")) Then .ObservacionesPreparacion = Trim(CType(dtvProveedoresTemp(0)("AvisosPreparacion"), String))
 
 
                         If Not tProveedores(i).IsPaisNull Then .Pais = Trim(tProveedores(i).Pais)
@@ -797,7 +799,7 @@ Partial Public Class TraspasoSolriRenDS
             'obtenemos las familias
             For i = 0 To tFamilias.Count - 1
 
-                RaiseEvent onFamiliasMasUno(i + 1, tFamilias.Count - 1)
+                RaiseEvent onFamiliasMasUno(i + 1, tFamilias.Count)
 
                 ' Families are matched by trimmed code. A code that already exists is skipped, and
                 ' its description is not updated.
@@ -808,7 +810,7 @@ Partial Public Class TraspasoSolriRenDS
             'obtenemos las subfamilias
             For i = 0 To tSubfamilias.Count - 1
 
-                RaiseEvent onSubfamiliasMasUno(i + 1, tSubfamilias.Count - 1)
+                RaiseEvent onSubfamiliasMasUno(i + 1, tSubfamilias.Count)
 
                 'Buscamos la familia
                 'Hay que buscar el campo nombre clave de familia para encontrar su Id
@@ -851,7 +853,7 @@ Partial Public Class TraspasoSolriRenDS
 
             For i = 0 To tArticulos.Count - 1
 
-                RaiseEvent onArticulosMasUno(i + 1, tArticulos.Count - 1)
+                RaiseEvent onArticulosMasUno(i + 1, tArticulos.Count)
 
                 ' Articles whose trimmed code already exists are skipped entirely, including their
                 ' barcodes.
@@ -878,7 +880,7 @@ Partial Public Class TraspasoSolriRenDS
                             If Not tArticulos(i).IsProveedorDefectoIDNull AndAlso _
                                 Not tArticulos(i).IsTempRazonSocialNull() Then
 
-                                dtvProveedoresTemp.RowFilter = "RazonSocial='" & tArticulos(i).TempRazonSocial & "'"
+                                dtvProveedoresTemp.RowFilter = "RazonSocial='" & tArticulos(i).TempRazonSocial.Replace("'", "''") & "'"
 
                                 If (dtvProveedoresTemp.Count > 0) Then
                                     NuevoIDProveedor = dtvProveedoresTemp(0)(oProveedores.Proveedores.IDProveedorColumn.ColumnName)
@@ -959,7 +961,7 @@ Partial Public Class TraspasoSolriRenDS
 
             For i = 0 To tArticulosTarifas.Count - 1
 
-                RaiseEvent onTarifasVentaMasUno(i + 1, tArticulosTarifas.Count - 1)
+                RaiseEvent onTarifasVentaMasUno(i + 1, tArticulosTarifas.Count)
 
                 NuevoIDTarifaVenta = -1
 
@@ -972,7 +974,7 @@ Partial Public Class TraspasoSolriRenDS
                     arrArticulos = oArticulos.Articulos.Select("Codigo='" & Trim(tArticulos.FindByIDArticulo(tArticulosTarifas(i).ArticuloID).CodArticulo) & "'")
 
                     'Buscamos la forma de tarifa
-                    dtvFormasTarifas.RowFilter = "Descripcion='" & Trim(tTarifas.FindByIDTarifa(tArticulosTarifas(i).TarifaID).Descripcion) & "' AND TipoTarifaID=" & FormasTarifasDS.TiposTarifa.Venta
+                    dtvFormasTarifas.RowFilter = "Descripcion='" & Trim(tTarifas.FindByIDTarifa(tArticulosTarifas(i).TarifaID).Descripcion).Replace("'", "''") & "' AND TipoTarifaID=" & FormasTarifasDS.TiposTarifa.Venta
 
                     'si selecciona alguna fila
                     If arrArticulos.Length > 0 And dtvFormasTarifas.Count > 0 Then
@@ -995,7 +997,7 @@ Partial Public Class TraspasoSolriRenDS
             'Traspasamos los precios de compra de los articulos
             For i = 0 To tArticulos.Count - 1
 
-                RaiseEvent onTarifasCompraMasUno(i + 1, tArticulos.Count - 1)
+                RaiseEvent onTarifasCompraMasUno(i + 1, tArticulos.Count)
 
                 ' The same variable holds purchase price rows here and condition rows below,
                 ' despite its name.
@@ -1306,7 +1308,7 @@ Partial Public Class TraspasoSolriRenDS
 
             For i = 0 To tAlmacenUbiLote.Count - 1
 
-                RaiseEvent onStockMasUno(i + 1, tAlmacenUbiLote.Count - 1)
+                RaiseEvent onStockMasUno(i + 1, tAlmacenUbiLote.Count)
 
                 If Not tAlmacenUbiLote(i).IsTempCodigoNull() Then
                     'obtenemos el id del producto
