@@ -102,12 +102,12 @@ Partial Class UsuariosDS
             EncriptaPasswords()
             'Guardamos los cambios
             Dim filas As Integer = 0
-            filas = taPermisos.Update(Permisos_Usuarios.Select("", "", DataViewRowState.Deleted))
-            filas = taUsuarios.Update(Usuarios.Select("", "", DataViewRowState.Deleted))
-            filas = taPermisos.Update(Permisos_Usuarios.Select("", "", DataViewRowState.ModifiedCurrent))
-            filas = taUsuarios.Update(Usuarios.Select("", "", DataViewRowState.ModifiedCurrent))
-            filas = taUsuarios.Update(Usuarios.Select("", "", DataViewRowState.Added))
-            filas = taPermisos.Update(Permisos_Usuarios.Select("", "", DataViewRowState.Added))
+            filas += taPermisos.Update(Permisos_Usuarios.Select("", "", DataViewRowState.Deleted))
+            filas += taUsuarios.Update(Usuarios.Select("", "", DataViewRowState.Deleted))
+            filas += taPermisos.Update(Permisos_Usuarios.Select("", "", DataViewRowState.ModifiedCurrent))
+            filas += taUsuarios.Update(Usuarios.Select("", "", DataViewRowState.ModifiedCurrent))
+            filas += taUsuarios.Update(Usuarios.Select("", "", DataViewRowState.Added))
+            filas += taPermisos.Update(Permisos_Usuarios.Select("", "", DataViewRowState.Added))
 
             'Volvemos a cargar el Almacen
             Comun.IDAlmacen = DameAlmacenID(Comun.IDUsuario)
