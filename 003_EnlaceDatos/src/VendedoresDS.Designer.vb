@@ -262,6 +262,7 @@ Public Class VendedoresDS
         Try
             Clear()
             taVendedores.Fill(Vendedores)
+            Cargar = Vendedores.Count
         Catch ex As Exception
             Throw ex
         End Try
