@@ -606,7 +606,7 @@ Public Class ZonaVentasDS
             'Antes de cargar los datos, vaciamos la tabla si contenía ya datos.
             Me.Clear()
 
-            Me.taZonasVenta.Fill(Me.Zonas_Venta)
+            res = Me.taZonasVenta.Fill(Me.Zonas_Venta)
         Catch ex As Exception
             Throw ex
         End Try
