@@ -20,6 +20,14 @@ Namespace CrystalDecisions.CrystalReports.Engine
             _FileName = filename
         End Sub
 
+        ''' <summary>
+        ''' Unloads the report: its file and data source are let go.
+        ''' </summary>
+        Public Sub Close()
+            _FileName = Nothing
+            Tablas.Clear()
+        End Sub
+
         Public Overridable ReadOnly Property FileName() As String
             Get
                 Return _FileName
