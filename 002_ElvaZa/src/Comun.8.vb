@@ -146,14 +146,18 @@ Partial Public Class Comun
         Finally
 
             ' Guardamos y cerramos el libro
-            oWB.Close()
-            NAR(oWB)
+            If oWB IsNot Nothing Then
+                oWB.Close()
+                NAR(oWB)
+            End If
 
             ' Cerramos la instancia de Excel
-            oXls.Workbooks.Close()
-            NAR(oXls.Workbooks)
-            oXls.Quit()
-            NAR(oXls)
+            If oXls IsNot Nothing Then
+                oXls.Workbooks.Close()
+                NAR(oXls.Workbooks)
+                oXls.Quit()
+                NAR(oXls)
+            End If
 
             ' Forzar al recolector de basura 
             ' para liberar memoria
