@@ -366,13 +366,13 @@ Partial Public Class Comun
                 End If
 
                 If Sel.FiltroDesde Then
-                    filtro.Append(" AND FechaVencimiento >= '" & Sel.FechaDesde & "'")
+                    filtro.Append(" AND FechaVencimiento >= '" & Sel.FechaDesde.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'")
                 End If
 
                 If Sel.FiltroHasta Then
                     ' Adding 23:59:59 keeps bills due at any time on the last day. For example, an
                     ' end date of 31/01 includes a bill due 31/01 at 10:00.
-                    filtro.Append(" AND FechaVencimiento <= '" & Sel.FechaHasta & " 23:59:59'")
+                    filtro.Append(" AND FechaVencimiento <= '" & Sel.FechaHasta.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture) & "T23:59:59'")
                 End If
 
                 If DS.Cargar(filtro.ToString, False) > 0 Then
