@@ -356,10 +356,9 @@ Partial Public Class fPrincipal
                     Else
                         subtitulofecha = Comun.DameMesTexto(mSelDatosFac.Desde.Month) & " " & mSelDatosFac.Desde.Year & " - " & Comun.DameMesTexto(mSelDatosFac.Hasta.Month) & " " & mSelDatosFac.Hasta.Date.Year
                     End If
-                    ' The dates are written into the SQL literal in the current culture's date
-                    ' format, so the database must accept that format. Hasta carries no time part
-                    ' here.
-                    filtro = "Facturas_Venta.Fecha >= '" & mSelDatosFac.Desde & "' AND Facturas_Venta.Fecha <= '" & mSelDatosFac.Hasta & "'"
+                    ' The dates are written into the SQL literal in ISO 8601, whatever the
+                    ' culture's date format. Hasta carries no time part here.
+                    filtro = "Facturas_Venta.Fecha >= '" & mSelDatosFac.Desde.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' AND Facturas_Venta.Fecha <= '" & mSelDatosFac.Hasta.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'"
                 Else
                     ' A single year is used as is; several are joined with ", ", e.g. "2022,
                     ' 2023".
