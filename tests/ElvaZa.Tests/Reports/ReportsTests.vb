@@ -135,6 +135,27 @@ Namespace ReportsTests
             Assert.DoesNotContain(Filas, Function(f) f.Length > 3 AndAlso f(3).Trim = CStr(Sql("SELECT Codigo FROM Facturas_Venta WHERE IDFacturaVenta = @p0", Fuera)).Trim)
         End Sub
 
+        <Fact>
+        Public Sub InformeGeneralVentas_ConArticulosYSubfamilias_MuestraLasVentas()
+            NuevoArticuloConStock("LGV-1", "Taladro rojo")
+            Dim Articulo As Integer = CInt(Sql("SELECT IDArticulo FROM Articulos WHERE Codigo = 'LGV-1'"))
+            Dim SubFamilia As Integer = CInt(Sql("SELECT SubFamiliaID FROM Articulos WHERE IDArticulo = @p0", Articulo))
+            NuevaFactura(NuevoCliente("Cliente del listado general"), Date.Today, New Object() {"LGV-1", 1D, 30D})
+
+            Using Ventanas As New Dialogos
+                ' As fPrincipal's Listado General de Ventas, with an article and a subfamily chosen
+                Global.ElvaZa.Comun.AbrirInformeGeneralVentas(Date.Today, CDate(Date.Today & " 23:59:59"), New ArrayList, New ArrayList, New ArrayList From {Articulo}, New ArrayList From {SubFamilia}, fSeleccionDatosListados.AgrupacionDatos.Articulos, fSeleccionDatosListados.SeleccionFechasAños.Fechas, Nothing)
+                Dim Visor As Form = Application.OpenForms.OfType(Of fPlantillaInforme).Single(Function(f) f.Text = "Listado General de Ventas")
+                Dim Salida As String = Path.GetTempFileName()
+                CType(Elemento(Of CrystalDecisions.Windows.Forms.CrystalReportViewer)(Visor, "CrystalReportViewer1").ReportSource, ReportDocument).ExportToDisk(ExportFormatType.PortableDocFormat, Salida)
+                Visor.Close()
+                Dim Texto As String = File.ReadAllText(Salida)
+                File.Delete(Salida)
+                Assert.Empty(Ventanas.Mensajes)
+                Assert.Contains("Taladro rojo", Texto)
+            End Using
+        End Sub
+
     End Class
 
 End Namespace
