@@ -204,10 +204,11 @@ Partial Public Class fAlbaranesCompra
         Try
             ' If the dialog is cancelled, movimientos is not assigned, and the caller gets back
             ' whatever it passed in.
-            Dim fml As New fSeleccionMaterial(MovimientosRealizados, IDArticulo, Cantidad, TipoMovimiento, -1)
+            Using fml As New fSeleccionMaterial(MovimientosRealizados, IDArticulo, Cantidad, TipoMovimiento, -1)
             If fml.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 movimientos = fml.MaterialSeleccionado
             End If
+            End Using
         Catch ex As Exception
             MsgBox(ex, Me.Text)
         End Try
@@ -325,11 +326,12 @@ Partial Public Class fAlbaranesCompra
 
     Private Sub AlbaranesCompraDS1_onSeleccionarArticuloVariosCodigosBarras(ByVal CodigoBarras As String, ByRef IDArticulo As Integer) Handles AlbaranesCompraDS1.onSeleccionarArticuloVariosCodigosBarras
         Try
-            Dim fsa As New fSelecArticulosCodBarras(CodigoBarras)
+            Using fsa As New fSelecArticulosCodBarras(CodigoBarras)
             ' If the selection is cancelled, IDArticulo keeps the value the caller passed in.
             If fsa.ShowDialog = Windows.Forms.DialogResult.OK Then
                 IDArticulo = fsa.IDArticulo
             End If
+            End Using
         Catch ex As Exception
             MsgBox(ex, Me.Text)
         End Try
