@@ -236,11 +236,12 @@ Partial Public Class fPedidos
     Private Sub PedidosDS1_onSeleccionarArticuloVariosCodigosBarras(ByVal CodigoBarras As String, ByRef IDArticulo As Integer) Handles PedidosDS1.onSeleccionarArticuloVariosCodigosBarras
         Try
 
-            Dim fSelecArticulos As New fSelecArticulosCodBarras(CodigoBarras)
+            Using fSelecArticulos As New fSelecArticulosCodBarras(CodigoBarras)
 
             If fSelecArticulos.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 IDArticulo = fSelecArticulos.IDArticulo
             End If
+            End Using
 
         Catch ex As Exception
             MsgBox(ex, Me.Text)
@@ -251,7 +252,7 @@ Partial Public Class fPedidos
 
         Try
             If Me.bsPedidos.Count > 0 Then
-                Dim fEtxTax As New fEntradaPorTaxonomia
+                Using fEtxTax As New fEntradaPorTaxonomia
 
                 If fEtxTax.ShowDialog() = Windows.Forms.DialogResult.OK Then
                     ' Adds one line per selected article, with its chosen quantity, all on the
@@ -260,6 +261,7 @@ Partial Public Class fPedidos
                         Me.PedidosDS1.NuevaLinea(CType(Me.bsPedidos.Current.row, PedidosDS.PedidosRow).IDPedido, CType(fEtxTax.Resultado.Item(i), fEntradaPorTaxonomia.ArticuloTax).IDArticulo, CType(fEtxTax.Resultado.Item(i), fEntradaPorTaxonomia.ArticuloTax).Cantidad)
                     Next
                 End If
+                End Using
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, Me.Text)
