@@ -456,10 +456,11 @@ Partial Public Class fTPV
 #Region "Eventos Dataset"
     Private Sub AlbaranesVentaDS1_onMovimientoMaterial(ByVal MovimientosRealizados As EnlaceDatos.MovimientosAlmacenDS, ByRef movimientos As System.Collections.ArrayList, ByVal IDArticulo As Integer, ByVal Cantidad As Decimal, ByVal TipoMovimiento As EnlaceDatos.EstadoAlmacenDS.TipoMovimiento) Handles AlbaranesVentaDS1.onMovimientoMaterial
         Try
-            Dim f As New fSeleccionMaterial(MovimientosRealizados, IDArticulo, Cantidad, TipoMovimiento, -1)
+            Using f As New fSeleccionMaterial(MovimientosRealizados, IDArticulo, Cantidad, TipoMovimiento, -1)
             If f.ShowDialog = DialogResult.OK Then
                 movimientos = f.MaterialSeleccionado
             End If
+            End Using
         Catch ex As Exception
             Comun.MsgBox(ex, Me.Text)
         End Try
