@@ -48,8 +48,9 @@ Public Class fTraspasosAlmacen
     ''' </summary>
     Private Sub TraspasoMaterialDS1_onMovimientoMaterial(ByVal MovimientosRealizados As EnlaceDatos.MovimientosAlmacenDS, ByRef movimientos As System.Collections.ArrayList, ByVal IDArticulo As Integer, ByVal Cantidad As Decimal, ByVal TipoMovimiento As EnlaceDatos.EstadoAlmacenDS.TipoMovimiento, ByVal IDAlmacen As Integer) Handles TraspasoMaterialDS1.onMovimientoMaterial
         Try
-            Dim fSelecMaterial As New fSeleccionMaterial(MovimientosRealizados, IDArticulo, Cantidad, TipoMovimiento, IDAlmacen)
+            Using fSelecMaterial As New fSeleccionMaterial(MovimientosRealizados, IDArticulo, Cantidad, TipoMovimiento, IDAlmacen)
             If fSelecMaterial.ShowDialog = Windows.Forms.DialogResult.OK Then movimientos = fSelecMaterial.MaterialSeleccionado
+            End Using
         Catch ex As Exception
             Comun.MsgBox(ex, Me.Text)
         End Try
