@@ -78,6 +78,22 @@ Namespace TPVTests
             End Using
         End Sub
 
+        ' Mantenimiento Complejo shows its own stored setting, not the one of showing the start screen.
+        <Fact>
+        Public Sub MantenimientoComplejo_MuestraSuValorGrabado()
+            Using d As New Dialogos
+                Dim Antes As Boolean = Comun.DameMantenimientoComplejo()
+                Comun.ActualizaMantenimientoComplejo(Not ElvaZa.Comun.MostrarInicio)
+                Try
+                    Dim f As Form = Abrir()
+                    Assert.Equal(Not ElvaZa.Comun.MostrarInicio, CType(Control(f, "chkMantenimientoComplejo"), CheckBox).Checked)
+                    f.Close()
+                Finally
+                    Comun.ActualizaMantenimientoComplejo(Antes)
+                End Try
+            End Using
+        End Sub
+
         ' Issue 24, item 2: the customers' search saved with CIF first, then Nombre Comercial; the picker that
         ' fClientes' "Nº Cliente" link opens shows them so, left to right.
         <Fact>
