@@ -380,12 +380,15 @@ Partial Public Class fAbonosVenta
                 If Not IsDBNull(gvLineas.GetDataRow(gHitInfo.RowHandle).Item(AlbaranesVentaDS1.Albaranes_Venta_Lineas.ArticuloIDColumn.ColumnName)) Then
                   ArticuloID = CInt(gvLineas.GetDataRow(gHitInfo.RowHandle).Item(AlbaranesVentaDS1.Albaranes_Venta_Lineas.ArticuloIDColumn.ColumnName))
                 End If
-                If ClienteID <> -1 And ArticuloID <> -1 Then
+                If (ClienteID <> -1 And ArticuloID <> -1) _
+                    AndAlso Not IsDBNull(gvLineas.GetDataRow(gHitInfo.RowHandle).Item(AlbaranesVentaDS1.Albaranes_Venta_Lineas.CantidadColumn.ColumnName)) _
+                    AndAlso Not (gHitInfo.Column.Name = colPrecio.Name AndAlso IsDBNull(gvLineas.GetDataRow(gHitInfo.RowHandle).Item(AlbaranesVentaDS1.Albaranes_Venta_Lineas.PrecioColumn.ColumnName))) _
+                    AndAlso Not (gHitInfo.Column.Name = colDto.Name AndAlso IsDBNull(gvLineas.GetDataRow(gHitInfo.RowHandle).Item(AlbaranesVentaDS1.Albaranes_Venta_Lineas.DtoColumn.ColumnName))) Then
                   Dim taTarifas As New TarifasDS
                   If gHitInfo.Column.Name = colPrecio.Name Then
                     ' Looks up the tariff for today and the line's quantity, then compares it with
-                    ' the price typed on the line. A null quantity or price makes CDec throw, and
-                    ' the catch shows the error.
+                    ' the price typed on the line. No tooltip is built while the quantity or the
+                    ' hovered value is still empty.
                     e.Info.SuperTip = DameToolTipoPrecio(taTarifas.DamePrecio(2, ClienteID, ArticuloID, Date.Today, CDec(gvLineas.GetDataRow(gHitInfo.RowHandle).Item(AlbaranesVentaDS1.Albaranes_Venta_Lineas.CantidadColumn.ColumnName))), CDec(gvLineas.GetDataRow(gHitInfo.RowHandle).Item(AlbaranesVentaDS1.Albaranes_Venta_Lineas.PrecioColumn.ColumnName)))
                   ElseIf gHitInfo.Column.Name = colDto.Name Then
                     ' Same lookup, compared with the line's discount.
