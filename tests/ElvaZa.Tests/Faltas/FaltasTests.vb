@@ -1,6 +1,6 @@
 ' The faults of issue 19, each through the program's own call: the restore of a backup (Comun's), the export to the
-' accounting database (its form), the town in the Norma 58 file, the batch invoicing filter (its form), the price of an
-' imported web order and the name and version read at start (the program's own Main, as ArranqueTests runs it).
+' accounting database (its form), the town in the Norma 58 file, the batch invoicing filter (its form), the price and shipping
+' cost of an imported web order and the name and version read at start (the program's own Main, as ArranqueTests runs it).
 Imports System.Globalization
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraGrid
@@ -158,6 +158,8 @@ Namespace FaltasTests
             Assert.False(Notas.ContainsKey("Tiempo"), "the import did not end: " & String.Join(" | ", If(Notas.ContainsKey("Ventanas"), Notas("Ventanas"), {})))
             Assert.Contains("Importación Completada", Notas("Ventanas"))
             Assert.Equal({"12.50"}, Notas("Precio"))
+            ' The shipping cost, written by the web with a dot as the prices are
+            Assert.Equal({"4.50"}, Notas("Portes"))
         End Sub
 
         Private Shared Sub ImportaPedidoWeb()
@@ -172,7 +174,7 @@ Namespace FaltasTests
                                 File.WriteAllText(Pedidos, New XElement("Pedidos", New XElement("Pedido",
                                     New XElement("NumPedido", "PW1"), New XElement("IdCliente", "CW1"), New XElement("FormaPago", "Contado"),
                                     New XElement("Fecha", "10/03/2025"), New XElement("ContactoEntrega", ""), New XElement("DireccionEntrega", ""),
-                                    New XElement("NombreFacturacion", "Cliente web"), New XElement("DireccionFacturacion", ""), New XElement("GastosEnvio", "0"),
+                                    New XElement("NombreFacturacion", "Cliente web"), New XElement("DireccionFacturacion", ""), New XElement("GastosEnvio", "4.50"),
                                     New XElement("Articulos", New XElement("Articulo", New XElement("IdArticulo", Articulo), New XElement("Cantidad", "1"), New XElement("Importe", "12.50"))),
                                     New XElement("ImporteIVAIncl", "15.13"))).ToString())
                                 ' As fPrincipal.miImportacionDatos_Click, with the orders' file chosen
@@ -185,6 +187,7 @@ Namespace FaltasTests
                             ' Done once the log is closed and the worker's completion has enabled the button again
                             If Not Elemento(Of Control)(Importacion, "txtLog").Text.Contains("Importación Finalizada") OrElse Not Elemento(Of Control)(Importacion, "btnImportar").Enabled Then Return False
                             Programa.Anota("Precio", CDec(Sql("SELECT L.Precio FROM Pedidos_Lineas L JOIN Pedidos P ON P.IDPedido = L.PedidoID WHERE P.Param1 = 'PW1'")).ToString("0.00", CultureInfo.InvariantCulture))
+                            Programa.Anota("Portes", CDec(Sql("SELECT Portes FROM Pedidos WHERE Param1 = 'PW1'")).ToString("0.00", CultureInfo.InvariantCulture))
                             Return True
                         End Function)
         End Sub
