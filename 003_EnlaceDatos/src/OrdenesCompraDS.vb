@@ -202,6 +202,7 @@ Partial Public Class OrdenesCompraDS
             Me.EnforceConstraints = ds.EnforceConstraints
             Me.Merge(ds, False, Global.System.Data.MissingSchemaAction.Add)
             Me.InitVars()
+            Me.ArticulosDS_Initialized(Me, Global.System.EventArgs.Empty)
         Else
             Me.ReadXml(reader)
             Me.InitVars()
