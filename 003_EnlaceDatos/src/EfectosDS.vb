@@ -163,6 +163,7 @@ Public Class EfectosDS
             Me.EnforceConstraints = ds.EnforceConstraints
             Me.Merge(ds, False, MissingSchemaAction.Add)
             Me.InitVars()
+            Me.EfectosDS_Initialized(Me, Global.System.EventArgs.Empty)
         Else
             Me.ReadXml(reader)
             Me.InitVars()
