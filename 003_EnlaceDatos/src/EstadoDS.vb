@@ -163,6 +163,7 @@ Public Class EstadoDS
             Me.EnforceConstraints = ds.EnforceConstraints
             Me.Merge(ds, False, Global.System.Data.MissingSchemaAction.Add)
             Me.InitVars()
+            Me.EstadoDS_Initialized(Me, Global.System.EventArgs.Empty)
         Else
             ' Without an embedded schema the XML is read into the schema already built by
             ' InitClass. InitVars then rebinds the fields.
