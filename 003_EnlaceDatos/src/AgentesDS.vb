@@ -39,7 +39,7 @@ Partial Class AgentesDS
         Try
             ' Clearing first drops every row, including unsaved changes, before the reload.
             Me.Clear()
-            taAgentes.Fill(Me.Agentes)
+            Return taAgentes.Fill(Me.Agentes)
         Catch ex As Exception
             Throw ex
         End Try
