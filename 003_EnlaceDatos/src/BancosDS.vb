@@ -1234,7 +1234,7 @@ Public Class BancosDS
     ''' <summary>
     ''' Reloads every bank, but only when TablaMantenimiento is the Bancos table, compared by name.
     ''' Any other table leaves the data set empty after Clear. A Nothing TablaMantenimiento throws.
-    ''' The result is always 0; the loaded count is in Bancos.Count.
+    ''' The result is the number of banks loaded.
     ''' </summary>
     Public Function CargarMantenimiento() As Integer
         Try
@@ -1245,6 +1245,8 @@ Public Class BancosDS
                     taBancos.Fill(Bancos)
                     AcceptChanges()
             End Select
+
+            Return Bancos.Count
         Catch ex As Exception
             Throw ex
         End Try
