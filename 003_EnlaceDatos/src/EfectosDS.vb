@@ -472,6 +472,8 @@ Public Class EfectosDS
                     Me.AcceptChanges()
             End Select
 
+            Return Efectos.Count
+
         Catch ex As Exception
             Throw ex
         Finally
