@@ -51,6 +51,19 @@ Namespace EnlaceDatosTests
         End Sub
 
         <Fact>
+        Public Sub Linea_ConLaCantidadTecleadaAntesQueElCodigo_TomaElPrecioDeLaTarifa()
+            Dim Albaranes As New AlbaranesVentaDS
+            Dim IDAlbaran As Integer = Albaranes.Nuevo(False)
+            Albaranes.Albaranes_Venta.FindByIDAlbaranVenta(IDAlbaran).ClienteID = Datos.IDCliente
+            Dim Linea As DataRowView = Albaranes.NuevaLinea(New DataView(Albaranes.Albaranes_Venta_Lineas, "AlbaranVentaID=" & IDAlbaran, "", DataViewRowState.CurrentRows), IDAlbaran)
+            Linea("Cantidad") = 3D
+            Linea("TempCodigo") = "00001"
+            Linea.EndEdit()
+
+            Assert.Equal(30D, Albaranes.Albaranes_Venta.FindByIDAlbaranVenta(IDAlbaran).TempNeto)
+        End Sub
+
+        <Fact>
         Public Sub Albaran_QueLlegaAlImporteSinPortes_NoCobraPortes()
             Dim Albaranes As New AlbaranesVentaDS
             Dim Albaran As AlbaranesVentaDS.Albaranes_VentaRow = NuevoAlbaran(Albaranes, 10)

@@ -54,6 +54,11 @@ Namespace EnlaceDatosTests
 
             ' 3 x 6.00 at 21 % VAT.
             Assert.Equal(21.78D, CDec(Comun.ConsultaDevuelveValor("SELECT ImporteSOLO_LISTADO FROM Albaranes_Compra WHERE IDAlbaranCompra=" & Albaranes.Albaranes_Compra(0).IDAlbaranCompra, Comun.TipoValor.NumDecimal)))
+
+            ' The order is all served now: a second note from it is refused, and the note being typed stays.
+            Dim IDNuevo As Integer = Albaranes.Nuevo(False)
+            Assert.Equal(-1, Albaranes.Nuevo(Ordenes.Ordenes_Compra(0).IDOrdenCompra))
+            Assert.NotNull(Albaranes.Albaranes_Compra.FindByIDAlbaranCompra(IDNuevo))
         End Sub
 
     End Class
