@@ -61,6 +61,29 @@ Namespace EnlaceDatosTests
             Assert.NotNull(Albaranes.Albaranes_Compra.FindByIDAlbaranCompra(IDNuevo))
         End Sub
 
+        ' fOrdenesCompra holds every order: one is deleted, then a line of another, and both are saved.
+        <Fact>
+        Public Sub OrdenBorrada_YLuegoUnaLineaDeOtra_SeRecalculaYSeGuarda()
+            Dim IDProveedor As Integer = NuevoProveedor("Suministros Dos Órdenes")
+            Dim Ordenes As New OrdenesCompraDS
+            For k As Integer = 1 To 2
+                Dim IDOrden As Integer = Ordenes.Nuevo()
+                Ordenes.Ordenes_Compra.FindByIDOrdenCompra(IDOrden).ProveedorID = IDProveedor
+                Ordenes.NuevaLinea(IDOrden, Datos.IDArticulo, 2)
+                Ordenes.NuevaLinea(IDOrden, Datos.IDArticulo, 3)
+            Next
+            Ordenes.Guardar()
+            Dim Segunda As OrdenesCompraDS.Ordenes_CompraRow = Ordenes.Ordenes_Compra(1)
+
+            Ordenes.Ordenes_Compra(0).Delete()
+            Segunda.GetOrdenes_Compra_LineasRows()(0).Delete()
+            Ordenes.Guardar()
+
+            ' The order's net is worked out again: the 3 left x 6.00.
+            Assert.Equal(18D, Segunda.TempNeto)
+            Assert.Equal(1, CInt(Comun.ConsultaDevuelveValor("SELECT COUNT(*) FROM Ordenes_Compra_Lineas WHERE OrdenCompraID=" & Segunda.IDOrdenCompra, Comun.TipoValor.Entero)))
+        End Sub
+
     End Class
 
 End Namespace
