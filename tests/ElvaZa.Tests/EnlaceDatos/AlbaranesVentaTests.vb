@@ -99,6 +99,65 @@ Namespace EnlaceDatosTests
             Assert.Equal(ClientesDS.IDTipoSujeto, Efectos.Efectos(0).TipoSujetoID)
         End Sub
 
+        <Fact>
+        Public Sub DosFacturasNuevas_GuardadasJuntas_TomanCodigosSeguidos()
+            Dim Albaranes As New AlbaranesVentaDS
+            NuevoAlbaran(Albaranes, 1)
+            NuevoAlbaran(Albaranes, 1)
+            Albaranes.Guardar()
+            Dim IDs As ArrayList = Albaranes.DameIDsCargados()
+
+            ' As fAlbaranesVenta invoices a note, twice, and one save for both
+            Dim Facturas As New FacturasVentaDS
+            Facturas.Nuevo(CInt(IDs(0)), False, -1)
+            Facturas.Nuevo(CInt(IDs(1)), False, -1)
+            Facturas.Guardar()
+
+            Dim Codigos As List(Of String) = Facturas.Facturas_Venta.Rows.Cast(Of FacturasVentaDS.Facturas_VentaRow).Select(Function(f) f.Codigo).OrderBy(Function(c) c).ToList()
+            Assert.Equal(2, Codigos.Count)
+            Assert.DoesNotContain("----", Codigos)
+            Assert.Equal(CLng(Codigos(0).Substring(Codigos(0).Length - 5)) + 1, CLng(Codigos(1).Substring(Codigos(1).Length - 5)))
+        End Sub
+
+        ' A point-of-sale ticket (its line carries PrecioTPV, the price with VAT) of a customer who pays no shipping.
+        Private Sub Ticket(Albaranes As AlbaranesVentaDS, Abono As Boolean, ClienteSinIva As Boolean)
+            Dim Clientes As New ClientesDS
+            With Clientes.Clientes.FindByIDCliente(Clientes.Nuevo())
+                .NombreComercial = "Ticket " & Abono & ClienteSinIva
+                .RazonSocial = .NombreComercial
+                .CIF = "B87654321"
+                .Portes = 0D
+                .ClienteSinIva = ClienteSinIva
+            End With
+            Clientes.Guardar()
+            Albaranes.EsTPV = True
+            Dim IDAlbaran As Integer = Albaranes.Nuevo(Abono)
+            Albaranes.Albaranes_Venta.FindByIDAlbaranVenta(IDAlbaran).ClienteID = CInt(Comun.ConsultaDevuelveValor("SELECT MAX(IDCliente) FROM Clientes", Comun.TipoValor.ID))
+            Albaranes.NuevaLineaTicket(IDAlbaran, Datos.IDArticulo)
+        End Sub
+
+        <Fact>
+        Public Sub FacturacionDeTickets_ElAbonoRestaElPrecioConIVA_YElClienteSinIVANoPagaIVA()
+            Dim Albaranes As New AlbaranesVentaDS
+            Ticket(Albaranes, True, False)
+            Ticket(Albaranes, False, True)
+            Albaranes.Guardar()
+            Dim IDs As ArrayList = Albaranes.DameIDsCargados()
+
+            Dim Facturacion As New FacturasVentaDS
+            Facturacion.FacturacionAutomatica(IDs, Date.Today)
+
+            ' One line of 10.00 (12.10 with 21 % VAT) each: the credit note gives back 12.10, the exempt customer pays 10.00.
+            Dim Facturados As New AlbaranesVentaDS
+            Facturados.Cargar(IDs)
+            Assert.Equal(2, Facturados.Albaranes_Venta.Count)
+            Dim Factura As New FacturasVentaDS
+            For Each Albaran As AlbaranesVentaDS.Albaranes_VentaRow In Facturados.Albaranes_Venta
+                Factura.Cargar(Albaran.FacturaVentaID)
+                Assert.Equal(If(Albaran.Abono, -12.1D, 10D), Factura.Facturas_Venta(0).ImporteSOLO_LISTADO)
+            Next
+        End Sub
+
     End Class
 
 End Namespace
