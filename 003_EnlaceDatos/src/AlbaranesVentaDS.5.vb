@@ -37,7 +37,7 @@ Partial Public Class AlbaranesVentaDS
                         PorcentajeIVA = 0
                         PorcentajeRecargoEqui = 0
                     End If
-                    If Not IsDBNull(LineasAlbaran(l)(Albaranes_Venta_Lineas.PrecioTPVColumn.ColumnName)) Then
+                    If Not IsDBNull(LineasAlbaran(l)(Albaranes_Venta_Lineas.PrecioTPVColumn.ColumnName)) AndAlso Not bemprPideIvaEnVentas Then
                         AñadeBaseImponible(IDAlbaranVenta, TipoIva, PorcentajeIVA, PorcentajeRecargoEqui, _
                                             CType(LineasAlbaran(l)(Albaranes_Venta_Lineas.RecargoEquivalenciaColumn.ColumnName), Boolean), _
                                             CType(LineasAlbaran(l)(Albaranes_Venta_Lineas.TempNetoColumn.ColumnName), Decimal), _
