@@ -147,7 +147,8 @@ Namespace EnlaceDatosTests
             Dim Facturacion As New FacturasVentaDS
             Facturacion.FacturacionAutomatica(IDs, Date.Today)
 
-            ' One line of 10.00 (12.10 with 21 % VAT) each: the credit note gives back 12.10, the exempt customer pays 10.00.
+            ' One line of 10.00 (12.10 with 21 % VAT) each: the credit note gives back 12.10, the exempt customer pays 10.00
+            ' (on the note too).
             Dim Facturados As New AlbaranesVentaDS
             Facturados.Cargar(IDs)
             Assert.Equal(2, Facturados.Albaranes_Venta.Count)
@@ -155,6 +156,7 @@ Namespace EnlaceDatosTests
             For Each Albaran As AlbaranesVentaDS.Albaranes_VentaRow In Facturados.Albaranes_Venta
                 Factura.Cargar(Albaran.FacturaVentaID)
                 Assert.Equal(If(Albaran.Abono, -12.1D, 10D), Factura.Facturas_Venta(0).ImporteSOLO_LISTADO)
+                If Not Albaran.Abono Then Assert.Equal(10D, Albaran.ImporteSOLO_LISTADO)
             Next
         End Sub
 
