@@ -28,7 +28,7 @@ Public Class fListadoFTP
     _DirectorioTrabajo = DirectorioTrabajo
   End Sub
 
-  Private Sub fSeleccion_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+  Private Sub fListadoFTP_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
     Try
       Dim cliente As New FTPclient(_HostFTP, _UsuarioFTP, _PasswordFTP)
       cliente.CurrentDirectory = _DirectorioTrabajo

@@ -4,7 +4,7 @@ Imports EnlaceDatos
 Partial Public Class fAbonosCompra
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub fAlbaranesCompra_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub fAbonosCompra_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             FormasPagoDS1.CargarTipoEfecto(1)
 
@@ -25,7 +25,7 @@ Partial Public Class fAbonosCompra
         End Try
     End Sub
 
-    Private Sub fAlbaranesCompra_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub fAbonosCompra_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
             ' Pending grid or editor edits are committed first, so that TieneCambios also sees the
             ' value still being typed.

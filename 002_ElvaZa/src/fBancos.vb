@@ -197,7 +197,7 @@ Public Class fBancos
         End Try
     End Sub
 
-    Private Sub fClientes_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub fBancos_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             'Establecemos MaxLenght en los controles
             CargaMaxLengths()

@@ -7,7 +7,7 @@ Public Class fDocumentosTraspaso
     ''' The grid's code editor takes its MaxLength from the dataset column, so typed codes cannot
     ''' exceed it.
     ''' </summary>
-    Private Sub fAlbaranesVenta_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub fDocumentosTraspaso_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             'Cargamos las MaxLengths
             CargaMaxLengths()
@@ -22,7 +22,7 @@ Public Class fDocumentosTraspaso
     ''' TerminaEdicion runs first so pending grid and binding edits are counted by TieneCambios.
     ''' Answering No closes the form without saving.
     ''' </summary>
-    Private Sub fAlbaranesVenta_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub fDocumentosTraspaso_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
             'Terminamos la edición en pantalla, y actualizamos los datos del dataset
             TerminaEdicion()

@@ -7,7 +7,7 @@ Partial Public Class fFacturasCompra
     ''' Loads the lookup data, links the datasets, applies limits and custom fields, and starts with
     ''' the controls disabled.
     ''' </summary>
-    Private Sub fFacturasVenta_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub fFacturasCompra_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
             Me.FormasPagoDS1.CargarTipoEfecto(2)
@@ -50,7 +50,7 @@ Partial Public Class fFacturasCompra
     ''' Offers to save pending changes before closing. A concurrency conflict can instead reload the
     ''' data and keep the form open.
     ''' </summary>
-    Private Sub fFacturasVenta_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub fFacturasCompra_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
             ' Any edit still in progress is finished first, so that TieneCambios also counts it.
             Me.TerminaEdicion()

@@ -7,7 +7,7 @@ Partial Public Class fMontaje
     ''' <summary>
     ''' Bound through the Handles clause, not the method name, so this runs on this form's Load.
     ''' </summary>
-    Private Sub fAlbaranesVenta_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub fMontaje_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             'Aplica Max Lengths
             Me.CargaMaxLengths()
@@ -35,7 +35,7 @@ Partial Public Class fMontaje
         End Try
     End Sub
 
-    Private Sub fAlbaranesVenta_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub fMontaje_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
             ' Runs before TieneCambios is checked, so the check sees the form's state after this
             ' call.

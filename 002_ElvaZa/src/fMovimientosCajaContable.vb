@@ -31,7 +31,7 @@ Public Class fMovimientosCajaContable
             Comun.MsgBox(ex, Me.Text)
         End Try
     End Sub
-    Private Sub fProveedores_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub fMovimientosCajaContable_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
             ' Pending edits are committed first so that TieneCambios also sees the values still
             ' held in the bound controls.
@@ -150,7 +150,7 @@ Public Class fMovimientosCajaContable
 #End Region
 
 #Region " Carga / Inicialización "
-    Private Sub fClientes_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub fMovimientosCajaContable_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             ' The bank list is loaded before the controls are enabled, so the bank lookup can show
             ' names.

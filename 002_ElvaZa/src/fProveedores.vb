@@ -417,7 +417,7 @@ Partial Public Class fProveedores
         End Try
     End Sub
 
-    Private Sub fClientes_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub fProveedores_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             EstadoDS1.Cargar()
             SectoresDS1.Cargar()

@@ -19,7 +19,7 @@ Partial Public Class fTarifas
     ''' counted by TieneCambios. Yes saves and closes, No closes without saving, and Cancel keeps
     ''' the form open.
     ''' </summary>
-    Private Sub fClientes_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub fTarifas_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
             TerminaEdicion()
 
