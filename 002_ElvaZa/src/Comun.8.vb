@@ -22,8 +22,8 @@ Partial Public Class Comun
         Dim i As Integer
         Dim rows() As DataRow
 
-        Dim rows18() As DataRow
-        Dim rows07() As DataRow
+        Dim registrosIVA10() As DataRow
+        Dim registrosIVA4() As DataRow
 
         Try
 
@@ -115,18 +115,18 @@ Partial Public Class Comun
                         .Range("L" & i + 8).Value = DirectCast(rows(0), EnlaceDatos.FacturasVentaDS.Bases_ImponiblesRow).ImporteIVA
                     End If
                     ' Same lookup for the 10% rate, written to columns M to O.
-                    rows18 = DS.Bases_Imponibles.Select("FacturaVentaID=" & DS.Facturas_Venta(i).IDFacturaVenta & " AND IVA=10")
-                    If rows18.Length > 0 Then
-                        .Range("M" & i + 8).Value = DirectCast(rows18(0), EnlaceDatos.FacturasVentaDS.Bases_ImponiblesRow).BaseImponible
-                        .Range("N" & i + 8).Value = DirectCast(rows18(0), EnlaceDatos.FacturasVentaDS.Bases_ImponiblesRow).IVA
-                        .Range("O" & i + 8).Value = DirectCast(rows18(0), EnlaceDatos.FacturasVentaDS.Bases_ImponiblesRow).ImporteIVA
+                    registrosIVA10 = DS.Bases_Imponibles.Select("FacturaVentaID=" & DS.Facturas_Venta(i).IDFacturaVenta & " AND IVA=10")
+                    If registrosIVA10.Length > 0 Then
+                        .Range("M" & i + 8).Value = DirectCast(registrosIVA10(0), EnlaceDatos.FacturasVentaDS.Bases_ImponiblesRow).BaseImponible
+                        .Range("N" & i + 8).Value = DirectCast(registrosIVA10(0), EnlaceDatos.FacturasVentaDS.Bases_ImponiblesRow).IVA
+                        .Range("O" & i + 8).Value = DirectCast(registrosIVA10(0), EnlaceDatos.FacturasVentaDS.Bases_ImponiblesRow).ImporteIVA
                     End If
                     ' Same lookup for the 4% rate, written to columns P to R.
-                    rows07 = DS.Bases_Imponibles.Select("FacturaVentaID=" & DS.Facturas_Venta(i).IDFacturaVenta & " AND IVA=4")
-                    If rows07.Length > 0 Then
-                        .Range("P" & i + 8).Value = DirectCast(rows07(0), EnlaceDatos.FacturasVentaDS.Bases_ImponiblesRow).BaseImponible
-                        .Range("Q" & i + 8).Value = DirectCast(rows07(0), EnlaceDatos.FacturasVentaDS.Bases_ImponiblesRow).IVA
-                        .Range("R" & i + 8).Value = DirectCast(rows07(0), EnlaceDatos.FacturasVentaDS.Bases_ImponiblesRow).ImporteIVA
+                    registrosIVA4 = DS.Bases_Imponibles.Select("FacturaVentaID=" & DS.Facturas_Venta(i).IDFacturaVenta & " AND IVA=4")
+                    If registrosIVA4.Length > 0 Then
+                        .Range("P" & i + 8).Value = DirectCast(registrosIVA4(0), EnlaceDatos.FacturasVentaDS.Bases_ImponiblesRow).BaseImponible
+                        .Range("Q" & i + 8).Value = DirectCast(registrosIVA4(0), EnlaceDatos.FacturasVentaDS.Bases_ImponiblesRow).IVA
+                        .Range("R" & i + 8).Value = DirectCast(registrosIVA4(0), EnlaceDatos.FacturasVentaDS.Bases_ImponiblesRow).ImporteIVA
                     End If
 
                 Next

@@ -67,8 +67,8 @@ Partial Public Class ClientesDS
     End Function
     Public Shared Function DameCodigoMandato(ByVal IDCliente As Integer) As String
         Try
-            Dim SWIFT As String = ConsultaDevuelveValor("SELECT CodigoMandato FROM clientes WHERE IDCliente=" & IDCliente, TipoValor.Texto)
-            Return SWIFT
+            Dim CodigoMandato As String = ConsultaDevuelveValor("SELECT CodigoMandato FROM clientes WHERE IDCliente=" & IDCliente, TipoValor.Texto)
+            Return CodigoMandato
         Catch ex As Exception
             Throw ex
         End Try
@@ -79,8 +79,8 @@ Partial Public Class ClientesDS
     ''' </summary>
     Public Shared Function DameFechaMandato(ByVal IDCliente As Integer) As Date
         Try
-            Dim SWIFT As Date = ConsultaDevuelveValor("SELECT FechaMandato FROM clientes WHERE IDCliente=" & IDCliente, TipoValor.Fecha)
-            Return SWIFT
+            Dim FechaMandato As Date = ConsultaDevuelveValor("SELECT FechaMandato FROM clientes WHERE IDCliente=" & IDCliente, TipoValor.Fecha)
+            Return FechaMandato
         Catch ex As Exception
             Throw ex
         End Try
@@ -89,8 +89,8 @@ Partial Public Class ClientesDS
         Try
             ' The CASE turns the nullable FechaMandato into 0 or 1, so this reports whether a date
             ' exists without reading it.
-            Dim SWIFT As Boolean = ConsultaDevuelveValor("SELECT CASE WHEN FechaMandato IS NULL THEN 0 ELSE 1 END FROM clientes WHERE IDCliente=" & IDCliente, TipoValor.Booleano)
-            Return SWIFT
+            Dim TieneFechaMandato As Boolean = ConsultaDevuelveValor("SELECT CASE WHEN FechaMandato IS NULL THEN 0 ELSE 1 END FROM clientes WHERE IDCliente=" & IDCliente, TipoValor.Booleano)
+            Return TieneFechaMandato
         Catch ex As Exception
             Throw ex
         End Try
