@@ -311,11 +311,11 @@ Partial Public Class fOrdenesCompra
                 If Not IsDBNull(CType(bsOrdenesCompra.Current.row, OrdenesCompraDS.Ordenes_CompraRow).Item(OrdenesCompraDS1.CampoCabecera)) Then
                     Me.Text = Formularios.Titulo(Me, CType(bsOrdenesCompra.Current.row, OrdenesCompraDS.Ordenes_CompraRow).Item(OrdenesCompraDS1.CampoCabecera))
                 End If
-                Comun.ActivarDesactivarControles(CType(Me, Form), True)
+                Comun.ActivarDesactivarControles(Me, True)
             Else
                 Me.Text = Formularios.Titulo(Me, Nothing)
                 ' With no order loaded, the title is reset and the controls are disabled.
-                Comun.ActivarDesactivarControles(CType(Me, Form), False)
+                Comun.ActivarDesactivarControles(Me, False)
             End If
             ActualizalbAlbaranesRelacionados()
         Catch ex As Exception

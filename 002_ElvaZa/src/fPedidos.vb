@@ -33,7 +33,7 @@ Partial Public Class fPedidos
             Me.tcPedidos.SelectedTabPage = tpDatosPedido
             ConfiguraParametrizables()
             ' The form opens with its controls deactivated, before any order is loaded.
-            ActivarDesactivarControles(CType(Me, Windows.Forms.Form), False)
+            ActivarDesactivarControles(Me, False)
         Catch ex As Exception
             MsgBox(ex, Me.Text)
         End Try
