@@ -16,7 +16,7 @@ Public Class fCreacionArchivoRemesa
 
         ' Both groups sit at the same position, so exactly one is shown: 1 means receipts, any
         ' other value means bills.
-        If IDTipoEfecto = 1 Then
+        If IDTipoEfecto = EnumTipoEfecto.Cliente Then
             Me.gbChequeBancario.Visible = False
         Else
             Me.gbNorma.Visible = False
@@ -39,7 +39,7 @@ Public Class fCreacionArchivoRemesa
 
     Private Sub btnAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAceptar.Click
         Try
-            If _IDTipoEfecto = 1 Then
+            If _IDTipoEfecto = EnumTipoEfecto.Cliente Then
                 'RECIBOS
                 If Me.rbNorma.EditValue = 19 Then
                     _Resultado = EnlaceDatos.RemesasDS.Norma.Norma19

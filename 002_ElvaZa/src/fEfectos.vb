@@ -343,7 +343,7 @@ Public Class fEfectos
 
                 ' States 3 and 4 lock the bill completely: no delete, no state buttons, no toolbar
                 ' actions and every data-entry control disabled.
-                If p.SituacionID = 3 Or p.SituacionID = 4 Then
+                If p.SituacionID = EnlaceDatos.Comun.SituacionEfectoLiquidadoID Or p.SituacionID = EnlaceDatos.Comun.SituacionEfectoAgrupadoID Then
                     Me.DataNavigator1.Buttons.Remove.Enabled = False
                     Me.btnPendienteDocumento.Visible = False
                     Me.btnRemesable.Visible = False

@@ -803,7 +803,7 @@ Public Class fRemesas
         Try
             ' IDTipoSujeto 1 means Cliente and any other value means Proveedor. IIf evaluates both
             ' arguments, so both name lookups run every time.
-            MsgBox("El " & IIf(IDTipoSujeto = 1, "Cliente " & ClientesDS.DameNombreComercial(IDSujeto), "Proveedor " & ProveedoresDS.DameNombreComercial(IDSujeto)) & " no tiene configurado el Código Postal." & vbCrLf & "La Remesa no se enviará.", MsgBoxStyle.OkOnly, Me.Text)
+            MsgBox("El " & IIf(IDTipoSujeto = TipoSujeto.Cliente, "Cliente " & ClientesDS.DameNombreComercial(IDSujeto), "Proveedor " & ProveedoresDS.DameNombreComercial(IDSujeto)) & " no tiene configurado el Código Postal." & vbCrLf & "La Remesa no se enviará.", MsgBoxStyle.OkOnly, Me.Text)
         Catch ex As Exception
             MsgBox(ex, Me.Text)
         End Try
@@ -811,7 +811,7 @@ Public Class fRemesas
 
     Private Sub RemesasDS1_onErrorRemesandoSujetoSinCuentaBancaria(ByVal IDTipoSujeto As Integer, ByVal IDSujeto As Integer) Handles RemesasDS1.onErrorRemesandoSujetoSinCuentaBancaria
         Try
-            MsgBox("El " & IIf(IDTipoSujeto = 1, "Cliente " & ClientesDS.DameNombreComercial(IDSujeto), "Proveedor " & ProveedoresDS.DameNombreComercial(IDSujeto)) & " no tiene configurada una Cuenta Bancaria, o la cuenta configurada es incorrecta." & vbCrLf & "La Remesa no se enviará.", MsgBoxStyle.OkOnly, Me.Text)
+            MsgBox("El " & IIf(IDTipoSujeto = TipoSujeto.Cliente, "Cliente " & ClientesDS.DameNombreComercial(IDSujeto), "Proveedor " & ProveedoresDS.DameNombreComercial(IDSujeto)) & " no tiene configurada una Cuenta Bancaria, o la cuenta configurada es incorrecta." & vbCrLf & "La Remesa no se enviará.", MsgBoxStyle.OkOnly, Me.Text)
         Catch ex As Exception
             MsgBox(ex, Me.Text)
         End Try
@@ -819,7 +819,7 @@ Public Class fRemesas
 
     Private Sub RemesasDS1_onErrorRemesandoSujetoSinDireccion(ByVal IDTipoSujeto As Integer, ByVal IDSujeto As Integer) Handles RemesasDS1.onErrorRemesandoSujetoSinDireccion
         Try
-            MsgBox("El " & IIf(IDTipoSujeto = 1, "Cliente " & ClientesDS.DameNombreComercial(IDSujeto), "Proveedor " & ProveedoresDS.DameNombreComercial(IDSujeto)) & " no tiene configurada la Dirección." & vbCrLf & "La Remesa no se enviará.", MsgBoxStyle.OkOnly, Me.Text)
+            MsgBox("El " & IIf(IDTipoSujeto = TipoSujeto.Cliente, "Cliente " & ClientesDS.DameNombreComercial(IDSujeto), "Proveedor " & ProveedoresDS.DameNombreComercial(IDSujeto)) & " no tiene configurada la Dirección." & vbCrLf & "La Remesa no se enviará.", MsgBoxStyle.OkOnly, Me.Text)
         Catch ex As Exception
             MsgBox(ex, Me.Text)
         End Try
@@ -827,7 +827,7 @@ Public Class fRemesas
 
     Private Sub RemesasDS1_onErrorRemesandoSujetoSinPoblacion(ByVal IDTipoSujeto As Integer, ByVal IDSujeto As Integer) Handles RemesasDS1.onErrorRemesandoSujetoSinPoblacion
         Try
-            MsgBox("El " & IIf(IDTipoSujeto = 1, "Cliente " & ClientesDS.DameNombreComercial(IDSujeto), "Proveedor " & ProveedoresDS.DameNombreComercial(IDSujeto)) & " no tiene configurada la Población." & vbCrLf & "La Remesa no se enviará.", MsgBoxStyle.OkOnly, Me.Text)
+            MsgBox("El " & IIf(IDTipoSujeto = TipoSujeto.Cliente, "Cliente " & ClientesDS.DameNombreComercial(IDSujeto), "Proveedor " & ProveedoresDS.DameNombreComercial(IDSujeto)) & " no tiene configurada la Población." & vbCrLf & "La Remesa no se enviará.", MsgBoxStyle.OkOnly, Me.Text)
         Catch ex As Exception
             MsgBox(ex, Me.Text)
         End Try
@@ -835,7 +835,7 @@ Public Class fRemesas
 
     Private Sub RemesasDS1_onErrorRemesandoSujetoSinRazonSocial(ByVal IDTipoSujeto As Integer, ByVal IDSujeto As Integer) Handles RemesasDS1.onErrorRemesandoSujetoSinRazonSocial
         Try
-            MsgBox("El " & IIf(IDTipoSujeto = 1, "Cliente " & ClientesDS.DameNombreComercial(IDSujeto), "Proveedor " & ProveedoresDS.DameNombreComercial(IDSujeto)) & " no tiene configurada la Razón Social." & vbCrLf & "La Remesa no se enviará.", MsgBoxStyle.OkOnly, Me.Text)
+            MsgBox("El " & IIf(IDTipoSujeto = TipoSujeto.Cliente, "Cliente " & ClientesDS.DameNombreComercial(IDSujeto), "Proveedor " & ProveedoresDS.DameNombreComercial(IDSujeto)) & " no tiene configurada la Razón Social." & vbCrLf & "La Remesa no se enviará.", MsgBoxStyle.OkOnly, Me.Text)
         Catch ex As Exception
             MsgBox(ex, Me.Text)
         End Try

@@ -553,10 +553,10 @@ Public Class EfectosDS
             Dim dr As EfectosDS.EfectosRow = Efectos.NewEfectosRow
             dr.FechaCreacion = Date.Today
             dr.FechaVencimiento = Date.Today
-            dr.FormaEfectoID = 3
-            dr.SituacionID = 1
-            dr.TipoEfectoID = 1
-            dr.TipoSujetoID = 1
+            dr.FormaEfectoID = FormasPagoDS.EnumFormasPagoEfectos.Giros
+            dr.SituacionID = SituacionEfectoCarteraID
+            dr.TipoEfectoID = EnumTipoEfecto.Cliente
+            dr.TipoSujetoID = TipoSujeto.Cliente
             Efectos.AddEfectosRow(dr)
             Return dr.IDEfecto
         Catch ex As Exception
@@ -1142,10 +1142,10 @@ Public Class EfectosDS
             With Efectos.FindByIDEfecto(IDEfecto)
                 If .TempImportePendiente >= Importe Then
                     .Liquidado += Importe
-                    If LiquidarResto Then .SituacionID = 3
+                    If LiquidarResto Then .SituacionID = SituacionEfectoLiquidadoID
                 Else
                     .Liquidado = .TempImportePendiente
-                    .SituacionID = 3
+                    .SituacionID = SituacionEfectoLiquidadoID
                 End If
                 .FechaLiquidacion = Fecha
                 If IDBanco <> -1 Then
@@ -1188,7 +1188,7 @@ Public Class EfectosDS
                 .Impagado = True
                 .Item(Efectos.RemesaIDColumn.ColumnName) = Convert.DBNull
                 .Item(Efectos.BancoIDColumn.ColumnName) = Convert.DBNull
-                .SituacionID = 1
+                .SituacionID = SituacionEfectoCarteraID
                 .Gastos = GastosBancarios
             End With
         Catch ex As Exception

@@ -100,8 +100,8 @@ Partial Class FormasPagoDS
                 ' TipoEfectoID, FormaEfectoID, VariacionFinancieraID and PorcVariacionF do not
                 ' allow DBNull. They must be set before the row is added, or the add fails.
                 .ACartera = True
-                .TipoEfectoID = 1
-                .FormaEfectoID = 3
+                .TipoEfectoID = EnumTipoEfecto.Cliente
+                .FormaEfectoID = EnumFormasPagoEfectos.Giros
                 .PorcVariacionF = True
                 .VariacionFinancieraID = 1
             End With
@@ -126,8 +126,8 @@ Partial Class FormasPagoDS
             Dim Fila As Formas_PagoRow = NewRow.Row
             With Fila
                 .ACartera = True
-                .TipoEfectoID = 1
-                .FormaEfectoID = 3
+                .TipoEfectoID = EnumTipoEfecto.Cliente
+                .FormaEfectoID = EnumFormasPagoEfectos.Giros
                 .PorcVariacionF = True
                 .VariacionFinancieraID = 1
             End With

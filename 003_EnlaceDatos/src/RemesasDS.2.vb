@@ -197,10 +197,10 @@ Partial Public Class RemesasDS
                             Efectos = DirectCast(Efectosview.Item(i).Row, EfectosDS.EfectosRow)
                             ' TipoSujetoID 1 reads the subject from ClientesDS, 2 from
                             ' ProveedoresDS.
-                            If Efectos.TipoSujetoID = 1 Then
+                            If Efectos.TipoSujetoID = TipoSujeto.Cliente Then
                                 razonsocialsujeto = ClientesDS.DameRazonSocial(Efectos.SujetoID)
                                 cuentasujeto = ClientesDS.DameCuentaBancaria(Efectos.SujetoID)
-                            ElseIf Efectos.TipoSujetoID = 2 Then
+                            ElseIf Efectos.TipoSujetoID = TipoSujeto.Proveedor Then
                                 razonsocialsujeto = ProveedoresDS.DameRazonSocial(Efectos.SujetoID)
                                 cuentasujeto = ProveedoresDS.DameCuentaBancaria(Efectos.SujetoID)
                             End If
@@ -515,11 +515,11 @@ Partial Public Class RemesasDS
                         ' detalledereferencia counts them all for the trailer.
                         For i = 0 To Efectosview.Count - 1
                             Efectos = DirectCast(Efectosview.Item(i).Row, EfectosDS.EfectosRow)
-                            If Efectos.TipoSujetoID = 1 Then
+                            If Efectos.TipoSujetoID = TipoSujeto.Cliente Then
                                 razonsocialsujeto = ClientesDS.DameRazonSocial(Efectos.SujetoID)
                                 cuentasujeto = ClientesDS.DameCuentaBancaria(Efectos.SujetoID)
 
-                            ElseIf Efectos.TipoSujetoID = 2 Then
+                            ElseIf Efectos.TipoSujetoID = TipoSujeto.Proveedor Then
 
                                 razonsocialsujeto = ProveedoresDS.DameRazonSocial(Efectos.SujetoID)
                                 cuentasujeto = ProveedoresDS.DameCuentaBancaria(Efectos.SujetoID)
@@ -751,13 +751,13 @@ Partial Public Class RemesasDS
                             continuacion = 0
                             Efectos = DirectCast(Efectosview.Item(i).Row, EfectosDS.EfectosRow)
 
-                            If Efectos.TipoSujetoID = 1 Then
+                            If Efectos.TipoSujetoID = TipoSujeto.Cliente Then
                                 RazonSocialCuenta = ClientesDS.DameRazonSocial(Efectos.SujetoID)
                                 CuentaHTM2 = ClientesDS.DameCuentaBancaria(Efectos.SujetoID)
                                 Direccionres = ClientesDS.DameDireccion(Efectos.SujetoID)
                                 poblacionsuj = ClientesDS.DamePoblacion(Efectos.SujetoID)
                                 CodProR = ClientesDS.DameCodPostal(Efectos.SujetoID)
-                            ElseIf Efectos.TipoSujetoID = 2 Then
+                            ElseIf Efectos.TipoSujetoID = TipoSujeto.Proveedor Then
                                 RazonSocialCuenta = ProveedoresDS.DameRazonSocial(Efectos.SujetoID)
                                 CuentaHTM2 = ProveedoresDS.DameCuentaBancaria(Efectos.SujetoID)
                                 Direccionres = ProveedoresDS.DameDireccion(Efectos.SujetoID)

@@ -162,7 +162,7 @@ Partial Public Class RemesasDS
 
                     ' Only TipoSujetoID = 1 is read as a client. Every other value, including 0,
                     ' takes the supplier branch and its lookups.
-                    If Registro.TipoSujetoID = 1 Then 'Cliente
+                    If Registro.TipoSujetoID = TipoSujeto.Cliente Then 'Cliente
                         codigoSWIFT = ClientesDS.DameSWIFT(Registro.SujetoID)
                         razonSocialDeudor = ClientesDS.DameRazonSocial(Registro.SujetoID)
                         direccionDeudor = ClientesDS.DameDireccion(Registro.SujetoID)
