@@ -1,5 +1,5 @@
 ' Articles picked with the search button of a row's code cell, where the form adds the rows itself with
-' BindingSource.AddNew and its AddingNew hands back the row the data layer has already added (issue 16, item 2):
+' BindingSource.AddNew and its AddingNew hands back the row the data layer has already added:
 ' fTaxonomia links a category to the articles picked at once. On the database of the Documentos tests.
 Imports System.Reflection
 Imports ElvaZa

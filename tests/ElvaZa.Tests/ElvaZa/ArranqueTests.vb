@@ -1,4 +1,4 @@
-' The program's start (issue 11) through its own Main, in a domain of its own, against the SQL Server stand-in
+' The program's start through its own Main, in a domain of its own, against the SQL Server stand-in
 ' (stubs/SqlServer): fLogin's start actions with no usable connection yet: the configuration file filled with its
 ' defaults, the culture, `net start msdtc` failing and only shown, the connection loop with the program's dialog
 ' (BaseDatos.OpenBDDialog), and the schema set up on the empty database. The intranet sign-in that follows is a

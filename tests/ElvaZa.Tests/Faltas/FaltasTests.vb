@@ -1,6 +1,6 @@
-' The faults of issue 19, each through the program's own call: the restore of a backup (Comun's), the export to the
-' accounting database (its form), the town in the Norma 58 file, the batch invoicing filter (its form), the price and shipping
-' cost of an imported web order and the name and version read at start (the program's own Main, as ArranqueTests runs it).
+' Faults fixed in the program, each through the program's own call: the restore of a backup (Comun's), the export to the
+' accounting database (its form), the town in the Norma 58 file, the batch invoicing filter (its form), the price and
+' shipping cost of an imported web order and the name and version read at start (the program's own Main, as ArranqueTests runs it).
 Imports System.Globalization
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraGrid

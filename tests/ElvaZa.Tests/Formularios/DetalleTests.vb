@@ -1,4 +1,4 @@
-' The detail level of a grid with a LevelTree (issue 17) in the program's own forms under Xvfb, on the database of
+' The detail level of a grid with a LevelTree in the program's own forms under Xvfb, on the database of
 ' EnlaceDatos/Datos.vb: a delivery note added to a new invoice in fFacturasVenta, whose detail shows the note's lines.
 Imports DevExpress.XtraGrid
 Imports EnlaceDatos

@@ -1,4 +1,4 @@
-' The forms that the menus of fPrincipal open (issue 12), each driven as its menu entry drives it, on rows made in
+' The forms that the menus of fPrincipal open, each driven as its menu entry drives it, on rows made in
 ' the test database.
 Imports CrystalDecisions.CrystalReports.Engine
 Imports CrystalDecisions.Shared

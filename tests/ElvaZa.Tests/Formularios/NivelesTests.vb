@@ -1,4 +1,4 @@
-' The grid's detail levels and grouped columns (issue 17), in the program's own forms under Xvfb, on the database of
+' The grid's detail levels and grouped columns, in the program's own forms under Xvfb, on the database of
 ' EnlaceDatos/Datos.vb: fFamilias' subfamilies typed in the detail level of the families grid, and fEfectos'
 ' "Nº Efecto" picker, whose fMantenimiento groups its rows by a column.
 Imports System.Reflection
@@ -45,7 +45,7 @@ Namespace FormulariosTests
                     Detalle.CurrentRow.Cells("colSubFamiliaCodigo").Value = Subfamilia(0)
                     Detalle.CurrentRow.Cells("colSubFamiliaDescripcion").Value = Subfamilia(1)
                 Next
-                ' The user clicks on the other family (issue 24): the subfamily still being typed stays.
+                ' The user clicks on the other family: the subfamily still being typed stays.
                 Rejilla.Focus()
                 Rejilla.CurrentCell = Rejilla.Rows(0).Cells(0)
                 TPVTests.Dialogos.Pulsar(Familias, "tsbGrabar")

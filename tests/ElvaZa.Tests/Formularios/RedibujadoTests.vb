@@ -1,4 +1,4 @@
-' Values the forms set behind their controls, shown as the user sees them (issue 16, items 3 to 5): the customer
+' Values the forms set behind their controls, shown as the user sees them: the customer
 ' picked in fPedidos and the new logo of fEmpresas, the lines and total of the point of sale as they are keyed, and the
 ' log the web import writes from its background job. On the point of sale's database (BaseTPV).
 Imports System.Reflection

@@ -1,4 +1,4 @@
-' The tariff names on a newly created database (issue 23, item 1): its mandatory rows hold a purchase and a sale "General",
+' The tariff names on a newly created database: its mandatory rows hold a purchase and a sale "General",
 ' which fFormasTarifas' grids and the import from the other program's database count on.
 Imports EnlaceDatos
 Imports ElvaZa

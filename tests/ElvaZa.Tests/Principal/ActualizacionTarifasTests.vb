@@ -1,4 +1,4 @@
-' The tariff update of the main window (issue 20): fPrincipal starts its timer when it opens, and the timer's tick lists
+' The tariff update of the main window: fPrincipal starts its timer when it opens, and the timer's tick lists
 ' /Intranet/<centre>/Central on the FTP server of .ci/ftp-server.sh (ELVAZA_FTP_HOST/PORT/USER/PASSWORD, its folder
 ' /tmp/elvaza-ftp), offers the newest TarifasYYYYMMDD.xml newer than the last installed, and imports it through
 ' fImportacionArticulos; on the database of the Documentos tests, with a centre of this test process.

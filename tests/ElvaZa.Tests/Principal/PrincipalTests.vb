@@ -1,4 +1,4 @@
-' The main window (issue 11): fPrincipal opened as fLogin opens it after sign-in, on a database of its own,
+' The main window: fPrincipal opened as fLogin opens it after sign-in, on a database of its own,
 ' ElvaZaPrincipal, built by the program's scripts on the SQL Server stand-in; each entry of its Maestros, Procesos and
 ' Herramientas menus that opens a form is clicked, and must open that form without an error message.
 Imports EnlaceDatos

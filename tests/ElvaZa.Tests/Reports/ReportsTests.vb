@@ -1,4 +1,4 @@
-' The sales-invoice report and the sales-invoice Excel export (issue 10), on a database of their own, ElvaZaInformes,
+' The sales-invoice report and the sales-invoice Excel export, on a database of their own, ElvaZaInformes,
 ' on the SQL Server stand-in: invoices made from delivery notes through the DataSets as the forms make them.
 Imports CrystalDecisions.CrystalReports.Engine
 Imports CrystalDecisions.Shared

@@ -94,7 +94,7 @@ Namespace TPVTests
             End Using
         End Sub
 
-        ' Issue 24, item 2: the customers' search saved with CIF first, then Nombre Comercial; the picker that
+        ' The customers' search saved with CIF first, then Nombre Comercial; the picker that
         ' fClientes' "Nº Cliente" link opens shows them so, left to right.
         <Fact>
         Public Sub BusquedaDeClientes_ElSelectorMuestraLasColumnasEnElOrdenGrabado()
