@@ -1,4 +1,0 @@
-Partial Class fAbonosCompra
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

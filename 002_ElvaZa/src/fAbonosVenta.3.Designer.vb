@@ -1,4 +1,0 @@
-Partial Class fAbonosVenta
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class fAlbaranesCompra
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

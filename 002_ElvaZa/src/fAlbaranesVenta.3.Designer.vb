@@ -1,4 +1,0 @@
-Partial Class fAlbaranesVenta
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

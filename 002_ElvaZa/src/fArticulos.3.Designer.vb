@@ -1,4 +1,0 @@
-Partial Class fArticulos
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

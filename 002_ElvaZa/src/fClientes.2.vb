@@ -1,4 +1,0 @@
-Partial Public Class fClientes
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

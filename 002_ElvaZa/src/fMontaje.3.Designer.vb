@@ -1,4 +1,0 @@
-Partial Class fMontaje
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class fOrdenesCompra
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

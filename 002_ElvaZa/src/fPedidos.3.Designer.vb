@@ -1,4 +1,0 @@
-Partial Class fPedidos
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

@@ -1,4 +1,0 @@
-Partial Public Class fProveedores
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

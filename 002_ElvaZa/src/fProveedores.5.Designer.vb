@@ -1,4 +1,0 @@
-Partial Class fProveedores
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class fTarifas
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class
