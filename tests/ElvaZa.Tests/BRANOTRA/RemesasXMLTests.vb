@@ -1,5 +1,5 @@
 ' RemesasXML.ConversorSEPA_XML over SEPA files laid out record by record as RemesasDS.CrearBinarioSEPA writes them
-' (003 RemesasDS.3.vb, EscribeLineaRemesa): 600-character lines, amounts in cents, fields padded with String.Format.
+' (003 RemesasDS.LineaRemesa.vb, EscribeLineaRemesa): 600-character lines, amounts in cents, fields padded with String.Format.
 Imports BRANOTRA
 
 Namespace BRANOTRATests
