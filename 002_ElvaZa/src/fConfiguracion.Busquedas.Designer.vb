@@ -5,7 +5,7 @@ Partial Class fConfiguracion
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart8()
+    Private Sub InitializeComponentBusquedas()
 
         Me.ColumnasMantenimientoDS1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         Me.gvArticulos.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colTempCaption, Me.GridColumn3})

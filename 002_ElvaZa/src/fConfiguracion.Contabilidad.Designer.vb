@@ -5,7 +5,7 @@ Partial Class fConfiguracion
     'Se puede modificar usando el Diseñador de Windows Forms.  
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeComponentContabilidad()
         CType(Me.txtAV1.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.xtpCompras.SuspendLayout()
         Me.GroupBox11.SuspendLayout()

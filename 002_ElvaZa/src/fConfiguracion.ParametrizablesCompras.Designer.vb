@@ -5,7 +5,7 @@ Partial Class fConfiguracion
     'Se puede modificar usando el Diseñador de Windows Forms.  
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart7()
+    Private Sub InitializeComponentParametrizablesCompras()
         Me.GroupBox12.Controls.Add(Me.LabelControl127)
         Me.GroupBox12.Controls.Add(Me.chkFC7)
         Me.GroupBox12.Controls.Add(Me.txtFC7)

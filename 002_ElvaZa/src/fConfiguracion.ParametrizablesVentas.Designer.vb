@@ -3,7 +3,7 @@ Partial Public Class fConfiguracion
     Inherits DevExpress.XtraEditors.XtraForm
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart6()
+    Private Sub InitializeComponentParametrizablesVentas()
         Me.txtPedido3.Location = New System.Drawing.Point(30, 69)
         Me.txtPedido3.Name = "txtPedido3"
         Me.txtPedido3.Properties.MaxLength = 50

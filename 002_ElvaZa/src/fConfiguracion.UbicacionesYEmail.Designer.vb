@@ -4,7 +4,7 @@ Partial Class fConfiguracion
     'NOTA: el Diseñador de Windows Forms requiere el siguiente procedimiento
     'Puede modificarse utilizando el Diseñador de Windows Forms.  
     'No lo modifique con el editor de código.
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart4()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentUbicacionesYEmail()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(fConfiguracion))
         '
         'txtUbicacion4
