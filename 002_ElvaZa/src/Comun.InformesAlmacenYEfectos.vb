@@ -366,7 +366,7 @@ Partial Public Class Comun
                 End If
 
                 If Sel.FiltroDesde Then
-                    filtro.Append(" AND FechaVencimiento >= '" & Sel.FechaDesde.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'")
+                    filtro.Append(" AND FechaVencimiento >= '" & EnlaceDatos.Comun.FechaSQL(Sel.FechaDesde) & "'")
                 End If
 
                 If Sel.FiltroHasta Then

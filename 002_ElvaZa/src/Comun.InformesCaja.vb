@@ -255,7 +255,7 @@ Partial Public Class Comun
                 With Listado
                     ' The end date gets 23:59:59 so the whole last day is included. Rows are
                     ' sorted by till code, then seller, then movement date.
-                    If .Cargar("FechaMovimiento >= '" & frm.Desde.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' AND FechaMovimiento <= '" & frm.Hasta.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture) & "T23:59:59'", "Cajas.Codigo ASC, Vendedores.Descripcion ASC, FechaMovimiento ASC") > 0 Then
+                    If .Cargar("FechaMovimiento >= '" & EnlaceDatos.Comun.FechaSQL(frm.Desde) & "' AND FechaMovimiento <= '" & frm.Hasta.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture) & "T23:59:59'", "Cajas.Codigo ASC, Vendedores.Descripcion ASC, FechaMovimiento ASC") > 0 Then
 
                         frmPresentacion = New fPlantillaInforme
 

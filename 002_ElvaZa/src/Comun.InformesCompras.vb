@@ -144,8 +144,8 @@ Partial Public Class Comun
             ' In date mode both ends are inclusive on FechaAlta. The Date values are written in
             ' ISO 8601, so the literal does not depend on the culture's date format.
             If FiltroFechasAños = fSeleccionDatosListados.SeleccionFechasAños.Fechas Then
-                Filtro = " Albaranes_Compra.FechaAlta >= '" & Desde.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' AND " & _
-                        "Albaranes_Compra.FechaAlta <= '" & Hasta.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'"
+                Filtro = " Albaranes_Compra.FechaAlta >= '" & EnlaceDatos.Comun.FechaSQL(Desde) & "' AND " & _
+                        "Albaranes_Compra.FechaAlta <= '" & EnlaceDatos.Comun.FechaSQL(Hasta) & "'"
             Else
                 ' In year mode an empty Años list adds no date condition, so every date is
                 ' included.
@@ -223,8 +223,8 @@ Partial Public Class Comun
             Dim Filtro As String
 
             If FiltroFechasAños = fSeleccionDatosListados.SeleccionFechasAños.Fechas Then
-                Filtro = " Facturas_Compra.Fecha >= '" & Desde.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' AND " & _
-                        "Facturas_Compra.Fecha <= '" & Hasta.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'"
+                Filtro = " Facturas_Compra.Fecha >= '" & EnlaceDatos.Comun.FechaSQL(Desde) & "' AND " & _
+                        "Facturas_Compra.Fecha <= '" & EnlaceDatos.Comun.FechaSQL(Hasta) & "'"
             Else
                 If Años.Count > 0 Then Filtro = " YEAR(Facturas_Compra.Fecha) IN (" & EnlaceDatos.Comun.ArrayListToString(Años) & ")"
             End If
@@ -280,8 +280,8 @@ Partial Public Class Comun
             Dim FiltroAlbaranes As String, FiltroArticulos As String
 
             If FiltroFechasAños = fSeleccionDatosListados.SeleccionFechasAños.Fechas Then
-                FiltroAlbaranes = " Albaranes_Compra.FechaAlta >= '" & Desde.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' AND " & _
-                        "Albaranes_Compra.FechaAlta <= '" & Hasta.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'"
+                FiltroAlbaranes = " Albaranes_Compra.FechaAlta >= '" & EnlaceDatos.Comun.FechaSQL(Desde) & "' AND " & _
+                        "Albaranes_Compra.FechaAlta <= '" & EnlaceDatos.Comun.FechaSQL(Hasta) & "'"
             Else
                 If Años.Count > 0 Then FiltroAlbaranes = " YEAR(Albaranes_Compra.FechaAlta) IN (" & EnlaceDatos.Comun.ArrayListToString(Años) & ")"
             End If

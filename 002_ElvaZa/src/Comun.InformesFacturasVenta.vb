@@ -237,7 +237,7 @@ Partial Public Class Comun
             Dim sCondicion As String = ""
             'Cargamos el dataset con las Facturas de ventas, seleccionadas según la condición
             If FiltroFechasAños = fSeleccionDatosListados.SeleccionFechasAños.Fechas Then
-                sCondicion &= " Facturas_Venta.Fecha >= '" & Desde.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' AND Facturas_Venta.Fecha <= '" & Hasta.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'"
+                sCondicion &= " Facturas_Venta.Fecha >= '" & EnlaceDatos.Comun.FechaSQL(Desde) & "' AND Facturas_Venta.Fecha <= '" & EnlaceDatos.Comun.FechaSQL(Hasta) & "'"
             Else
                 ' In year mode with no years chosen, no date filter is applied.
                 If Años.Count > 0 Then

@@ -128,9 +128,9 @@ Partial Public Class Comun
             ' In date mode both ends are inclusive and Años is ignored. In year mode, an empty
             ' Años adds no date condition at all.
             If FiltroFechasAños = fSeleccionDatosListados.SeleccionFechasAños.Fechas Then
-                ' Desde and Hasta are written as yyyyMMdd text inside quotes, and the range runs
+                ' Desde and Hasta go in as the days they name, and the range runs
                 ' up to the start of the day after Hasta.
-                Filtro = " Pedidos.FechaAlta >= '" & Desde.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "' AND Pedidos.FechaAlta < '" & Hasta.Date.AddDays(1).ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "'"
+                Filtro = " Pedidos.FechaAlta >= '" & EnlaceDatos.Comun.FechaSQL(Desde.Date) & "' AND Pedidos.FechaAlta < '" & EnlaceDatos.Comun.FechaSQL(Hasta.Date.AddDays(1)) & "'"
             Else
                 If Años.Count > 0 Then
                     Filtro = " YEAR(Pedidos.FechaAlta) IN (" & EnlaceDatos.Comun.ArrayListToString(Años) & ")"
@@ -284,7 +284,7 @@ Partial Public Class Comun
             ' In date mode both ends are inclusive and Años is ignored. In year mode, an empty
             ' Años adds no date condition.
             If FiltroFechasAños = fSeleccionDatosListados.SeleccionFechasAños.Fechas Then
-                Filtro = " Albaranes_Venta.FechaAlta >= '" & Desde.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "' AND Albaranes_Venta.FechaAlta < '" & Hasta.Date.AddDays(1).ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "'"
+                Filtro = " Albaranes_Venta.FechaAlta >= '" & EnlaceDatos.Comun.FechaSQL(Desde.Date) & "' AND Albaranes_Venta.FechaAlta < '" & EnlaceDatos.Comun.FechaSQL(Hasta.Date.AddDays(1)) & "'"
             Else
                 If Años.Count > 0 Then
                     Filtro = " YEAR(Albaranes_Venta.FechaAlta) IN (" & EnlaceDatos.Comun.ArrayListToString(Años) & ")"

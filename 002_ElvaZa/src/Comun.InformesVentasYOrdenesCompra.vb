@@ -223,7 +223,7 @@ Partial Public Class Comun
             ' equal to String.Empty, so the customer filter is then added without a leading
             ' AND.
             If FiltroFechasAños = fSeleccionDatosListados.SeleccionFechasAños.Fechas Then
-                whereFecha = " Facturas_Venta.Fecha >= '" & Desde.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' AND Facturas_Venta.Fecha <= '" & Hasta.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'"
+                whereFecha = " Facturas_Venta.Fecha >= '" & EnlaceDatos.Comun.FechaSQL(Desde) & "' AND Facturas_Venta.Fecha <= '" & EnlaceDatos.Comun.FechaSQL(Hasta) & "'"
             ElseIf Años.Count > 0 Then
                 whereFecha = " YEAR(Facturas_Venta.Fecha) IN (" & EnlaceDatos.Comun.ArrayListToString(Años) & ")"
             End If
@@ -338,7 +338,7 @@ Partial Public Class Comun
             Dim whereArt As String
 
             If FiltroFechasAños = fSeleccionDatosListados.SeleccionFechasAños.Fechas Then
-                whereFechas = " Albaranes_Venta.FechaAlta >= '" & Desde.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' AND Albaranes_Venta.FechaAlta <= '" & Hasta.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'"
+                whereFechas = " Albaranes_Venta.FechaAlta >= '" & EnlaceDatos.Comun.FechaSQL(Desde) & "' AND Albaranes_Venta.FechaAlta <= '" & EnlaceDatos.Comun.FechaSQL(Hasta) & "'"
             ElseIf Años.Count > 0 Then
                 whereFechas = " YEAR(Albaranes_Venta.FechaAlta) IN (" & EnlaceDatos.Comun.ArrayListToString(Años) & ")"
             End If
@@ -551,7 +551,7 @@ Partial Public Class Comun
             Dim selectFecha As String = ""
 
             If FiltroFechasAños = fSeleccionDatosListados.SeleccionFechasAños.Fechas Then
-                selectFecha = " Ordenes_Compra.FechaAlta >= '" & Desde.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' AND Ordenes_Compra.FechaAlta <= '" & Hasta.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'"
+                selectFecha = " Ordenes_Compra.FechaAlta >= '" & EnlaceDatos.Comun.FechaSQL(Desde) & "' AND Ordenes_Compra.FechaAlta <= '" & EnlaceDatos.Comun.FechaSQL(Hasta) & "'"
             ElseIf Años.Count > 0 Then
                 selectFecha = " YEAR(Ordenes_Compra.FechaAlta) IN (" & EnlaceDatos.Comun.ArrayListToString(Años) & ")"
             End If

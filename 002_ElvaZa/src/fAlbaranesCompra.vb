@@ -118,7 +118,7 @@ Partial Public Class fAlbaranesCompra
             ' With a positive month limit, the lookup is restricted to rows with Abono=0 and
             ' FechaAlta on or after the limit date. Zero or less loads the whole history.
             If NumMeses > 0 Then
-                AlbaranesCompraDS.CargarMantenimiento("Albaranes_Compra.Abono=0 AND Albaranes_Compra.FechaAlta >= '" & EnlaceDatos.Comun.DameFechaLimiteBusquedas(NumMeses).ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'", (False))
+                AlbaranesCompraDS.CargarMantenimiento("Albaranes_Compra.Abono=0 AND Albaranes_Compra.FechaAlta >= '" & EnlaceDatos.Comun.FechaSQL(EnlaceDatos.Comun.DameFechaLimiteBusquedas(NumMeses)) & "'", (False))
             Else
                 AlbaranesCompraDS.CargarMantenimiento(False)
             End If

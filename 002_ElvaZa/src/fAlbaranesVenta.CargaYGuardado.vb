@@ -96,7 +96,7 @@ Partial Public Class fAlbaranesVenta
             If intMesesLimite > 0 Then
                 ' Only notes whose FechaAlta is on or after the date limit are listed, so the
                 ' search covers only the configured number of months.
-                ds.CargarMantenimiento("Albaranes_Venta.Abono=0 AND Albaranes_Venta.FechaAlta >= '" & EnlaceDatos.Comun.DameFechaLimiteBusquedas(intMesesLimite).ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'", False)
+                ds.CargarMantenimiento("Albaranes_Venta.Abono=0 AND Albaranes_Venta.FechaAlta >= '" & EnlaceDatos.Comun.FechaSQL(EnlaceDatos.Comun.DameFechaLimiteBusquedas(intMesesLimite)) & "'", False)
             Else
                 ds.CargarMantenimiento(False)
             End If

@@ -23,7 +23,7 @@ Partial Public Class fFacturasCompra
             If lngNumMesesLimite > 0 Then
                 ' When the month limit is set, the quick search loads only invoices dated from the
                 ' limit date on. A limit of zero or less loads everything.
-                dsFacturasCompra.CargarMantenimiento("Facturas_Compra.Fecha >= '" & EnlaceDatos.Comun.DameFechaLimiteBusquedas(lngNumMesesLimite).ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'")
+                dsFacturasCompra.CargarMantenimiento("Facturas_Compra.Fecha >= '" & EnlaceDatos.Comun.FechaSQL(EnlaceDatos.Comun.DameFechaLimiteBusquedas(lngNumMesesLimite)) & "'")
             Else
                 dsFacturasCompra.CargarMantenimiento()
             End If

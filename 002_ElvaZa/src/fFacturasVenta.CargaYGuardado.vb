@@ -47,7 +47,7 @@ Partial Public Class fFacturasVenta
             ' A limit of zero or less loads every invoice; otherwise only invoices dated on or
             ' after the limit date are searched.
             If MesesLimiteBusqueda > 0 Then
-                oFacturasVentasDS.CargarMantenimiento("Facturas_Venta.Fecha >= '" & EnlaceDatos.Comun.DameFechaLimiteBusquedas(MesesLimiteBusqueda).ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'")
+                oFacturasVentasDS.CargarMantenimiento("Facturas_Venta.Fecha >= '" & EnlaceDatos.Comun.FechaSQL(EnlaceDatos.Comun.DameFechaLimiteBusquedas(MesesLimiteBusqueda)) & "'")
             Else
                 oFacturasVentasDS.CargarMantenimiento()
             End If

@@ -91,7 +91,7 @@ Partial Public Class fOrdenesCompra
             ' With a month limit, only orders whose FechaAlta is on or after the limit date are
             ' offered. With zero or less, the whole history is searched.
             If numMeses > 0 Then   ' Hay lìmite de meses en el que ir a buscar coincidencias
-                ds.CargarMantenimientoOrdenesCompra("Ordenes_Compra.FechaAlta >= '" & EnlaceDatos.Comun.DameFechaLimiteBusquedas(numMeses).ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'", False)
+                ds.CargarMantenimientoOrdenesCompra("Ordenes_Compra.FechaAlta >= '" & EnlaceDatos.Comun.FechaSQL(EnlaceDatos.Comun.DameFechaLimiteBusquedas(numMeses)) & "'", False)
             Else
                 ds.CargarMantenimientoOrdenesCompra()
             End If

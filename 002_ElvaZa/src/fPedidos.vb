@@ -50,7 +50,7 @@ Partial Public Class fPedidos
             If NumMesesLimite > 0 Then
                 ' When a month limit is configured, only orders with FechaAlta on or after the
                 ' limit date are loaded. A limit of zero or less loads the whole history.
-                Pedidos.CargarMantenimientoPedidos("Pedidos.FechaAlta >= '" & EnlaceDatos.Comun.DameFechaLimiteBusquedas(NumMesesLimite).ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'", False)
+                Pedidos.CargarMantenimientoPedidos("Pedidos.FechaAlta >= '" & EnlaceDatos.Comun.FechaSQL(EnlaceDatos.Comun.DameFechaLimiteBusquedas(NumMesesLimite)) & "'", False)
             Else
                 Pedidos.CargarMantenimientoPedidos()
             End If

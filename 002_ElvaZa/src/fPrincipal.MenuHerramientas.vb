@@ -51,7 +51,7 @@ Partial Public Class fPrincipal
                     End If
                     ' Both bounds are inclusive. This clause, or the year clause below, always
                     ' starts filtro, so every later clause can begin with " AND ".
-                    filtro = "Facturas_Compra.Fecha >= '" & f.Desde.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' AND Facturas_Compra.Fecha <= '" & f.Hasta.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'"
+                    filtro = "Facturas_Compra.Fecha >= '" & EnlaceDatos.Comun.FechaSQL(f.Desde) & "' AND Facturas_Compra.Fecha <= '" & EnlaceDatos.Comun.FechaSQL(f.Hasta) & "'"
                 Else
                     ' With one year selected the label is just that year. With several, they are
                     ' joined with ", " in the order the dialog returns them, so three years read

@@ -358,7 +358,7 @@ Partial Public Class fPrincipal
                     End If
                     ' The dates are written into the SQL literal in ISO 8601, whatever the
                     ' culture's date format. Hasta carries no time part here.
-                    filtro = "Facturas_Venta.Fecha >= '" & mSelDatosFac.Desde.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' AND Facturas_Venta.Fecha <= '" & mSelDatosFac.Hasta.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'"
+                    filtro = "Facturas_Venta.Fecha >= '" & EnlaceDatos.Comun.FechaSQL(mSelDatosFac.Desde) & "' AND Facturas_Venta.Fecha <= '" & EnlaceDatos.Comun.FechaSQL(mSelDatosFac.Hasta) & "'"
                 Else
                     ' A single year is used as is; several are joined with ", ", e.g. "2022,
                     ' 2023".

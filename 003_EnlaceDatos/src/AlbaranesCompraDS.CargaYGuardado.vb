@@ -626,7 +626,7 @@ Partial Public Class AlbaranesCompraDS
 
         Try
             Me.Clear()
-            Return Cargar("Albaranes_Compra.FechaAlta >= '" & Desde.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' AND Albaranes_Compra.FechaAlta <= '" & Hasta.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'")
+            Return Cargar("Albaranes_Compra.FechaAlta >= '" & FechaSQL(Desde) & "' AND Albaranes_Compra.FechaAlta <= '" & FechaSQL(Hasta) & "'")
         Catch ex As Exception
             Throw ex
         End Try

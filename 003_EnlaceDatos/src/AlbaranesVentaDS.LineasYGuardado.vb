@@ -659,8 +659,8 @@ Partial Public Class AlbaranesVentaDS
 
             Me.Clear()
             Return Me.Cargar( _
-                            "Albaranes_Venta.FechaAlta >= '" & Desde.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & _
-                            "' AND Albaranes_Venta.FechaAlta <= '" & Hasta.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'", False)
+                            "Albaranes_Venta.FechaAlta >= '" & FechaSQL(Desde) & _
+                            "' AND Albaranes_Venta.FechaAlta <= '" & FechaSQL(Hasta) & "'", False)
 
         Catch ex As Exception
             Throw ex

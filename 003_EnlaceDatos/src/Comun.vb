@@ -231,6 +231,13 @@ Public Class Comun
       Throw ex
     End Try
   End Function
+  ''' <summary>
+  ''' The date for a literal in the SQL text: yyyy-MM-ddTHH:mm:ss, with the milliseconds when asked, which
+  ''' SQL Server reads the same whatever the login's language.
+  ''' </summary>
+  Public Shared Function FechaSQL(ByVal Fecha As DateTime, Optional ByVal ConMilisegundos As Boolean = False) As String
+    Return Fecha.ToString(If(ConMilisegundos, "yyyy-MM-dd'T'HH:mm:ss.fff", "yyyy-MM-dd'T'HH:mm:ss"), System.Globalization.CultureInfo.InvariantCulture)
+  End Function
   Public Shared Function FechaToString(ByVal Fecha As DateTime, ByVal AñadirHora As Boolean) As String
     Try
       If AñadirHora = True Then

@@ -336,7 +336,7 @@ Partial Public Class EstadoAlmacenDS
             Me.Clear()
             ' Fecha is written into the query in the ISO format, which the database reads the same
             ' whatever its language.
-            Me.taEstadoAlmacen.daEstadoAlmacen.SelectCommand.CommandText = Me.taEstadoAlmacen.daEstadoAlmacen.SelectCommand.CommandText.Replace("GROUP BY", " AND FechaMovimiento <= '" & Fecha.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' GROUP BY")
+            Me.taEstadoAlmacen.daEstadoAlmacen.SelectCommand.CommandText = Me.taEstadoAlmacen.daEstadoAlmacen.SelectCommand.CommandText.Replace("GROUP BY", " AND FechaMovimiento <= '" & FechaSQL(Fecha) & "' GROUP BY")
             Me.taEstadoAlmacen.Fill(Me.Estado_Almacen, _IDAlmacen)
             Return Me.Estado_Almacen.Count
         Catch ex As Exception
@@ -353,7 +353,7 @@ Partial Public Class EstadoAlmacenDS
         Try
             'Limpiamos el dataset por si hubiera datos
             Me.Clear()
-            Me.taEstadoAlmacen.daEstadoAlmacen.SelectCommand.CommandText = Me.taEstadoAlmacen.daEstadoAlmacen.SelectCommand.CommandText.Replace("GROUP BY", " AND ArticuloID=" & IDArticulo & " AND FechaMovimiento <= '" & Fecha.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' GROUP BY")
+            Me.taEstadoAlmacen.daEstadoAlmacen.SelectCommand.CommandText = Me.taEstadoAlmacen.daEstadoAlmacen.SelectCommand.CommandText.Replace("GROUP BY", " AND ArticuloID=" & IDArticulo & " AND FechaMovimiento <= '" & FechaSQL(Fecha) & "' GROUP BY")
             Me.taEstadoAlmacen.Fill(Me.Estado_Almacen, _IDAlmacen)
             Return Me.Estado_Almacen.Count
         Catch ex As Exception
@@ -387,7 +387,7 @@ Partial Public Class EstadoAlmacenDS
         Try
             'Limpiamos el dataset por si hubiera datos
             Me.Clear()
-            Me.taEstadoAlmacen.daEstadoAlmacen.SelectCommand.CommandText = Me.taEstadoAlmacen.daEstadoAlmacen.SelectCommand.CommandText.Replace("GROUP BY", " AND SubFamiliaID=" & IDSubFamilia & " AND FechaMovimiento <= '" & Fecha.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' GROUP BY")
+            Me.taEstadoAlmacen.daEstadoAlmacen.SelectCommand.CommandText = Me.taEstadoAlmacen.daEstadoAlmacen.SelectCommand.CommandText.Replace("GROUP BY", " AND SubFamiliaID=" & IDSubFamilia & " AND FechaMovimiento <= '" & FechaSQL(Fecha) & "' GROUP BY")
             Me.taEstadoAlmacen.Fill(Me.Estado_Almacen, _IDAlmacen)
             Return Me.Estado_Almacen.Count
         Catch ex As Exception
@@ -421,7 +421,7 @@ Partial Public Class EstadoAlmacenDS
         Try
             'Limpiamos el dataset por si hubiera datos
             Me.Clear()
-            Me.taEstadoAlmacen.daEstadoAlmacen.SelectCommand.CommandText = Me.taEstadoAlmacen.daEstadoAlmacen.SelectCommand.CommandText.Replace("GROUP BY", " AND FamiliaID=" & IDFamilia & " AND FechaMovimiento <= '" & Fecha.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' GROUP BY")
+            Me.taEstadoAlmacen.daEstadoAlmacen.SelectCommand.CommandText = Me.taEstadoAlmacen.daEstadoAlmacen.SelectCommand.CommandText.Replace("GROUP BY", " AND FamiliaID=" & IDFamilia & " AND FechaMovimiento <= '" & FechaSQL(Fecha) & "' GROUP BY")
             Me.taEstadoAlmacen.Fill(Me.Estado_Almacen, _IDAlmacen)
             Return Me.Estado_Almacen.Count
         Catch ex As Exception

@@ -99,7 +99,7 @@ Partial Public Class FacturasCompraDS
         Dim Resultado As Integer
         Try
             Me.Clear()
-            Resultado = Me.Cargar("Facturas_Compra.Fecha >= '" & Desde.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' AND Facturas_Compra.Fecha <= '" & Hasta.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'", "")
+            Resultado = Me.Cargar("Facturas_Compra.Fecha >= '" & FechaSQL(Desde) & "' AND Facturas_Compra.Fecha <= '" & FechaSQL(Hasta) & "'", "")
         Catch ex As Exception
             Throw ex
         End Try

@@ -88,7 +88,7 @@ Partial Public Class FacturasVentaDS
     Public Function CargarListado(ByVal Desde As Date, ByVal Hasta As Date) As Integer
         Try
             Me.Clear()
-            Return Cargar("Facturas_Venta.Fecha >= '" & Desde.ToString("yyyy-MM-dd'T'HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "' AND Facturas_Venta.Fecha <= '" & Hasta.ToString("yyyy-MM-dd'T'HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "'", "Codigo ASC")
+            Return Cargar("Facturas_Venta.Fecha >= '" & FechaSQL(Desde) & "' AND Facturas_Venta.Fecha <= '" & FechaSQL(Hasta) & "'", "Codigo ASC")
         Catch ex As Exception
             Throw (ex)
         End Try

@@ -11,7 +11,7 @@ Public Class Logger
             ' Single quotes become double quotes so a value cannot end the SQL literal early, e.g.
             ' l'error is stored as l"error.
             ConsultaNonQuery("INSERT INTO log (Fecha,TipoLogID,Texto,Usuario,StackTrace,VersionApp,VersionBD,NombreMaquina)" _
-                        & " VALUES ('" & Now.ToString("yyyy-MM-dd'T'HH:mm:ss", Globalization.CultureInfo.InvariantCulture) _
+                        & " VALUES ('" & FechaSQL(Now) _
                         & "',1" _
                         & ",'" & excepcion.Message.Replace("'", """") _
                         & "','" & CStr(UsuariosDS.DameLogin(IDUsuario)).Replace("'", """") _
@@ -30,7 +30,7 @@ Public Class Logger
         Try
             ' This overload stores an empty StackTrace column.
             ConsultaNonQuery("INSERT INTO log (Fecha,TipoLogID,Texto,Usuario,StackTrace,VersionApp,VersionBD,NombreMaquina)" _
-                        & " VALUES ('" & Now.ToString("yyyy-MM-dd'T'HH:mm:ss", Globalization.CultureInfo.InvariantCulture) _
+                        & " VALUES ('" & FechaSQL(Now) _
                         & "',1" _
                         & ",'" & Texto.Replace("'", """") _
                         & "','" & CStr(UsuariosDS.DameLogin(IDUsuario)).Replace("'", """") _

@@ -688,12 +688,12 @@ Partial Public Class MovimientosAlmacenDS
             Dim constraint As New System.Text.StringBuilder
             constraint.Append(" WHERE ArticuloID=" & IDArticulo)
             If TieneDesde = True Then
-                constraint.Append(" AND FechaMovimiento >= '" & Desde.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'")
+                constraint.Append(" AND FechaMovimiento >= '" & FechaSQL(Desde) & "'")
             End If
             If TieneHasta = True Then
                 ' Hasta is compared with its time part, so a Hasta at midnight leaves out later
                 ' movements of that same day.
-                constraint.Append(" AND FechaMovimiento <= '" & Hasta.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'")
+                constraint.Append(" AND FechaMovimiento <= '" & FechaSQL(Hasta) & "'")
             End If
             ' Grouped by warehouse, oldest movement first within each.
             constraint.Append(" ORDER BY AlmacenID ASC, FechaMovimiento ASC")

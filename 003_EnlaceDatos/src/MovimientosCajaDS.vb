@@ -257,7 +257,7 @@ Partial Class MovimientosCajaDS
             If Not IsNothing(objFechaApertura) Then
                 Return Comun.ConsultaDevuelveValor("SELECT COUNT(TicketID) FROM " & _
                                                    "(SELECT DISTINCT TicketID FROM Movimientos_Caja WHERE CajaID=" & IDCaja & _
-                                                   " AND FechaMovimiento >= '" & CDate(objFechaApertura).ToString("yyyy-MM-ddTHH:mm:ss.fff", System.Globalization.CultureInfo.InvariantCulture) & "' AND TicketID IS NOT NULL) AS Vista", Comun.TipoValor.Entero)
+                                                   " AND FechaMovimiento >= '" & FechaSQL(CDate(objFechaApertura), True) & "' AND TicketID IS NOT NULL) AS Vista", Comun.TipoValor.Entero)
             End If
 
         Catch ex As Exception
@@ -271,7 +271,7 @@ Partial Class MovimientosCajaDS
                 Dim Strconsulta As String
                 Strconsulta = "SELECT COUNT(Albaranes_Venta_Lineas.IDAlbaranVentaLinea) FROM Albaranes_Venta_Lineas INNER JOIN Albaranes_Venta ON Albaranes_Venta_Lineas.AlbaranVentaID = Albaranes_Venta.IDAlbaranVenta INNER JOIN Tickets ON Albaranes_Venta.IDAlbaranVenta = Tickets.AlbaranVentaID " & _
                         "WHERE IDTicket IN ( SELECT DISTINCT TicketID FROM Movimientos_Caja WHERE CajaID=" & IDCaja & _
-                         " AND FechaMovimiento >= '" & CDate(objFechaApertura).ToString("yyyy-MM-ddTHH:mm:ss.fff", System.Globalization.CultureInfo.InvariantCulture) & "' AND TicketID IS NOT NULL) "
+                         " AND FechaMovimiento >= '" & FechaSQL(CDate(objFechaApertura), True) & "' AND TicketID IS NOT NULL) "
                 Return Comun.ConsultaDevuelveValor(Strconsulta, Comun.TipoValor.Entero)
             End If
 
@@ -293,7 +293,7 @@ Partial Class MovimientosCajaDS
             Dim objFechaApertura = DameFechaAperturaCaja(IDCaja)
             If Not IsNothing(objFechaApertura) Then
                 Return Comun.ConsultaDevuelveValor("SELECT SUM(Efectivo * (CASE TipoMovimientoCajaID WHEN 3 THEN 1 WHEN 4 THEN -1 END)) FROM Movimientos_Caja " & _
-                                                    "WHERE CajaID=" & IDCaja & " AND FechaMovimiento >= '" & CDate(objFechaApertura).ToString("yyyy-MM-ddTHH:mm:ss.fff", System.Globalization.CultureInfo.InvariantCulture) & "' AND TicketID IS NOT NULL AND TipoMovimientoCajaID IN (3,4)",
+                                                    "WHERE CajaID=" & IDCaja & " AND FechaMovimiento >= '" & FechaSQL(CDate(objFechaApertura), True) & "' AND TicketID IS NOT NULL AND TipoMovimientoCajaID IN (3,4)",
                                                     Comun.TipoValor.NumDecimal)
             End If
 
@@ -306,7 +306,7 @@ Partial Class MovimientosCajaDS
             Dim objFechaApertura = DameFechaAperturaCaja(IDCaja)
             If Not IsNothing(objFechaApertura) Then
                 Return Comun.ConsultaDevuelveValor("SELECT SUM(Efectivo * (CASE TipoMovimientoCajaID WHEN 7 THEN 1 WHEN 8 THEN -1 END)) FROM Movimientos_Caja " & _
-                                                    "WHERE CajaID=" & IDCaja & " AND FechaMovimiento >= '" & CDate(objFechaApertura).ToString("yyyy-MM-ddTHH:mm:ss.fff", System.Globalization.CultureInfo.InvariantCulture) & "' AND TicketID IS NOT NULL AND TipoMovimientoCajaID IN (7,8)",
+                                                    "WHERE CajaID=" & IDCaja & " AND FechaMovimiento >= '" & FechaSQL(CDate(objFechaApertura), True) & "' AND TicketID IS NOT NULL AND TipoMovimientoCajaID IN (7,8)",
                                                     Comun.TipoValor.NumDecimal)
             End If
 
@@ -319,7 +319,7 @@ Partial Class MovimientosCajaDS
             Dim objFechaApertura = DameFechaAperturaCaja(IDCaja)
             If Not IsNothing(objFechaApertura) Then
                 Return Comun.ConsultaDevuelveValor("SELECT SUM(Efectivo * (CASE TipoMovimientoCajaID WHEN 5 THEN 1 WHEN 6 THEN -1 END)) FROM Movimientos_Caja " & _
-                                                    "WHERE CajaID=" & IDCaja & " AND FechaMovimiento >= '" & CDate(objFechaApertura).ToString("yyyy-MM-ddTHH:mm:ss.fff", System.Globalization.CultureInfo.InvariantCulture) & "' AND TicketID IS NOT NULL AND TipoMovimientoCajaID IN (5,6)",
+                                                    "WHERE CajaID=" & IDCaja & " AND FechaMovimiento >= '" & FechaSQL(CDate(objFechaApertura), True) & "' AND TicketID IS NOT NULL AND TipoMovimientoCajaID IN (5,6)",
                                                     Comun.TipoValor.NumDecimal)
             End If
 
@@ -332,7 +332,7 @@ Partial Class MovimientosCajaDS
             Dim objFechaApertura = DameFechaAperturaCaja(IDCaja)
             If Not IsNothing(objFechaApertura) Then
                 Return Comun.ConsultaDevuelveValor("SELECT SUM(Efectivo * (CASE TipoMovimientoCajaID WHEN 11 THEN 1 WHEN 12 THEN -1 END)) FROM Movimientos_Caja " & _
-                                                    "WHERE CajaID=" & IDCaja & " AND FechaMovimiento >= '" & CDate(objFechaApertura).ToString("yyyy-MM-ddTHH:mm:ss.fff", System.Globalization.CultureInfo.InvariantCulture) & "' AND TicketID IS NOT NULL AND TipoMovimientoCajaID IN (11,12)",
+                                                    "WHERE CajaID=" & IDCaja & " AND FechaMovimiento >= '" & FechaSQL(CDate(objFechaApertura), True) & "' AND TicketID IS NOT NULL AND TipoMovimientoCajaID IN (11,12)",
                                                     Comun.TipoValor.NumDecimal)
             End If
 
@@ -345,7 +345,7 @@ Partial Class MovimientosCajaDS
             Dim objFechaApertura = DameFechaAperturaCaja(IDCaja)
             If Not IsNothing(objFechaApertura) Then
                 Return Comun.ConsultaDevuelveValor("SELECT SUM(Efectivo * (CASE TipoMovimientoCajaID WHEN 9 THEN 1 WHEN 10 THEN -1 END)) FROM Movimientos_Caja " & _
-                                                    "WHERE CajaID=" & IDCaja & " AND FechaMovimiento >= '" & CDate(objFechaApertura).ToString("yyyy-MM-ddTHH:mm:ss.fff", System.Globalization.CultureInfo.InvariantCulture) & "' AND TicketID IS NOT NULL AND TipoMovimientoCajaID IN (9,10)",
+                                                    "WHERE CajaID=" & IDCaja & " AND FechaMovimiento >= '" & FechaSQL(CDate(objFechaApertura), True) & "' AND TicketID IS NOT NULL AND TipoMovimientoCajaID IN (9,10)",
                                                     Comun.TipoValor.NumDecimal)
             End If
 
@@ -359,7 +359,7 @@ Partial Class MovimientosCajaDS
             If Not IsNothing(objFechaApertura) Then
 
                 Return Comun.ConsultaDevuelveValor("SELECT SUM(Efectivo * (CASE TipoMovimientoCajaID WHEN 13 THEN 1 WHEN 14 THEN -1 END)) FROM Movimientos_Caja " & _
-                                                    "WHERE CajaID=" & IDCaja & " AND FechaMovimiento >= '" & CDate(objFechaApertura).ToString("yyyy-MM-ddTHH:mm:ss.fff", System.Globalization.CultureInfo.InvariantCulture) & "' AND TicketID IS NOT NULL AND TipoMovimientoCajaID IN (13,14)",
+                                                    "WHERE CajaID=" & IDCaja & " AND FechaMovimiento >= '" & FechaSQL(CDate(objFechaApertura), True) & "' AND TicketID IS NOT NULL AND TipoMovimientoCajaID IN (13,14)",
                                                     Comun.TipoValor.NumDecimal)
             End If
 
@@ -374,7 +374,7 @@ Partial Class MovimientosCajaDS
             If Not IsNothing(objFechaApertura) Then
 
                 Return Comun.ConsultaDevuelveValor("SELECT SUM(Efectivo * (CASE WHEN TipoMovimientoCajaID IN (3,5,7,9,11) THEN 1 WHEN TipoMovimientoCajaID IN (4,6,8,10,12) THEN -1 END)) FROM Movimientos_Caja " & _
-                                                    "WHERE CajaID=" & IDCaja & " AND FechaMovimiento >= '" & CDate(objFechaApertura).ToString("yyyy-MM-ddTHH:mm:ss.fff", System.Globalization.CultureInfo.InvariantCulture) & "' AND TicketID IS NOT NULL AND TipoMovimientoCajaID IN (3,4,5,6,7,8,9,10,11,12)",
+                                                    "WHERE CajaID=" & IDCaja & " AND FechaMovimiento >= '" & FechaSQL(CDate(objFechaApertura), True) & "' AND TicketID IS NOT NULL AND TipoMovimientoCajaID IN (3,4,5,6,7,8,9,10,11,12)",
                                                     Comun.TipoValor.NumDecimal)
             End If
 
@@ -387,7 +387,7 @@ Partial Class MovimientosCajaDS
             Dim objFechaApertura = DameFechaAperturaCaja(IDCaja)
             If Not IsNothing(objFechaApertura) Then
                 Return Comun.ConsultaDevuelveValor("SELECT SUM(Efectivo) FROM Movimientos_Caja " & _
-                                                    "WHERE CajaID=" & IDCaja & " AND FechaMovimiento >= '" & CDate(objFechaApertura).ToString("yyyy-MM-ddTHH:mm:ss.fff", System.Globalization.CultureInfo.InvariantCulture) & "' AND TipoMovimientoCajaID IN (3,5,7,9,11)",
+                                                    "WHERE CajaID=" & IDCaja & " AND FechaMovimiento >= '" & FechaSQL(CDate(objFechaApertura), True) & "' AND TipoMovimientoCajaID IN (3,5,7,9,11)",
                                                     Comun.TipoValor.NumDecimal)
             End If
         Catch ex As Exception
@@ -399,7 +399,7 @@ Partial Class MovimientosCajaDS
             Dim objFechaApertura = DameFechaAperturaCaja(IDCaja)
             If Not IsNothing(objFechaApertura) Then
                 Return Comun.ConsultaDevuelveValor("SELECT SUM(Efectivo) FROM Movimientos_Caja " & _
-                                                    "WHERE CajaID=" & IDCaja & " AND FechaMovimiento >= '" & CDate(objFechaApertura).ToString("yyyy-MM-ddTHH:mm:ss.fff", System.Globalization.CultureInfo.InvariantCulture) & "' AND TipoMovimientoCajaID IN (4,6,8,10,12)",
+                                                    "WHERE CajaID=" & IDCaja & " AND FechaMovimiento >= '" & FechaSQL(CDate(objFechaApertura), True) & "' AND TipoMovimientoCajaID IN (4,6,8,10,12)",
                                                     Comun.TipoValor.NumDecimal)
             End If
         Catch ex As Exception

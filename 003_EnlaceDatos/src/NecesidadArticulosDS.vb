@@ -36,7 +36,7 @@ Partial Public Class NecesidadArticulosDS
         Dim sSelect As String = Me.taNecesidadArticulos.daNecesidadArticulos.SelectCommand.CommandText
         Try
             Me.taNecesidadArticulos.daNecesidadArticulos.SelectCommand.CommandText = _
-                Me.taNecesidadArticulos.daNecesidadArticulos.SelectCommand.CommandText.Replace("DEFAULT", "'" & Fecha.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'")
+                Me.taNecesidadArticulos.daNecesidadArticulos.SelectCommand.CommandText.Replace("DEFAULT", "'" & FechaSQL(Fecha) & "'")
             taNecesidadArticulos.Fill(Me.NecesidadArticulos)
             AñadeTempNecesidad()
             Return Me.NecesidadArticulos.Count
@@ -74,7 +74,7 @@ Partial Public Class NecesidadArticulosDS
             ' The filter goes in before the date, so one restore at the end undoes both.
             Me.taNecesidadArticulos.daNecesidadArticulos.SelectCommand.CommandText = sSelect & " WHERE Articulos.IDArticulo=" & IDArticulo
             Me.taNecesidadArticulos.daNecesidadArticulos.SelectCommand.CommandText = _
-                Me.taNecesidadArticulos.daNecesidadArticulos.SelectCommand.CommandText.Replace("DEFAULT", "'" & Fecha.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'")
+                Me.taNecesidadArticulos.daNecesidadArticulos.SelectCommand.CommandText.Replace("DEFAULT", "'" & FechaSQL(Fecha) & "'")
             taNecesidadArticulos.Fill(Me.NecesidadArticulos)
             AñadeTempNecesidad()
             Return Me.NecesidadArticulos.Count
@@ -107,7 +107,7 @@ Partial Public Class NecesidadArticulosDS
         Try
             Me.taNecesidadArticulos.daNecesidadArticulos.SelectCommand.CommandText = sSelect & " WHERE Articulos.SubFamiliaID=" & IDSubFamilia
             Me.taNecesidadArticulos.daNecesidadArticulos.SelectCommand.CommandText = _
-                Me.taNecesidadArticulos.daNecesidadArticulos.SelectCommand.CommandText.Replace("DEFAULT", "'" & Fecha.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'")
+                Me.taNecesidadArticulos.daNecesidadArticulos.SelectCommand.CommandText.Replace("DEFAULT", "'" & FechaSQL(Fecha) & "'")
             taNecesidadArticulos.Fill(Me.NecesidadArticulos)
             AñadeTempNecesidad()
             Return Me.NecesidadArticulos.Count
@@ -140,7 +140,7 @@ Partial Public Class NecesidadArticulosDS
         Try
             Me.taNecesidadArticulos.daNecesidadArticulos.SelectCommand.CommandText = sSelect & " WHERE SubFamilias.FamiliaID=" & IDFamilia
             Me.taNecesidadArticulos.daNecesidadArticulos.SelectCommand.CommandText = _
-                Me.taNecesidadArticulos.daNecesidadArticulos.SelectCommand.CommandText.Replace("DEFAULT", "'" & Fecha.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'")
+                Me.taNecesidadArticulos.daNecesidadArticulos.SelectCommand.CommandText.Replace("DEFAULT", "'" & FechaSQL(Fecha) & "'")
             taNecesidadArticulos.Fill(Me.NecesidadArticulos)
             AñadeTempNecesidad()
             Return Me.NecesidadArticulos.Count

@@ -205,9 +205,9 @@ Partial Public Class OrdenesCompraDS
 
             Clear()
 
-            taOrdenesCompra.daOrdenesCompra.SelectCommand.CommandText = ComandoOriginal & " WHERE IDOrdenCompra IN (SELECT OrdenCompraID FROM Ordenes_Compra_Lineas WHERE FechaEntrega <= '" & Fecha.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "')"
+            taOrdenesCompra.daOrdenesCompra.SelectCommand.CommandText = ComandoOriginal & " WHERE IDOrdenCompra IN (SELECT OrdenCompraID FROM Ordenes_Compra_Lineas WHERE FechaEntrega <= '" & FechaSQL(Fecha) & "')"
 
-            taOrdenesCompraLineas.cmCargarPendiente.CommandText = taOrdenesCompraLineas.cmCargarPendiente.CommandText.Replace("WHERE", "WHERE Ordenes_Compra_Lineas.FechaEntrega <= '" & Fecha.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' AND ")
+            taOrdenesCompraLineas.cmCargarPendiente.CommandText = taOrdenesCompraLineas.cmCargarPendiente.CommandText.Replace("WHERE", "WHERE Ordenes_Compra_Lineas.FechaEntrega <= '" & FechaSQL(Fecha) & "' AND ")
             taOrdenesCompra.Fill(Ordenes_Compra)
             taOrdenesCompraLineas.CargarPendiente(Ordenes_Compra_Lineas)
 
@@ -268,9 +268,9 @@ Partial Public Class OrdenesCompraDS
             Clear()
 
             If IDArticulo.Count > 0 Then
-                taOrdenesCompra.daOrdenesCompra.SelectCommand.CommandText = ComandoOriginal & " WHERE IDOrdenCompra IN (SELECT OrdenCompraID FROM Ordenes_Compra_Lineas WHERE FechaEntrega <= '" & Fecha.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' AND ArticuloID IN (" & Comun.ArrayListToString(IDArticulo) & "))"
+                taOrdenesCompra.daOrdenesCompra.SelectCommand.CommandText = ComandoOriginal & " WHERE IDOrdenCompra IN (SELECT OrdenCompraID FROM Ordenes_Compra_Lineas WHERE FechaEntrega <= '" & FechaSQL(Fecha) & "' AND ArticuloID IN (" & Comun.ArrayListToString(IDArticulo) & "))"
 
-                taOrdenesCompraLineas.cmCargarPendiente.CommandText = taOrdenesCompraLineas.cmCargarPendiente.CommandText.Replace("WHERE", "WHERE Ordenes_Compra_Lineas.FechaEntrega <= '" & Fecha.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' AND Ordenes_Compra_Lineas.ArticuloID IN (" & Comun.ArrayListToString(IDArticulo) & ") AND ")
+                taOrdenesCompraLineas.cmCargarPendiente.CommandText = taOrdenesCompraLineas.cmCargarPendiente.CommandText.Replace("WHERE", "WHERE Ordenes_Compra_Lineas.FechaEntrega <= '" & FechaSQL(Fecha) & "' AND Ordenes_Compra_Lineas.ArticuloID IN (" & Comun.ArrayListToString(IDArticulo) & ") AND ")
                 taOrdenesCompra.Fill(Ordenes_Compra)
                 taOrdenesCompraLineas.CargarPendiente(Ordenes_Compra_Lineas)
 
@@ -553,7 +553,7 @@ Partial Public Class OrdenesCompraDS
         Try
             Clear()
 
-            Return Cargar("Ordenes_Compra.FechaAlta >= '" & Desde.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' AND Ordenes_Compra.FechaAlta <= '" & Hasta.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'")
+            Return Cargar("Ordenes_Compra.FechaAlta >= '" & FechaSQL(Desde) & "' AND Ordenes_Compra.FechaAlta <= '" & FechaSQL(Hasta) & "'")
         Catch ex As Exception
             Throw ex
         End Try

@@ -232,8 +232,8 @@ Partial Public Class PedidosDS
 
             Clear()
 
-            taPedidos.daPedidos.SelectCommand.CommandText = oldPedidos & " WHERE IDPedido IN (SELECT PedidoID FROM Pedidos_Lineas WHERE FechaEntrega <= '" & Fecha.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "')"
-            taPedidosLineas.cmCargarPendiente.CommandText = taPedidosLineas.cmCargarPendiente.CommandText.Replace("WHERE", "WHERE Pedidos_Lineas.FechaEntrega <= '" & Fecha.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' AND ")
+            taPedidos.daPedidos.SelectCommand.CommandText = oldPedidos & " WHERE IDPedido IN (SELECT PedidoID FROM Pedidos_Lineas WHERE FechaEntrega <= '" & FechaSQL(Fecha) & "')"
+            taPedidosLineas.cmCargarPendiente.CommandText = taPedidosLineas.cmCargarPendiente.CommandText.Replace("WHERE", "WHERE Pedidos_Lineas.FechaEntrega <= '" & FechaSQL(Fecha) & "' AND ")
 
             taPedidos.Fill(Pedidos)
             taPedidosLineas.CargarPendiente(Pedidos_Lineas)
@@ -293,8 +293,8 @@ Partial Public Class PedidosDS
             Clear()
 
             If IDArticulo.Count > 0 Then
-                taPedidos.daPedidos.SelectCommand.CommandText = oldPedidos & " WHERE IDPedido IN (SELECT PedidoID FROM Pedidos_Lineas WHERE FechaEntrega <= '" & Fecha.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' AND ArticuloID IN (" & ArrayListToString(IDArticulo) & "))"
-                taPedidosLineas.cmCargarPendiente.CommandText = taPedidosLineas.cmCargarPendiente.CommandText.Replace("WHERE", "WHERE Pedidos_Lineas.FechaEntrega <= '" & Fecha.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' AND Pedidos_Lineas.ArticuloID IN (" & ArrayListToString(IDArticulo) & ") AND ")
+                taPedidos.daPedidos.SelectCommand.CommandText = oldPedidos & " WHERE IDPedido IN (SELECT PedidoID FROM Pedidos_Lineas WHERE FechaEntrega <= '" & FechaSQL(Fecha) & "' AND ArticuloID IN (" & ArrayListToString(IDArticulo) & "))"
+                taPedidosLineas.cmCargarPendiente.CommandText = taPedidosLineas.cmCargarPendiente.CommandText.Replace("WHERE", "WHERE Pedidos_Lineas.FechaEntrega <= '" & FechaSQL(Fecha) & "' AND Pedidos_Lineas.ArticuloID IN (" & ArrayListToString(IDArticulo) & ") AND ")
 
                 taPedidos.Fill(Pedidos)
                 taPedidosLineas.CargarPendiente(Pedidos_Lineas)
@@ -457,7 +457,7 @@ Partial Public Class PedidosDS
         Try
             Clear()
 
-            Return Cargar("Pedidos.FechaAlta >= '" & Desde.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' AND Pedidos.FechaAlta <= '" & Hasta.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'")
+            Return Cargar("Pedidos.FechaAlta >= '" & FechaSQL(Desde) & "' AND Pedidos.FechaAlta <= '" & FechaSQL(Hasta) & "'")
         Catch ex As Exception
             Throw ex
         End Try

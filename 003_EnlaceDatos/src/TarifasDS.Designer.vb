@@ -295,7 +295,7 @@ Partial Public Class TarifasDS
             Dim sb As New System.Text.StringBuilder
             Dim IDSubFamilia As Integer = ArticulosDS.DameSubFamiliaID(IDArticulo)
 
-            sb.Append("tarifas.TipoTarifaID=" & IDTipoTarifa & " AND (tarifas.FechaInicio IS NULL OR tarifas.FechaInicio <= '" & Fecha.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "') AND (tarifas.FechaFin IS NULL OR tarifas.FechaFin >= '" & Fecha.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "') AND tarifas.CantidadMin <= " & Cantidad.ToString(System.Globalization.CultureInfo.InvariantCulture) & " AND tarifas.Precio IS NOT NULL")
+            sb.Append("tarifas.TipoTarifaID=" & IDTipoTarifa & " AND (tarifas.FechaInicio IS NULL OR tarifas.FechaInicio <= '" & FechaSQL(Fecha) & "') AND (tarifas.FechaFin IS NULL OR tarifas.FechaFin >= '" & FechaSQL(Fecha) & "') AND tarifas.CantidadMin <= " & Cantidad.ToString(System.Globalization.CultureInfo.InvariantCulture) & " AND tarifas.Precio IS NOT NULL")
 
             If IDTipoTarifa = 1 Then        '' TARIFA PROVEEDOR
                 sb.Append(" AND tarifas.ProveedorID=" & IDSujeto & " AND tarifas.ArticuloID=" & IDArticulo)
@@ -335,7 +335,7 @@ Partial Public Class TarifasDS
             Dim sb As New System.Text.StringBuilder
             Dim IDSubFamilia As Integer = ArticulosDS.DameSubFamiliaID(IDArticulo)
 
-            sb.Append("tarifas.TipoTarifaID=" & IDTipoTarifa & " AND (tarifas.FechaInicio IS NULL OR tarifas.FechaInicio <= '" & Fecha.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "') AND (tarifas.FechaFin IS NULL OR tarifas.FechaFin >= '" & Fecha.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "') AND tarifas.CantidadMin <= " & Cantidad.ToString(System.Globalization.CultureInfo.InvariantCulture) & " AND tarifas.ArticuloID=" & IDArticulo & " AND tarifas.FormaTarifaID=" & IDFormaTarifa & " AND tarifas.Precio IS NOT NULL")
+            sb.Append("tarifas.TipoTarifaID=" & IDTipoTarifa & " AND (tarifas.FechaInicio IS NULL OR tarifas.FechaInicio <= '" & FechaSQL(Fecha) & "') AND (tarifas.FechaFin IS NULL OR tarifas.FechaFin >= '" & FechaSQL(Fecha) & "') AND tarifas.CantidadMin <= " & Cantidad.ToString(System.Globalization.CultureInfo.InvariantCulture) & " AND tarifas.ArticuloID=" & IDArticulo & " AND tarifas.FormaTarifaID=" & IDFormaTarifa & " AND tarifas.Precio IS NOT NULL")
 
             taTarifas.daTarifas.SelectCommand.CommandText = SQLBase & " WHERE " & sb.ToString
             taTarifas.Fill(Me.Tarifas)
@@ -367,7 +367,7 @@ Partial Public Class TarifasDS
             Dim sb As New System.Text.StringBuilder
             Dim IDSubFamilia As Integer = ArticulosDS.DameSubFamiliaID(IDArticulo)
 
-            sb.Append("tarifas.TipoTarifaID=" & IDTipoTarifa & " AND (tarifas.FechaInicio IS NULL OR tarifas.FechaInicio <= '" & Fecha.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "') AND (tarifas.FechaFin IS NULL OR tarifas.FechaFin >= '" & Fecha.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "') AND tarifas.CantidadMin <= " & Cantidad.ToString(System.Globalization.CultureInfo.InvariantCulture) & " AND tarifas.ArticuloID=" & IDArticulo & " AND tarifas.Precio IS NOT NULL")
+            sb.Append("tarifas.TipoTarifaID=" & IDTipoTarifa & " AND (tarifas.FechaInicio IS NULL OR tarifas.FechaInicio <= '" & FechaSQL(Fecha) & "') AND (tarifas.FechaFin IS NULL OR tarifas.FechaFin >= '" & FechaSQL(Fecha) & "') AND tarifas.CantidadMin <= " & Cantidad.ToString(System.Globalization.CultureInfo.InvariantCulture) & " AND tarifas.ArticuloID=" & IDArticulo & " AND tarifas.Precio IS NOT NULL")
 
             taTarifas.daTarifas.SelectCommand.CommandText = SQLBase & " WHERE " & sb.ToString
             taTarifas.Fill(Me.Tarifas)
@@ -404,7 +404,7 @@ Partial Public Class TarifasDS
             Dim IDSubFamilia As Integer = ArticulosDS.DameSubFamiliaID(IDArticulo)
 
             'Se cargan las tarifas
-            sb.Append("tarifas.TipoTarifaID=" & IDTipoTarifa & " AND (tarifas.FechaInicio IS NULL OR tarifas.FechaInicio <= '" & Fecha.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "') AND (tarifas.FechaFin IS NULL OR tarifas.FechaFin >= '" & Fecha.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "') AND tarifas.CantidadMin <= " & Cantidad.ToString(System.Globalization.CultureInfo.InvariantCulture) & " AND tarifas.Dto IS NOT NULL")
+            sb.Append("tarifas.TipoTarifaID=" & IDTipoTarifa & " AND (tarifas.FechaInicio IS NULL OR tarifas.FechaInicio <= '" & FechaSQL(Fecha) & "') AND (tarifas.FechaFin IS NULL OR tarifas.FechaFin >= '" & FechaSQL(Fecha) & "') AND tarifas.CantidadMin <= " & Cantidad.ToString(System.Globalization.CultureInfo.InvariantCulture) & " AND tarifas.Dto IS NOT NULL")
             If IDTipoTarifa = 1 Then    '' TARIFA PROVEEDOR
                 '' SE CARGAN LAS LINEAS DEL PROVEEDOR
                 sb.Append(" AND ((tarifas.ProveedorID=" & IDSujeto & " AND tarifas.ArticuloID=" & IDArticulo & ")")

@@ -204,9 +204,9 @@ Partial Public Class TicketsDS
             ' With no opening date for the till, nothing is loaded and 0 is returned.
             If Not IsNothing(FechaApertura) Then
                 ' Only tickets of this till created since it was opened.
-                taTickets.daTickets.SelectCommand.CommandText = OrdenadoPor & " WHERE FechaCreacion >= '" & CDate(FechaApertura).ToString("yyyy-MM-dd'T'HH:mm:ss.fff", System.Globalization.CultureInfo.InvariantCulture) & "' AND CajaID=" & IDCaja
+                taTickets.daTickets.SelectCommand.CommandText = OrdenadoPor & " WHERE FechaCreacion >= '" & FechaSQL(CDate(FechaApertura), True) & "' AND CajaID=" & IDCaja
                 taTickets.Fill(Tickets)
-                AlbaranesDS.Cargar("IDAlbaranVenta IN (SELECT AlbaranVentaID FROM Tickets WHERE FechaCreacion >= '" & CDate(FechaApertura).ToString("yyyy-MM-dd'T'HH:mm:ss.fff", System.Globalization.CultureInfo.InvariantCulture) & "' AND CajaID=" & IDCaja & ")", False)
+                AlbaranesDS.Cargar("IDAlbaranVenta IN (SELECT AlbaranVentaID FROM Tickets WHERE FechaCreacion >= '" & FechaSQL(CDate(FechaApertura), True) & "' AND CajaID=" & IDCaja & ")", False)
             End If
             AcceptChanges()
             Return Tickets.Count
