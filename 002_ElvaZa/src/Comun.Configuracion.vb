@@ -565,6 +565,14 @@ Partial Public Class Comun
     End Function
 
     ''' <summary>
+    ''' Whether a document line has what its price or discount tooltip needs: the quantity, and the
+    ''' value of the hovered column when that is the price or the discount.
+    ''' </summary>
+    Public Shared Function LineaCompletaParaToolTip(ByVal Fila As DataRow, ByVal Columna As DevExpress.XtraGrid.Columns.GridColumn) As Boolean
+        Return Not IsDBNull(Fila("Cantidad")) AndAlso Not ((Columna.FieldName = "Precio" OrElse Columna.FieldName = "Dto") AndAlso IsDBNull(Fila(Columna.FieldName)))
+    End Function
+
+    ''' <summary>
     ''' Devuelve un tooltip detallado de como se ha calculado el precio de la tarifa
     ''' </summary>
     ''' <param name="InfoPrecio">Dataset con la informacion del calculo de precios</param>

@@ -501,9 +501,7 @@ Partial Public Class fAbonosCompra
                                 ' -1 marks a supplier or article that is not known yet. The tariff
                                 ' is looked up only when both are present.
                                 If (proveedorID <> -1 And articuloID <> -1) _
-                                    AndAlso Not IsDBNull(gvLineas.GetDataRow(hitInfo.RowHandle)(AlbaranesCompraDS1.Albaranes_Compra_Lineas.CantidadColumn.ColumnName)) _
-                                    AndAlso Not (hitInfo.Column.Name = colPrecio.Name AndAlso IsDBNull(gvLineas.GetDataRow(hitInfo.RowHandle)(AlbaranesCompraDS1.Albaranes_Compra_Lineas.PrecioColumn.ColumnName))) _
-                                    AndAlso Not (hitInfo.Column.Name = colDto.Name AndAlso IsDBNull(gvLineas.GetDataRow(hitInfo.RowHandle)(AlbaranesCompraDS1.Albaranes_Compra_Lineas.DtoColumn.ColumnName))) Then
+                                    AndAlso Comun.LineaCompletaParaToolTip(gvLineas.GetDataRow(hitInfo.RowHandle), hitInfo.Column) Then
                                     dsTarifa = New TarifasDS
                                     If hitInfo.Column.Name = colPrecio.Name Then
                                         ' The tariff is asked for today's date and the line's

@@ -381,9 +381,7 @@ Partial Public Class fAbonosVenta
                   ArticuloID = CInt(gvLineas.GetDataRow(gHitInfo.RowHandle).Item(AlbaranesVentaDS1.Albaranes_Venta_Lineas.ArticuloIDColumn.ColumnName))
                 End If
                 If (ClienteID <> -1 And ArticuloID <> -1) _
-                    AndAlso Not IsDBNull(gvLineas.GetDataRow(gHitInfo.RowHandle).Item(AlbaranesVentaDS1.Albaranes_Venta_Lineas.CantidadColumn.ColumnName)) _
-                    AndAlso Not (gHitInfo.Column.Name = colPrecio.Name AndAlso IsDBNull(gvLineas.GetDataRow(gHitInfo.RowHandle).Item(AlbaranesVentaDS1.Albaranes_Venta_Lineas.PrecioColumn.ColumnName))) _
-                    AndAlso Not (gHitInfo.Column.Name = colDto.Name AndAlso IsDBNull(gvLineas.GetDataRow(gHitInfo.RowHandle).Item(AlbaranesVentaDS1.Albaranes_Venta_Lineas.DtoColumn.ColumnName))) Then
+                    AndAlso Comun.LineaCompletaParaToolTip(gvLineas.GetDataRow(gHitInfo.RowHandle), gHitInfo.Column) Then
                   Dim taTarifas As New TarifasDS
                   If gHitInfo.Column.Name = colPrecio.Name Then
                     ' Looks up the tariff for today and the line's quantity, then compares it with

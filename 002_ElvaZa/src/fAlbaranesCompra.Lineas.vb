@@ -134,9 +134,7 @@ Partial Public Class fAlbaranesCompra
                                     End If
 
                                     If (Not ProveedorID = -1 And Not ArticuloID = -1) _
-                                        AndAlso Not IsDBNull(gvLineas.GetDataRow(hi.RowHandle).Item(AlbaranesCompraDS1.Albaranes_Compra_Lineas.CantidadColumn.ColumnName)) _
-                                        AndAlso Not (hi.Column.Name = colPrecio.Name AndAlso IsDBNull(gvLineas.GetDataRow(hi.RowHandle).Item(AlbaranesCompraDS1.Albaranes_Compra_Lineas.PrecioColumn.ColumnName))) _
-                                        AndAlso Not (hi.Column.Name = colDto.Name AndAlso IsDBNull(gvLineas.GetDataRow(hi.RowHandle).Item(AlbaranesCompraDS1.Albaranes_Compra_Lineas.DtoColumn.ColumnName))) Then
+                                        AndAlso Comun.LineaCompletaParaToolTip(gvLineas.GetDataRow(hi.RowHandle), hi.Column) Then
                                         Dim TarifasDS As New TarifasDS
 
                                         ' The tariff is looked up for today's date and for the

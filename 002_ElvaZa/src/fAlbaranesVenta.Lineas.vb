@@ -328,9 +328,7 @@ Partial Public Class fAlbaranesVenta
 
 
                                         If (ClienteID <> -1 And ArticuloID <> -1) _
-                                            AndAlso Not IsDBNull(gvLineas.GetDataRow(Info.RowHandle).Item(AlbaranesVentaDS1.Albaranes_Venta_Lineas.CantidadColumn.ColumnName)) _
-                                            AndAlso Not (Info.Column.Name = colPrecio.Name AndAlso IsDBNull(gvLineas.GetDataRow(Info.RowHandle).Item(AlbaranesVentaDS1.Albaranes_Venta_Lineas.PrecioColumn.ColumnName))) _
-                                            AndAlso Not (Info.Column.Name = colDto.Name AndAlso IsDBNull(gvLineas.GetDataRow(Info.RowHandle).Item(AlbaranesVentaDS1.Albaranes_Venta_Lineas.DtoColumn.ColumnName))) Then
+                                            AndAlso Comun.LineaCompletaParaToolTip(gvLineas.GetDataRow(Info.RowHandle), Info.Column) Then
                                             ' A new TarifasDS is created on every hover over these
                                             ' cells.
                                             Dim Tarifas As New TarifasDS

@@ -365,9 +365,7 @@ Partial Public Class fOrdenesCompra
                                     IDArticulo = CInt(gvLineas.GetDataRow(Info.RowHandle).Item(OrdenesCompraDS1.Ordenes_Compra_Lineas.ArticuloIDColumn.ColumnName))
                                 End If
                                 If (IDProveedor <> -1 And IDArticulo <> -1) _
-                                    AndAlso Not IsDBNull(gvLineas.GetDataRow(Info.RowHandle).Item(OrdenesCompraDS1.Ordenes_Compra_Lineas.CantidadColumn.ColumnName)) _
-                                    AndAlso Not (Info.Column.Name = colPrecio.Name AndAlso IsDBNull(gvLineas.GetDataRow(Info.RowHandle).Item(OrdenesCompraDS1.Ordenes_Compra_Lineas.PrecioColumn.ColumnName))) _
-                                    AndAlso Not (Info.Column.Name = colDto.Name AndAlso IsDBNull(gvLineas.GetDataRow(Info.RowHandle).Item(OrdenesCompraDS1.Ordenes_Compra_Lineas.DtoColumn.ColumnName))) Then
+                                    AndAlso Comun.LineaCompletaParaToolTip(gvLineas.GetDataRow(Info.RowHandle), Info.Column) Then
                                     Dim T As New TarifasDS
 
                                     If Info.Column.Name = colPrecio.Name Then

@@ -51,9 +51,7 @@ Partial Public Class fPedidos
                             ' article; the tariff lookup needs both, so without them no tip text
                             ' is set.
                             If (IDCliente <> -1 And IDArticulo <> -1) _
-                                AndAlso Not IsDBNull(gvLineas.GetDataRow(info.RowHandle).Item(PedidosDS1.Pedidos_Lineas.CantidadColumn.ColumnName)) _
-                                AndAlso Not (info.Column.Name = colPrecio.Name AndAlso IsDBNull(gvLineas.GetDataRow(info.RowHandle).Item(PedidosDS1.Pedidos_Lineas.PrecioColumn.ColumnName))) _
-                                AndAlso Not (info.Column.Name = colDto.Name AndAlso IsDBNull(gvLineas.GetDataRow(info.RowHandle).Item(PedidosDS1.Pedidos_Lineas.DtoColumn.ColumnName))) Then
+                                AndAlso Comun.LineaCompletaParaToolTip(gvLineas.GetDataRow(info.RowHandle), info.Column) Then
 
                                 TarifasDS = New TarifasDS
 
