@@ -331,6 +331,7 @@ Partial Public Class OrdenesCompraDS
                 .ImporteSOLO_LISTADO = .TempImporteTotal
             End With
 
+            Return r.IDOrdenCompra
         Catch ex As Exception
             Throw ex
         Finally
