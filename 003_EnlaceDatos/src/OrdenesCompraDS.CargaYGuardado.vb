@@ -371,11 +371,6 @@ Partial Public Class OrdenesCompraDS
 
                     With r
                         Ordenes_Compra.AddOrdenes_CompraRow(r)
-                        If DameSumaNeto(.IDOrdenCompra) < .TempImporteSinPortes Then
-                            .PortesPagados = False
-                        Else
-                            .PortesPagados = True
-                        End If
                     End With
                 End If
 
@@ -390,13 +385,15 @@ Partial Public Class OrdenesCompraDS
                     With r2
                         Ordenes_Compra.AddOrdenes_CompraRow(r2)
                         NuevaLinea(.IDOrdenCompra, Articulo, Cantidad)
-                        If DameSumaNeto(.IDOrdenCompra) < .TempImporteSinPortes Then
-                            .PortesPagados = False
-                        Else
-                            .PortesPagados = True
-                        End If
                     End With
                 End If
+                With Ordenes_Compra.FindByIDOrdenCompra(IDOrden)
+                    If DameSumaNeto(.IDOrdenCompra) < .TempImporteSinPortes Then
+                        .PortesPagados = False
+                    Else
+                        .PortesPagados = True
+                    End If
+                End With
                 CalculaImportesOrdenCompra(IDOrden)
                 ' The events are off, so the TempImporteTotal handler doesn't copy the total for the listing.
                 Ordenes_Compra.FindByIDOrdenCompra(IDOrden).ImporteSOLO_LISTADO = Ordenes_Compra.FindByIDOrdenCompra(IDOrden).TempImporteTotal

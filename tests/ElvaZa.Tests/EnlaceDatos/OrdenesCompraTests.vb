@@ -15,11 +15,13 @@ Namespace EnlaceDatosTests
             Datos.Usar()
         End Sub
 
-        ' A supplier saved as fProveedores saves it, with its trade name.
-        Friend Shared Function NuevoProveedor(Nombre As String) As Integer
+        ' A supplier saved as fProveedores saves it, with its trade name, freight and free-freight amount.
+        Friend Shared Function NuevoProveedor(Nombre As String, Optional Portes As Decimal = 0D, Optional ImporteSinPortes As Decimal = 0D) As Integer
             Dim Proveedores As New ProveedoresDS
             Dim Proveedor As ProveedoresDS.ProveedoresRow = Proveedores.Proveedores.FindByIDProveedor(Proveedores.Nuevo())
             Proveedor.NombreComercial = Nombre
+            Proveedor.Portes = Portes
+            Proveedor.ImporteSinPortes = ImporteSinPortes
             Proveedores.Guardar(New TarifasDS)
             Return Proveedor.IDProveedor
         End Function
@@ -39,6 +41,22 @@ Namespace EnlaceDatosTests
             ' 4 x 6.00 (the article's purchase price) at 21 % VAT.
             Assert.Equal(1, Ordenes.Ordenes_Compra.Count)
             Assert.Equal(29.04D, CDec(Comun.ConsultaDevuelveValor("SELECT ImporteSOLO_LISTADO FROM Ordenes_Compra WHERE IDOrdenCompra=" & Ordenes.Ordenes_Compra(0).IDOrdenCompra, Comun.TipoValor.NumDecimal)))
+        End Sub
+
+        ' A supplier who pays the 5.00 freight from 20.00 up: the order's 4 x 6.00 takes no freight.
+        <Fact>
+        Public Sub CompraMultiple_PorEncimaDelImporteSinPortes_NoCobraPortes()
+            Dim Necesidad As New NecesidadArticulosDS
+            Necesidad.Cargar()
+            With Necesidad.NecesidadArticulos.FindByIDArticulo(Datos.IDArticulo)
+                .IDProveedor = NuevoProveedor("Suministros Portes Pagados", 5D, 20D)
+                .TempComprar = 4
+            End With
+            Dim Ordenes As New OrdenesCompraDS
+            Ordenes.Nuevo(Necesidad)
+
+            Assert.True(Ordenes.Ordenes_Compra(0).PortesPagados)
+            Assert.Equal(29.04D, Ordenes.Ordenes_Compra(0).ImporteSOLO_LISTADO)
         End Sub
 
         <Fact>
