@@ -71,9 +71,12 @@ Partial Public Class TraspasoMaterialDS
             Next
 
             ' The origin movements are saved before the destination ones, after every row has
-            ' succeeded.
-            MovimientosOrigen.Actualizar()
-            MovimientosDestino.Actualizar()
+            ' succeeded, in one transaction.
+            Using Transaccion As New TransaccionVALLELOR
+                MovimientosOrigen.Actualizar()
+                MovimientosDestino.Actualizar()
+                Transaccion.Complete()
+            End Using
 
 
 
