@@ -567,32 +567,31 @@ Public Class fExportacionMaestros
                         xmlNodo.InnerText = Trim(CType(rwClienteDirecciones(j), ClientesDS.Clientes_DireccionesRow).Predeterminada)
                         xmlDireccion.AppendChild(xmlNodo)
 
-                        ' These contact fields are appended to the Cliente element, not to the
-                        ' Direccion element, once per address. A customer with two addresses gets
-                        ' two Telefono1 elements, and one with no addresses gets none.
+                        ' The contact fields belong to each address, so they go into its
+                        ' Direccion element.
                         xmlNodo = xmlDoc.CreateElement("Telefono1")
                         xmlNodo.InnerText = Trim(CType(rwClienteDirecciones(j), ClientesDS.Clientes_DireccionesRow).Telefono1)
-                        xmlNodoCliente.AppendChild(xmlNodo)
+                        xmlDireccion.AppendChild(xmlNodo)
 
                         xmlNodo = xmlDoc.CreateElement("Telefono2")
                         xmlNodo.InnerText = Trim(CType(rwClienteDirecciones(j), ClientesDS.Clientes_DireccionesRow).Telefono2)
-                        xmlNodoCliente.AppendChild(xmlNodo)
+                        xmlDireccion.AppendChild(xmlNodo)
 
                         xmlNodo = xmlDoc.CreateElement("Movil")
                         xmlNodo.InnerText = Trim(CType(rwClienteDirecciones(j), ClientesDS.Clientes_DireccionesRow).Movil)
-                        xmlNodoCliente.AppendChild(xmlNodo)
+                        xmlDireccion.AppendChild(xmlNodo)
 
                         xmlNodo = xmlDoc.CreateElement("Fax")
                         xmlNodo.InnerText = Trim(CType(rwClienteDirecciones(j), ClientesDS.Clientes_DireccionesRow).Fax)
-                        xmlNodoCliente.AppendChild(xmlNodo)
+                        xmlDireccion.AppendChild(xmlNodo)
 
                         xmlNodo = xmlDoc.CreateElement("Web")
                         xmlNodo.InnerText = Trim(CType(rwClienteDirecciones(j), ClientesDS.Clientes_DireccionesRow).Web)
-                        xmlNodoCliente.AppendChild(xmlNodo)
+                        xmlDireccion.AppendChild(xmlNodo)
 
                         xmlNodo = xmlDoc.CreateElement("Email")
                         xmlNodo.InnerText = Trim(CType(rwClienteDirecciones(j), ClientesDS.Clientes_DireccionesRow).EMail)
-                        xmlNodoCliente.AppendChild(xmlNodo)
+                        xmlDireccion.AppendChild(xmlNodo)
                     Next
                 End With
             Next
