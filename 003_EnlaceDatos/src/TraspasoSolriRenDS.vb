@@ -1053,14 +1053,17 @@ Partial Public Class TraspasoSolriRenDS
                     If Not tCliOfertas(i).IsSubFamiliaIDNull Then IDSubFamilia = tCliOfertas(i).SubFamiliaID
                     If Not tCliOfertas(i).IsArticuloIDNull Then IDArticulo = tCliOfertas(i).ArticuloID
 
+                    ' The customer is found again by its trimmed source RazonSocial, which is
+                    ' how the customers step stored it.
+                    NuevoIDCliente = ClientesDS.DameIDCliente(Trim(tClientes.FindByIDCliente(tCliOfertas(i).ClienteID).RazonSocial))
+
                     ' An existing customer tariff with the same family, subfamily and article
-                    ' combination is not duplicated. -1 stands for a level that is not set.
-                    If Not oTarifas.ExisteTarifaCliente(tCliOfertas(i).ClienteID, IDFamilia, IDSubFamilia, IDArticulo) Then
+                    ' combination is not duplicated. The tariffs hold this system's IDs, so the
+                    ' check takes the IDs the insert below sets. -1 stands for a level that is not
+                    ' set or not found.
+                    If Not oTarifas.ExisteTarifaCliente(NuevoIDCliente, DameNuevoIDFamilia(oFamilias, IDFamilia), DameNuevoIDSubFamilia(oFamilias, IDSubFamilia), DameNuevoIDArticulo(oArticulos, IDArticulo)) Then
 
-
-                        ' The customer is found again by its trimmed source RazonSocial, which is
-                        ' how the customers step stored it.
-                        NuevoIDTarifaVenta = oTarifas.NuevoCliente(ClientesDS.DameIDCliente(Trim(tClientes.FindByIDCliente(tCliOfertas(i).ClienteID).RazonSocial)))
+                        NuevoIDTarifaVenta = oTarifas.NuevoCliente(NuevoIDCliente)
 
                         With oTarifas.Tarifas.FindByIDTarifa(NuevoIDTarifaVenta)
 
@@ -1124,9 +1127,10 @@ Partial Public Class TraspasoSolriRenDS
                     If Not tCliCondicion(i).IsArticuloIDNull Then IDArticulo = tCliCondicion(i).ArticuloID
 
                     ' Same rules as for offers, except that conditions carry no minimum quantity.
-                    If Not oTarifas.ExisteTarifaCliente(tCliCondicion(i).ClienteID, IDFamilia, IDSubFamilia, IDArticulo) Then
+                    NuevoIDCliente = ClientesDS.DameIDCliente(Trim(tClientes.FindByIDCliente(tCliCondicion(i).ClienteID).RazonSocial))
+                    If Not oTarifas.ExisteTarifaCliente(NuevoIDCliente, DameNuevoIDFamilia(oFamilias, IDFamilia), DameNuevoIDSubFamilia(oFamilias, IDSubFamilia), DameNuevoIDArticulo(oArticulos, IDArticulo)) Then
 
-                        NuevoIDTarifaVenta = oTarifas.NuevoCliente(ClientesDS.DameIDCliente(Trim(tClientes.FindByIDCliente(tCliCondicion(i).ClienteID).RazonSocial)))
+                        NuevoIDTarifaVenta = oTarifas.NuevoCliente(NuevoIDCliente)
 
                         With oTarifas.Tarifas.FindByIDTarifa(NuevoIDTarifaVenta)
 
@@ -1195,11 +1199,13 @@ Partial Public Class TraspasoSolriRenDS
                     If Not tProOfertas(i).IsSubFamiliaIDNull Then IDSubFamilia = tProOfertas(i).SubFamiliaID
                     If Not tProOfertas(i).IsArticuloIDNull Then IDArticulo = tProOfertas(i).ArticuloID
 
-                    If Not oTarifas.ExisteTarifaProveedor(tProOfertas(i).ProveedorID, IDFamilia, IDSubFamilia, IDArticulo) Then
+                    ' The supplier is found again by its trimmed source RazonSocial, which is
+                    ' how the suppliers step stored it. As for customers, the check takes the IDs
+                    ' the insert below sets.
+                    NuevoIDProveedor = ProveedoresDS.DameIDProveedor(Trim(tProveedores.FindByIDProveedor(tProOfertas(i).ProveedorID).RazonSocial))
+                    If Not oTarifas.ExisteTarifaProveedor(NuevoIDProveedor, DameNuevoIDFamilia(oFamilias, IDFamilia), DameNuevoIDSubFamilia(oFamilias, IDSubFamilia), DameNuevoIDArticulo(oArticulos, IDArticulo)) Then
 
-                        ' The supplier is found again by its trimmed source RazonSocial, which is
-                        ' how the suppliers step stored it.
-                        NuevoIDTarifaVenta = oTarifas.NuevoProveedor(ProveedoresDS.DameIDProveedor(Trim(tProveedores.FindByIDProveedor(tProOfertas(i).ProveedorID).RazonSocial)))
+                        NuevoIDTarifaVenta = oTarifas.NuevoProveedor(NuevoIDProveedor)
 
                         With oTarifas.Tarifas.FindByIDTarifa(NuevoIDTarifaVenta)
 
@@ -1249,9 +1255,10 @@ Partial Public Class TraspasoSolriRenDS
 
                     ' A condition is not duplicated when a supplier tariff with the same family,
                     ' subfamily and article combination exists.
-                    If Not oTarifas.ExisteTarifaProveedor(tProCondicion(i).ProveedorID, IDFamilia, IDSubFamilia, IDArticulo) Then
+                    NuevoIDProveedor = ProveedoresDS.DameIDProveedor(Trim(tProveedores.FindByIDProveedor(tProCondicion(i).ProveedorID).RazonSocial))
+                    If Not oTarifas.ExisteTarifaProveedor(NuevoIDProveedor, DameNuevoIDFamilia(oFamilias, IDFamilia), DameNuevoIDSubFamilia(oFamilias, IDSubFamilia), DameNuevoIDArticulo(oArticulos, IDArticulo)) Then
 
-                        NuevoIDTarifaVenta = oTarifas.NuevoProveedor(ProveedoresDS.DameIDProveedor(Trim(tProveedores.FindByIDProveedor(tProCondicion(i).ProveedorID).RazonSocial)))
+                        NuevoIDTarifaVenta = oTarifas.NuevoProveedor(NuevoIDProveedor)
 
                         With oTarifas.Tarifas.FindByIDTarifa(NuevoIDTarifaVenta)
 
@@ -1375,6 +1382,51 @@ Partial Public Class TraspasoSolriRenDS
         End Try
 
     End Sub
+
+    ''' <summary>
+    ''' This system's ID of a source family, matched on code as the conditions steps set it; -1
+    ''' when IDFamilia is -1 or no family has that code.
+    ''' </summary>
+    Private Function DameNuevoIDFamilia(ByVal oFamilias As FamiliasDS, ByVal IDFamilia As Integer) As Integer
+        Try
+            If IDFamilia = -1 Then Return -1
+            Dim arrFamilias() As DataRow = oFamilias.Familias.Select("Codigo='" & tFamilias.FindByIDFamilia(IDFamilia).CodigoFamilia & "'")
+            If arrFamilias.Length > 0 Then Return CType(arrFamilias(0), FamiliasDS.FamiliasRow).IDFamilia
+            Return -1
+        Catch ex As Exception
+            Throw ex
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' This system's ID of a source subfamily, matched on code alone as the conditions steps set
+    ''' it; -1 when IDSubFamilia is -1 or no subfamily has that code.
+    ''' </summary>
+    Private Function DameNuevoIDSubFamilia(ByVal oFamilias As FamiliasDS, ByVal IDSubFamilia As Integer) As Integer
+        Try
+            If IDSubFamilia = -1 Then Return -1
+            Dim arrSubFamilias() As DataRow = oFamilias.SubFamilias.Select("Codigo='" & tSubfamilias.FindByIDSubFamilia(IDSubFamilia).CodSubFamilia & "'")
+            If arrSubFamilias.Length > 0 Then Return CType(arrSubFamilias(0), FamiliasDS.SubFamiliasRow).IDSubFamilia
+            Return -1
+        Catch ex As Exception
+            Throw ex
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' This system's ID of a source article, matched on code as the conditions steps set it; -1
+    ''' when IDArticulo is -1 or no article has that code.
+    ''' </summary>
+    Private Function DameNuevoIDArticulo(ByVal oArticulos As ArticulosDS, ByVal IDArticulo As Integer) As Integer
+        Try
+            If IDArticulo = -1 Then Return -1
+            Dim arrArticulos() As DataRow = oArticulos.Articulos.Select("Codigo='" & tArticulos.FindByIDArticulo(IDArticulo).CodArticulo & "'")
+            If arrArticulos.Length > 0 Then Return CType(arrArticulos(0), ArticulosDS.ArticulosRow).IDArticulo
+            Return -1
+        Catch ex As Exception
+            Throw ex
+        End Try
+    End Function
 
 #End Region
 

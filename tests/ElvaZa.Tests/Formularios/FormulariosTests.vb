@@ -179,6 +179,38 @@ Namespace FormulariosTests
             Assert.True(SectoresDS.ExisteSector("Sector traspasado"))
         End Sub
 
+        ' A customer's offer and condition on the same article make one tariff line, and so do a supplier's: the
+        ' second is found among the lines made before it, which hold this database's IDs.
+        <Fact>
+        Public Sub TraspasoElnotraSolriren_OfertaYCondicionDelMismoArticulo_DanUnaLineaDeTarifa()
+            ' One customer and one supplier here already, so the transferred ones get other IDs than in the other database.
+            NuevoCliente("Cliente de antes")
+            EnlaceDatosTests.OrdenesCompraTests.NuevoProveedor("Proveedor de antes")
+            Dim Familia As Object = SqlEn(Base.Traspaso, "INSERT INTO tFamilias (CodigoFamilia, Descripcion) VALUES (77, 'Tornillería'); SELECT SCOPE_IDENTITY()")
+            Dim SubFamilia As Object = SqlEn(Base.Traspaso, "INSERT INTO tSubfamilias (FamiliaID, CodSubFamilia, Descripcion) VALUES (@p0, '771', 'Tornillos'); SELECT SCOPE_IDENTITY()", Familia)
+            Dim Iva As Object = SqlEn(Base.Traspaso, "INSERT INTO tIva (IVA) VALUES (21); SELECT SCOPE_IDENTITY()")
+            Dim Articulo As Object = SqlEn(Base.Traspaso, "INSERT INTO tArticulos (CodArticulo, SubfamiliaID, Descripcion, IvaID) VALUES ('TS1', @p0, 'Tornillo traspasado', @p1); SELECT SCOPE_IDENTITY()", SubFamilia, Iva)
+            Dim Cliente As Object = SqlEn(Base.Traspaso, "INSERT INTO tClientes (Codigo, RazonSocial, TipoFacturacion, FormaFacturacion) VALUES (1, 'Cliente traspasado', 'N', 'N'); SELECT SCOPE_IDENTITY()")
+            Dim Proveedor As Object = SqlEn(Base.Traspaso, "INSERT INTO tProveedores (Codigo, RazonSocial) VALUES (1, 'Proveedor traspasado'); SELECT SCOPE_IDENTITY()")
+            For Each Tabla As String In {"tCliOfertas", "tCliCondicion"}
+                SqlEn(Base.Traspaso, "INSERT INTO " & Tabla & " (ClienteID, ArticuloID, Descuento) VALUES (@p0, @p1, 5)", Cliente, Articulo)
+            Next
+            For Each Tabla As String In {"tProOfertas", "tProCondicion"}
+                SqlEn(Base.Traspaso, "INSERT INTO " & Tabla & " (ProveedorID, ArticuloID, Descuento) VALUES (@p0, @p1, 5)", Proveedor, Articulo)
+            Next
+
+            Using Ventanas As New Dialogos
+                Dim Traspaso As New fTraspasoElnotraSolriren
+                Traspaso.CadenaConexion = Base.Traspaso
+                Traspaso.Show()
+                Pulsa(Traspaso, "btnIniciar")
+                Traspaso.Close()
+                Assert.Equal({"Traspaso realizado correctamente."}, Ventanas.Mensajes)
+            End Using
+            Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM Tarifas WHERE ClienteID = @p0", ClientesDS.DameIDCliente("Cliente traspasado"))))
+            Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM Tarifas WHERE ProveedorID = @p0", ProveedoresDS.DameIDProveedor("Proveedor traspasado"))))
+        End Sub
+
         <Fact>
         Public Sub TraspasoMaterial_MueveElStockDeUnAlmacenAOtro()
             Dim Origen As Integer = EnlaceDatos.Comun.IDAlmacen
