@@ -458,12 +458,15 @@ Public Class fRemesas
         Try
             If bsRemesas.Count > 0 Then
                 If gvEfectos.SelectedRowsCount > 0 Then
-                    ' Runs from the last selected handle to the first. A row leaving the filtered
-                    ' view then cannot shift the handles still to be read. GetSelectedRows is read
-                    ' again on every pass.
-                    For i As Integer = gvEfectos.GetSelectedRows.Length - 1 To 0 Step -1
-                        remesasDS1.DesremesarEfecto(CType(gvEfectos.GetDataRow(gvEfectos.GetSelectedRows()(i)), EfectosDS.EfectosRow).IDEfecto, _
-                                                    CType(bsRemesas.Current.Row, RemesasDS.RemesasRow).IDRemesa)
+                    Dim miListaIDEfectos As New ArrayList
+                    ' All IDs are read out before any DesremesarEfecto call, as in btnSubir_Click. A
+                    ' row leaving the filtered view moves the focus, and with it the selection, to
+                    ' rows that were not chosen.
+                    For i As Integer = 0 To gvEfectos.GetSelectedRows.Length - 1
+                        miListaIDEfectos.Add(CType(gvEfectos.GetDataRow(gvEfectos.GetSelectedRows()(i)), EfectosDS.EfectosRow).IDEfecto)
+                    Next
+                    For i As Integer = 0 To miListaIDEfectos.Count - 1
+                        remesasDS1.DesremesarEfecto(CInt(miListaIDEfectos(i)), CType(bsRemesas.Current.Row, RemesasDS.RemesasRow).IDRemesa)
                     Next
                 End If
             End If

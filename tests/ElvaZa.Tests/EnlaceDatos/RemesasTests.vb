@@ -1,6 +1,7 @@
 ' A customer's effect through a remittance, as fRemesas and fEfectos move it: remitted, sent (with its accounting
-' entries), then returned unpaid.
+' entries), then returned unpaid; and effects selected in fRemesas taken back out of their remittance.
 Imports EnlaceDatos
+Imports Pruebas.FormulariosTests
 
 Namespace EnlaceDatosTests
 
@@ -93,6 +94,41 @@ Namespace EnlaceDatosTests
             Assert.Equal(4, Asientos.Asientos.Count)
             Assert.Equal(1, Asientos.Asientos.Select("Concepto LIKE 'Imp. GB%' AND Debe=2").Length)
             Assert.Equal("57200030", Asientos.Asientos.Select("Concepto LIKE 'Imp. E%' AND Haber>0")(0)("Cuenta"))
+        End Sub
+
+        <Fact>
+        Public Sub Formulario_BajarVariosEfectos_SacaDeLaRemesaLosSeleccionados()
+            ' A remittance of three effects due on three days, opened in fRemesas.
+            Dim Bancos As New BancosDS
+            Bancos.Bancos.FindByIDBanco(Bancos.Nuevo()).Nombre = "Banco de la remesa abierta"
+            Bancos.Guardar()
+            Dim Efectos As New EfectosDS
+            For Dia As Integer = 1 To 3
+                Efectos.Nuevo(EnumTipoEfecto.Cliente, FormasPagoDS.EnumFormasPagoEfectos.Giros, ClientesDS.IDTipoSujeto, Datos.IDCliente, Date.Today.AddDays(Dia), 80D + Dia, Comun.SituacionEfectoCarteraID)
+            Next
+            Efectos.Guardar()
+            Dim Remesas As New RemesasDS
+            Remesas.EfectosDS = New EfectosDS
+            Dim IDRemesa As Integer = Remesas.Nuevo()
+            Remesas.Remesas.FindByIDRemesa(IDRemesa).BancoID = CInt(Comun.ConsultaDevuelveValor("SELECT MAX(IDBanco) FROM Bancos", Comun.TipoValor.ID))
+            For Each Efecto As EfectosDS.EfectosRow In Remesas.EfectosDS.Efectos.Select("Importe IN (81, 82, 83)")
+                Remesas.RemesarEfecto(Efecto.IDEfecto, IDRemesa)
+            Next
+            Remesas.Guardar()
+
+            Using Ventanas As New Dialogos, Formulario As New Global.ElvaZa.fRemesas
+                Formulario.Show()
+                Formulario.Cargar(Remesas.Remesas(0).IDRemesa)
+                Application.DoEvents()
+                ' The first row clicked, the third Ctrl+clicked (and focused), then the down button.
+                Dim Rejilla As DataGridView = Elemento(Of DataGridView)(Formulario, "dgEfectos")
+                Rejilla.CurrentCell = Rejilla.Rows(2).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
+                Rejilla.ClearSelection()
+                Rejilla.Rows(0).Selected = True
+                Rejilla.Rows(2).Selected = True
+                Pulsa(Formulario, "btnBajar")
+                Assert.Equal({82D}, Rejilla.Rows.Cast(Of DataGridViewRow).Select(Function(f) CDec(CType(f.DataBoundItem, DataRowView)("Importe"))))
+            End Using
         End Sub
 
     End Class
