@@ -909,7 +909,7 @@ Public Class EfectosDS
                     If Listado Then
                         Efectos(i).TempCIFSujeto = ProveedoresDS.DameCIF(Efectos(i).SujetoID)
                         Efectos(i).TempCtaBancariaSujeto = ProveedoresDS.DameCuentaBancaria(Efectos(i).SujetoID)
-                        Efectos(i).TempTelefono = ClientesDS.DameTelefono(Efectos(i).SujetoID)
+                        Efectos(i).TempTelefono = ProveedoresDS.DameTelefono(Efectos(i).SujetoID)
                     End If
                 End If
                 ' The invoice code is filled only for sales or purchase invoices; other document

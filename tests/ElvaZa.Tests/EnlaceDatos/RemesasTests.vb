@@ -1,5 +1,6 @@
 ' A customer's effect through a remittance, as fRemesas and fEfectos move it: remitted, sent (with its accounting
-' entries), then returned unpaid; and effects selected in fRemesas taken back out of their remittance.
+' entries), then returned unpaid; effects selected in fRemesas taken back out of their remittance; a supplier's
+' effect in a remittance's listing.
 Imports EnlaceDatos
 Imports Pruebas.FormulariosTests
 
@@ -129,6 +130,29 @@ Namespace EnlaceDatosTests
                 Pulsa(Formulario, "btnBajar")
                 Assert.Equal({82D}, Rejilla.Rows.Cast(Of DataGridViewRow).Select(Function(f) CDec(CType(f.DataBoundItem, DataRowView)("Importe"))))
             End Using
+        End Sub
+
+        <Fact>
+        Public Sub ListadoDeRemesa_EfectoDeProveedor_LlevaElTelefonoDelProveedor()
+            ' A payment remittance of a supplier's effect, listed as AbrirInformeRemesa lists it.
+            Dim IDProveedor As Integer = OrdenesCompraTests.NuevoProveedor("Proveedor del listado")
+            Sql("UPDATE Proveedores SET Telefono1 = @p0 WHERE IDProveedor = @p1", "976100200", IDProveedor)
+            Dim Bancos As New BancosDS
+            Bancos.Bancos.FindByIDBanco(Bancos.Nuevo()).Nombre = "Banco de pagos"
+            Bancos.Guardar()
+            Dim Remesas As New RemesasDS
+            Remesas.EfectosDS = New EfectosDS
+            Dim IDRemesa As Integer = Remesas.Nuevo()
+            With Remesas.Remesas.FindByIDRemesa(IDRemesa)
+                .BancoID = CInt(Comun.ConsultaDevuelveValor("SELECT MAX(IDBanco) FROM Bancos", Comun.TipoValor.ID))
+                .TipoEfectoID = EnumTipoEfecto.Proveedor
+            End With
+            Remesas.RemesarEfecto(Remesas.EfectosDS.Nuevo(EnumTipoEfecto.Proveedor, FormasPagoDS.EnumFormasPagoEfectos.Giros, ProveedoresDS.IDTipoSujeto, IDProveedor, Date.Today, 64D, Comun.SituacionEfectoCarteraID), IDRemesa)
+            Remesas.Guardar()
+
+            Dim Listado As New RemesasDS
+            Listado.CargarListado(New ArrayList From {Remesas.Remesas(0).IDRemesa})
+            Assert.Equal("976100200", Listado.EfectosDS.Efectos.Select("Importe=64")(0)("TempTelefono"))
         End Sub
 
     End Class
