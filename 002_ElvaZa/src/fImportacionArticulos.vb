@@ -111,8 +111,8 @@ Public Class fImportacionArticulos
 
             If bwImportacion.IsBusy Then
                 If MsgBox("El proceso de Importación aún no ha terminado." & vbCrLf & "¿Desea salir igualmente?", MsgBoxStyle.OkCancel, Me.Text) = MsgBoxResult.Ok Then
-                    ' CancelAsync only sets CancellationPending. DoWork never reads it, so the
-                    ' import keeps running after the form closes.
+                    ' CancelAsync sets CancellationPending, which the progress handler reads: the
+                    ' import stops at its next article, before anything is saved.
                     bwImportacion.CancelAsync()
                 Else
                     e.Cancel = True
@@ -168,9 +168,13 @@ Public Class fImportacionArticulos
             If _FicheroInicial <> String.Empty AndAlso Fichero = Trim(_FicheroInicial) Then EnlaceDatos.Comun.ActualizaActualizacionTarifas(EnlaceDatos.Comun.StringToFecha(IO.Path.GetFileNameWithoutExtension(_FicheroInicial).Substring(7, 8)))
             ErrorImportacion = False
 
+        Catch ex As Exception When bwImportacion.CancellationPending
+            ' The form was closed during the import (the progress handler stopped it, on this
+            ' thread or on the form's): it is cancelled, with nothing saved.
+            e.Cancel = True
         Catch ex As Exception
             ' Exceptions are caught here, so RunWorkerCompleted never gets one in e.Error. This
-            ' flag is the only way the result reaches it.
+            ' flag (or e.Cancelled) is the only way the result reaches it.
             ErrorImportacion = True
             Comun.MsgBox(ex, Me.Text)
         End Try
@@ -185,6 +189,8 @@ Public Class fImportacionArticulos
     Private Sub bwImportacion_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bwImportacion.RunWorkerCompleted
         Try
 
+            ' A cancelled import belongs to a form that is already closed.
+            If e.Cancelled Then Exit Sub
             If Not ErrorImportacion Then
                 MsgBox("Importación realizada Correctamente", MsgBoxStyle.OkOnly, Me.Text)
                 lblProgreso.Text = "Importación realizada Correctamente."
@@ -206,6 +212,9 @@ Public Class fImportacionArticulos
     ''' <param name="Total"></param>
     ''' <remarks></remarks>
     Private Sub ArticulosDS1_onMovimientoExportacionImportacion(ByVal Actual As Integer, ByVal Total As Integer) Handles ArticulosDS1.onMovimientoExportacionImportacion
+        ' Raised for each article before the import saves: once the form is closing, this ends the
+        ' import (DoWork takes it as cancelled) instead of reaching the closed form.
+        If bwImportacion.CancellationPending Then Throw New OperationCanceledException
         Try
 
             If Me.InvokeRequired Then
@@ -225,7 +234,9 @@ Public Class fImportacionArticulos
                 lblProgreso.Text = "Grabando Cambios..."
             End If
 
-        Catch ex As Exception
+        Catch ex As Exception When Not bwImportacion.CancellationPending
+            ' Once the form is closing, an error here (the stop above, thrown on the form's thread)
+            ' goes on to DoWork, which ends the import as cancelled.
             Comun.MsgBox(ex, Me.Text)
         End Try
     End Sub
@@ -241,6 +252,9 @@ Public Class fImportacionArticulos
     ''' <param name="numTarifasModificadas"></param>
     ''' <remarks></remarks>
     Private Sub ArticulosDS1_onImportacionFinalizada(ByVal numCreados As Integer, ByVal numModificados As Integer, ByVal numFamCreadas As Integer, ByVal numSubFamCreadas As Integer, ByVal numTarifasCreadas As Integer, ByVal numTarifasModificadas As Integer) Handles ArticulosDS1.onImportacionFinalizada
+        ' The form closed while the import was saving: the import is done, and there is no form to
+        ' show its summary.
+        If bwImportacion.CancellationPending Then Return
         Try
 
             If Me.InvokeRequired Then

@@ -276,6 +276,30 @@ Namespace FormulariosTests
         End Sub
 
         <Fact>
+        Public Sub ImportacionArticulos_CerrarDuranteLaImportacionLaCancela()
+            Dim Fichero As String = Path.Combine(Path.GetTempPath(), "importacion-" & Guid.NewGuid().ToString("N") & ".xml")
+            File.WriteAllText(Fichero, New XElement("Exportacion", Enumerable.Range(1, 300).Select(Function(i) New XElement("Articulo",
+                New XElement("Codigo", "CANC" & i), New XElement("Descripcion", "Cancelado " & i), New XElement("Trazable", "False"), New XElement("IVA", "21"), New XElement("Observaciones", ""),
+                New XElement("CodFamilia", "FCANC"), New XElement("Familia", "Familia cancelada"), New XElement("CodSubFamilia", "SCANC"), New XElement("SubFamilia", "Subfamilia cancelada"),
+                New XElement("TarifasVenta"), New XElement("TarifasCompra")))).ToString())
+
+            Using Ventanas As New Dialogos
+                ' As fPrincipal.miImportacionArticulosTarifas_Click; the user closes the form during the import and confirms
+                Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+                Dim Importacion As New fImportacionArticulos
+                Importacion.Show()
+                Dim Trabajo As ComponentModel.BackgroundWorker = CType(GetType(fImportacionArticulos).GetField("_bwImportacion", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Importacion), ComponentModel.BackgroundWorker)
+                Elemento(Of LabelControl)(Importacion, "lblFichero").Text = Fichero
+                Pulsa(Importacion, "btnAceptar")
+                Ventanas.Espera(Function() Elemento(Of LabelControl)(Importacion, "lblProgreso").Text.StartsWith("Importando Artículos"))
+                Importacion.Close()
+                Ventanas.Espera(Function() Not Trabajo.IsBusy)
+                Assert.Equal({"El proceso de Importación aún no ha terminado." & vbCrLf & "¿Desea salir igualmente?"}, Ventanas.Mensajes)
+            End Using
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM Articulos WHERE Codigo LIKE 'CANC%'")))
+        End Sub
+
+        <Fact>
         Public Sub EnvioEmail_ElPDFDelInformeLlegaAlServidorSMTP()
             Using Buzon As New BuzonSMTP, Ventanas As New Dialogos
                 For Each Valor As String() In {New String() {"ServidorEmail", "127.0.0.1"}, New String() {"Puerto", CStr(Buzon.Puerto)}, New String() {"SSL", "0"}, New String() {"AsuntoEmail", "Documento"}}
