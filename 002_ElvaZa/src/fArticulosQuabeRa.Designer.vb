@@ -261,8 +261,8 @@ Partial Class fArticulosQuabeRa
         '
         'PiezasBindingSource
         '
-        Me.PiezasBindingSource.DataMember = "Piezas"
         Me.PiezasBindingSource.DataSource = Me.bsArticulos
+        Me.PiezasBindingSource.DataMember = "Piezas"
         '
         'GridView1
         '
@@ -379,8 +379,8 @@ Partial Class fArticulosQuabeRa
         '
         'MotosBindingSource
         '
-        Me.MotosBindingSource.DataMember = "Motos"
         Me.MotosBindingSource.DataSource = Me.bsArticulos
+        Me.MotosBindingSource.DataMember = "Motos"
         '
         'GridView2
         '
@@ -468,8 +468,8 @@ Partial Class fArticulosQuabeRa
         '
         'ArticulosBindingSource
         '
-        Me.ArticulosBindingSource.DataMember = "Articulos"
         Me.ArticulosBindingSource.DataSource = Me.bsArticulos
+        Me.ArticulosBindingSource.DataMember = "Articulos"
         Me.ArticulosBindingSource.Sort = ""
         '
         'gvArticulos

@@ -132,6 +132,8 @@ Public Class fArticulosQuabeRa
     End Sub
 
     Private Sub bwLeer_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bwLeer.DoWork
+        ' The work writes to the form's controls: it runs on the form's thread (Mono's controls fail when touched from another).
+        If InvokeRequired Then Invoke(Sub() bwLeer_DoWork(sender, e)) : Exit Sub
 
         Dim miHoja As Microsoft.Office.Interop.Excel.Worksheet
         Dim miLibro As Microsoft.Office.Interop.Excel._Workbook = Nothing
@@ -251,8 +253,10 @@ Public Class fArticulosQuabeRa
     Private Sub bwLeer_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bwLeer.RunWorkerCompleted
         Try
 
+            ' The read runs on the form's thread through Invoke, which can wrap its error (Mono's
+            ' does): the message shown is the read's own.
             If e.Error IsNot Nothing Then
-                MsgBox(e.Error.Message, MsgBoxStyle.OkOnly, Me.Text)
+                MsgBox(e.Error.GetBaseException().Message, MsgBoxStyle.OkOnly, Me.Text)
                 Exit Sub
             End If
 
@@ -344,8 +348,10 @@ Public Class fArticulosQuabeRa
             Vista.Sort = "Descripcion ASC"
             Vista.RowFilter = "TempSeleccionado=1"
 
-            ' The bar is set with the 0-based index i, so the last article reaches Count - 1.
-            pbLineas.Properties.Maximum = Vista.Count - 1
+            ' The bar is set with the 0-based index i, so the last article reaches Count - 1. The
+            ' controls are written on the form's thread; the work stays on this one, so that
+            ' btnCancelar can stop it.
+            Invoke(Sub() pbLineas.Properties.Maximum = Vista.Count - 1)
 
             Dim dsTaxones As New EnlaceDatos.TaxonesDS
             dsTaxones.Cargar()
@@ -362,8 +368,10 @@ Public Class fArticulosQuabeRa
 
                 With CType(Vista(i).Row, dsArticulosQuabeRa.ArticulosRow)
 
-                    lblLineas.Text = "Actualizando Artículo " & i + 1 & " de " & Vista.Count
-                    pbLineas.EditValue = i
+                    Invoke(Sub()
+                               lblLineas.Text = "Actualizando Artículo " & i + 1 & " de " & Vista.Count
+                               pbLineas.EditValue = i
+                           End Sub)
 
                     'Creamos la ficha del Artículo
                     Dim IDArticulo As Integer = dsArticulos.Nuevo(.Codigo, .Descripcion, _IDSubFamilia, .Descripcion)
@@ -429,6 +437,8 @@ Public Class fArticulosQuabeRa
     End Sub
 
     Private Sub bwCrearArticulos_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bwCrearArticulos.DoWork
+        ' The work writes to the form's controls: it runs on the form's thread (Mono's controls fail when touched from another).
+        If InvokeRequired Then Invoke(Sub() bwCrearArticulos_DoWork(sender, e)) : Exit Sub
         Try
 
             pbHojas.EditValue = pbHojas.Properties.Maximum

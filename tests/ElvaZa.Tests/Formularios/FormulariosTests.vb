@@ -300,6 +300,40 @@ Namespace FormulariosTests
         End Sub
 
         <Fact>
+        Public Sub ArticulosQuabeRa_LeeConstruyeYCreaLosArticulos()
+            ' The subfamily the form takes by default (code 1 of family 1); a workbook of 60 pieces and a sheet of 300 motos
+            If CInt(Sql("SELECT COUNT(*) FROM SubFamilias S JOIN Familias F ON F.IDFamilia = S.FamiliaID WHERE S.Codigo = '1' AND F.Codigo = '1'")) = 0 Then
+                Sql("INSERT INTO SubFamilias (Descripcion, FamiliaID, Codigo) VALUES ('Recambios', @p0, '1')", Sql("INSERT INTO Familias (Descripcion, Codigo) VALUES ('Motos', '1'); SELECT SCOPE_IDENTITY()"))
+            End If
+            Dim Libro As String = Path.Combine(Path.GetTempPath(), "motos-" & Guid.NewGuid().ToString("N") & ".xls")
+            File.WriteAllLines(Libro, Enumerable.Range(1, 60).Select(Function(i) vbTab & "07" & vbTab & "Frenos" & vbTab & "P" & i & vbTab & "Pastilla " & i & vbTab & "A" & vbTab & "B" & vbTab & "C" & vbTab & "D").
+                               Concat({ChrW(12) & "Honda", "Marca" & vbTab & "Modelo" & vbTab & "Año" & vbTab & "Codigo"}).Concat(Enumerable.Range(1, 300).Select(Function(i) "Honda" & vbTab & "CB" & i & vbTab & "2001" & vbTab & "QHN" & i & "-")))
+
+            Using Ventanas As New Dialogos
+                ' As fImportacionQuabeRa.btnImportarArticulos_Click; the user ticks one moto, then every article built for it, and processes them
+                Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+                Dim Articulos As New fArticulosQuabeRa
+                Articulos.Show()
+                Elemento(Of Control)(Articulos, "btnFichero").Text = Libro
+                Ventanas.Al(Of fSeleccionMoto)(Sub(f)
+                                                   For Each Moto As DataRowView In CType(Elemento(Of GridControl)(f, "dgMotos").DataSource, BindingSource)
+                                                       Moto.Row("TempSeleccionado") = CStr(Moto("Codigo")) = "QHN1-"
+                                                   Next
+                                                   Pulsa(f, "btnAceptar")
+                                               End Sub)
+                Pulsa(Articulos, "btnLeer")
+                Ventanas.Espera(Function() Elemento(Of Control)(Articulos, "XtraTabControl1").Visible)
+                Elemento(Of DevExpress.XtraTab.XtraTabControl)(Articulos, "XtraTabControl1").SelectedTabPage = Elemento(Of DevExpress.XtraTab.XtraTabPage)(Articulos, "xtpArticulos")
+                Assert.Equal(60, Elemento(Of DataGridView)(Articulos, "dgArticulos").Rows.Count)
+                Pulsa(Articulos, "btnTodo")
+                Pulsa(Articulos, "btnProcesar")
+                Ventanas.Espera(Function() Articulos.IsDisposed)
+                Assert.Equal({"Carga Finalizada", "Todos los artículos seleccionados se añadirán a la Base de Datos. ¿Desea continuar?", "Proceso finalizado correctamente"}, Ventanas.Mensajes)
+            End Using
+            Assert.Equal(60, CInt(Sql("SELECT COUNT(*) FROM Articulos WHERE Codigo LIKE 'QHN1-%'")))
+        End Sub
+
+        <Fact>
         Public Sub EnvioEmail_ElPDFDelInformeLlegaAlServidorSMTP()
             Using Buzon As New BuzonSMTP, Ventanas As New Dialogos
                 For Each Valor As String() In {New String() {"ServidorEmail", "127.0.0.1"}, New String() {"Puerto", CStr(Buzon.Puerto)}, New String() {"SSL", "0"}, New String() {"AsuntoEmail", "Documento"}}
