@@ -3,8 +3,8 @@ Option Explicit On
 Option Infer Off
 
 ''' <summary>
-''' Form that fills an empty database with demonstration data. All the work runs on miBW, so the
-''' form remains responsive while the sections are created.
+''' Form that fills an empty database with demonstration data. The work is started through miBW
+''' and runs on the form's thread, as it writes to the form's controls.
 ''' </summary>
 Public Class fCreacionBDDemo
 
@@ -41,6 +41,8 @@ Public Class fCreacionBDDemo
     ''' match.
     ''' </summary>
     Private Sub miBW_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles miBW.DoWork
+        ' The work writes to the form's controls: it runs on the form's thread (Mono's controls fail when touched from another).
+        If InvokeRequired Then Invoke(Sub() miBW_DoWork(sender, e)) : Exit Sub
         Try
 
             ' This view is used only to look up the two subfamily IDs. Setting a new RowFilter
@@ -603,8 +605,10 @@ Public Class fCreacionBDDemo
         Try
             ' On error, the message is shown and the form stays open. The progress bar and label
             ' keep the state they had when the run stopped.
+            ' The work runs through Invoke, which can wrap its error (Mono's does): the error shown
+            ' is the work's own.
             If e.Error IsNot Nothing Then
-                MsgBox(e.Error, Me.Text)
+                MsgBox(e.Error.GetBaseException(), Me.Text)
                 Exit Sub
             End If
 
