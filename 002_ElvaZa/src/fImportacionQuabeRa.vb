@@ -337,8 +337,8 @@ Public Class fImportacionQuabeRa
                                     mIDLinea = mDs.NuevaLinea(mIDPedido, CInt(Trim(miNodo.Item("IdArticulo").InnerText)), CDec(Trim(miNodo.Item("Cantidad").InnerText)))
                                     With mDs.Pedidos_Lineas.FindByIDPedidoLinea(mIDLinea)
                                         ' Dots become the decimal separator of the culture CDec
-                                        ' parses with (the worker's: fLogin's, which flows to it, or
-                                        ' the system's). These values overwrite the ones just passed
+                                        ' parses with (the form's thread's, where DoWork runs: fLogin's,
+                                        ' or the system's). These values overwrite the ones just passed
                                         ' to NuevaLinea.
                                         .Cantidad = CDec(Trim(miNodo.Item("Cantidad").InnerText).Replace(".", Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
                                         .Precio = CDec(Trim(miNodo.Item("Importe").InnerText).Replace(".", Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
@@ -413,8 +413,8 @@ Public Class fImportacionQuabeRa
 
     Private Sub fImportacionQuabeRa_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            ' DoWork and the import methods read and write the form's controls from the worker
-            ' thread, and this setting stops WinForms from throwing on those cross-thread calls.
+            ' DoWork and the import methods run on the form's thread (DoWork's first line); this
+            ' setting stops WinForms from throwing on controls written from another thread.
             Control.CheckForIllegalCrossThreadCalls = False
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, Me.Text)
