@@ -29,15 +29,14 @@ Partial Public Class TraspasoSolriRenDS
             Dim IDZonaventas As Integer
             Dim IDFormaTarifa As Integer
             Dim NuevoIDCliente As Integer
-            Dim arrSubFamilias() As DataRow
             Dim dtvSubFamilias As DataView
             Dim arrArticulos() As ArticulosDS.ArticulosRow
             Dim arrCodigoBarras() As DataRow
             Dim dtvClientesTarifas As DataView
             Dim NuevoIDClienteDireccionEnvio As Integer
-            Dim arrFamilias() As DataRow
             Dim arrCli_Dir() As DataRow
             Dim IDFamilia As Integer
+            Dim NuevoIDFamilia, NuevoIDSubFamilia As Integer
             Dim IDSubFamilia As Integer
             Dim IDArticulo As Integer
             Dim intIVA As Integer
@@ -1061,36 +1060,33 @@ Partial Public Class TraspasoSolriRenDS
                     ' combination is not duplicated. The tariffs hold this system's IDs, so the
                     ' check takes the IDs the insert below sets. -1 stands for a level that is not
                     ' set or not found.
-                    If Not oTarifas.ExisteTarifaCliente(NuevoIDCliente, DameNuevoIDFamilia(oFamilias, IDFamilia), DameNuevoIDSubFamilia(oFamilias, IDSubFamilia), DameNuevoIDArticulo(oArticulos, IDArticulo)) Then
+                    NuevoIDFamilia = DameNuevoIDFamilia(oFamilias, IDFamilia)
+                    NuevoIDSubFamilia = DameNuevoIDSubFamilia(oFamilias, IDSubFamilia)
+                    NuevoIDArticulo = DameNuevoIDArticulo(oArticulos, IDArticulo)
+                    If Not oTarifas.ExisteTarifaCliente(NuevoIDCliente, NuevoIDFamilia, NuevoIDSubFamilia, NuevoIDArticulo) Then
 
                         NuevoIDTarifaVenta = oTarifas.NuevoCliente(NuevoIDCliente)
 
                         With oTarifas.Tarifas.FindByIDTarifa(NuevoIDTarifaVenta)
 
-                            If IDFamilia <> -1 Then
+                            If NuevoIDFamilia <> -1 Then
                                 ' A family in a condition is matched on code only. If no new
                                 ' family has that code, the condition row is kept without
                                 ' FamiliaID.
-                                arrFamilias = oFamilias.Familias.Select("Codigo='" & tFamilias.FindByIDFamilia(IDFamilia).CodigoFamilia & "'")
-
-                                If arrFamilias.Length > 0 Then .FamiliaID = CType(arrFamilias(0), FamiliasDS.FamiliasRow).IDFamilia
+                                .FamiliaID = NuevoIDFamilia
                             End If
 
-                            If IDSubFamilia <> -1 Then
+                            If NuevoIDSubFamilia <> -1 Then
 
                                 ' A subfamily is matched on code alone, with no family filter. If
                                 ' codes repeat across families, the first row returned is taken.
-                                arrSubFamilias = oFamilias.SubFamilias.Select("Codigo='" & tSubfamilias.FindByIDSubFamilia(IDSubFamilia).CodSubFamilia & "'")
-
-                                If arrSubFamilias.Length > 0 Then .SubFamiliaID = CType(arrSubFamilias(0), FamiliasDS.SubFamiliasRow).IDSubFamilia
+                                .SubFamiliaID = NuevoIDSubFamilia
                             End If
 
-                            If IDArticulo <> -1 Then
+                            If NuevoIDArticulo <> -1 Then
                                 ' An article is matched on code. When no article matches, the
                                 ' condition row still exists, just without ArticuloID.
-                                arrArticulos = oArticulos.Articulos.Select("Codigo='" & tArticulos.FindByIDArticulo(IDArticulo).CodArticulo & "'")
-
-                                If arrArticulos.Length > 0 Then .ArticuloID = CType(arrArticulos(0), ArticulosDS.ArticulosRow).IDArticulo
+                                .ArticuloID = NuevoIDArticulo
                             End If
 
                             If Not tCliOfertas(i).IsPrecioNetoNull Then .Precio = tCliOfertas(i).PrecioNeto
@@ -1128,29 +1124,25 @@ Partial Public Class TraspasoSolriRenDS
 
                     ' Same rules as for offers, except that conditions carry no minimum quantity.
                     NuevoIDCliente = ClientesDS.DameIDCliente(Trim(tClientes.FindByIDCliente(tCliCondicion(i).ClienteID).RazonSocial))
-                    If Not oTarifas.ExisteTarifaCliente(NuevoIDCliente, DameNuevoIDFamilia(oFamilias, IDFamilia), DameNuevoIDSubFamilia(oFamilias, IDSubFamilia), DameNuevoIDArticulo(oArticulos, IDArticulo)) Then
+                    NuevoIDFamilia = DameNuevoIDFamilia(oFamilias, IDFamilia)
+                    NuevoIDSubFamilia = DameNuevoIDSubFamilia(oFamilias, IDSubFamilia)
+                    NuevoIDArticulo = DameNuevoIDArticulo(oArticulos, IDArticulo)
+                    If Not oTarifas.ExisteTarifaCliente(NuevoIDCliente, NuevoIDFamilia, NuevoIDSubFamilia, NuevoIDArticulo) Then
 
                         NuevoIDTarifaVenta = oTarifas.NuevoCliente(NuevoIDCliente)
 
                         With oTarifas.Tarifas.FindByIDTarifa(NuevoIDTarifaVenta)
 
-                            If IDFamilia <> -1 Then
-                                arrFamilias = oFamilias.Familias.Select("Codigo='" & tFamilias.FindByIDFamilia(IDFamilia).CodigoFamilia & "'")
-
-                                If arrFamilias.Length > 0 Then .FamiliaID = CType(arrFamilias(0), FamiliasDS.FamiliasRow).IDFamilia
+                            If NuevoIDFamilia <> -1 Then
+                                .FamiliaID = NuevoIDFamilia
                             End If
 
-                            If IDSubFamilia <> -1 Then
-
-                                arrSubFamilias = oFamilias.SubFamilias.Select("Codigo='" & tSubfamilias.FindByIDSubFamilia(IDSubFamilia).CodSubFamilia & "'")
-
-                                If arrSubFamilias.Length > 0 Then .SubFamiliaID = CType(arrSubFamilias(0), FamiliasDS.SubFamiliasRow).IDSubFamilia
+                            If NuevoIDSubFamilia <> -1 Then
+                                .SubFamiliaID = NuevoIDSubFamilia
                             End If
 
-                            If IDArticulo <> -1 Then
-                                arrArticulos = oArticulos.Articulos.Select("Codigo='" & tArticulos.FindByIDArticulo(IDArticulo).CodArticulo & "'")
-
-                                If arrArticulos.Length > 0 Then .ArticuloID = CType(arrArticulos(0), ArticulosDS.ArticulosRow).IDArticulo
+                            If NuevoIDArticulo <> -1 Then
+                                .ArticuloID = NuevoIDArticulo
                             End If
 
                             If Not tCliCondicion(i).IsPrecioNetoNull Then .Precio = tCliCondicion(i).PrecioNeto
@@ -1203,29 +1195,25 @@ Partial Public Class TraspasoSolriRenDS
                     ' how the suppliers step stored it. As for customers, the check takes the IDs
                     ' the insert below sets.
                     NuevoIDProveedor = ProveedoresDS.DameIDProveedor(Trim(tProveedores.FindByIDProveedor(tProOfertas(i).ProveedorID).RazonSocial))
-                    If Not oTarifas.ExisteTarifaProveedor(NuevoIDProveedor, DameNuevoIDFamilia(oFamilias, IDFamilia), DameNuevoIDSubFamilia(oFamilias, IDSubFamilia), DameNuevoIDArticulo(oArticulos, IDArticulo)) Then
+                    NuevoIDFamilia = DameNuevoIDFamilia(oFamilias, IDFamilia)
+                    NuevoIDSubFamilia = DameNuevoIDSubFamilia(oFamilias, IDSubFamilia)
+                    NuevoIDArticulo = DameNuevoIDArticulo(oArticulos, IDArticulo)
+                    If Not oTarifas.ExisteTarifaProveedor(NuevoIDProveedor, NuevoIDFamilia, NuevoIDSubFamilia, NuevoIDArticulo) Then
 
                         NuevoIDTarifaVenta = oTarifas.NuevoProveedor(NuevoIDProveedor)
 
                         With oTarifas.Tarifas.FindByIDTarifa(NuevoIDTarifaVenta)
 
-                            If IDFamilia <> -1 Then
-                                arrFamilias = oFamilias.Familias.Select("Codigo='" & tFamilias.FindByIDFamilia(IDFamilia).CodigoFamilia & "'")
-
-                                If arrFamilias.Length > 0 Then .FamiliaID = CType(arrFamilias(0), FamiliasDS.FamiliasRow).IDFamilia
+                            If NuevoIDFamilia <> -1 Then
+                                .FamiliaID = NuevoIDFamilia
                             End If
 
-                            If IDSubFamilia <> -1 Then
-
-                                arrSubFamilias = oFamilias.SubFamilias.Select("Codigo='" & tSubfamilias.FindByIDSubFamilia(IDSubFamilia).CodSubFamilia & "'")
-
-                                If arrSubFamilias.Length > 0 Then .SubFamiliaID = CType(arrSubFamilias(0), FamiliasDS.SubFamiliasRow).IDSubFamilia
+                            If NuevoIDSubFamilia <> -1 Then
+                                .SubFamiliaID = NuevoIDSubFamilia
                             End If
 
-                            If IDArticulo <> -1 Then
-                                arrArticulos = oArticulos.Articulos.Select("Codigo='" & tArticulos.FindByIDArticulo(IDArticulo).CodArticulo & "'")
-
-                                If arrArticulos.Length > 0 Then .ArticuloID = CType(arrArticulos(0), ArticulosDS.ArticulosRow).IDArticulo
+                            If NuevoIDArticulo <> -1 Then
+                                .ArticuloID = NuevoIDArticulo
                             End If
 
                             If Not tProOfertas(i).IsPrecioNetoNull Then .Precio = tProOfertas(i).PrecioNeto
@@ -1256,29 +1244,25 @@ Partial Public Class TraspasoSolriRenDS
                     ' A condition is not duplicated when a supplier tariff with the same family,
                     ' subfamily and article combination exists.
                     NuevoIDProveedor = ProveedoresDS.DameIDProveedor(Trim(tProveedores.FindByIDProveedor(tProCondicion(i).ProveedorID).RazonSocial))
-                    If Not oTarifas.ExisteTarifaProveedor(NuevoIDProveedor, DameNuevoIDFamilia(oFamilias, IDFamilia), DameNuevoIDSubFamilia(oFamilias, IDSubFamilia), DameNuevoIDArticulo(oArticulos, IDArticulo)) Then
+                    NuevoIDFamilia = DameNuevoIDFamilia(oFamilias, IDFamilia)
+                    NuevoIDSubFamilia = DameNuevoIDSubFamilia(oFamilias, IDSubFamilia)
+                    NuevoIDArticulo = DameNuevoIDArticulo(oArticulos, IDArticulo)
+                    If Not oTarifas.ExisteTarifaProveedor(NuevoIDProveedor, NuevoIDFamilia, NuevoIDSubFamilia, NuevoIDArticulo) Then
 
                         NuevoIDTarifaVenta = oTarifas.NuevoProveedor(NuevoIDProveedor)
 
                         With oTarifas.Tarifas.FindByIDTarifa(NuevoIDTarifaVenta)
 
-                            If IDFamilia <> -1 Then
-                                arrFamilias = oFamilias.Familias.Select("Codigo='" & tFamilias.FindByIDFamilia(IDFamilia).CodigoFamilia & "'")
-
-                                If arrFamilias.Length > 0 Then .FamiliaID = CType(arrFamilias(0), FamiliasDS.FamiliasRow).IDFamilia
+                            If NuevoIDFamilia <> -1 Then
+                                .FamiliaID = NuevoIDFamilia
                             End If
 
-                            If IDSubFamilia <> -1 Then
-
-                                arrSubFamilias = oFamilias.SubFamilias.Select("Codigo='" & tSubfamilias.FindByIDSubFamilia(IDSubFamilia).CodSubFamilia & "'")
-
-                                If arrSubFamilias.Length > 0 Then .SubFamiliaID = CType(arrSubFamilias(0), FamiliasDS.SubFamiliasRow).IDSubFamilia
+                            If NuevoIDSubFamilia <> -1 Then
+                                .SubFamiliaID = NuevoIDSubFamilia
                             End If
 
-                            If IDArticulo <> -1 Then
-                                arrArticulos = oArticulos.Articulos.Select("Codigo='" & tArticulos.FindByIDArticulo(IDArticulo).CodArticulo & "'")
-
-                                If arrArticulos.Length > 0 Then .ArticuloID = CType(arrArticulos(0), ArticulosDS.ArticulosRow).IDArticulo
+                            If NuevoIDArticulo <> -1 Then
+                                .ArticuloID = NuevoIDArticulo
                             End If
 
                             If Not tProCondicion(i).IsPrecioNetoNull Then .Precio = tProCondicion(i).PrecioNeto
@@ -1384,8 +1368,8 @@ Partial Public Class TraspasoSolriRenDS
     End Sub
 
     ''' <summary>
-    ''' This system's ID of a source family, matched on code as the conditions steps set it; -1
-    ''' when IDFamilia is -1 or no family has that code.
+    ''' This system's ID of a source family, matched on code, for the offers' and conditions'
+    ''' duplicate check and insert; -1 when IDFamilia is -1 or no family has that code.
     ''' </summary>
     Private Function DameNuevoIDFamilia(ByVal oFamilias As FamiliasDS, ByVal IDFamilia As Integer) As Integer
         Try
@@ -1399,8 +1383,8 @@ Partial Public Class TraspasoSolriRenDS
     End Function
 
     ''' <summary>
-    ''' This system's ID of a source subfamily, matched on code alone as the conditions steps set
-    ''' it; -1 when IDSubFamilia is -1 or no subfamily has that code.
+    ''' This system's ID of a source subfamily, matched on code alone, for the offers' and
+    ''' conditions' duplicate check and insert; -1 when IDSubFamilia is -1 or no subfamily has that code.
     ''' </summary>
     Private Function DameNuevoIDSubFamilia(ByVal oFamilias As FamiliasDS, ByVal IDSubFamilia As Integer) As Integer
         Try
@@ -1414,8 +1398,8 @@ Partial Public Class TraspasoSolriRenDS
     End Function
 
     ''' <summary>
-    ''' This system's ID of a source article, matched on code as the conditions steps set it; -1
-    ''' when IDArticulo is -1 or no article has that code.
+    ''' This system's ID of a source article, matched on code, for the offers' and conditions'
+    ''' duplicate check and insert; -1 when IDArticulo is -1 or no article has that code.
     ''' </summary>
     Private Function DameNuevoIDArticulo(ByVal oArticulos As ArticulosDS, ByVal IDArticulo As Integer) As Integer
         Try
