@@ -21,25 +21,34 @@ Namespace EnlaceDatosTests
         ''' marks the remittance sent and saves again. Returns the remittance's DataSet, whose EfectosDS holds the effect.
         ''' </summary>
         Private Function RemesaEnviada(Importe As Decimal, ByRef IDEfecto As Integer, Optional Cuenta As String = "57200001") As RemesasDS
-            Dim Bancos As New BancosDS
-            With Bancos.Bancos.FindByIDBanco(Bancos.Nuevo())
-                .Nombre = "Banco " & Importe
-                .CuentaContable = Cuenta
-            End With
-            Bancos.Guardar()
             Dim Efectos As New EfectosDS
             Efectos.Nuevo(EnumTipoEfecto.Cliente, FormasPagoDS.EnumFormasPagoEfectos.Giros, ClientesDS.IDTipoSujeto, Datos.IDCliente, Date.Today, Importe, Comun.SituacionEfectoCarteraID)
             Efectos.Guardar()
 
-            Dim Remesas As New RemesasDS
-            Remesas.EfectosDS = New EfectosDS
-            Dim IDRemesa As Integer = Remesas.Nuevo()
-            Remesas.Remesas.FindByIDRemesa(IDRemesa).BancoID = CInt(Comun.ConsultaDevuelveValor("SELECT MAX(IDBanco) FROM Bancos", Comun.TipoValor.ID))
+            Dim Remesas As RemesasDS = NuevaRemesa("Banco " & Importe, Cuenta)
+            Dim IDRemesa As Integer = Remesas.Remesas(0).IDRemesa
             IDEfecto = CInt(Remesas.EfectosDS.Efectos.Select("Importe=" & Importe)(0)("IDEfecto"))
             Remesas.RemesarEfecto(IDEfecto, IDRemesa)
             Remesas.Guardar()
             Remesas.MarcarEnviada(Remesas.Remesas(0).IDRemesa)
             Remesas.Guardar()
+            Return Remesas
+        End Function
+
+        ''' <summary>
+        ''' A new remittance, not saved, of a new bank NombreBanco (of account Cuenta), in a RemesasDS whose EfectosDS holds
+        ''' the effects saved so far and not remitted.
+        ''' </summary>
+        Private Shared Function NuevaRemesa(NombreBanco As String, Optional Cuenta As String = Nothing) As RemesasDS
+            Dim Bancos As New BancosDS
+            With Bancos.Bancos.FindByIDBanco(Bancos.Nuevo())
+                .Nombre = NombreBanco
+                If Cuenta IsNot Nothing Then .CuentaContable = Cuenta
+            End With
+            Bancos.Guardar()
+            Dim Remesas As New RemesasDS
+            Remesas.EfectosDS = New EfectosDS
+            Remesas.Remesas.FindByIDRemesa(Remesas.Nuevo()).BancoID = CInt(Comun.ConsultaDevuelveValor("SELECT MAX(IDBanco) FROM Bancos", Comun.TipoValor.ID))
             Return Remesas
         End Function
 
@@ -100,18 +109,13 @@ Namespace EnlaceDatosTests
         <Fact>
         Public Sub Formulario_BajarVariosEfectos_SacaDeLaRemesaLosSeleccionados()
             ' A remittance of three effects due on three days, opened in fRemesas.
-            Dim Bancos As New BancosDS
-            Bancos.Bancos.FindByIDBanco(Bancos.Nuevo()).Nombre = "Banco de la remesa abierta"
-            Bancos.Guardar()
             Dim Efectos As New EfectosDS
             For Dia As Integer = 1 To 3
                 Efectos.Nuevo(EnumTipoEfecto.Cliente, FormasPagoDS.EnumFormasPagoEfectos.Giros, ClientesDS.IDTipoSujeto, Datos.IDCliente, Date.Today.AddDays(Dia), 80D + Dia, Comun.SituacionEfectoCarteraID)
             Next
             Efectos.Guardar()
-            Dim Remesas As New RemesasDS
-            Remesas.EfectosDS = New EfectosDS
-            Dim IDRemesa As Integer = Remesas.Nuevo()
-            Remesas.Remesas.FindByIDRemesa(IDRemesa).BancoID = CInt(Comun.ConsultaDevuelveValor("SELECT MAX(IDBanco) FROM Bancos", Comun.TipoValor.ID))
+            Dim Remesas As RemesasDS = NuevaRemesa("Banco de la remesa abierta")
+            Dim IDRemesa As Integer = Remesas.Remesas(0).IDRemesa
             For Each Efecto As EfectosDS.EfectosRow In Remesas.EfectosDS.Efectos.Select("Importe IN (81, 82, 83)")
                 Remesas.RemesarEfecto(Efecto.IDEfecto, IDRemesa)
             Next
@@ -137,16 +141,9 @@ Namespace EnlaceDatosTests
             ' A payment remittance of a supplier's effect, listed as AbrirInformeRemesa lists it.
             Dim IDProveedor As Integer = OrdenesCompraTests.NuevoProveedor("Proveedor del listado")
             Sql("UPDATE Proveedores SET Telefono1 = @p0 WHERE IDProveedor = @p1", "976100200", IDProveedor)
-            Dim Bancos As New BancosDS
-            Bancos.Bancos.FindByIDBanco(Bancos.Nuevo()).Nombre = "Banco de pagos"
-            Bancos.Guardar()
-            Dim Remesas As New RemesasDS
-            Remesas.EfectosDS = New EfectosDS
-            Dim IDRemesa As Integer = Remesas.Nuevo()
-            With Remesas.Remesas.FindByIDRemesa(IDRemesa)
-                .BancoID = CInt(Comun.ConsultaDevuelveValor("SELECT MAX(IDBanco) FROM Bancos", Comun.TipoValor.ID))
-                .TipoEfectoID = EnumTipoEfecto.Proveedor
-            End With
+            Dim Remesas As RemesasDS = NuevaRemesa("Banco de pagos")
+            Dim IDRemesa As Integer = Remesas.Remesas(0).IDRemesa
+            Remesas.Remesas(0).TipoEfectoID = EnumTipoEfecto.Proveedor
             Remesas.RemesarEfecto(Remesas.EfectosDS.Nuevo(EnumTipoEfecto.Proveedor, FormasPagoDS.EnumFormasPagoEfectos.Giros, ProveedoresDS.IDTipoSujeto, IDProveedor, Date.Today, 64D, Comun.SituacionEfectoCarteraID), IDRemesa)
             Remesas.Guardar()
 
